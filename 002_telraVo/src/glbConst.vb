@@ -1,0 +1,3 @@
+Module glbConst
+   Public Const APPL_TITLE As String = "hi MidaVio"
+End Module

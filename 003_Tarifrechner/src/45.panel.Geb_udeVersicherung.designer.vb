@@ -1,0 +1,53 @@
+Partial Class panelGebäudeVersicherung
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp03BS As Tarifrechner.genGroupBox
+    Friend WithEvents GenLabel3 As Tarifrechner.genLabel
+    Friend WithEvents lblAnfrage_ST As Tarifrechner.genLabel
+    Friend WithEvents lblCalcGrundbeitragssatz As Tarifrechner.genLabel
+    Friend WithEvents lblAnfrage_LW As Tarifrechner.genLabel
+    Friend WithEvents lblAnfrage_F As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_GBS_ST As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_GBS_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc_F As Tarifrechner.genCheckEdit
+    Friend WithEvents unitCalc_GBS_LW As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_GBS_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents bsCalc_GBS_F As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_GBS_F As Tarifrechner.genLabel
+    Friend WithEvents chkCalc_ST As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc_LW As Tarifrechner.genCheckEdit
+    Friend WithEvents grp02VSe As Tarifrechner.genGroupBox
+    Friend WithEvents infoCalc_GG_VSU3 As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalc_GG_VSU1 As System.Windows.Forms.PictureBox
+    Friend WithEvents sufCalc_GG_VSU As Tarifrechner.genLabelEUR
+    Friend WithEvents sufCalc_GG_VSU3 As Tarifrechner.genLabelEUR
+    Friend WithEvents sufCalc_GG_VSU1 As Tarifrechner.genLabelEUR
+    Friend WithEvents curCalc_GG_VSU3 As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_GG_VSU1 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU1 As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_GG_VSU3 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_GG_VSU As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_GS As Tarifrechner.genNumericEdit
+    Friend WithEvents perCalc_Abw_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_GS As Tarifrechner.genLabel
+    Friend WithEvents lblAbweichungGesamt As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_Abw_ST As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_LW As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_Abw_F As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_F As Tarifrechner.genNumericEdit
+    Friend WithEvents lblAbweichenderGrundbeitrag As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_ABS_ST As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_ABS_LW As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_ABS_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_F As Tarifrechner.genNumericEdit
+    Friend WithEvents grp06Selbstbehalt As Tarifrechner.genGroupBox
+    Friend WithEvents info06Selbstbehalt As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCalcSBRabatt As Tarifrechner.genLabel
+    Friend WithEvents cmbCalcSB_ST As Tarifrechner.genComboBox
+    Friend WithEvents cmbCalcSB_LW As Tarifrechner.genComboBox
+    Friend WithEvents unitCalcSB_ST As Tarifrechner.genLabel
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmAntragGruppenunfall
+  Inherits DevExpress.XtraEditors.XtraForm
+
+  Friend WithEvents objInteressent As Tarifrechner.ucInteressent
+  Friend WithEvents pg03Versicherungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents pg04Vorversicherung As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents objVorversicherungenVorschaeden As Tarifrechner.ucVorversicherungenVorschaeden
+  Friend WithEvents pg05Vertrieb As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents objAnlagenauswahl As Tarifrechner.ucGUVDokumente
+  Friend WithEvents grpDruck As Tarifrechner.genGroupBox
+  Friend WithEvents optDruckprozess As DevExpress.XtraEditors.RadioGroup
+  Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+  Friend WithEvents objVertrieb As Tarifrechner.ucVertrieb
+  Friend WithEvents objTabKalkulationBetriebe As DevExpress.XtraTab.XtraTabControl
+  Friend WithEvents page01Risiken As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents page02Leistungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents cmd02Auf As Tarifrechner.genCommandPrioA
+  Friend WithEvents cmd02Zu As Tarifrechner.genCommandPrioA
+  Friend WithEvents objGUVBetrieb As Tarifrechner.panelGUVBetriebe
+  Friend WithEvents objAllgemeineFragen As Tarifrechner.panelGUVAllgemeineFragen
+  Friend WithEvents pg01KalkulationSportverein As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents objTabKalkulationSportvereine As DevExpress.XtraTab.XtraTabControl
+  Friend WithEvents page11Risiken As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents page12Leistungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents cmd12Auf As Tarifrechner.genCommandPrioA
+  Friend WithEvents cmd12Zu As Tarifrechner.genCommandPrioA
+  Friend WithEvents GenGroupBox1 As Tarifrechner.genGroupBox
+  Friend WithEvents txtHinweisVereine As Tarifrechner.genLabel
+  Friend WithEvents GenGroupBox2 As Tarifrechner.genGroupBox
+  Friend WithEvents GenLabel10 As Tarifrechner.genLabel
+  Friend WithEvents curGUVBruttoSportvereine As Tarifrechner.genNumericEdit
+  Friend WithEvents GenLabelEUR1 As Tarifrechner.genLabelEUR
+  Friend WithEvents objGUVSportvereine As Tarifrechner.panelGUVSportvereine
+  Friend WithEvents page13Leistungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents txtHinweisVereine2 As Tarifrechner.genLabel
+  Friend WithEvents pg01KalkulationVerein As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents cmd13Auf As Tarifrechner.genCommandPrioA
+  Friend WithEvents cmd13Zu As Tarifrechner.genCommandPrioA
+  Friend WithEvents objTabKalkulationVereine As DevExpress.XtraTab.XtraTabControl
+  Friend WithEvents page21Risiken As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents page22Leistungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents cmd22Auf As Tarifrechner.genCommandPrioA
+  Friend WithEvents cmd22Zu As Tarifrechner.genCommandPrioA
+  Friend WithEvents page23Leistungsumfang As DevExpress.XtraTab.XtraTabPage
+  Friend WithEvents cmd23Auf As Tarifrechner.genCommandPrioA
+  Friend WithEvents cmd23Zu As Tarifrechner.genCommandPrioA
+  Friend WithEvents GenGroupBox3 As Tarifrechner.genGroupBox
+  Friend WithEvents GenLabel1 As Tarifrechner.genLabel
+  Friend WithEvents GenLabel2 As Tarifrechner.genLabel
+  Friend WithEvents GenGroupBox4 As Tarifrechner.genGroupBox
+  Friend WithEvents GenLabel3 As Tarifrechner.genLabel
+End Class

@@ -1,0 +1,487 @@
+Partial Class frmAntragInhalt
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart21()
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_ZS0_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_ST.Properties.AutoHeight = False
+		Me.bsRechenweg_ZS0_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_ZS0_ST.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_ST.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_ZS0_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_ZS0_ST.Properties.ReadOnly = True
+		Me.bsRechenweg_ZS0_ST.Round1000 = False
+		Me.bsRechenweg_ZS0_ST.ShowErrorMsg = True
+		Me.bsRechenweg_ZS0_ST.ShowZeroValue = False
+		Me.bsRechenweg_ZS0_ST.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_ZS0_ST.TabIndex = 393
+		Me.bsRechenweg_ZS0_ST.TabStop = False
+		Me.bsRechenweg_ZS0_ST.Visible = False
+		'
+		'LabelControl30
+		'
+		Me.LabelControl30.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl30.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl30.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl30.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl30.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl30.Location = New System.Drawing.Point(683, 122)
+		Me.LabelControl30.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl30.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl30.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl30.Name = "LabelControl30"
+		Me.LabelControl30.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl30.TabIndex = 394
+		Me.LabelControl30.Text = "‰"
+		Me.LabelControl30.Visible = False
+		'
+		'bsRechenweg_ZS0_LW
+		'
+		Me.bsRechenweg_ZS0_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_ZS0_LW.EditValue = ""
+		Me.bsRechenweg_ZS0_LW.Fehlermeldung = Nothing
+		Me.bsRechenweg_ZS0_LW.HideValueByDisabling = False
+		Me.bsRechenweg_ZS0_LW.IsError = False
+		Me.bsRechenweg_ZS0_LW.IsPflichtfeld = False
+		Me.bsRechenweg_ZS0_LW.IsReadOnly = True
+		Me.bsRechenweg_ZS0_LW.KillValueByDisabling = True
+		Me.bsRechenweg_ZS0_LW.Location = New System.Drawing.Point(514, 116)
+		Me.bsRechenweg_ZS0_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+		Me.bsRechenweg_ZS0_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+		Me.bsRechenweg_ZS0_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_ZS0_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+		Me.bsRechenweg_ZS0_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+		Me.bsRechenweg_ZS0_LW.Name = "bsRechenweg_ZS0_LW"
+		Me.bsRechenweg_ZS0_LW.NullByDisabled = True
+		Me.bsRechenweg_ZS0_LW.NumericFormat = "n5"
+		Me.bsRechenweg_ZS0_LW.Precision = 5
+		Me.bsRechenweg_ZS0_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.Options.UseFont = True
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_ZS0_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_LW.Properties.AutoHeight = False
+		Me.bsRechenweg_ZS0_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_ZS0_LW.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_LW.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_ZS0_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_ZS0_LW.Properties.ReadOnly = True
+		Me.bsRechenweg_ZS0_LW.Round1000 = False
+		Me.bsRechenweg_ZS0_LW.ShowErrorMsg = True
+		Me.bsRechenweg_ZS0_LW.ShowZeroValue = False
+		Me.bsRechenweg_ZS0_LW.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_ZS0_LW.TabIndex = 391
+		Me.bsRechenweg_ZS0_LW.TabStop = False
+		Me.bsRechenweg_ZS0_LW.Visible = False
+		'
+		'LabelControl31
+		'
+		Me.LabelControl31.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl31.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl31.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl31.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl31.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl31.Location = New System.Drawing.Point(577, 121)
+		Me.LabelControl31.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl31.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl31.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl31.Name = "LabelControl31"
+		Me.LabelControl31.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl31.TabIndex = 392
+		Me.LabelControl31.Text = "‰"
+		Me.LabelControl31.Visible = False
+		'
+		'LabelControl32
+		'
+		Me.LabelControl32.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl32.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl32.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl32.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl32.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl32.Location = New System.Drawing.Point(471, 122)
+		Me.LabelControl32.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl32.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl32.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl32.Name = "LabelControl32"
+		Me.LabelControl32.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl32.TabIndex = 390
+		Me.LabelControl32.Text = "‰"
+		Me.LabelControl32.Visible = False
+		'
+		'bsRechenweg_ZS0_ED
+		'
+		Me.bsRechenweg_ZS0_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_ZS0_ED.EditValue = ""
+		Me.bsRechenweg_ZS0_ED.Fehlermeldung = Nothing
+		Me.bsRechenweg_ZS0_ED.HideValueByDisabling = False
+		Me.bsRechenweg_ZS0_ED.IsError = False
+		Me.bsRechenweg_ZS0_ED.IsPflichtfeld = False
+		Me.bsRechenweg_ZS0_ED.IsReadOnly = True
+		Me.bsRechenweg_ZS0_ED.KillValueByDisabling = True
+		Me.bsRechenweg_ZS0_ED.Location = New System.Drawing.Point(408, 116)
+		Me.bsRechenweg_ZS0_ED.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+		Me.bsRechenweg_ZS0_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+		Me.bsRechenweg_ZS0_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_ZS0_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+		Me.bsRechenweg_ZS0_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+		Me.bsRechenweg_ZS0_ED.Name = "bsRechenweg_ZS0_ED"
+		Me.bsRechenweg_ZS0_ED.NullByDisabled = True
+		Me.bsRechenweg_ZS0_ED.NumericFormat = "n5"
+		Me.bsRechenweg_ZS0_ED.Precision = 5
+		Me.bsRechenweg_ZS0_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_ZS0_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_ZS0_ED.Properties.AutoHeight = False
+		Me.bsRechenweg_ZS0_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_ZS0_ED.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_ED.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_ZS0_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_ZS0_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_ZS0_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_ZS0_ED.Properties.ReadOnly = True
+		Me.bsRechenweg_ZS0_ED.Round1000 = False
+		Me.bsRechenweg_ZS0_ED.ShowErrorMsg = True
+		Me.bsRechenweg_ZS0_ED.ShowZeroValue = False
+		Me.bsRechenweg_ZS0_ED.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_ZS0_ED.TabIndex = 389
+		Me.bsRechenweg_ZS0_ED.TabStop = False
+		Me.bsRechenweg_ZS0_ED.Visible = False
+		'
+		'bsRechenweg_314_ST
+		'
+		Me.bsRechenweg_314_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_ST.EditValue = ""
+		Me.bsRechenweg_314_ST.Fehlermeldung = Nothing
+		Me.bsRechenweg_314_ST.HideValueByDisabling = False
+		Me.bsRechenweg_314_ST.IsError = False
+		Me.bsRechenweg_314_ST.IsPflichtfeld = False
+		Me.bsRechenweg_314_ST.IsReadOnly = True
+		Me.bsRechenweg_314_ST.KillValueByDisabling = True
+		Me.bsRechenweg_314_ST.Location = New System.Drawing.Point(620, 84)
+		Me.bsRechenweg_314_ST.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+		Me.bsRechenweg_314_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+		Me.bsRechenweg_314_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+		Me.bsRechenweg_314_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+		Me.bsRechenweg_314_ST.Name = "bsRechenweg_314_ST"
+		Me.bsRechenweg_314_ST.NullByDisabled = True
+		Me.bsRechenweg_314_ST.NumericFormat = "n5"
+		Me.bsRechenweg_314_ST.Precision = 5
+		Me.bsRechenweg_314_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+		Me.bsRechenweg_314_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+		Me.bsRechenweg_314_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ST.Properties.Appearance.Options.UseBackColor = True
+		Me.bsRechenweg_314_ST.Properties.Appearance.Options.UseFont = True
+		Me.bsRechenweg_314_ST.Properties.Appearance.Options.UseForeColor = True
+		Me.bsRechenweg_314_ST.Properties.Appearance.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ST.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_ST.Properties.AutoHeight = False
+		Me.bsRechenweg_314_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_314_ST.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_314_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_ST.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_314_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_314_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_314_ST.Properties.ReadOnly = True
+		Me.bsRechenweg_314_ST.Round1000 = False
+		Me.bsRechenweg_314_ST.ShowErrorMsg = True
+		Me.bsRechenweg_314_ST.ShowZeroValue = False
+		Me.bsRechenweg_314_ST.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_314_ST.TabIndex = 385
+		Me.bsRechenweg_314_ST.TabStop = False
+		Me.bsRechenweg_314_ST.Visible = False
+		'
+		'LabelControl34
+		'
+		Me.LabelControl34.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl34.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl34.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl34.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl34.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl34.Location = New System.Drawing.Point(683, 90)
+		Me.LabelControl34.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl34.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl34.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl34.Name = "LabelControl34"
+		Me.LabelControl34.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl34.TabIndex = 386
+		Me.LabelControl34.Text = "‰"
+		Me.LabelControl34.Visible = False
+		'
+		'bsRechenweg_314_LW
+		'
+		Me.bsRechenweg_314_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_LW.EditValue = ""
+		Me.bsRechenweg_314_LW.Fehlermeldung = Nothing
+		Me.bsRechenweg_314_LW.HideValueByDisabling = False
+		Me.bsRechenweg_314_LW.IsError = False
+		Me.bsRechenweg_314_LW.IsPflichtfeld = False
+		Me.bsRechenweg_314_LW.IsReadOnly = True
+		Me.bsRechenweg_314_LW.KillValueByDisabling = True
+		Me.bsRechenweg_314_LW.Location = New System.Drawing.Point(514, 84)
+		Me.bsRechenweg_314_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+		Me.bsRechenweg_314_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+		Me.bsRechenweg_314_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+		Me.bsRechenweg_314_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+		Me.bsRechenweg_314_LW.Name = "bsRechenweg_314_LW"
+		Me.bsRechenweg_314_LW.NullByDisabled = True
+		Me.bsRechenweg_314_LW.NumericFormat = "n5"
+		Me.bsRechenweg_314_LW.Precision = 5
+		Me.bsRechenweg_314_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+		Me.bsRechenweg_314_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+		Me.bsRechenweg_314_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_LW.Properties.Appearance.Options.UseBackColor = True
+		Me.bsRechenweg_314_LW.Properties.Appearance.Options.UseFont = True
+		Me.bsRechenweg_314_LW.Properties.Appearance.Options.UseForeColor = True
+		Me.bsRechenweg_314_LW.Properties.Appearance.Options.UseTextOptions = True
+		Me.bsRechenweg_314_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_LW.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_LW.Properties.AutoHeight = False
+		Me.bsRechenweg_314_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_314_LW.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_314_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_LW.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_314_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_314_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_314_LW.Properties.ReadOnly = True
+		Me.bsRechenweg_314_LW.Round1000 = False
+		Me.bsRechenweg_314_LW.ShowErrorMsg = True
+		Me.bsRechenweg_314_LW.ShowZeroValue = False
+		Me.bsRechenweg_314_LW.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_314_LW.TabIndex = 383
+		Me.bsRechenweg_314_LW.TabStop = False
+		Me.bsRechenweg_314_LW.Visible = False
+		'
+		'LabelControl35
+		'
+		Me.LabelControl35.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl35.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl35.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl35.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl35.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl35.Location = New System.Drawing.Point(577, 89)
+		Me.LabelControl35.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl35.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl35.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl35.Name = "LabelControl35"
+		Me.LabelControl35.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl35.TabIndex = 384
+		Me.LabelControl35.Text = "‰"
+		Me.LabelControl35.Visible = False
+		'
+		'LabelControl36
+		'
+		Me.LabelControl36.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.LabelControl36.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.LabelControl36.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+		Me.LabelControl36.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+		Me.LabelControl36.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+		Me.LabelControl36.Location = New System.Drawing.Point(471, 90)
+		Me.LabelControl36.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.LabelControl36.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.LabelControl36.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+		Me.LabelControl36.Name = "LabelControl36"
+		Me.LabelControl36.Size = New System.Drawing.Size(20, 16)
+		Me.LabelControl36.TabIndex = 382
+		Me.LabelControl36.Text = "‰"
+		Me.LabelControl36.Visible = False
+		'
+		'bsRechenweg_314_ED
+		'
+		Me.bsRechenweg_314_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_ED.EditValue = ""
+		Me.bsRechenweg_314_ED.Fehlermeldung = Nothing
+		Me.bsRechenweg_314_ED.HideValueByDisabling = False
+		Me.bsRechenweg_314_ED.IsError = False
+		Me.bsRechenweg_314_ED.IsPflichtfeld = False
+		Me.bsRechenweg_314_ED.IsReadOnly = True
+		Me.bsRechenweg_314_ED.KillValueByDisabling = True
+		Me.bsRechenweg_314_ED.Location = New System.Drawing.Point(408, 84)
+		Me.bsRechenweg_314_ED.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+		Me.bsRechenweg_314_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+		Me.bsRechenweg_314_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+		Me.bsRechenweg_314_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+		Me.bsRechenweg_314_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+		Me.bsRechenweg_314_ED.Name = "bsRechenweg_314_ED"
+		Me.bsRechenweg_314_ED.NullByDisabled = True
+		Me.bsRechenweg_314_ED.NumericFormat = "n5"
+		Me.bsRechenweg_314_ED.Precision = 5
+		Me.bsRechenweg_314_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+		Me.bsRechenweg_314_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+		Me.bsRechenweg_314_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ED.Properties.Appearance.Options.UseBackColor = True
+		Me.bsRechenweg_314_ED.Properties.Appearance.Options.UseFont = True
+		Me.bsRechenweg_314_ED.Properties.Appearance.Options.UseForeColor = True
+		Me.bsRechenweg_314_ED.Properties.Appearance.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.Options.UseFont = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ED.Properties.AppearanceFocused.Options.UseFont = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+		Me.bsRechenweg_314_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+		Me.bsRechenweg_314_ED.Properties.AutoHeight = False
+		Me.bsRechenweg_314_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+		Me.bsRechenweg_314_ED.Properties.DisplayFormat.FormatString = "c2"
+		Me.bsRechenweg_314_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_ED.Properties.EditFormat.FormatString = "c2"
+		Me.bsRechenweg_314_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+		Me.bsRechenweg_314_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+		Me.bsRechenweg_314_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+		Me.bsRechenweg_314_ED.Properties.ReadOnly = True
+		Me.bsRechenweg_314_ED.Round1000 = False
+		Me.bsRechenweg_314_ED.ShowErrorMsg = True
+		Me.bsRechenweg_314_ED.ShowZeroValue = False
+		Me.bsRechenweg_314_ED.Size = New System.Drawing.Size(60, 25)
+		Me.bsRechenweg_314_ED.TabIndex = 381
+		Me.bsRechenweg_314_ED.TabStop = False
+		Me.bsRechenweg_314_ED.Visible = False
+		'
+		'lblRechenweg_1c
+		'
+		Me.lblRechenweg_1c.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+	End Sub
+
+End Class

@@ -1,0 +1,487 @@
+Partial Public Class frmAntragInhalt
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart23()
+        Me.bsRechenweg_BS_F.Properties.ReadOnly = True
+        Me.bsRechenweg_BS_F.Round1000 = False
+        Me.bsRechenweg_BS_F.ShowErrorMsg = True
+        Me.bsRechenweg_BS_F.ShowZeroValue = False
+        Me.bsRechenweg_BS_F.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_BS_F.TabIndex = 367
+        Me.bsRechenweg_BS_F.TabStop = False
+        '
+        'bsRechenweg_35_ST
+        '
+        Me.bsRechenweg_35_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_ST.EditValue = ""
+        Me.bsRechenweg_35_ST.Fehlermeldung = Nothing
+        Me.bsRechenweg_35_ST.HideValueByDisabling = False
+        Me.bsRechenweg_35_ST.IsError = False
+        Me.bsRechenweg_35_ST.IsPflichtfeld = False
+        Me.bsRechenweg_35_ST.IsReadOnly = True
+        Me.bsRechenweg_35_ST.KillValueByDisabling = True
+        Me.bsRechenweg_35_ST.Location = New System.Drawing.Point(620, 276)
+        Me.bsRechenweg_35_ST.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_35_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_35_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_35_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_35_ST.Name = "bsRechenweg_35_ST"
+        Me.bsRechenweg_35_ST.NullByDisabled = True
+        Me.bsRechenweg_35_ST.NumericFormat = "n5"
+        Me.bsRechenweg_35_ST.Precision = 5
+        Me.bsRechenweg_35_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_35_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_35_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_35_ST.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_35_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_35_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_ST.Properties.AutoHeight = False
+        Me.bsRechenweg_35_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_35_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_35_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_ST.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_35_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_35_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_35_ST.Properties.ReadOnly = True
+        Me.bsRechenweg_35_ST.Round1000 = False
+        Me.bsRechenweg_35_ST.ShowErrorMsg = True
+        Me.bsRechenweg_35_ST.ShowZeroValue = False
+        Me.bsRechenweg_35_ST.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_35_ST.TabIndex = 365
+        Me.bsRechenweg_35_ST.TabStop = False
+        '
+        'unitRechenweg_BS_F
+        '
+        Me.unitRechenweg_BS_F.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_BS_F.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_BS_F.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_BS_F.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_BS_F.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_BS_F.Location = New System.Drawing.Point(365, 314)
+        Me.unitRechenweg_BS_F.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_BS_F.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_BS_F.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_BS_F.Name = "unitRechenweg_BS_F"
+        Me.unitRechenweg_BS_F.Size = New System.Drawing.Size(19, 17)
+        Me.unitRechenweg_BS_F.TabIndex = 368
+        Me.unitRechenweg_BS_F.Text = "‰"
+        '
+        'unitRechenweg_35_ST
+        '
+        Me.unitRechenweg_35_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_35_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_35_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_35_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_35_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_35_ST.Location = New System.Drawing.Point(683, 282)
+        Me.unitRechenweg_35_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_35_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_35_ST.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_35_ST.Name = "unitRechenweg_35_ST"
+        Me.unitRechenweg_35_ST.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_35_ST.TabIndex = 366
+        Me.unitRechenweg_35_ST.Text = "‰"
+        '
+        'bsRechenweg_35_LW
+        '
+        Me.bsRechenweg_35_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_LW.EditValue = ""
+        Me.bsRechenweg_35_LW.Fehlermeldung = Nothing
+        Me.bsRechenweg_35_LW.HideValueByDisabling = False
+        Me.bsRechenweg_35_LW.IsError = False
+        Me.bsRechenweg_35_LW.IsPflichtfeld = False
+        Me.bsRechenweg_35_LW.IsReadOnly = True
+        Me.bsRechenweg_35_LW.KillValueByDisabling = True
+        Me.bsRechenweg_35_LW.Location = New System.Drawing.Point(514, 276)
+        Me.bsRechenweg_35_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_35_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_35_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_35_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_35_LW.Name = "bsRechenweg_35_LW"
+        Me.bsRechenweg_35_LW.NullByDisabled = True
+        Me.bsRechenweg_35_LW.NumericFormat = "n5"
+        Me.bsRechenweg_35_LW.Precision = 5
+        Me.bsRechenweg_35_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_35_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_35_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_35_LW.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_35_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_35_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_35_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_LW.Properties.AutoHeight = False
+        Me.bsRechenweg_35_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_35_LW.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_35_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_LW.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_35_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_35_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_35_LW.Properties.ReadOnly = True
+        Me.bsRechenweg_35_LW.Round1000 = False
+        Me.bsRechenweg_35_LW.ShowErrorMsg = True
+        Me.bsRechenweg_35_LW.ShowZeroValue = False
+        Me.bsRechenweg_35_LW.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_35_LW.TabIndex = 363
+        Me.bsRechenweg_35_LW.TabStop = False
+        Me.bsRechenweg_35_LW.Visible = False
+        '
+        'unitRechenweg_35_LW
+        '
+        Me.unitRechenweg_35_LW.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_35_LW.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_35_LW.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_35_LW.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_35_LW.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_35_LW.Location = New System.Drawing.Point(577, 282)
+        Me.unitRechenweg_35_LW.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_35_LW.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_35_LW.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_35_LW.Name = "unitRechenweg_35_LW"
+        Me.unitRechenweg_35_LW.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_35_LW.TabIndex = 364
+        Me.unitRechenweg_35_LW.Text = "‰"
+        Me.unitRechenweg_35_LW.Visible = False
+        '
+        'bsRechenweg_35_ED
+        '
+        Me.bsRechenweg_35_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_ED.EditValue = ""
+        Me.bsRechenweg_35_ED.Fehlermeldung = Nothing
+        Me.bsRechenweg_35_ED.HideValueByDisabling = False
+        Me.bsRechenweg_35_ED.IsError = False
+        Me.bsRechenweg_35_ED.IsPflichtfeld = False
+        Me.bsRechenweg_35_ED.IsReadOnly = True
+        Me.bsRechenweg_35_ED.KillValueByDisabling = True
+        Me.bsRechenweg_35_ED.Location = New System.Drawing.Point(408, 276)
+        Me.bsRechenweg_35_ED.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_35_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_35_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_35_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_35_ED.Name = "bsRechenweg_35_ED"
+        Me.bsRechenweg_35_ED.NullByDisabled = True
+        Me.bsRechenweg_35_ED.NumericFormat = "n5"
+        Me.bsRechenweg_35_ED.Precision = 5
+        Me.bsRechenweg_35_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_35_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_35_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ED.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_35_ED.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_35_ED.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_35_ED.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ED.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_ED.Properties.AutoHeight = False
+        Me.bsRechenweg_35_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_35_ED.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_35_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_ED.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_35_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_35_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_35_ED.Properties.ReadOnly = True
+        Me.bsRechenweg_35_ED.Round1000 = False
+        Me.bsRechenweg_35_ED.ShowErrorMsg = True
+        Me.bsRechenweg_35_ED.ShowZeroValue = False
+        Me.bsRechenweg_35_ED.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_35_ED.TabIndex = 361
+        Me.bsRechenweg_35_ED.TabStop = False
+        Me.bsRechenweg_35_ED.Visible = False
+        '
+        'unitRechenweg_35_ED
+        '
+        Me.unitRechenweg_35_ED.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_35_ED.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_35_ED.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_35_ED.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_35_ED.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_35_ED.Location = New System.Drawing.Point(471, 282)
+        Me.unitRechenweg_35_ED.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_35_ED.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_35_ED.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_35_ED.Name = "unitRechenweg_35_ED"
+        Me.unitRechenweg_35_ED.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_35_ED.TabIndex = 362
+        Me.unitRechenweg_35_ED.Text = "‰"
+        Me.unitRechenweg_35_ED.Visible = False
+        '
+        'bsRechenweg_35_F
+        '
+        Me.bsRechenweg_35_F.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_F.EditValue = ""
+        Me.bsRechenweg_35_F.Fehlermeldung = Nothing
+        Me.bsRechenweg_35_F.HideValueByDisabling = False
+        Me.bsRechenweg_35_F.IsError = False
+        Me.bsRechenweg_35_F.IsPflichtfeld = False
+        Me.bsRechenweg_35_F.IsReadOnly = True
+        Me.bsRechenweg_35_F.KillValueByDisabling = True
+        Me.bsRechenweg_35_F.Location = New System.Drawing.Point(302, 276)
+        Me.bsRechenweg_35_F.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_35_F.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_35_F.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_35_F.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_35_F.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_35_F.Name = "bsRechenweg_35_F"
+        Me.bsRechenweg_35_F.NullByDisabled = True
+        Me.bsRechenweg_35_F.NumericFormat = "n5"
+        Me.bsRechenweg_35_F.Precision = 5
+        Me.bsRechenweg_35_F.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_35_F.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_35_F.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_F.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_F.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_35_F.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_35_F.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_35_F.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_35_F.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_35_F.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_F.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_F.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_F.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_35_F.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_35_F.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_35_F.Properties.AutoHeight = False
+        Me.bsRechenweg_35_F.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_35_F.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_35_F.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_F.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_35_F.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_F.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_35_F.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_35_F.Properties.ReadOnly = True
+        Me.bsRechenweg_35_F.Round1000 = False
+        Me.bsRechenweg_35_F.ShowErrorMsg = True
+        Me.bsRechenweg_35_F.ShowZeroValue = False
+        Me.bsRechenweg_35_F.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_35_F.TabIndex = 359
+        Me.bsRechenweg_35_F.TabStop = False
+        '
+        'bsRechenweg_ZS2_ST
+        '
+        Me.bsRechenweg_ZS2_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ST.EditValue = ""
+        Me.bsRechenweg_ZS2_ST.Fehlermeldung = Nothing
+        Me.bsRechenweg_ZS2_ST.HideValueByDisabling = False
+        Me.bsRechenweg_ZS2_ST.IsError = False
+        Me.bsRechenweg_ZS2_ST.IsPflichtfeld = False
+        Me.bsRechenweg_ZS2_ST.IsReadOnly = True
+        Me.bsRechenweg_ZS2_ST.KillValueByDisabling = True
+        Me.bsRechenweg_ZS2_ST.Location = New System.Drawing.Point(620, 244)
+        Me.bsRechenweg_ZS2_ST.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_ZS2_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_ZS2_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_ZS2_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_ZS2_ST.Name = "bsRechenweg_ZS2_ST"
+        Me.bsRechenweg_ZS2_ST.NullByDisabled = True
+        Me.bsRechenweg_ZS2_ST.NumericFormat = "n5"
+        Me.bsRechenweg_ZS2_ST.Precision = 5
+        Me.bsRechenweg_ZS2_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ST.Properties.AutoHeight = False
+        Me.bsRechenweg_ZS2_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_ZS2_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ST.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_ZS2_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_ZS2_ST.Properties.ReadOnly = True
+        Me.bsRechenweg_ZS2_ST.Round1000 = False
+        Me.bsRechenweg_ZS2_ST.ShowErrorMsg = True
+        Me.bsRechenweg_ZS2_ST.ShowZeroValue = False
+        Me.bsRechenweg_ZS2_ST.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_ZS2_ST.TabIndex = 357
+        Me.bsRechenweg_ZS2_ST.TabStop = False
+        '
+        'unitRechenweg_35_F
+        '
+        Me.unitRechenweg_35_F.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_35_F.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_35_F.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_35_F.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_35_F.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_35_F.Location = New System.Drawing.Point(365, 282)
+        Me.unitRechenweg_35_F.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_35_F.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_35_F.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_35_F.Name = "unitRechenweg_35_F"
+        Me.unitRechenweg_35_F.Size = New System.Drawing.Size(19, 17)
+        Me.unitRechenweg_35_F.TabIndex = 360
+        Me.unitRechenweg_35_F.Text = "‰"
+        '
+        'unitRechenweg_ZS2_ST
+        '
+        Me.unitRechenweg_ZS2_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_ZS2_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_ZS2_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_ZS2_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_ZS2_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitRechenweg_ZS2_ST.Location = New System.Drawing.Point(683, 250)
+        Me.unitRechenweg_ZS2_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_ZS2_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_ZS2_ST.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_ZS2_ST.Name = "unitRechenweg_ZS2_ST"
+        Me.unitRechenweg_ZS2_ST.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_ZS2_ST.TabIndex = 358
+        Me.unitRechenweg_ZS2_ST.Text = "‰"
+        '
+        'bsRechenweg_ZS2_LW
+        '
+        Me.bsRechenweg_ZS2_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_LW.EditValue = ""
+        Me.bsRechenweg_ZS2_LW.Fehlermeldung = Nothing
+        Me.bsRechenweg_ZS2_LW.HideValueByDisabling = False
+        Me.bsRechenweg_ZS2_LW.IsError = False
+        Me.bsRechenweg_ZS2_LW.IsPflichtfeld = False
+        Me.bsRechenweg_ZS2_LW.IsReadOnly = True
+        Me.bsRechenweg_ZS2_LW.KillValueByDisabling = True
+        Me.bsRechenweg_ZS2_LW.Location = New System.Drawing.Point(514, 244)
+        Me.bsRechenweg_ZS2_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_ZS2_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_ZS2_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_ZS2_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_ZS2_LW.Name = "bsRechenweg_ZS2_LW"
+        Me.bsRechenweg_ZS2_LW.NullByDisabled = True
+        Me.bsRechenweg_ZS2_LW.NumericFormat = "n5"
+        Me.bsRechenweg_ZS2_LW.Precision = 5
+        Me.bsRechenweg_ZS2_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+    End Sub
+
+End Class

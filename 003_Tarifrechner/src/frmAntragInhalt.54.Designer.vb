@@ -1,0 +1,49 @@
+Partial Class frmAntragInhalt
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents curRechenweg_38_F As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg_ZS5_F As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg_342_F As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg_341_F As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg_B_F As Tarifrechner.genNumericEdit
+    Friend WithEvents grpRechenwegBU As Tarifrechner.genGroupBox
+    Friend WithEvents grpRechenweg3 As Tarifrechner.genGroupBox
+    Friend WithEvents curRechenweg3_NB_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_BU As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_ST_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_LW_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_Min As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_ST_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_LW_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_BB As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl8 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl9 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl15 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl27 As Tarifrechner.genLabel
+    Friend WithEvents lblRechenweg3_Brutto As Tarifrechner.genLabel
+    Friend WithEvents lblRechenweg3_VersSt As Tarifrechner.genLabel
+    Friend WithEvents lblRechenweg3_Inhalt As genLabel
+    Friend WithEvents curRechenweg3_BB_ST As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_ST As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ST As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_LW As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_LW As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_LW As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_F As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_F As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F As genNumericEdit
+    Friend WithEvents LabelControl29 As genLabel
+    Friend WithEvents curRechenweg3_VS_GL As genNumericEdit
+    Friend WithEvents LabelControl28 As genLabel
+    Friend WithEvents curRechenweg3_NB_GL_Min As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_GL As genNumericEdit
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmAntragInhalt
+    Inherits DevExpress.XtraEditors.XtraForm
+
+	Friend WithEvents curRechenweg_38_LW_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS7a_ED_BU As genNumericEdit
+	Friend WithEvents curRechenweg_38_ED_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS7a_F_BU As genNumericEdit
+	Friend WithEvents curRechenweg_38_F_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS7a_Elem_BU As genNumericEdit
+	Friend WithEvents lblRechenweg_Elem_BU As genLabel
+	Friend WithEvents curRechenweg_NB_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_DN_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS9_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_SN_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS8_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_EGN_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_ZS7_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_BN_Elem_BU As genNumericEdit
+	Friend WithEvents unitRechenweg_BS_Elem_BU As genLabel
+	Friend WithEvents bsRechenweg_BS_Elem_BU As genNumericEdit
+	Friend WithEvents curRechenweg_B_Elem_BU As genNumericEdit
+	Friend WithEvents objInteressent As Tarifrechner.ucInteressent
+	Friend WithEvents objAllgemeineFragen As Tarifrechner.panelVersicherungsumfangBetrieb
+	Friend WithEvents cmbHauptwagnis As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents infoTarifGewerbe1 As System.Windows.Forms.PictureBox
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents objErrorProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents infoTarifSpezial1 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmbRKZ As genTextEdit
+    Friend WithEvents objVorversicherungenVorschaeden As Tarifrechner.ucVorversicherungenVorschaeden
+    Friend WithEvents objVertrieb As Tarifrechner.ucVertrieb
+	Friend WithEvents cmdPDDel1 As DevExpress.XtraEditors.SimpleButton
+	Friend WithEvents cmdPDAdd1 As DevExpress.XtraEditors.SimpleButton
+	Friend WithEvents cmdPDReset1 As DevExpress.XtraEditors.SimpleButton
+	Friend WithEvents cmdPrintRechenweg As DevExpress.XtraEditors.SimpleButton
+	Friend WithEvents GenLabelEUR162 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR163 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR164 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR165 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR166 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR157 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR158 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR159 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR160 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR161 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR152 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR153 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR154 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR155 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR156 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR147 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR148 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR149 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR150 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR151 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR142 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR143 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR144 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR145 As Tarifrechner.genLabelEUR
+	Friend WithEvents GenLabelEUR146 As Tarifrechner.genLabelEUR
+
+End Class

@@ -1,0 +1,485 @@
+Partial Class frmAntragLWFeuer
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart20()
+        Me.bsRechenweg_35_F.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_35_F.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_F.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_35_F.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_35_F.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_35_F.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_35_F.Properties.ReadOnly = True
+        Me.bsRechenweg_35_F.Round1000 = False
+        Me.bsRechenweg_35_F.ShowErrorMsg = True
+        Me.bsRechenweg_35_F.ShowZeroValue = False
+        Me.bsRechenweg_35_F.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_35_F.TabIndex = 359
+        Me.bsRechenweg_35_F.TabStop = False
+        Me.bsRechenweg_35_F.Visible = False
+        '
+        'bsRechenweg_ZS2_ST
+        '
+        Me.bsRechenweg_ZS2_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ST.EditValue = ""
+        Me.bsRechenweg_ZS2_ST.Fehlermeldung = Nothing
+        Me.bsRechenweg_ZS2_ST.HideValueByDisabling = False
+        Me.bsRechenweg_ZS2_ST.IsError = False
+        Me.bsRechenweg_ZS2_ST.IsPflichtfeld = False
+        Me.bsRechenweg_ZS2_ST.IsReadOnly = True
+        Me.bsRechenweg_ZS2_ST.KillValueByDisabling = True
+        Me.bsRechenweg_ZS2_ST.Location = New System.Drawing.Point(620, 244)
+        Me.bsRechenweg_ZS2_ST.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_ZS2_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_ZS2_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_ZS2_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_ZS2_ST.Name = "bsRechenweg_ZS2_ST"
+        Me.bsRechenweg_ZS2_ST.NullByDisabled = True
+        Me.bsRechenweg_ZS2_ST.NumericFormat = "n5"
+        Me.bsRechenweg_ZS2_ST.Precision = 5
+        Me.bsRechenweg_ZS2_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ST.Properties.AutoHeight = False
+        Me.bsRechenweg_ZS2_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_ZS2_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ST.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_ZS2_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_ZS2_ST.Properties.ReadOnly = True
+        Me.bsRechenweg_ZS2_ST.Round1000 = False
+        Me.bsRechenweg_ZS2_ST.ShowErrorMsg = True
+        Me.bsRechenweg_ZS2_ST.ShowZeroValue = False
+        Me.bsRechenweg_ZS2_ST.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_ZS2_ST.TabIndex = 357
+        Me.bsRechenweg_ZS2_ST.TabStop = False
+        '
+        'unitRechenweg_35_F
+        '
+        Me.unitRechenweg_35_F.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_35_F.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_35_F.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_35_F.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_35_F.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_35_F.Location = New System.Drawing.Point(365, 282)
+        Me.unitRechenweg_35_F.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_35_F.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_35_F.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_35_F.Name = "unitRechenweg_35_F"
+        Me.unitRechenweg_35_F.Size = New System.Drawing.Size(19, 17)
+        Me.unitRechenweg_35_F.TabIndex = 360
+        Me.unitRechenweg_35_F.Text = "‰"
+        Me.unitRechenweg_35_F.Visible = False
+        '
+        'unitRechenweg_ZS2_ST
+        '
+        Me.unitRechenweg_ZS2_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_ZS2_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_ZS2_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_ZS2_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_ZS2_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_ZS2_ST.Location = New System.Drawing.Point(683, 250)
+        Me.unitRechenweg_ZS2_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_ZS2_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_ZS2_ST.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_ZS2_ST.Name = "unitRechenweg_ZS2_ST"
+        Me.unitRechenweg_ZS2_ST.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_ZS2_ST.TabIndex = 358
+        Me.unitRechenweg_ZS2_ST.Text = "‰"
+        '
+        'bsRechenweg_ZS2_LW
+        '
+        Me.bsRechenweg_ZS2_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_LW.EditValue = ""
+        Me.bsRechenweg_ZS2_LW.Fehlermeldung = Nothing
+        Me.bsRechenweg_ZS2_LW.HideValueByDisabling = False
+        Me.bsRechenweg_ZS2_LW.IsError = False
+        Me.bsRechenweg_ZS2_LW.IsPflichtfeld = False
+        Me.bsRechenweg_ZS2_LW.IsReadOnly = True
+        Me.bsRechenweg_ZS2_LW.KillValueByDisabling = True
+        Me.bsRechenweg_ZS2_LW.Location = New System.Drawing.Point(514, 244)
+        Me.bsRechenweg_ZS2_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_ZS2_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_ZS2_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_ZS2_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_ZS2_LW.Name = "bsRechenweg_ZS2_LW"
+        Me.bsRechenweg_ZS2_LW.NullByDisabled = True
+        Me.bsRechenweg_ZS2_LW.NumericFormat = "n5"
+        Me.bsRechenweg_ZS2_LW.Precision = 5
+        Me.bsRechenweg_ZS2_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_LW.Properties.AutoHeight = False
+        Me.bsRechenweg_ZS2_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_ZS2_LW.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_LW.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_ZS2_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_ZS2_LW.Properties.ReadOnly = True
+        Me.bsRechenweg_ZS2_LW.Round1000 = False
+        Me.bsRechenweg_ZS2_LW.ShowErrorMsg = True
+        Me.bsRechenweg_ZS2_LW.ShowZeroValue = False
+        Me.bsRechenweg_ZS2_LW.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_ZS2_LW.TabIndex = 355
+        Me.bsRechenweg_ZS2_LW.TabStop = False
+        '
+        'unitRechenweg_ZS2_LW
+        '
+        Me.unitRechenweg_ZS2_LW.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_ZS2_LW.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_ZS2_LW.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_ZS2_LW.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_ZS2_LW.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_ZS2_LW.Location = New System.Drawing.Point(577, 250)
+        Me.unitRechenweg_ZS2_LW.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_ZS2_LW.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_ZS2_LW.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_ZS2_LW.Name = "unitRechenweg_ZS2_LW"
+        Me.unitRechenweg_ZS2_LW.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_ZS2_LW.TabIndex = 356
+        Me.unitRechenweg_ZS2_LW.Text = "‰"
+        '
+        'bsRechenweg_ZS2_ED
+        '
+        Me.bsRechenweg_ZS2_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ED.EditValue = ""
+        Me.bsRechenweg_ZS2_ED.Fehlermeldung = Nothing
+        Me.bsRechenweg_ZS2_ED.HideValueByDisabling = False
+        Me.bsRechenweg_ZS2_ED.IsError = False
+        Me.bsRechenweg_ZS2_ED.IsPflichtfeld = False
+        Me.bsRechenweg_ZS2_ED.IsReadOnly = True
+        Me.bsRechenweg_ZS2_ED.KillValueByDisabling = True
+        Me.bsRechenweg_ZS2_ED.Location = New System.Drawing.Point(408, 244)
+        Me.bsRechenweg_ZS2_ED.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_ZS2_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_ZS2_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_ZS2_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_ZS2_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_ZS2_ED.Name = "bsRechenweg_ZS2_ED"
+        Me.bsRechenweg_ZS2_ED.NullByDisabled = True
+        Me.bsRechenweg_ZS2_ED.NumericFormat = "n5"
+        Me.bsRechenweg_ZS2_ED.Precision = 5
+        Me.bsRechenweg_ZS2_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_ZS2_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_ZS2_ED.Properties.AutoHeight = False
+        Me.bsRechenweg_ZS2_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_ZS2_ED.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ED.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_ZS2_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_ZS2_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_ZS2_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_ZS2_ED.Properties.ReadOnly = True
+        Me.bsRechenweg_ZS2_ED.Round1000 = False
+        Me.bsRechenweg_ZS2_ED.ShowErrorMsg = True
+        Me.bsRechenweg_ZS2_ED.ShowZeroValue = False
+        Me.bsRechenweg_ZS2_ED.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_ZS2_ED.TabIndex = 353
+        Me.bsRechenweg_ZS2_ED.TabStop = False
+        '
+        'unitRechenweg_ZS2_ED
+        '
+        Me.unitRechenweg_ZS2_ED.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_ZS2_ED.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_ZS2_ED.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_ZS2_ED.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_ZS2_ED.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_ZS2_ED.Location = New System.Drawing.Point(471, 250)
+        Me.unitRechenweg_ZS2_ED.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_ZS2_ED.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_ZS2_ED.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_ZS2_ED.Name = "unitRechenweg_ZS2_ED"
+        Me.unitRechenweg_ZS2_ED.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_ZS2_ED.TabIndex = 354
+        Me.unitRechenweg_ZS2_ED.Text = "‰"
+        '
+        'bsRechenweg_323_ST
+        '
+        Me.bsRechenweg_323_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_ST.EditValue = ""
+        Me.bsRechenweg_323_ST.Fehlermeldung = Nothing
+        Me.bsRechenweg_323_ST.HideValueByDisabling = False
+        Me.bsRechenweg_323_ST.IsError = False
+        Me.bsRechenweg_323_ST.IsPflichtfeld = False
+        Me.bsRechenweg_323_ST.IsReadOnly = True
+        Me.bsRechenweg_323_ST.KillValueByDisabling = True
+        Me.bsRechenweg_323_ST.Location = New System.Drawing.Point(620, 212)
+        Me.bsRechenweg_323_ST.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_323_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_323_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_323_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_323_ST.Name = "bsRechenweg_323_ST"
+        Me.bsRechenweg_323_ST.NullByDisabled = True
+        Me.bsRechenweg_323_ST.NumericFormat = "n5"
+        Me.bsRechenweg_323_ST.Precision = 5
+        Me.bsRechenweg_323_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_323_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_323_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_323_ST.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_323_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_323_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_323_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_323_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_323_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_323_ST.Properties.AutoHeight = False
+        Me.bsRechenweg_323_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_323_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_323_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_323_ST.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_323_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_323_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_323_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_323_ST.Properties.ReadOnly = True
+        Me.bsRechenweg_323_ST.Round1000 = False
+        Me.bsRechenweg_323_ST.ShowErrorMsg = True
+        Me.bsRechenweg_323_ST.ShowZeroValue = False
+        Me.bsRechenweg_323_ST.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_323_ST.TabIndex = 349
+        Me.bsRechenweg_323_ST.TabStop = False
+        '
+        'unitRechenweg_323_ST
+        '
+        Me.unitRechenweg_323_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_323_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_323_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_323_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_323_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_323_ST.Location = New System.Drawing.Point(683, 218)
+        Me.unitRechenweg_323_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_323_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_323_ST.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_323_ST.Name = "unitRechenweg_323_ST"
+        Me.unitRechenweg_323_ST.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_323_ST.TabIndex = 350
+        Me.unitRechenweg_323_ST.Text = "‰"
+        '
+        'bsRechenweg_323_LW
+        '
+        Me.bsRechenweg_323_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_LW.EditValue = ""
+        Me.bsRechenweg_323_LW.Fehlermeldung = Nothing
+        Me.bsRechenweg_323_LW.HideValueByDisabling = False
+        Me.bsRechenweg_323_LW.IsError = False
+        Me.bsRechenweg_323_LW.IsPflichtfeld = False
+        Me.bsRechenweg_323_LW.IsReadOnly = True
+        Me.bsRechenweg_323_LW.KillValueByDisabling = True
+        Me.bsRechenweg_323_LW.Location = New System.Drawing.Point(514, 212)
+        Me.bsRechenweg_323_LW.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_323_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_323_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_323_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_323_LW.Name = "bsRechenweg_323_LW"
+        Me.bsRechenweg_323_LW.NullByDisabled = True
+        Me.bsRechenweg_323_LW.NumericFormat = "n5"
+        Me.bsRechenweg_323_LW.Precision = 5
+        Me.bsRechenweg_323_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_323_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_323_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_323_LW.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_323_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_323_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_323_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_323_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_323_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.bsRechenweg_323_LW.Properties.AutoHeight = False
+        Me.bsRechenweg_323_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.bsRechenweg_323_LW.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsRechenweg_323_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_323_LW.Properties.EditFormat.FormatString = "c2"
+        Me.bsRechenweg_323_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsRechenweg_323_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsRechenweg_323_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsRechenweg_323_LW.Properties.ReadOnly = True
+        Me.bsRechenweg_323_LW.Round1000 = False
+        Me.bsRechenweg_323_LW.ShowErrorMsg = True
+        Me.bsRechenweg_323_LW.ShowZeroValue = False
+        Me.bsRechenweg_323_LW.Size = New System.Drawing.Size(60, 25)
+        Me.bsRechenweg_323_LW.TabIndex = 347
+        Me.bsRechenweg_323_LW.TabStop = False
+        '
+        'unitRechenweg_323_LW
+        '
+        Me.unitRechenweg_323_LW.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitRechenweg_323_LW.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitRechenweg_323_LW.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitRechenweg_323_LW.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitRechenweg_323_LW.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.unitRechenweg_323_LW.Location = New System.Drawing.Point(577, 218)
+        Me.unitRechenweg_323_LW.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitRechenweg_323_LW.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitRechenweg_323_LW.Margin = New System.Windows.Forms.Padding(0, 5, 3, 5)
+        Me.unitRechenweg_323_LW.Name = "unitRechenweg_323_LW"
+        Me.unitRechenweg_323_LW.Size = New System.Drawing.Size(20, 16)
+        Me.unitRechenweg_323_LW.TabIndex = 348
+        Me.unitRechenweg_323_LW.Text = "‰"
+        '
+        'bsRechenweg_323_ED
+        '
+        Me.bsRechenweg_323_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_ED.EditValue = ""
+        Me.bsRechenweg_323_ED.Fehlermeldung = Nothing
+        Me.bsRechenweg_323_ED.HideValueByDisabling = False
+        Me.bsRechenweg_323_ED.IsError = False
+        Me.bsRechenweg_323_ED.IsPflichtfeld = False
+        Me.bsRechenweg_323_ED.IsReadOnly = True
+        Me.bsRechenweg_323_ED.KillValueByDisabling = True
+        Me.bsRechenweg_323_ED.Location = New System.Drawing.Point(408, 212)
+        Me.bsRechenweg_323_ED.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.bsRechenweg_323_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsRechenweg_323_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsRechenweg_323_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsRechenweg_323_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsRechenweg_323_ED.Name = "bsRechenweg_323_ED"
+        Me.bsRechenweg_323_ED.NullByDisabled = True
+        Me.bsRechenweg_323_ED.NumericFormat = "n5"
+        Me.bsRechenweg_323_ED.Precision = 5
+        Me.bsRechenweg_323_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.bsRechenweg_323_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.bsRechenweg_323_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsRechenweg_323_ED.Properties.Appearance.Options.UseBackColor = True
+        Me.bsRechenweg_323_ED.Properties.Appearance.Options.UseFont = True
+        Me.bsRechenweg_323_ED.Properties.Appearance.Options.UseForeColor = True
+        Me.bsRechenweg_323_ED.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsRechenweg_323_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.bsRechenweg_323_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.bsRechenweg_323_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsRechenweg_323_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+    End Sub
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmAntragLWFeuer
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GenLabelEUR34 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR39 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR28 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR33 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR22 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR23 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR24 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR25 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR26 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR27 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR16 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR18 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR19 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR20 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR21 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR15 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR14 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR13 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR12 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR11 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR10 As Tarifrechner.genLabelEUR
+    Friend WithEvents curRechenweg3_VS_GS As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_WeTerrorBU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_FE_WeTerrorBU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_NB_FE_WeTerrorBU As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_WeTerror As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_FE_WeTerror As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_NB_FE_WeTerror As Tarifrechner.genLabel
+    Friend WithEvents LabelControl29 As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_VS_GL As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl28 As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_GL_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_BB_GL As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_GL As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_BU As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_ST_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_LW_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F_BU As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents lblRechenweg3_Min As Tarifrechner.genLabel
+    Friend WithEvents curRechenweg3_NB_ST_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_LW_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F_Min As Tarifrechner.genNumericEdit
+    Friend WithEvents curRechenweg3_VS_LW As Tarifrechner.genNumericEdit
+End Class

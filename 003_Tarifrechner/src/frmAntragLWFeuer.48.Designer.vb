@@ -1,0 +1,57 @@
+Partial Class frmAntragLWFeuer
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents curRechenweg3_NB_LW As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_ED As genNumericEdit
+    Friend WithEvents curRechenweg3_BB_F As genNumericEdit
+    Friend WithEvents curRechenweg3_VS_F As genNumericEdit
+    Friend WithEvents curRechenweg3_NB_F As genNumericEdit
+    Friend WithEvents pgCalcBeitragstableau As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objBeitragsberechnung As panelBeitragstableau
+    Friend WithEvents grpCalcJahresbeiträge As genGroupBox
+    Friend WithEvents GenLabelEUR9 As genLabelEUR
+    Friend WithEvents GenLabelEUR3 As genLabelEUR
+    Friend WithEvents GenLabelEUR2 As genLabelEUR
+    Friend WithEvents GenLabelEUR1 As genLabelEUR
+    Friend WithEvents suffixBruttoBeitragBHV As genLabelEUR
+    Friend WithEvents lblJBB_ST As genLabel
+    Friend WithEvents lblJBB_LW As genLabel
+    Friend WithEvents curJBB_ED As genNumericEdit
+    Friend WithEvents curJBB_ST As genNumericEdit
+    Friend WithEvents lblJBB_ED As genLabel
+    Friend WithEvents curJBB_LW As genNumericEdit
+    Friend WithEvents lblJBB_F As genLabel
+    Friend WithEvents curJBB_F As genNumericEdit
+    Friend WithEvents lblJBB_GS As genLabel
+    Friend WithEvents curJBB_GS As genNumericEdit
+    Friend WithEvents grpTarifierungsmerkmale As genGroupBox
+    Friend WithEvents txtBANR As genTextEdit
+    Friend WithEvents lblBANR As genLabel
+    Friend WithEvents cmbHauptwagnis As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents chkCalc_FE As genCheckEdit
+    Friend WithEvents chkCalc_EDLWST As genCheckEdit
+    Friend WithEvents lblCalcRisikoPLZ As genLabel
+    Friend WithEvents cmbRKZ As genTextEdit
+    Friend WithEvents txtRisikozone As genTextEdit
+    Friend WithEvents lblRisikozone As genLabel
+    Friend WithEvents lblSicherheitsklasse As genLabel
+    Friend WithEvents lblBetriebsart As genLabel
+    Friend WithEvents txtSicherheitsklasse As genTextEdit
+    Friend WithEvents lblRKZ As genLabel
+    Friend WithEvents lblRisikogruppe As genLabel
+    Friend WithEvents txtCalcRisikoPLZ As genTextEdit
+    Friend WithEvents txtRisikogruppe As genTextEdit
+    Friend WithEvents pgAntragssteller As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objInteressent As ucInteressent
+    Friend WithEvents pgBetrieb As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objAllgemeineFragen As panelVersicherungsumfangBetrieb
+    Friend WithEvents pgVorversicherung As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objVorversicherungenVorschaeden As ucVorversicherungenVorschaeden
+    Friend WithEvents pgFrageboegen As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objTabControlFragen As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents pgFragenA As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objGewerbeFragebogenFE As panelFragebogenFE
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmGewerbeGebäude
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tabControlHaft As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents pg01Kalkulation As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents grpJahresbruttobeitraege As genGroupBox
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents GenLabelEUR2 As genLabelEUR
+    Friend WithEvents curBruttoGL As genNumericEdit
+    Friend WithEvents GenLabel1 As genLabel
+    Friend WithEvents GenLabelEUR1 As genLabelEUR
+    Friend WithEvents curBruttoMV As genNumericEdit
+    Friend WithEvents suffixBruttoBeitragGesamt As genLabelEUR
+    Friend WithEvents curBruttoSum As genNumericEdit
+    Friend WithEvents curBruttoLW As genNumericEdit
+    Friend WithEvents lblBruttoBeitragGesamt As genLabel
+    Friend WithEvents lblBruttoBeitragPrivateRisiken As genLabel
+    Friend WithEvents suffixBruttoBeitragPrivateRisiken As genLabelEUR
+    Friend WithEvents lblBruttoBeitragUHV As genLabel
+    Friend WithEvents curBruttoST As genNumericEdit
+    Friend WithEvents suffixBruttoBeitragUHV As genLabelEUR
+    Friend WithEvents lblBruttoBeitragBHV As genLabel
+    Friend WithEvents suffixBruttoBeitragBHV As genLabelEUR
+    Friend WithEvents curBruttoFE As genNumericEdit
+    Friend WithEvents objTabKalkulation As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents page01Risiken As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents page03Pauschaldeklaration As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents page04Mietverlust As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents page05Glas As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pg02Interessent As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objInteressent As ucInteressent
+    Friend WithEvents pg03Versicherungsumfang As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pg04Vorversicherung As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objVorversicherungenVorschaeden As ucVorversicherungenVorschaeden
+    Friend WithEvents pg05Vertrieb As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objVertrieb As ucVertrieb
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents objBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents menuSave As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents menuLoad As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents menuPrint As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents menuReset As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents mnuTarif As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents hinweisRisiko As genLabel
+    Friend WithEvents objVersicherungsort1 As ucRisikoOrtMitGebaeude
+    Friend WithEvents page02Gebauede As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents cmdAddRisikoort As genCommandPrioA
+    Friend WithEvents page06Rechenweg As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents cmdGBAuf As genCommandPrioA
+End Class

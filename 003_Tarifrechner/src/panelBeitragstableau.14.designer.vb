@@ -1,0 +1,51 @@
+Partial Class panelBeitragstableau
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents lblBeitragsberechnungNettobeitrag As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungDauernachlass As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungZwischensumme As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungBeitrag As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungVersSteuer As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungGesamtbeitrag As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungDUMMY As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungFeuer As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungSonst As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungGlas As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungTransport As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungElektronik As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungHaftpflicht As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungGesamt As Tarifrechner.genLabel
+    Friend WithEvents lblBeitragsberechnungGebGeschäft As Tarifrechner.genLabel
+    Friend WithEvents curBB_F_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_F_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_F_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_F_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_F_VS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GG_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GG_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GG_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GL_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GL_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GL_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_TR_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_TR_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_TR_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_EL_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_EL_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_EL_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_HP_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_HP_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_HP_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GS_NB As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GS_DN As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GS_ZS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GG_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GL_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_TR_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_EL_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_HP_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GS_ZW As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GG_VS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_GL_VS As Tarifrechner.genNumericEdit
+    Friend WithEvents curBB_TR_VS As Tarifrechner.genNumericEdit
+End Class

@@ -1,0 +1,52 @@
+Partial Class panelGUVSportvereine
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp06Mitarbeiter As genGroupBox
+    Friend WithEvents objDetailBetrieb As ucDetailBetrieb
+    Friend WithEvents cmdAddDetailGruppeBetriebe As genCommandPrioA
+    Friend WithEvents grp05AnspruchMitarbeiter As genGroupBox
+    Friend WithEvents lblGUB03_01 As genLabel
+    Friend WithEvents optGUB03_01 As genOptionBox
+    Friend WithEvents optGUB03_02 As genOptionBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblGUB03_02 As genLabel
+    Friend WithEvents grp04Mitglieder As genGroupBox
+    Friend WithEvents cmdAdDetailAbteilung As genCommandPrioA
+    Friend WithEvents msgHinweis As genLabel
+    Friend WithEvents lblHinweis As genLabel
+    Friend WithEvents msgHinweis2 As genLabel
+    Friend WithEvents lblHinweis2 As genLabel
+    Friend WithEvents objDetailSportverein As ucDetailSportverein
+    Friend WithEvents grp02Angaben As genGroupBox
+    Friend WithEvents GenLabel4 As genLabel
+    Friend WithEvents txtJahrGründung As genTextEdit
+    Friend WithEvents info03Invalidität As System.Windows.Forms.PictureBox
+    Friend WithEvents optDeutschland As genOptionBox
+    Friend WithEvents lblGUBGliedertaxe As genLabel
+    Friend WithEvents optAlleMitglieder As genOptionBox
+    Friend WithEvents GenLabel1 As genLabel
+    Friend WithEvents GenLabel3 As genLabel
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents hinweisPflicht3 As genLabel
+    Friend WithEvents hinweisPflicht2 As genLabel
+    Friend WithEvents hinweisPflicht1 As genLabel
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents grp03AnspruchMitglieder As genGroupBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel5 As genLabel
+    Friend WithEvents GenLabel7 As genLabel
+    Friend WithEvents optGUB03_02Mitglieder As genOptionBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel8 As genLabel
+    Friend WithEvents grpGruppenBetriebe02bUmsatz As genGroupBox
+    Friend WithEvents sufGUBUnfalltod As genLabelEUR
+    Friend WithEvents curUmsatzsumme As genNumericEdit
+    Friend WithEvents GenLabel6 As genLabel
+    Friend WithEvents optMidCorp As genOptionBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel9 As genLabel
+    Friend WithEvents GenLabelEUR1 As genLabelEUR
+    Friend WithEvents GenLabel10 As genLabel
+    Friend WithEvents txtGeschäftsjahr As genTextEdit
+End Class

@@ -1,0 +1,52 @@
+Partial Public Class panelGebäudeAllgemeineFragen
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp08Vereinbarungen As Tarifrechner.genGroupBox
+    Friend WithEvents txtVereinbarung2 As Tarifrechner.genTextEdit
+    Friend WithEvents txtVereinbarung1 As Tarifrechner.genTextEdit
+    Friend WithEvents lblVereinbarung1 As Tarifrechner.genLabel
+    Friend WithEvents lblVereinbarung2 As Tarifrechner.genLabel
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents grp01WeitereAngaben As Tarifrechner.genGroupBox
+    Friend WithEvents txtAbwBetriebsart As Tarifrechner.genTextEdit
+    Friend WithEvents GenLabel1 As Tarifrechner.genLabel
+    Friend WithEvents memoVereinbarungen As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel11 As Tarifrechner.genLabel
+    Friend WithEvents grp00LaufzeitZahlweise As Tarifrechner.genGroupBox
+    Friend WithEvents lblJährlich As Tarifrechner.genLabel
+    Friend WithEvents lblEinmalig As Tarifrechner.genLabel
+    Friend WithEvents GenLabel6 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel7 As Tarifrechner.genLabel
+    Friend WithEvents txtVertrag As Tarifrechner.genTextEdit
+    Friend WithEvents GenLabel8 As Tarifrechner.genLabel
+    Friend WithEvents optVertrag As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel4 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel3 As Tarifrechner.genLabel
+    Friend WithEvents lblZahlweise As Tarifrechner.genLabel
+    Friend WithEvents optZahlweise As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents dtmVertragsende As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents sufVertragsende As Tarifrechner.genLabel
+    Friend WithEvents optVertragsdauer As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents dtmVertragsbeginn As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents sufVertragsbeginn As Tarifrechner.genLabel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblVertragsbeginn As Tarifrechner.genLabel
+    Friend WithEvents lblVertragsdauer As Tarifrechner.genLabel
+    Friend WithEvents grp02AllgAngaben As Tarifrechner.genGroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents opt02_2 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel5 As Tarifrechner.genLabel
+    Friend WithEvents opt02_1 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel2 As Tarifrechner.genLabel
+    Friend WithEvents opt02_4 As Tarifrechner.genOptionBox
+    Friend WithEvents lblBesitzGebaeude As Tarifrechner.genLabel
+    Friend WithEvents opt02_3 As Tarifrechner.genOptionBox
+    Friend WithEvents lblBesitzBetrieb As Tarifrechner.genLabel
+    Friend WithEvents grp03Unterversicherungsverzicht As Tarifrechner.genGroupBox
+    Friend WithEvents opt03_2 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents opt03_1 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel9 As Tarifrechner.genLabel
+    Friend WithEvents info03Unterversicherungsverzicht As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel10 As Tarifrechner.genLabel
+End Class

@@ -1,0 +1,59 @@
+Partial Class panelGebäudeGlas
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grpGlas1 As genGroupBox
+
+    Friend WithEvents chkGlasI As genCheckEdit
+    Friend WithEvents GenLabelEUR10 As genLabelEUR
+    Friend WithEvents GenLabelEUR7 As genLabelEUR
+    Friend WithEvents GenLabelEUR3 As genLabelEUR
+    Friend WithEvents GenLabelEUR2 As genLabelEUR
+    Friend WithEvents GenLabelEUR5 As genLabelEUR
+    Friend WithEvents unitBeitragsatzIII As genLabel
+    Friend WithEvents curBeitragsatzI As genNumericEdit
+    Friend WithEvents curBeitragI As genNumericEdit
+    Friend WithEvents lblBeitragI As genLabel
+    Friend WithEvents lblBeitragsatzI As genLabel
+    Friend WithEvents chkGlasIII As genCheckEdit
+    Friend WithEvents curBeitragIII As genNumericEdit
+    Friend WithEvents bsBeitragsatzIII As genNumericEdit
+    Friend WithEvents chkGlasIV As genCheckEdit
+    Friend WithEvents intFlaecheIV As genNumericEdit
+    Friend WithEvents curBeitragsatzIV As genNumericEdit
+    Friend WithEvents lblFlaecheIV As genLabel
+    Friend WithEvents curBeitragIV As genNumericEdit
+    Friend WithEvents unitFlaecheIV As genLabel
+    Friend WithEvents sufCalc_GG_VSU1 As genLabelEUR
+    Friend WithEvents lblCalc_GG_VSU1 As genLabel
+    Friend WithEvents curCalc_GG_VSU1 As genNumericEdit
+    Friend WithEvents grp02ZusEinschluesse As genGroupBox
+    Friend WithEvents GenLabelEUR23 As genLabelEUR
+    Friend WithEvents GenLabelEUR22 As genLabelEUR
+    Friend WithEvents GenLabelEUR21 As genLabelEUR
+    Friend WithEvents GenLabelEUR20 As genLabelEUR
+    Friend WithEvents GenLabelEUR14 As genLabelEUR
+    Friend WithEvents GenLabelEUR13 As genLabelEUR
+    Friend WithEvents GenLabelEUR12 As genLabelEUR
+    Friend WithEvents GenLabelEUR11 As genLabelEUR
+    Friend WithEvents lblGlasEinschlussGrenze As genLabel
+    Friend WithEvents lblGlasEinschlussBeitrag As genLabel
+    Friend WithEvents lblGlasEinschlussBS As genLabel
+    Friend WithEvents curErhoehung1 As genNumericEdit
+    Friend WithEvents curEinschluss1 As genNumericEdit
+    Friend WithEvents bsEinschluss1 As genNumericEdit
+    Friend WithEvents curErhoehung2 As genNumericEdit
+    Friend WithEvents unitEinschluss1 As genLabel
+    Friend WithEvents curEinschluss2 As genNumericEdit
+    Friend WithEvents bsEinschluss2 As genNumericEdit
+    Friend WithEvents curErhoehung3 As genNumericEdit
+    Friend WithEvents unitEinschluss2 As genLabel
+    Friend WithEvents curEinschluss3 As genNumericEdit
+    Friend WithEvents bsEinschluss3 As genNumericEdit
+    Friend WithEvents curErhoehung4 As genNumericEdit
+    Friend WithEvents unitEinschluss3 As genLabel
+    Friend WithEvents curEinschluss4 As genNumericEdit
+    Friend WithEvents bsEinschluss4 As genNumericEdit
+    Friend WithEvents unitEinschluss4 As genLabel
+    Friend WithEvents chkEinschluss4 As genCheckEdit
+    Friend WithEvents chkEinschluss3 As genCheckEdit
+End Class

@@ -1,0 +1,63 @@
+Partial Class panelGebäudeGlas
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkEinschluss2 As genCheckEdit
+    Friend WithEvents chkEinschluss1 As genCheckEdit
+    Friend WithEvents grp03BesEinschluesse As genGroupBox
+    Friend WithEvents GenLabelEUR30 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR29 As Tarifrechner.genLabelEUR
+    Friend WithEvents chkGlasSonnenkollektoren As genCheckEdit
+    Friend WithEvents bsEinschlussSonnenkollektoren As genNumericEdit
+    Friend WithEvents curErhoehungSonnenkollektoren As genNumericEdit
+    Friend WithEvents curEinschlussSonnenkollektoren As genNumericEdit
+    Friend WithEvents unitEinschlussSonnenkollektoren As genLabel
+    Friend WithEvents lblEntschaediungsgrenze As genLabel
+    Friend WithEvents lblGlasEinschlussBeitrag2 As genLabel
+    Friend WithEvents lblGlasEinschlussBS2 As genLabel
+    Friend WithEvents grp07Beitragsermittlung As genGroupBox
+    Friend WithEvents lblRisikozuschlag As genLabel
+    Friend WithEvents perRisikozuschlag As genNumericEdit
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents GenLabelEUR44 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR43 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR42 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR39 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR38 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR37 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR36 As Tarifrechner.genLabelEUR
+    Friend WithEvents LabelControl4 As genLabel
+    Friend WithEvents curZwischensumme0b As genNumericEdit
+    Friend WithEvents LabelControl1 As genLabel
+    Friend WithEvents curZwischensumme0a As genNumericEdit
+    Friend WithEvents curBündelnachlass As genNumericEdit
+    Friend WithEvents LabelControl2 As genLabel
+    Friend WithEvents perBündelnachlass As genNumericEdit
+    Friend WithEvents lblSondernachlass As genLabel
+    Friend WithEvents LabelControl3 As genLabel
+    Friend WithEvents lblGesamtnachlass As genLabel
+    Friend WithEvents perSondernachlass As genNumericEdit
+    Friend WithEvents unitSondernachlass As genLabel
+    Friend WithEvents curSondernachlass As genNumericEdit
+    Friend WithEvents curDauernachlass As genNumericEdit
+    Friend WithEvents curNettobeitrag As genNumericEdit
+    Friend WithEvents lblBruttobeitrag As genLabel
+    Friend WithEvents curBruttobeitrag As genNumericEdit
+    Friend WithEvents lblNettobeitrag As genLabel
+    Friend WithEvents lblDauernachlass As genLabel
+    Friend WithEvents perDauernachlass As genNumericEdit
+    Friend WithEvents unitDauernachlass As genLabel
+    Friend WithEvents grp06Selbstbehalt As genGroupBox
+    Friend WithEvents GenLabelEUR35 As Tarifrechner.genLabelEUR
+    Friend WithEvents lblGlasSBBetrag As genLabel
+    Friend WithEvents cmbGlasSB As genComboBox
+    Friend WithEvents perGlasSB As genNumericEdit
+    Friend WithEvents curGlasSBBetrag As genNumericEdit
+    Friend WithEvents unitGlasSB As genLabel
+    Friend WithEvents lblGlasSB As genLabel
+    Friend WithEvents lblGlasSelbstbehalt As genLabel
+    Friend WithEvents grp05Werbeanlagen As genGroupBox
+    Friend WithEvents GenLabelEUR34 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR33 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabelEUR32 As Tarifrechner.genLabelEUR
+
+End Class

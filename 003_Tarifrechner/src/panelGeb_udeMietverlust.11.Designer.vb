@@ -1,0 +1,57 @@
+Partial Class panelGebäudeMietverlust
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp02VSe As genGroupBox
+    Friend WithEvents lblBetriebsunterbrechung As genLabel
+    Friend WithEvents cmbHaftzeit As genComboBox
+    Friend WithEvents infoCalc_GG_VSU1 As System.Windows.Forms.PictureBox
+    Friend WithEvents sufCalc_GG_VSU1 As genLabelEUR
+    Friend WithEvents sufCalc_GG_VSU As genLabelEUR
+    Friend WithEvents lblCalc_GG_VSU1 As genLabel
+    Friend WithEvents curJahresmietwert As genNumericEdit
+    Friend WithEvents curVSU As genNumericEdit
+    Friend WithEvents lblCalc_GG_VSU As genLabel
+    Friend WithEvents grp03BS As genGroupBox
+    Friend WithEvents GenLabel3 As genLabel
+    Friend WithEvents lblCalcGrundbeitragssatz As genLabel
+    Friend WithEvents lblAbweichungGesamt As genLabel
+    Friend WithEvents chkCalc_F As genCheckEdit
+    Friend WithEvents perCalc_Abw_GS As genNumericEdit
+    Friend WithEvents lblAnfrage_F As genLabel
+    Friend WithEvents perCalc_Abw_ST As genNumericEdit
+    Friend WithEvents lblAnfrage_ST As genLabel
+    Friend WithEvents unitCalc_Abw_GS As genLabel
+    Friend WithEvents chkCalc_ST As genCheckEdit
+    Friend WithEvents perCalc_Abw_LW As genNumericEdit
+    Friend WithEvents lblAnfrage_LW As genLabel
+    Friend WithEvents unitCalc_Abw_ST As genLabel
+    Friend WithEvents bsCalc_GBS_F As genNumericEdit
+    Friend WithEvents unitCalc_Abw_F As genLabel
+    Friend WithEvents unitCalc_GBS_ST As genLabel
+    Friend WithEvents unitCalc_Abw_LW As genLabel
+    Friend WithEvents bsCalc_GBS_ST As genNumericEdit
+    Friend WithEvents unitCalc_GBS_F As genLabel
+    Friend WithEvents perCalc_Abw_F As genNumericEdit
+    Friend WithEvents unitCalc_GBS_LW As genLabel
+    Friend WithEvents bsCalc_GBS_LW As genNumericEdit
+    Friend WithEvents chkCalc_LW As genCheckEdit
+    Friend WithEvents lblAbweichenderGrundbeitrag As genLabel
+    Friend WithEvents bsCalc_ABS_LW As genNumericEdit
+    Friend WithEvents unitCalc_ABS_F As genLabel
+    Friend WithEvents bsCalc_ABS_F As genNumericEdit
+    Friend WithEvents bsCalc_ABS_ST As genNumericEdit
+    Friend WithEvents unitCalc_ABS_LW As genLabel
+    Friend WithEvents unitCalc_ABS_ST As genLabel
+    Friend WithEvents grp04ZusGefahren As genGroupBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel7 As genLabel
+    Friend WithEvents GenLabel8 As genLabel
+    Friend WithEvents unitCalc_Elementar_F As genLabel
+    Friend WithEvents bsCalc_Elementar_ST As genNumericEdit
+    Friend WithEvents unitCalc_Fahrzeuganprall_F As genLabel
+    Friend WithEvents bsCalc_Fahrzeuganprall_F As genNumericEdit
+    Friend WithEvents chkCalc_Opt3_Elementar As genCheckEdit
+    Friend WithEvents unitCalc_Unruhen_F As genLabel
+    Friend WithEvents bsCalc_Unruhen_F As genNumericEdit
+    Friend WithEvents chkCalc_Opt2_Fahrzeuganprall As genCheckEdit
+End Class

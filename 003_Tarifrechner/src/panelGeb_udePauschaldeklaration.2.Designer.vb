@@ -1,0 +1,52 @@
+Partial Class panelGebäudePauschaldeklaration
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp04ZusGefahren As Tarifrechner.genGroupBox
+    Friend WithEvents infoCalc_Opt1_Unruhen As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel7 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel8 As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_Elementar_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_Elementar_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Fahrzeuganprall_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_Fahrzeuganprall_F As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc_Opt3_Elementar As Tarifrechner.genCheckEdit
+    Friend WithEvents unitCalc_Unruhen_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_Unruhen_F As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc_Opt2_Fahrzeuganprall As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc_Opt1_Unruhen As Tarifrechner.genCheckEdit
+    Friend WithEvents lblCalcGefahren_Zuschlag6 As Tarifrechner.genLabel
+    Friend WithEvents grp07BesEinschlüsse As Tarifrechner.genGroupBox
+    Friend WithEvents GenLabel1 As Tarifrechner.genLabel
+    Friend WithEvents infoCalc344 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabelEUR30 As Tarifrechner.genLabelEUR
+    Friend WithEvents lblCalc344_VSU As Tarifrechner.genLabel
+    Friend WithEvents infoCalc343 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabelEUR29 As Tarifrechner.genLabelEUR
+    Friend WithEvents curCalc344_VSU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc344 As Tarifrechner.genLabel
+    Friend WithEvents lblCalc343_VSU As Tarifrechner.genLabel
+    Friend WithEvents unitCalc344_LW As Tarifrechner.genLabel
+    Friend WithEvents lblCalc343 As Tarifrechner.genLabel
+    Friend WithEvents bsCalc344_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc344_LW As Tarifrechner.genCheckEdit
+    Friend WithEvents curCalc343_VSU As Tarifrechner.genNumericEdit
+    Friend WithEvents bsCalc343_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc343_LW As Tarifrechner.genCheckEdit
+    Friend WithEvents unitCalc343_LW As Tarifrechner.genLabel
+    Friend WithEvents infoCalc_Opt3_Elementar As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalc_Opt2_Fahrzeuganprall As System.Windows.Forms.PictureBox
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents objErrorProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents cmdPDDel1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tabPD As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents objTabPD_F As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objGridControlPD_F As DevExpress.XtraGrid.GridControl
+    Friend WithEvents objGridViewPD_F As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents objTabPD_LW As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objGridControlPD_LW As DevExpress.XtraGrid.GridControl
+    Friend WithEvents objGridViewPD_LW As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents objTabPD_ST As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents objGridControlPD_ST As DevExpress.XtraGrid.GridControl
+    Friend WithEvents objGridViewPD_ST As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmdPDAdd1 As DevExpress.XtraEditors.SimpleButton
+End Class

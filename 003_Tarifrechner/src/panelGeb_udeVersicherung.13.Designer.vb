@@ -1,0 +1,52 @@
+Partial Class panelGebäudeVersicherung
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents GenLabelEUR43 As Tarifrechner.genLabelEUR
+    Friend WithEvents curNB_FE As Tarifrechner.genNumericEdit
+    Friend WithEvents lblBruttobeitrag As Tarifrechner.genLabel
+    Friend WithEvents curBB_FE As Tarifrechner.genNumericEdit
+    Friend WithEvents lblNettobeitrag As Tarifrechner.genLabel
+    Friend WithEvents lblCalcGefahren_Zuschlag6 As Tarifrechner.genLabel
+    Friend WithEvents grp05bBesGefahrenFeuer As Tarifrechner.genGroupBox
+    Friend WithEvents optBetriebInnerhalb As Tarifrechner.genOptionBox
+    Friend WithEvents infoFeuerBetrieb As System.Windows.Forms.PictureBox
+    Friend WithEvents lblFeuerBetrieb As Tarifrechner.genLabel
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents objErrorProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents infoBetriebsunterbrechung As System.Windows.Forms.PictureBox
+    Friend WithEvents info01FeuerRohbau As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalc_GG_VSU As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalcGefahren_Zuschlag6 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel11 As Tarifrechner.genLabel
+    Friend WithEvents cmbErmittlungVSU As Tarifrechner.genComboBox
+    Friend WithEvents info03Unterversicherungsverzicht As System.Windows.Forms.PictureBox
+    Friend WithEvents lblBetriebsartenInnerhalb As Tarifrechner.genLabel
+    Friend WithEvents objListeBetriebsartInnerhalb As Tarifrechner.ucBetriebsart
+    Friend WithEvents cmdAddBetriebsartInnerhalb As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grp05cBesGefahrenFeuer As Tarifrechner.genGroupBox
+    Friend WithEvents cmdAddBetriebsartUmgebung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents objListeBetriebsartUmgebung As Tarifrechner.ucBetriebsart
+    Friend WithEvents GenLabel15 As Tarifrechner.genLabel
+    Friend WithEvents optBetriebUmgebung As Tarifrechner.genOptionBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel34 As Tarifrechner.genLabel
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel25 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel24 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel26 As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Zuschlag1_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents lbl2 As Tarifrechner.genLabel
+    Friend WithEvents lbl1 As Tarifrechner.genLabel
+    Friend WithEvents grp02VSeSilo As Tarifrechner.genGroupBox
+    Friend WithEvents objSilo As Tarifrechner.ucSilo
+    Friend WithEvents cmdAddSilo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel27 As Tarifrechner.genLabel
+    Friend WithEvents optCalcGefahren_Zuschlag6 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents optCalcGefahren_Zuschlag2 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel29 As Tarifrechner.genLabel
+    Friend WithEvents optCalcGefahren_Zuschlag5 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GenLabel28 As Tarifrechner.genLabel
+End Class

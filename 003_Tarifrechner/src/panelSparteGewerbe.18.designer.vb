@@ -1,0 +1,500 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart21()
+        '
+        'chkCalc346_ED
+        '
+        Me.chkCalc346_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc346_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc346_ED.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkCalc346_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkCalc346_ED.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkCalc346_ED.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkCalc346_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc346_ED.Properties.AutoWidth = True
+        Me.chkCalc346_ED.Properties.Caption = ""
+        Me.chkCalc346_ED.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkCalc346_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkCalc346_ED.Size = New System.Drawing.Size(23, 19)
+        Me.chkCalc346_ED.TabIndex = 60
+        Me.chkCalc346_ED.Tag = "Save"
+        Me.chkCalc346_ED.ToolTip = "Einbruchdiebstahl einschl. Vandalismus"
+        '
+        'unitCalc345_ST
+        '
+        Me.unitCalc345_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc345_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc345_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.unitCalc345_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc345_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc345_ST.Location = New System.Drawing.Point(788, 219)
+        Me.unitCalc345_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc345_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc345_ST.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.unitCalc345_ST.Name = "unitCalc345_ST"
+        Me.unitCalc345_ST.Size = New System.Drawing.Size(19, 17)
+        Me.unitCalc345_ST.TabIndex = 53
+        Me.unitCalc345_ST.Text = "‰"
+        '
+        'chkCalc345_ST
+        '
+        Me.chkCalc345_ST.Enabled = False
+        Me.chkCalc345_ST.Fehlermeldung = Nothing
+        Me.chkCalc345_ST.IsError = False
+        Me.chkCalc345_ST.IsPflichtfeld = False
+        Me.chkCalc345_ST.KillCheckByDisabling = False
+        Me.chkCalc345_ST.Location = New System.Drawing.Point(700, 217)
+        Me.chkCalc345_ST.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.chkCalc345_ST.Name = "chkCalc345_ST"
+        Me.chkCalc345_ST.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkCalc345_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.chkCalc345_ST.Properties.Appearance.Options.UseFont = True
+        Me.chkCalc345_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.chkCalc345_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkCalc345_ST.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkCalc345_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkCalc345_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkCalc345_ST.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkCalc345_ST.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkCalc345_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_ST.Properties.AutoWidth = True
+        Me.chkCalc345_ST.Properties.Caption = ""
+        Me.chkCalc345_ST.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkCalc345_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkCalc345_ST.Size = New System.Drawing.Size(23, 19)
+        Me.chkCalc345_ST.TabIndex = 51
+        Me.chkCalc345_ST.Tag = "Save"
+        Me.chkCalc345_ST.ToolTip = "Sturm/Hagel"
+        '
+        'bsCalc345_ST
+        '
+        Me.bsCalc345_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_ST.EditValue = ""
+        Me.bsCalc345_ST.Enabled = False
+        Me.bsCalc345_ST.Fehlermeldung = Nothing
+        Me.bsCalc345_ST.HideValueByDisabling = True
+        Me.bsCalc345_ST.IsError = False
+        Me.bsCalc345_ST.IsPflichtfeld = False
+        Me.bsCalc345_ST.IsReadOnly = False
+        Me.bsCalc345_ST.KillValueByDisabling = False
+        Me.bsCalc345_ST.Location = New System.Drawing.Point(724, 214)
+        Me.bsCalc345_ST.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.bsCalc345_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsCalc345_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsCalc345_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsCalc345_ST.Name = "bsCalc345_ST"
+        Me.bsCalc345_ST.NullByDisabled = True
+        Me.bsCalc345_ST.NumericFormat = "n2"
+        Me.bsCalc345_ST.Precision = 2
+        Me.bsCalc345_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsCalc345_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ST.Properties.Appearance.Options.UseFont = True
+        Me.bsCalc345_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.bsCalc345_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsCalc345_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsCalc345_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsCalc345_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_ST.Properties.AutoHeight = False
+        Me.bsCalc345_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.bsCalc345_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsCalc345_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_ST.Properties.EditFormat.FormatString = "c2"
+        Me.bsCalc345_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsCalc345_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsCalc345_ST.Round1000 = False
+        Me.bsCalc345_ST.ShowErrorMsg = True
+        Me.bsCalc345_ST.ShowZeroValue = False
+        Me.bsCalc345_ST.Size = New System.Drawing.Size(60, 25)
+        Me.bsCalc345_ST.TabIndex = 52
+        Me.bsCalc345_ST.Tag = "Save"
+        '
+        'unitCalc345_LW
+        '
+        Me.unitCalc345_LW.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc345_LW.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc345_LW.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.unitCalc345_LW.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc345_LW.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc345_LW.Location = New System.Drawing.Point(667, 219)
+        Me.unitCalc345_LW.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc345_LW.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc345_LW.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.unitCalc345_LW.Name = "unitCalc345_LW"
+        Me.unitCalc345_LW.Size = New System.Drawing.Size(19, 17)
+        Me.unitCalc345_LW.TabIndex = 50
+        Me.unitCalc345_LW.Text = "‰"
+        '
+        'bsCalc345_LW
+        '
+        Me.bsCalc345_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_LW.EditValue = ""
+        Me.bsCalc345_LW.Enabled = False
+        Me.bsCalc345_LW.Fehlermeldung = Nothing
+        Me.bsCalc345_LW.HideValueByDisabling = True
+        Me.bsCalc345_LW.IsError = False
+        Me.bsCalc345_LW.IsPflichtfeld = False
+        Me.bsCalc345_LW.IsReadOnly = False
+        Me.bsCalc345_LW.KillValueByDisabling = False
+        Me.bsCalc345_LW.Location = New System.Drawing.Point(603, 214)
+        Me.bsCalc345_LW.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.bsCalc345_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsCalc345_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsCalc345_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsCalc345_LW.Name = "bsCalc345_LW"
+        Me.bsCalc345_LW.NullByDisabled = True
+        Me.bsCalc345_LW.NumericFormat = "n2"
+        Me.bsCalc345_LW.Precision = 2
+        Me.bsCalc345_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsCalc345_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_LW.Properties.Appearance.Options.UseFont = True
+        Me.bsCalc345_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.bsCalc345_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsCalc345_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsCalc345_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsCalc345_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_LW.Properties.AutoHeight = False
+        Me.bsCalc345_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.bsCalc345_LW.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsCalc345_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_LW.Properties.EditFormat.FormatString = "c2"
+        Me.bsCalc345_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsCalc345_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsCalc345_LW.Round1000 = False
+        Me.bsCalc345_LW.ShowErrorMsg = True
+        Me.bsCalc345_LW.ShowZeroValue = False
+        Me.bsCalc345_LW.Size = New System.Drawing.Size(60, 25)
+        Me.bsCalc345_LW.TabIndex = 49
+        Me.bsCalc345_LW.Tag = "Save"
+        '
+        'unitCalc345_ED
+        '
+        Me.unitCalc345_ED.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc345_ED.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc345_ED.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.unitCalc345_ED.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc345_ED.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc345_ED.Location = New System.Drawing.Point(547, 219)
+        Me.unitCalc345_ED.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc345_ED.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc345_ED.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.unitCalc345_ED.Name = "unitCalc345_ED"
+        Me.unitCalc345_ED.Size = New System.Drawing.Size(19, 17)
+        Me.unitCalc345_ED.TabIndex = 47
+        Me.unitCalc345_ED.Text = "‰"
+        '
+        'bsCalc345_ED
+        '
+        Me.bsCalc345_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_ED.EditValue = ""
+        Me.bsCalc345_ED.Enabled = False
+        Me.bsCalc345_ED.Fehlermeldung = Nothing
+        Me.bsCalc345_ED.HideValueByDisabling = True
+        Me.bsCalc345_ED.IsError = False
+        Me.bsCalc345_ED.IsPflichtfeld = False
+        Me.bsCalc345_ED.IsReadOnly = False
+        Me.bsCalc345_ED.KillValueByDisabling = False
+        Me.bsCalc345_ED.Location = New System.Drawing.Point(484, 214)
+        Me.bsCalc345_ED.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.bsCalc345_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsCalc345_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsCalc345_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsCalc345_ED.Name = "bsCalc345_ED"
+        Me.bsCalc345_ED.NullByDisabled = True
+        Me.bsCalc345_ED.NumericFormat = "n2"
+        Me.bsCalc345_ED.Precision = 2
+        Me.bsCalc345_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsCalc345_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ED.Properties.Appearance.Options.UseFont = True
+        Me.bsCalc345_ED.Properties.Appearance.Options.UseForeColor = True
+        Me.bsCalc345_ED.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsCalc345_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsCalc345_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ED.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsCalc345_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_ED.Properties.AutoHeight = False
+        Me.bsCalc345_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.bsCalc345_ED.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsCalc345_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_ED.Properties.EditFormat.FormatString = "c2"
+        Me.bsCalc345_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsCalc345_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsCalc345_ED.Round1000 = False
+        Me.bsCalc345_ED.ShowErrorMsg = True
+        Me.bsCalc345_ED.ShowZeroValue = False
+        Me.bsCalc345_ED.Size = New System.Drawing.Size(60, 25)
+        Me.bsCalc345_ED.TabIndex = 46
+        Me.bsCalc345_ED.Tag = "Save"
+        '
+        'unitCalc345_F
+        '
+        Me.unitCalc345_F.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc345_F.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc345_F.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.unitCalc345_F.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc345_F.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc345_F.Location = New System.Drawing.Point(427, 219)
+        Me.unitCalc345_F.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc345_F.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc345_F.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.unitCalc345_F.Name = "unitCalc345_F"
+        Me.unitCalc345_F.Size = New System.Drawing.Size(19, 17)
+        Me.unitCalc345_F.TabIndex = 44
+        Me.unitCalc345_F.Text = "‰"
+        '
+        'bsCalc345_F
+        '
+        Me.bsCalc345_F.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_F.EditValue = ""
+        Me.bsCalc345_F.Enabled = False
+        Me.bsCalc345_F.Fehlermeldung = Nothing
+        Me.bsCalc345_F.HideValueByDisabling = True
+        Me.bsCalc345_F.IsError = False
+        Me.bsCalc345_F.IsPflichtfeld = False
+        Me.bsCalc345_F.IsReadOnly = False
+        Me.bsCalc345_F.KillValueByDisabling = False
+        Me.bsCalc345_F.Location = New System.Drawing.Point(363, 214)
+        Me.bsCalc345_F.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.bsCalc345_F.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsCalc345_F.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsCalc345_F.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.bsCalc345_F.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.bsCalc345_F.Name = "bsCalc345_F"
+        Me.bsCalc345_F.NullByDisabled = True
+        Me.bsCalc345_F.NumericFormat = "n3"
+        Me.bsCalc345_F.Precision = 3
+        Me.bsCalc345_F.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.bsCalc345_F.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_F.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_F.Properties.Appearance.Options.UseFont = True
+        Me.bsCalc345_F.Properties.Appearance.Options.UseForeColor = True
+        Me.bsCalc345_F.Properties.Appearance.Options.UseTextOptions = True
+        Me.bsCalc345_F.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_F.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_F.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_F.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_F.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.bsCalc345_F.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.bsCalc345_F.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.bsCalc345_F.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.bsCalc345_F.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_F.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_F.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_F.Properties.AppearanceFocused.Options.UseFont = True
+        Me.bsCalc345_F.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.bsCalc345_F.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.bsCalc345_F.Properties.AutoHeight = False
+        Me.bsCalc345_F.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.bsCalc345_F.Properties.DisplayFormat.FormatString = "c2"
+        Me.bsCalc345_F.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_F.Properties.EditFormat.FormatString = "c2"
+        Me.bsCalc345_F.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.bsCalc345_F.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.bsCalc345_F.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.bsCalc345_F.Round1000 = False
+        Me.bsCalc345_F.ShowErrorMsg = True
+        Me.bsCalc345_F.ShowZeroValue = False
+        Me.bsCalc345_F.Size = New System.Drawing.Size(60, 25)
+        Me.bsCalc345_F.TabIndex = 43
+        Me.bsCalc345_F.Tag = "Save"
+        '
+        'chkCalc345_F
+        '
+        Me.chkCalc345_F.Enabled = False
+        Me.chkCalc345_F.Fehlermeldung = Nothing
+        Me.chkCalc345_F.IsError = False
+        Me.chkCalc345_F.IsPflichtfeld = False
+        Me.chkCalc345_F.KillCheckByDisabling = False
+        Me.chkCalc345_F.Location = New System.Drawing.Point(340, 217)
+        Me.chkCalc345_F.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.chkCalc345_F.Name = "chkCalc345_F"
+        Me.chkCalc345_F.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkCalc345_F.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_F.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_F.Properties.Appearance.Options.UseBackColor = True
+        Me.chkCalc345_F.Properties.Appearance.Options.UseFont = True
+        Me.chkCalc345_F.Properties.Appearance.Options.UseForeColor = True
+        Me.chkCalc345_F.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkCalc345_F.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_F.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_F.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_F.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkCalc345_F.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkCalc345_F.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkCalc345_F.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_F.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_F.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_F.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkCalc345_F.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkCalc345_F.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkCalc345_F.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkCalc345_F.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_F.Properties.AutoWidth = True
+        Me.chkCalc345_F.Properties.Caption = ""
+        Me.chkCalc345_F.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkCalc345_F.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkCalc345_F.Size = New System.Drawing.Size(23, 19)
+        Me.chkCalc345_F.TabIndex = 42
+        Me.chkCalc345_F.Tag = "Save"
+        Me.chkCalc345_F.ToolTip = "Feuer"
+        '
+        'chkCalc345_LW
+        '
+        Me.chkCalc345_LW.Enabled = False
+        Me.chkCalc345_LW.Fehlermeldung = Nothing
+        Me.chkCalc345_LW.IsError = False
+        Me.chkCalc345_LW.IsPflichtfeld = False
+        Me.chkCalc345_LW.KillCheckByDisabling = False
+        Me.chkCalc345_LW.Location = New System.Drawing.Point(580, 217)
+        Me.chkCalc345_LW.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.chkCalc345_LW.Name = "chkCalc345_LW"
+        Me.chkCalc345_LW.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkCalc345_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.chkCalc345_LW.Properties.Appearance.Options.UseFont = True
+        Me.chkCalc345_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.chkCalc345_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkCalc345_LW.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkCalc345_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkCalc345_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkCalc345_LW.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkCalc345_LW.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkCalc345_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.chkCalc345_LW.Properties.AutoWidth = True
+        Me.chkCalc345_LW.Properties.Caption = ""
+        Me.chkCalc345_LW.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkCalc345_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkCalc345_LW.Size = New System.Drawing.Size(23, 19)
+        Me.chkCalc345_LW.TabIndex = 48
+        Me.chkCalc345_LW.Tag = "Save"
+        Me.chkCalc345_LW.ToolTip = "Leitungswasser"
+        '
+        'chkCalc345_ED
+        '
+        Me.chkCalc345_ED.Enabled = False
+        Me.chkCalc345_ED.Fehlermeldung = Nothing
+        Me.chkCalc345_ED.IsError = False
+        Me.chkCalc345_ED.IsPflichtfeld = False
+        Me.chkCalc345_ED.KillCheckByDisabling = False
+        Me.chkCalc345_ED.Location = New System.Drawing.Point(460, 217)
+        Me.chkCalc345_ED.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.chkCalc345_ED.Name = "chkCalc345_ED"
+    End Sub
+
+End Class

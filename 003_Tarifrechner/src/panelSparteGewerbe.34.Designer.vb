@@ -1,0 +1,496 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart38()
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.perCalc_Nachlass_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Nachlass_ED.Properties.AutoHeight = False
+        Me.perCalc_Nachlass_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.perCalc_Nachlass_ED.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Nachlass_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Nachlass_ED.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Nachlass_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Nachlass_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Nachlass_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Nachlass_ED.Round1000 = False
+        Me.perCalc_Nachlass_ED.ShowErrorMsg = True
+        Me.perCalc_Nachlass_ED.ShowZeroValue = False
+        Me.perCalc_Nachlass_ED.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Nachlass_ED.TabIndex = 16
+        Me.perCalc_Nachlass_ED.Tag = "Save"
+        '
+        'LabelControl57
+        '
+        Me.LabelControl57.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.LabelControl57.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.LabelControl57.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.LabelControl57.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.LabelControl57.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.LabelControl57.Location = New System.Drawing.Point(404, 85)
+        Me.LabelControl57.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.LabelControl57.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.LabelControl57.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.LabelControl57.Name = "LabelControl57"
+        Me.LabelControl57.Size = New System.Drawing.Size(13, 14)
+        Me.LabelControl57.TabIndex = 15
+        Me.LabelControl57.Text = "%"
+        '
+        'perCalc_Nachlass_F
+        '
+        Me.perCalc_Nachlass_F.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Nachlass_F.EditValue = ""
+        Me.perCalc_Nachlass_F.Enabled = False
+        Me.perCalc_Nachlass_F.Fehlermeldung = Nothing
+        Me.perCalc_Nachlass_F.HideValueByDisabling = True
+        Me.perCalc_Nachlass_F.IsError = False
+        Me.perCalc_Nachlass_F.IsPflichtfeld = False
+        Me.perCalc_Nachlass_F.IsReadOnly = False
+        Me.perCalc_Nachlass_F.KillValueByDisabling = False
+        Me.perCalc_Nachlass_F.Location = New System.Drawing.Point(340, 79)
+        Me.perCalc_Nachlass_F.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Nachlass_F.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Nachlass_F.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Nachlass_F.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Nachlass_F.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Nachlass_F.Name = "perCalc_Nachlass_F"
+        Me.perCalc_Nachlass_F.NullByDisabled = True
+        Me.perCalc_Nachlass_F.NumericFormat = "n1"
+        Me.perCalc_Nachlass_F.Precision = 1
+        Me.perCalc_Nachlass_F.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Nachlass_F.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Nachlass_F.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Nachlass_F.Properties.Appearance.Options.UseFont = True
+        Me.perCalc_Nachlass_F.Properties.Appearance.Options.UseForeColor = True
+        Me.perCalc_Nachlass_F.Properties.Appearance.Options.UseTextOptions = True
+        Me.perCalc_Nachlass_F.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Nachlass_F.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Nachlass_F.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Nachlass_F.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.perCalc_Nachlass_F.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Nachlass_F.Properties.AutoHeight = False
+        Me.perCalc_Nachlass_F.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.perCalc_Nachlass_F.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Nachlass_F.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Nachlass_F.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Nachlass_F.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Nachlass_F.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Nachlass_F.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Nachlass_F.Round1000 = False
+        Me.perCalc_Nachlass_F.ShowErrorMsg = True
+        Me.perCalc_Nachlass_F.ShowZeroValue = False
+        Me.perCalc_Nachlass_F.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Nachlass_F.TabIndex = 14
+        Me.perCalc_Nachlass_F.Tag = "Save"
+        '
+        'perCalc_Abw_GS
+        '
+        Me.perCalc_Abw_GS.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_GS.EditValue = ""
+        Me.perCalc_Abw_GS.Fehlermeldung = Nothing
+        Me.perCalc_Abw_GS.HideValueByDisabling = False
+        Me.perCalc_Abw_GS.IsError = False
+        Me.perCalc_Abw_GS.IsPflichtfeld = False
+        Me.perCalc_Abw_GS.IsReadOnly = True
+        Me.perCalc_Abw_GS.KillValueByDisabling = True
+        Me.perCalc_Abw_GS.Location = New System.Drawing.Point(820, 143)
+        Me.perCalc_Abw_GS.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Abw_GS.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Abw_GS.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_GS.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Abw_GS.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Abw_GS.Name = "perCalc_Abw_GS"
+        Me.perCalc_Abw_GS.NullByDisabled = True
+        Me.perCalc_Abw_GS.NumericFormat = "n1"
+        Me.perCalc_Abw_GS.Precision = 1
+        Me.perCalc_Abw_GS.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Abw_GS.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perCalc_Abw_GS.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_GS.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_GS.Properties.Appearance.Options.UseBackColor = True
+        Me.perCalc_Abw_GS.Properties.Appearance.Options.UseFont = True
+        Me.perCalc_Abw_GS.Properties.Appearance.Options.UseForeColor = True
+        Me.perCalc_Abw_GS.Properties.Appearance.Options.UseTextOptions = True
+        Me.perCalc_Abw_GS.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perCalc_Abw_GS.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_GS.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_GS.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_GS.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perCalc_Abw_GS.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_GS.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_GS.Properties.AutoHeight = False
+        Me.perCalc_Abw_GS.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.perCalc_Abw_GS.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Abw_GS.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_GS.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Abw_GS.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_GS.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Abw_GS.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Abw_GS.Properties.ReadOnly = True
+        Me.perCalc_Abw_GS.Round1000 = False
+        Me.perCalc_Abw_GS.ShowErrorMsg = True
+        Me.perCalc_Abw_GS.ShowZeroValue = False
+        Me.perCalc_Abw_GS.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Abw_GS.TabIndex = 40
+        Me.perCalc_Abw_GS.TabStop = False
+        '
+        'perCalc_Abw_ST
+        '
+        Me.perCalc_Abw_ST.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_ST.EditValue = ""
+        Me.perCalc_Abw_ST.Fehlermeldung = Nothing
+        Me.perCalc_Abw_ST.HideValueByDisabling = False
+        Me.perCalc_Abw_ST.IsError = False
+        Me.perCalc_Abw_ST.IsPflichtfeld = False
+        Me.perCalc_Abw_ST.IsReadOnly = True
+        Me.perCalc_Abw_ST.KillValueByDisabling = True
+        Me.perCalc_Abw_ST.Location = New System.Drawing.Point(700, 143)
+        Me.perCalc_Abw_ST.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Abw_ST.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Abw_ST.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_ST.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Abw_ST.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Abw_ST.Name = "perCalc_Abw_ST"
+        Me.perCalc_Abw_ST.NullByDisabled = True
+        Me.perCalc_Abw_ST.NumericFormat = "n1"
+        Me.perCalc_Abw_ST.Precision = 1
+        Me.perCalc_Abw_ST.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Abw_ST.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perCalc_Abw_ST.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ST.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ST.Properties.Appearance.Options.UseBackColor = True
+        Me.perCalc_Abw_ST.Properties.Appearance.Options.UseFont = True
+        Me.perCalc_Abw_ST.Properties.Appearance.Options.UseForeColor = True
+        Me.perCalc_Abw_ST.Properties.Appearance.Options.UseTextOptions = True
+        Me.perCalc_Abw_ST.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perCalc_Abw_ST.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_ST.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ST.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ST.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perCalc_Abw_ST.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_ST.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_ST.Properties.AutoHeight = False
+        Me.perCalc_Abw_ST.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.perCalc_Abw_ST.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Abw_ST.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_ST.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Abw_ST.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_ST.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Abw_ST.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Abw_ST.Properties.ReadOnly = True
+        Me.perCalc_Abw_ST.Round1000 = False
+        Me.perCalc_Abw_ST.ShowErrorMsg = True
+        Me.perCalc_Abw_ST.ShowZeroValue = False
+        Me.perCalc_Abw_ST.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Abw_ST.TabIndex = 38
+        Me.perCalc_Abw_ST.TabStop = False
+        '
+        'unitCalc_Abw_GS
+        '
+        Me.unitCalc_Abw_GS.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc_Abw_GS.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc_Abw_GS.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitCalc_Abw_GS.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc_Abw_GS.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc_Abw_GS.Location = New System.Drawing.Point(884, 148)
+        Me.unitCalc_Abw_GS.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc_Abw_GS.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc_Abw_GS.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.unitCalc_Abw_GS.Name = "unitCalc_Abw_GS"
+        Me.unitCalc_Abw_GS.Size = New System.Drawing.Size(13, 14)
+        Me.unitCalc_Abw_GS.TabIndex = 41
+        Me.unitCalc_Abw_GS.Text = "%"
+        '
+        'lblAbweichungGesamt
+        '
+        Me.lblAbweichungGesamt.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblAbweichungGesamt.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblAbweichungGesamt.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblAbweichungGesamt.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.lblAbweichungGesamt.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblAbweichungGesamt.Location = New System.Drawing.Point(12, 148)
+        Me.lblAbweichungGesamt.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblAbweichungGesamt.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblAbweichungGesamt.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.lblAbweichungGesamt.Name = "lblAbweichungGesamt"
+        Me.lblAbweichungGesamt.Size = New System.Drawing.Size(132, 14)
+        Me.lblAbweichungGesamt.TabIndex = 31
+        Me.lblAbweichungGesamt.Text = "Abweichung gesamt"
+        '
+        'unitCalc_Abw_ST
+        '
+        Me.unitCalc_Abw_ST.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc_Abw_ST.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc_Abw_ST.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitCalc_Abw_ST.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc_Abw_ST.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc_Abw_ST.Location = New System.Drawing.Point(764, 148)
+        Me.unitCalc_Abw_ST.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc_Abw_ST.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc_Abw_ST.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.unitCalc_Abw_ST.Name = "unitCalc_Abw_ST"
+        Me.unitCalc_Abw_ST.Size = New System.Drawing.Size(13, 14)
+        Me.unitCalc_Abw_ST.TabIndex = 39
+        Me.unitCalc_Abw_ST.Text = "%"
+        '
+        'perCalc_Abw_LW
+        '
+        Me.perCalc_Abw_LW.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_LW.EditValue = ""
+        Me.perCalc_Abw_LW.Fehlermeldung = Nothing
+        Me.perCalc_Abw_LW.HideValueByDisabling = False
+        Me.perCalc_Abw_LW.IsError = False
+        Me.perCalc_Abw_LW.IsPflichtfeld = False
+        Me.perCalc_Abw_LW.IsReadOnly = True
+        Me.perCalc_Abw_LW.KillValueByDisabling = True
+        Me.perCalc_Abw_LW.Location = New System.Drawing.Point(580, 143)
+        Me.perCalc_Abw_LW.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Abw_LW.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Abw_LW.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_LW.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Abw_LW.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Abw_LW.Name = "perCalc_Abw_LW"
+        Me.perCalc_Abw_LW.NullByDisabled = True
+        Me.perCalc_Abw_LW.NumericFormat = "n1"
+        Me.perCalc_Abw_LW.Precision = 1
+        Me.perCalc_Abw_LW.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Abw_LW.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perCalc_Abw_LW.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_LW.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_LW.Properties.Appearance.Options.UseBackColor = True
+        Me.perCalc_Abw_LW.Properties.Appearance.Options.UseFont = True
+        Me.perCalc_Abw_LW.Properties.Appearance.Options.UseForeColor = True
+        Me.perCalc_Abw_LW.Properties.Appearance.Options.UseTextOptions = True
+        Me.perCalc_Abw_LW.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perCalc_Abw_LW.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_LW.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_LW.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_LW.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perCalc_Abw_LW.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_LW.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_LW.Properties.AutoHeight = False
+        Me.perCalc_Abw_LW.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.perCalc_Abw_LW.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Abw_LW.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_LW.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Abw_LW.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_LW.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Abw_LW.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Abw_LW.Properties.ReadOnly = True
+        Me.perCalc_Abw_LW.Round1000 = False
+        Me.perCalc_Abw_LW.ShowErrorMsg = True
+        Me.perCalc_Abw_LW.ShowZeroValue = False
+        Me.perCalc_Abw_LW.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Abw_LW.TabIndex = 36
+        Me.perCalc_Abw_LW.TabStop = False
+        '
+        'unitCalc_Abw_LW
+        '
+        Me.unitCalc_Abw_LW.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc_Abw_LW.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc_Abw_LW.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitCalc_Abw_LW.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc_Abw_LW.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc_Abw_LW.Location = New System.Drawing.Point(644, 148)
+        Me.unitCalc_Abw_LW.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc_Abw_LW.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc_Abw_LW.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.unitCalc_Abw_LW.Name = "unitCalc_Abw_LW"
+        Me.unitCalc_Abw_LW.Size = New System.Drawing.Size(13, 14)
+        Me.unitCalc_Abw_LW.TabIndex = 37
+        Me.unitCalc_Abw_LW.Text = "%"
+        '
+        'unitCalc_Abw_ED
+        '
+        Me.unitCalc_Abw_ED.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc_Abw_ED.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc_Abw_ED.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitCalc_Abw_ED.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc_Abw_ED.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc_Abw_ED.Location = New System.Drawing.Point(524, 148)
+        Me.unitCalc_Abw_ED.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc_Abw_ED.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc_Abw_ED.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.unitCalc_Abw_ED.Name = "unitCalc_Abw_ED"
+        Me.unitCalc_Abw_ED.Size = New System.Drawing.Size(13, 14)
+        Me.unitCalc_Abw_ED.TabIndex = 35
+        Me.unitCalc_Abw_ED.Text = "%"
+        '
+        'perCalc_Abw_ED
+        '
+        Me.perCalc_Abw_ED.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_ED.EditValue = ""
+        Me.perCalc_Abw_ED.Fehlermeldung = Nothing
+        Me.perCalc_Abw_ED.HideValueByDisabling = False
+        Me.perCalc_Abw_ED.IsError = False
+        Me.perCalc_Abw_ED.IsPflichtfeld = False
+        Me.perCalc_Abw_ED.IsReadOnly = True
+        Me.perCalc_Abw_ED.KillValueByDisabling = True
+        Me.perCalc_Abw_ED.Location = New System.Drawing.Point(460, 143)
+        Me.perCalc_Abw_ED.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Abw_ED.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Abw_ED.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_ED.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Abw_ED.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Abw_ED.Name = "perCalc_Abw_ED"
+        Me.perCalc_Abw_ED.NullByDisabled = True
+        Me.perCalc_Abw_ED.NumericFormat = "n1"
+        Me.perCalc_Abw_ED.Precision = 1
+        Me.perCalc_Abw_ED.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Abw_ED.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perCalc_Abw_ED.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ED.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ED.Properties.Appearance.Options.UseBackColor = True
+        Me.perCalc_Abw_ED.Properties.Appearance.Options.UseFont = True
+        Me.perCalc_Abw_ED.Properties.Appearance.Options.UseForeColor = True
+        Me.perCalc_Abw_ED.Properties.Appearance.Options.UseTextOptions = True
+        Me.perCalc_Abw_ED.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perCalc_Abw_ED.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_ED.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ED.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ED.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perCalc_Abw_ED.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perCalc_Abw_ED.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perCalc_Abw_ED.Properties.AutoHeight = False
+        Me.perCalc_Abw_ED.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.perCalc_Abw_ED.Properties.DisplayFormat.FormatString = "c2"
+        Me.perCalc_Abw_ED.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_ED.Properties.EditFormat.FormatString = "c2"
+        Me.perCalc_Abw_ED.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.perCalc_Abw_ED.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perCalc_Abw_ED.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perCalc_Abw_ED.Properties.ReadOnly = True
+        Me.perCalc_Abw_ED.Round1000 = False
+        Me.perCalc_Abw_ED.ShowErrorMsg = True
+        Me.perCalc_Abw_ED.ShowZeroValue = False
+        Me.perCalc_Abw_ED.Size = New System.Drawing.Size(60, 25)
+        Me.perCalc_Abw_ED.TabIndex = 34
+        Me.perCalc_Abw_ED.TabStop = False
+        '
+        'unitCalc_Abw_F
+        '
+        Me.unitCalc_Abw_F.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitCalc_Abw_F.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitCalc_Abw_F.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitCalc_Abw_F.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitCalc_Abw_F.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitCalc_Abw_F.Location = New System.Drawing.Point(404, 148)
+        Me.unitCalc_Abw_F.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitCalc_Abw_F.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitCalc_Abw_F.Margin = New System.Windows.Forms.Padding(0, 4, 5, 4)
+        Me.unitCalc_Abw_F.Name = "unitCalc_Abw_F"
+        Me.unitCalc_Abw_F.Size = New System.Drawing.Size(13, 14)
+        Me.unitCalc_Abw_F.TabIndex = 33
+        Me.unitCalc_Abw_F.Text = "%"
+        '
+        'perCalc_Abw_F
+        '
+        Me.perCalc_Abw_F.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perCalc_Abw_F.EditValue = ""
+        Me.perCalc_Abw_F.Fehlermeldung = Nothing
+        Me.perCalc_Abw_F.HideValueByDisabling = False
+        Me.perCalc_Abw_F.IsError = False
+        Me.perCalc_Abw_F.IsPflichtfeld = False
+        Me.perCalc_Abw_F.IsReadOnly = True
+        Me.perCalc_Abw_F.KillValueByDisabling = True
+        Me.perCalc_Abw_F.Location = New System.Drawing.Point(340, 143)
+        Me.perCalc_Abw_F.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.perCalc_Abw_F.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perCalc_Abw_F.MinValue = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.perCalc_Abw_F.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perCalc_Abw_F.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perCalc_Abw_F.Name = "perCalc_Abw_F"
+        Me.perCalc_Abw_F.NullByDisabled = True
+        Me.perCalc_Abw_F.NumericFormat = "n1"
+        Me.perCalc_Abw_F.Precision = 1
+        Me.perCalc_Abw_F.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perCalc_Abw_F.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perCalc_Abw_F.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perCalc_Abw_F.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perCalc_Abw_F.Properties.Appearance.Options.UseBackColor = True
+
+    End Sub
+
+End Class

@@ -1,0 +1,49 @@
+Partial Public Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents objErrorProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents grpCalc_3_AbweichenderGrundbeitragssatz As Tarifrechner.genGroupBox
+    Friend WithEvents LabelControl40 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl52 As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Nachlass_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl55 As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Nachlass_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl56 As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Nachlass_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl57 As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Nachlass_F As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_GS As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_GS As Tarifrechner.genNumericEdit
+    Friend WithEvents lblAbweichungGesamt As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_Abw_ST As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_LW As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_ED As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Abw_F As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Abw_F As Tarifrechner.genNumericEdit
+    Friend WithEvents lblZuschlagAbschlag As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_Zuschlag_ST As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Zuschlag_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Zuschlag_LW As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Zuschlag_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Zuschlag_ED As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Zuschlag_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_Zuschlag_F As Tarifrechner.genLabel
+    Friend WithEvents perCalc_Zuschlag_F As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_2_ST As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_2_LW As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_2_ED As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_2_F As Tarifrechner.genLabel
+    Friend WithEvents lblAbweichenderGrundbeitrag As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_ABS_ST As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_ABS_LW As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_ABS_ED As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_ABS_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_ABS_F As Tarifrechner.genNumericEdit
+End Class

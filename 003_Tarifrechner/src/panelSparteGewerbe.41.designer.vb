@@ -1,0 +1,54 @@
+Partial Public Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grpCalc_2_Grundbeitragssatz As genGroupBox
+    Friend WithEvents lblAnfrage_ST As genLabel
+    Friend WithEvents lblAnfrage_LW As genLabel
+    Friend WithEvents lblAnfrage_ED As genLabel
+    Friend WithEvents lblAnfrage_F As genLabel
+    Friend WithEvents lblCalcMindestbeitrag As genLabel
+    Friend WithEvents curCalc_Min_LW As genNumericEdit
+    Friend WithEvents curCalc_Min_ED As genNumericEdit
+    Friend WithEvents lblCalcGrundbeitragssatz As genLabel
+    Friend WithEvents unitCalc_GBS_ST As genLabel
+    Friend WithEvents bsCalc_GBS_ST As genNumericEdit
+    Friend WithEvents unitCalc_GBS_LW As genLabel
+    Friend WithEvents bsCalc_GBS_LW As genNumericEdit
+    Friend WithEvents unitCalc_GBS_ED As genLabel
+    Friend WithEvents bsCalc_GBS_ED As genNumericEdit
+    Friend WithEvents unitCalc_GBS_F As genLabel
+    Friend WithEvents bsCalc_GBS_F As genNumericEdit
+    Friend WithEvents chkCalc_ST As genCheckEdit
+    Friend WithEvents chkCalc_LW As genCheckEdit
+    Friend WithEvents chkCalc_F As genCheckEdit
+    Friend WithEvents chkCalc_ED As genCheckEdit
+    Friend WithEvents unitCalc_Elementar_F As genLabel
+    Friend WithEvents bsCalc_Elementar_ST As genNumericEdit
+    Friend WithEvents unitCalc_Fahrzeuganprall_F As genLabel
+    Friend WithEvents bsCalc_Fahrzeuganprall_F As genNumericEdit
+    Friend WithEvents unitCalc_Unruhen_F As genLabel
+    Friend WithEvents bsCalc_Unruhen_F As genNumericEdit
+    Friend WithEvents chkCalc_Opt3_Elementar As genCheckEdit
+    Friend WithEvents chkCalc_Opt2_Fahrzeuganprall As genCheckEdit
+    Friend WithEvents chkCalc_Opt1_Unruhen As genCheckEdit
+    Friend WithEvents grpCalc_5_Sicherungsmassnahmen As genGroupBox
+    Friend WithEvents msgCalc_Rabatt6_ED As genLabel
+    Friend WithEvents lblCalc_Rabatt_ED As genLabel
+    Friend WithEvents unitCalc_Rabatt_ED As genLabel
+    Friend WithEvents perCalc_Rabatt_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt7_ED As genLabel
+    Friend WithEvents perCalc_Rabatt6_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt6_ED As genLabel
+    Friend WithEvents perCalc_Rabatt5_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt5_ED As genLabel
+    Friend WithEvents perCalc_Rabatt4_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt3_ED As genLabel
+    Friend WithEvents perCalc_Rabatt3_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt2_ED As genLabel
+    Friend WithEvents perCalc_Rabatt2_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt1_ED As genLabel
+    Friend WithEvents perCalc_Rabatt1_ED As genNumericEdit
+    Friend WithEvents lblCalc_5_ED As genLabel
+    Friend WithEvents chkCalc_Rabatt6_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt5_ED As genCheckEdit
+End Class

@@ -1,0 +1,52 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkCalc_Rabatt4_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc_Rabatt3_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc_Rabatt2_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc_Rabatt1_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents grpCalc_10_Betriebsunterbrechung As Tarifrechner.genGroupBox
+    Friend WithEvents bsCalc_BU_ELEM_man As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl43 As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_ST_man As Tarifrechner.genNumericEdit
+    Friend WithEvents bsCalc_BU_LW_man As Tarifrechner.genNumericEdit
+    Friend WithEvents bsCalc_BU_ED_man As Tarifrechner.genNumericEdit
+    Friend WithEvents bsCalc_BU_F_man As Tarifrechner.genNumericEdit
+    Friend WithEvents perAnteilBUanGG As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_BU_Summe As Tarifrechner.genLabel
+    Friend WithEvents curCalc_BU_Summe As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_BU_ELEM As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_BU_ELEM As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_ELEM As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_BU_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_BU_F As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl3 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_BU_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_BU_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents lblBU_BS As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_BU_ST As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_BU_LW As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_BU_ED As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_BU_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc_BU_F As Tarifrechner.genNumericEdit
+    Friend WithEvents lblBetriebsunterbrechung As Tarifrechner.genLabel
+    Friend WithEvents cmbBUHaftzeit As Tarifrechner.genComboBox
+    Friend WithEvents chkGG_BU_ST As Tarifrechner.genCheckEdit
+    Friend WithEvents chkGG_BU_LW As Tarifrechner.genCheckEdit
+    Friend WithEvents chkGG_BU_F As Tarifrechner.genCheckEdit
+    Friend WithEvents chkGG_BU_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents LabelControl20 As Tarifrechner.genLabel
+    Friend WithEvents perZuschlagBU_ELEM As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl19 As Tarifrechner.genLabel
+    Friend WithEvents perZuschlagBU_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl18 As Tarifrechner.genLabel
+    Friend WithEvents perZuschlagBU_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl17 As Tarifrechner.genLabel
+    Friend WithEvents perZuschlagBU_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl12 As Tarifrechner.genLabel
+    Friend WithEvents perZuschlagBU_F As Tarifrechner.genNumericEdit
+    Friend WithEvents curBUVSU As Tarifrechner.genNumericEdit
+End Class

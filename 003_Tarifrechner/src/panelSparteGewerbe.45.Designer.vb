@@ -1,0 +1,60 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents curCalc341_VSU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc341 As Tarifrechner.genLabel
+    Friend WithEvents unitCalc341_ST As Tarifrechner.genLabel
+    Friend WithEvents bsCalc341_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc341_LW As Tarifrechner.genLabel
+    Friend WithEvents bsCalc341_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc341_ED As Tarifrechner.genLabel
+    Friend WithEvents bsCalc341_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc341_F As Tarifrechner.genLabel
+    Friend WithEvents bsCalc341_F As Tarifrechner.genNumericEdit
+    Friend WithEvents chkCalc341_ST As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc341_LW As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc341_F As Tarifrechner.genCheckEdit
+    Friend WithEvents chkCalc341_ED As Tarifrechner.genCheckEdit
+    Friend WithEvents grpCalc_11_EE As Tarifrechner.genGroupBox
+    Friend WithEvents curCalc_EE_BU_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_EE_BU_F As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl4 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_EE_BU_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_EE_BU_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents lblCalc_EE_ST As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_EE_LW As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_EE_ED As Tarifrechner.genLabel
+    Friend WithEvents lblCalc_EE_F As Tarifrechner.genLabel
+    Friend WithEvents curCalc_EE_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_EE_F As Tarifrechner.genNumericEdit
+    Friend WithEvents lblBeitragsfreieEinschlüsse As Tarifrechner.genLabel
+    Friend WithEvents curCalc_EE_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents curCalc_EE_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents grpCalc_12_Nachlässe As Tarifrechner.genGroupBox
+    Friend WithEvents unitTerrorWEBU As Tarifrechner.genLabel
+    Friend WithEvents unitTerrorWE As Tarifrechner.genLabel
+    Friend WithEvents lblTerrorWEBU As Tarifrechner.genLabel
+    Friend WithEvents bsTerrorWEBU As Tarifrechner.genNumericEdit
+    Friend WithEvents lblTerrorWE As Tarifrechner.genLabel
+    Friend WithEvents bsTerrorWE As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl21 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl22 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl23 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl24 As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_DN_F As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_DN_ST As Tarifrechner.genLabel
+    Friend WithEvents perCalc_DN_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_DN_LW As Tarifrechner.genLabel
+    Friend WithEvents perCalc_DN_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_DN_ED As Tarifrechner.genLabel
+    Friend WithEvents perCalc_DN_ED As Tarifrechner.genNumericEdit
+    Friend WithEvents perCalc_DN_F As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl25 As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_SN_F As Tarifrechner.genLabel
+    Friend WithEvents unitCalc_SN_ST As Tarifrechner.genLabel
+    Friend WithEvents perCalc_SN_ST As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_SN_LW As Tarifrechner.genLabel
+    Friend WithEvents perCalc_SN_LW As Tarifrechner.genNumericEdit
+    Friend WithEvents unitCalc_SN_ED As Tarifrechner.genLabel
+
+End Class

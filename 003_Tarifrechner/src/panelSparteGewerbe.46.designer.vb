@@ -1,0 +1,80 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents perCalc_SN_ED As genNumericEdit
+    Friend WithEvents perCalc_SN_F As genNumericEdit
+    Friend WithEvents lblExistengruendernachlass As genLabel
+    Friend WithEvents unitCalc_EGN_F As genLabel
+    Friend WithEvents unitCalc_EGN_ST As genLabel
+
+    Friend WithEvents perCalc_EGN_ST As genNumericEdit
+    Friend WithEvents unitCalc_EGN_LW As genLabel
+
+    Friend WithEvents perCalc_EGN_LW As genNumericEdit
+    Friend WithEvents unitCalc_EGN_ED As genLabel
+    Friend WithEvents perCalc_EGN_ED As genNumericEdit
+    Friend WithEvents perCalc_EGN_F As genNumericEdit
+    Friend WithEvents lblBündelnachlass As genLabel
+    Friend WithEvents unitCalc_BN_F As genLabel
+    Friend WithEvents unitCalc_BN_ST As genLabel
+    Friend WithEvents perCalc_BN_ST As genNumericEdit
+    Friend WithEvents unitCalc_BN_LW As genLabel
+    Friend WithEvents perCalc_BN_LW As genNumericEdit
+    Friend WithEvents unitCalc_BN_ED As genLabel
+
+    Friend WithEvents perCalc_BN_ED As genNumericEdit
+    Friend WithEvents perCalc_BN_F As genNumericEdit
+    Friend WithEvents chkPauschaldeklaration As genCheckEdit
+    Friend WithEvents lblDauernachlass As genLabel
+    Friend WithEvents GenLabelEUR1 As genLabelEUR
+    Friend WithEvents GenLabelEUR5 As genLabelEUR
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents GenLabel1 As genLabel
+    Friend WithEvents GenLabelEUR7 As genLabelEUR
+    Friend WithEvents GenLabelEUR6 As genLabelEUR
+    Friend WithEvents GenLabelEUR4 As genLabelEUR
+    Friend WithEvents GenLabelEUR3 As genLabelEUR
+    Friend WithEvents GenLabelEUR2 As genLabelEUR
+    Friend WithEvents GenLabelEUR21 As genLabelEUR
+    Friend WithEvents GenLabelEUR20 As genLabelEUR
+    Friend WithEvents GenLabelEUR22 As genLabelEUR
+    Friend WithEvents GenLabelEUR23 As genLabelEUR
+    Friend WithEvents GenLabelEUR24 As genLabelEUR
+    Friend WithEvents GenLabelEUR15 As genLabelEUR
+    Friend WithEvents GenLabelEUR14 As genLabelEUR
+    Friend WithEvents GenLabelEUR13 As genLabelEUR
+    Friend WithEvents GenLabelEUR12 As genLabelEUR
+    Friend WithEvents GenLabelEUR11 As genLabelEUR
+    Friend WithEvents GenLabelEUR10 As genLabelEUR
+    Friend WithEvents GenLabelEUR9 As genLabelEUR
+    Friend WithEvents GenLabelEUR8 As genLabelEUR
+    Friend WithEvents GenLabel3 As genLabel
+    Friend WithEvents infoVSeKlauselTerror As System.Windows.Forms.PictureBox
+    Friend WithEvents infoVSeKlausel3 As System.Windows.Forms.PictureBox
+    Friend WithEvents infoVSeKlausel2 As System.Windows.Forms.PictureBox
+    Friend WithEvents infoVSeKlausel1 As System.Windows.Forms.PictureBox
+    Friend WithEvents infoVSeSummarisch As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalc_GG_VSU3 As System.Windows.Forms.PictureBox
+    Friend WithEvents infoCalc_GG_VSU1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabelEUR27 As genLabelEUR
+    Friend WithEvents GenLabelEUR32 As genLabelEUR
+    Friend WithEvents GenLabelEUR31 As genLabelEUR
+    Friend WithEvents GenLabelEUR30 As genLabelEUR
+    Friend WithEvents GenLabelEUR29 As genLabelEUR
+    Friend WithEvents GenLabelEUR28 As genLabelEUR
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel4 As genLabel
+    Friend WithEvents GenLabel5 As genLabel
+    Friend WithEvents GenLabel6 As genLabel
+End Class

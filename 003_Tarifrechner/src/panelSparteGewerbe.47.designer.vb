@@ -1,0 +1,51 @@
+Partial Class panelSparteGewerbe
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents cmdAddBetriebsartUmgebung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents objListeBetriebsartUmgebung As Tarifrechner.ucBetriebsart
+    Friend WithEvents GenLabel15 As Tarifrechner.genLabel
+    Friend WithEvents optBetriebUmgebung As Tarifrechner.genOptionBox
+    Friend WithEvents PictureBox28 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel34 As Tarifrechner.genLabel
+    Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents grp05bBesGefahrenFeuer As Tarifrechner.genGroupBox
+    Friend WithEvents cmdAddBetriebsartInnerhalb As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents objListeBetriebsartInnerhalb As Tarifrechner.ucBetriebsart
+    Friend WithEvents lblBetriebsartenInnerhalb As Tarifrechner.genLabel
+    Friend WithEvents optBetriebInnerhalb As Tarifrechner.genOptionBox
+    Friend WithEvents infoFeuerBetrieb As System.Windows.Forms.PictureBox
+    Friend WithEvents lblFeuerBetrieb As Tarifrechner.genLabel
+    Friend WithEvents PictureBox30 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel22 As Tarifrechner.genLabel
+    Friend WithEvents GenLabelEUR43 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel21 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_9 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR42 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel20 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_8 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR41 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel19 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_7 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR40 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel18 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_6 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR39 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel17 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_5 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR38 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel16 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_4 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR35 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel14 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_3 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR34 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel13 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_2 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenLabelEUR33 As Tarifrechner.genLabelEUR
+    Friend WithEvents GenLabel12 As Tarifrechner.genLabel
+    Friend WithEvents curCalc_GG_VSU2_1 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenNumericEdit1 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenNumericEdit2 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenNumericEdit3 As Tarifrechner.genNumericEdit
+    Friend WithEvents GenNumericEdit4 As Tarifrechner.genNumericEdit
+End Class

@@ -1,0 +1,63 @@
+Partial Class panelSparteGlas
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents unitEinschluss8 As genLabel
+    Friend WithEvents unitEinschluss7 As genLabel
+    Friend WithEvents unitEinschluss6 As genLabel
+    Friend WithEvents unitEinschluss5 As genLabel
+    Friend WithEvents unitEinschluss4 As genLabel
+    Friend WithEvents unitEinschluss3 As genLabel
+    Friend WithEvents unitEinschluss2 As genLabel
+    Friend WithEvents unitEinschluss1 As genLabel
+    Friend WithEvents lblEntschaediungsgrenze As genLabel
+    Friend WithEvents unitEinschlussSonnenkollektoren As genLabel
+    Friend WithEvents chkGlasSonnenkollektoren As genCheckEdit
+    Friend WithEvents lblGlasIV As genLabel
+    Friend WithEvents lblGlasI As genLabel
+    Friend WithEvents lblZwischensumme2 As genLabel
+    Friend WithEvents lblBruttobeitrag As genLabel
+    Friend WithEvents lblNettobeitrag As genLabel
+    Friend WithEvents unitDauernachlass As genLabel
+    Friend WithEvents lblDauernachlass As genLabel
+    Friend WithEvents unitSondernachlass As genLabel
+    Friend WithEvents perSondernachlass As genNumericEdit
+    Friend WithEvents lblSondernachlass As genLabel
+    Friend WithEvents unitEinschlussWerbeanlagen As genLabel
+    Friend WithEvents lblGlasEinschlussBS As genLabel
+    Friend WithEvents unitBeitragsatzIII As genLabel
+    Friend WithEvents lblGesamtnachlass As genLabel
+    Friend WithEvents chkGlasWerbeanlagen As genCheckEdit
+    Friend WithEvents lblGlasEinschlussBeitrag As genLabel
+    Friend WithEvents lblGlasEinschlussGrenze As genLabel
+    Friend WithEvents lblBeitragIV As genLabel
+    Friend WithEvents unitFlaecheIV As genLabel
+    Friend WithEvents lblBeitragsatzIV As genLabel
+    Friend WithEvents lblFlaecheIV As genLabel
+    Friend WithEvents chkGlasIV As genCheckEdit
+    Friend WithEvents lblGlasIII As genLabel
+    Friend WithEvents lblBeitragIII As genLabel
+    Friend WithEvents lblBeitragsatzIII As genLabel
+    Friend WithEvents lblVSUIII As genLabel
+    Friend WithEvents chkGlasIII As genCheckEdit
+    Friend WithEvents lblGlasII As genLabel
+    Friend WithEvents lblBeitragII As genLabel
+    Friend WithEvents unitFlaecheII As genLabel
+    Friend WithEvents lblBeitragsatzII As genLabel
+    Friend WithEvents lblFlaecheII As genLabel
+    Friend WithEvents chkGlasII As genCheckEdit
+    Friend WithEvents lblBeitragI As genLabel
+    Friend WithEvents unitFlaecheI As genLabel
+    Friend WithEvents lblBeitragsatzI As genLabel
+    Friend WithEvents lblFlaecheI As genLabel
+    Friend WithEvents chkGlasI As genCheckEdit
+    Friend WithEvents chkEinschluss1 As genCheckEdit
+    Friend WithEvents chkEinschluss2 As genCheckEdit
+    Friend WithEvents chkEinschluss3 As genCheckEdit
+    Friend WithEvents chkEinschluss4 As genCheckEdit
+    Friend WithEvents chkEinschluss5 As genCheckEdit
+    Friend WithEvents chkEinschluss6 As genCheckEdit
+    Friend WithEvents chkEinschluss7 As genCheckEdit
+    Friend WithEvents chkEinschluss8 As genCheckEdit
+    Friend WithEvents lblEinschluss1_8 As genLabel
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class panelSparteGlas
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents lblGlasEinschlussBS2 As genLabel
+    Friend WithEvents lblGlasEinschlussBeitrag2 As genLabel
+    Friend WithEvents lblEinschlussWerbeanlagen As genLabel
+    Friend WithEvents lblEinschlussWerbeanlagenBeitrag As genLabel
+    Friend WithEvents lblErhoehungWerbeanlagen As genLabel
+    Friend WithEvents unitGlasSonderkosten As genLabel
+    Friend WithEvents chkGlasSonderkosten As genCheckEdit
+    Friend WithEvents lblGlasSonderkosten As genLabel
+    Friend WithEvents lblGlasSonderkostenBeitrag As genLabel
+    Friend WithEvents lblGlasSonderkostenErhoehung As genLabel
+    Friend WithEvents grpGlas1 As genGroupBox
+    Friend WithEvents grpGlasII As genGroupBox
+    Friend WithEvents grpGlasIII As genGroupBox
+    Friend WithEvents grpGlasIV As genGroupBox
+    Friend WithEvents grpGlasV As genGroupBox
+    Friend WithEvents grpGlasVI As genGroupBox
+    Friend WithEvents lblGlasSBBetrag As genLabel
+    Friend WithEvents cmbGlasSB As genComboBox
+    Friend WithEvents unitGlasSB As genLabel
+    Friend WithEvents lblGlasSB As genLabel
+    Friend WithEvents lblGlasSelbstbehalt As genLabel
+    Friend WithEvents lblMindestbeitragIII As genLabel
+    Friend WithEvents lblMindestbeitragII As genLabel
+    Friend WithEvents chkEinschluss9 As genCheckEdit
+    Friend WithEvents unitEinschluss9 As genLabel
+    Friend WithEvents LabelControl4 As genLabel
+    Friend WithEvents LabelControl5 As genLabel
+    Friend WithEvents LabelControl6 As genLabel
+    Friend WithEvents LabelControl1 As genLabel
+    Friend WithEvents LabelControl2 As genLabel
+    Friend WithEvents LabelControl3 As genLabel
+    Friend WithEvents bsEinschluss8 As genNumericEdit
+    Friend WithEvents curEinschluss8 As genNumericEdit
+    Friend WithEvents curErhoehung8 As genNumericEdit
+    Friend WithEvents bsEinschluss7 As genNumericEdit
+    Friend WithEvents curEinschluss7 As genNumericEdit
+    Friend WithEvents curErhoehung7 As genNumericEdit
+    Friend WithEvents bsEinschluss6 As genNumericEdit
+    Friend WithEvents curEinschluss6 As genNumericEdit
+    Friend WithEvents curErhoehung6 As genNumericEdit
+    Friend WithEvents bsEinschluss5 As genNumericEdit
+    Friend WithEvents curEinschluss5 As genNumericEdit
+    Friend WithEvents curErhoehung5 As genNumericEdit
+    Friend WithEvents bsEinschluss4 As genNumericEdit
+    Friend WithEvents curEinschluss4 As genNumericEdit
+    Friend WithEvents curErhoehung4 As genNumericEdit
+    Friend WithEvents bsEinschluss3 As genNumericEdit
+    Friend WithEvents curEinschluss3 As genNumericEdit
+    Friend WithEvents curErhoehung3 As genNumericEdit
+    Friend WithEvents bsEinschluss2 As genNumericEdit
+    Friend WithEvents curEinschluss2 As genNumericEdit
+End Class

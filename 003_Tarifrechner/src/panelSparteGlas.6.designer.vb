@@ -1,0 +1,495 @@
+Partial Class panelSparteGlas
+    Inherits System.Windows.Forms.UserControl
+
+
+    'Wichtig: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+        Me.curNettobeitrag.Precision = 2
+        Me.curNettobeitrag.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curNettobeitrag.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curNettobeitrag.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curNettobeitrag.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curNettobeitrag.Properties.Appearance.Options.UseBackColor = True
+        Me.curNettobeitrag.Properties.Appearance.Options.UseFont = True
+        Me.curNettobeitrag.Properties.Appearance.Options.UseForeColor = True
+        Me.curNettobeitrag.Properties.Appearance.Options.UseTextOptions = True
+        Me.curNettobeitrag.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curNettobeitrag.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curNettobeitrag.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curNettobeitrag.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curNettobeitrag.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curNettobeitrag.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curNettobeitrag.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curNettobeitrag.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curNettobeitrag.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curNettobeitrag.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curNettobeitrag.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curNettobeitrag.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curNettobeitrag.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curNettobeitrag.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curNettobeitrag.Properties.AutoHeight = False
+        Me.curNettobeitrag.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curNettobeitrag.Properties.DisplayFormat.FormatString = "c2"
+        Me.curNettobeitrag.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curNettobeitrag.Properties.EditFormat.FormatString = "c2"
+        Me.curNettobeitrag.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curNettobeitrag.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curNettobeitrag.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curNettobeitrag.Properties.ReadOnly = True
+        Me.curNettobeitrag.Round1000 = False
+        Me.curNettobeitrag.ShowErrorMsg = True
+        Me.curNettobeitrag.ShowZeroValue = False
+        Me.curNettobeitrag.Size = New System.Drawing.Size(90, 25)
+        Me.curNettobeitrag.TabIndex = 34
+        Me.curNettobeitrag.TabStop = False
+        '
+        'curDauernachlass
+        '
+        Me.curDauernachlass.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curDauernachlass.EditValue = ""
+        Me.curDauernachlass.Fehlermeldung = Nothing
+        Me.curDauernachlass.HideValueByDisabling = False
+        Me.curDauernachlass.IsError = False
+        Me.curDauernachlass.IsPflichtfeld = False
+        Me.curDauernachlass.IsReadOnly = True
+        Me.curDauernachlass.KillValueByDisabling = True
+        Me.curDauernachlass.Location = New System.Drawing.Point(375, 164)
+        Me.curDauernachlass.Margin = New System.Windows.Forms.Padding(4, 4, 4, 7)
+        Me.curDauernachlass.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curDauernachlass.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curDauernachlass.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curDauernachlass.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curDauernachlass.Name = "curDauernachlass"
+        Me.curDauernachlass.NullByDisabled = True
+        Me.curDauernachlass.NumericFormat = "n2"
+        Me.curDauernachlass.Precision = 2
+        Me.curDauernachlass.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curDauernachlass.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curDauernachlass.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curDauernachlass.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curDauernachlass.Properties.Appearance.Options.UseBackColor = True
+        Me.curDauernachlass.Properties.Appearance.Options.UseFont = True
+        Me.curDauernachlass.Properties.Appearance.Options.UseForeColor = True
+        Me.curDauernachlass.Properties.Appearance.Options.UseTextOptions = True
+        Me.curDauernachlass.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curDauernachlass.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curDauernachlass.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curDauernachlass.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curDauernachlass.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curDauernachlass.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curDauernachlass.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curDauernachlass.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curDauernachlass.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curDauernachlass.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curDauernachlass.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curDauernachlass.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curDauernachlass.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curDauernachlass.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curDauernachlass.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curDauernachlass.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curDauernachlass.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curDauernachlass.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curDauernachlass.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curDauernachlass.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curDauernachlass.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curDauernachlass.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curDauernachlass.Properties.AutoHeight = False
+        Me.curDauernachlass.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curDauernachlass.Properties.DisplayFormat.FormatString = "c2"
+        Me.curDauernachlass.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curDauernachlass.Properties.EditFormat.FormatString = "c2"
+        Me.curDauernachlass.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curDauernachlass.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curDauernachlass.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curDauernachlass.Properties.ReadOnly = True
+        Me.curDauernachlass.Round1000 = False
+        Me.curDauernachlass.ShowErrorMsg = True
+        Me.curDauernachlass.ShowZeroValue = False
+        Me.curDauernachlass.Size = New System.Drawing.Size(120, 25)
+        Me.curDauernachlass.TabIndex = 31
+        Me.curDauernachlass.TabStop = False
+        Me.curDauernachlass.Visible = False
+        '
+        'curSondernachlass
+        '
+        Me.curSondernachlass.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curSondernachlass.EditValue = ""
+        Me.curSondernachlass.Fehlermeldung = Nothing
+        Me.curSondernachlass.HideValueByDisabling = False
+        Me.curSondernachlass.IsError = False
+        Me.curSondernachlass.IsPflichtfeld = False
+        Me.curSondernachlass.IsReadOnly = True
+        Me.curSondernachlass.KillValueByDisabling = True
+        Me.curSondernachlass.Location = New System.Drawing.Point(246, 208)
+        Me.curSondernachlass.Margin = New System.Windows.Forms.Padding(4, 7, 4, 4)
+        Me.curSondernachlass.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curSondernachlass.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curSondernachlass.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curSondernachlass.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curSondernachlass.Name = "curSondernachlass"
+        Me.curSondernachlass.NullByDisabled = True
+        Me.curSondernachlass.NumericFormat = "c2"
+        Me.curSondernachlass.Precision = 2
+        Me.curSondernachlass.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curSondernachlass.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curSondernachlass.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curSondernachlass.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curSondernachlass.Properties.Appearance.Options.UseBackColor = True
+        Me.curSondernachlass.Properties.Appearance.Options.UseFont = True
+        Me.curSondernachlass.Properties.Appearance.Options.UseForeColor = True
+        Me.curSondernachlass.Properties.Appearance.Options.UseTextOptions = True
+        Me.curSondernachlass.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curSondernachlass.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curSondernachlass.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curSondernachlass.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curSondernachlass.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curSondernachlass.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curSondernachlass.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curSondernachlass.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curSondernachlass.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curSondernachlass.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curSondernachlass.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curSondernachlass.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curSondernachlass.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curSondernachlass.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curSondernachlass.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curSondernachlass.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curSondernachlass.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curSondernachlass.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curSondernachlass.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curSondernachlass.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curSondernachlass.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curSondernachlass.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curSondernachlass.Properties.AutoHeight = False
+        Me.curSondernachlass.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curSondernachlass.Properties.DisplayFormat.FormatString = "c2"
+        Me.curSondernachlass.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curSondernachlass.Properties.EditFormat.FormatString = "c2"
+        Me.curSondernachlass.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curSondernachlass.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curSondernachlass.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curSondernachlass.Properties.ReadOnly = True
+        Me.curSondernachlass.Round1000 = False
+        Me.curSondernachlass.ShowErrorMsg = True
+        Me.curSondernachlass.ShowZeroValue = False
+        Me.curSondernachlass.Size = New System.Drawing.Size(120, 25)
+        Me.curSondernachlass.TabIndex = 7
+        Me.curSondernachlass.TabStop = False
+        Me.curSondernachlass.Visible = False
+        '
+        'unitSondernachlass
+        '
+        Me.unitSondernachlass.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitSondernachlass.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitSondernachlass.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitSondernachlass.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitSondernachlass.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitSondernachlass.Location = New System.Drawing.Point(354, 37)
+        Me.unitSondernachlass.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitSondernachlass.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitSondernachlass.Margin = New System.Windows.Forms.Padding(0, 4, 4, 4)
+        Me.unitSondernachlass.Name = "unitSondernachlass"
+        Me.unitSondernachlass.Size = New System.Drawing.Size(13, 14)
+        Me.unitSondernachlass.TabIndex = 2
+        Me.unitSondernachlass.Text = "%"
+        '
+        'perSondernachlass
+        '
+        Me.perSondernachlass.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perSondernachlass.EditValue = ""
+        Me.perSondernachlass.Fehlermeldung = Nothing
+        Me.perSondernachlass.HideValueByDisabling = False
+        Me.perSondernachlass.IsError = False
+        Me.perSondernachlass.IsPflichtfeld = False
+        Me.perSondernachlass.IsReadOnly = False
+        Me.perSondernachlass.KillValueByDisabling = True
+        Me.perSondernachlass.Location = New System.Drawing.Point(300, 32)
+        Me.perSondernachlass.Margin = New System.Windows.Forms.Padding(16, 4, 4, 4)
+        Me.perSondernachlass.MaxValue = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.perSondernachlass.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perSondernachlass.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perSondernachlass.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perSondernachlass.Name = "perSondernachlass"
+        Me.perSondernachlass.NullByDisabled = True
+        Me.perSondernachlass.NumericFormat = "n1"
+        Me.perSondernachlass.Precision = 1
+        Me.perSondernachlass.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perSondernachlass.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perSondernachlass.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perSondernachlass.Properties.Appearance.Options.UseFont = True
+        Me.perSondernachlass.Properties.Appearance.Options.UseForeColor = True
+        Me.perSondernachlass.Properties.Appearance.Options.UseTextOptions = True
+        Me.perSondernachlass.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.perSondernachlass.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perSondernachlass.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perSondernachlass.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perSondernachlass.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perSondernachlass.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perSondernachlass.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perSondernachlass.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perSondernachlass.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perSondernachlass.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perSondernachlass.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perSondernachlass.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perSondernachlass.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perSondernachlass.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perSondernachlass.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perSondernachlass.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perSondernachlass.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perSondernachlass.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perSondernachlass.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perSondernachlass.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perSondernachlass.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perSondernachlass.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perSondernachlass.Properties.AutoHeight = False
+        Me.perSondernachlass.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.perSondernachlass.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perSondernachlass.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perSondernachlass.Round1000 = False
+        Me.perSondernachlass.ShowErrorMsg = True
+        Me.perSondernachlass.ShowZeroValue = False
+        Me.perSondernachlass.Size = New System.Drawing.Size(50, 25)
+        Me.perSondernachlass.TabIndex = 1
+        Me.perSondernachlass.Tag = "Save"
+        '
+        'lblSondernachlass
+        '
+        Me.lblSondernachlass.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblSondernachlass.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblSondernachlass.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblSondernachlass.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.lblSondernachlass.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblSondernachlass.Location = New System.Drawing.Point(12, 37)
+        Me.lblSondernachlass.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblSondernachlass.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblSondernachlass.Margin = New System.Windows.Forms.Padding(4, 4, 4, 0)
+        Me.lblSondernachlass.Name = "lblSondernachlass"
+        Me.lblSondernachlass.Size = New System.Drawing.Size(100, 14)
+        Me.lblSondernachlass.TabIndex = 0
+        Me.lblSondernachlass.Text = "Sondernachlass"
+        '
+        'unitEinschlussWerbeanlagen
+        '
+        Me.unitEinschlussWerbeanlagen.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitEinschlussWerbeanlagen.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitEinschlussWerbeanlagen.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitEinschlussWerbeanlagen.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitEinschlussWerbeanlagen.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitEinschlussWerbeanlagen.Location = New System.Drawing.Point(774, 62)
+        Me.unitEinschlussWerbeanlagen.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitEinschlussWerbeanlagen.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitEinschlussWerbeanlagen.Margin = New System.Windows.Forms.Padding(0, 4, 4, 4)
+        Me.unitEinschlussWerbeanlagen.Name = "unitEinschlussWerbeanlagen"
+        Me.unitEinschlussWerbeanlagen.Size = New System.Drawing.Size(13, 14)
+        Me.unitEinschlussWerbeanlagen.TabIndex = 7
+        Me.unitEinschlussWerbeanlagen.Text = "%"
+        '
+        'lblGlasEinschlussBS
+        '
+        Me.lblGlasEinschlussBS.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblGlasEinschlussBS.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblGlasEinschlussBS.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblGlasEinschlussBS.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.lblGlasEinschlussBS.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblGlasEinschlussBS.Location = New System.Drawing.Point(690, 37)
+        Me.lblGlasEinschlussBS.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblGlasEinschlussBS.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblGlasEinschlussBS.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblGlasEinschlussBS.Name = "lblGlasEinschlussBS"
+        Me.lblGlasEinschlussBS.Size = New System.Drawing.Size(79, 14)
+        Me.lblGlasEinschlussBS.TabIndex = 4
+        Me.lblGlasEinschlussBS.Text = "Beitragssatz"
+        '
+        'unitBeitragsatzIII
+        '
+        Me.unitBeitragsatzIII.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitBeitragsatzIII.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitBeitragsatzIII.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitBeitragsatzIII.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.unitBeitragsatzIII.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitBeitragsatzIII.Location = New System.Drawing.Point(634, 180)
+        Me.unitBeitragsatzIII.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitBeitragsatzIII.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitBeitragsatzIII.Margin = New System.Windows.Forms.Padding(4)
+        Me.unitBeitragsatzIII.Name = "unitBeitragsatzIII"
+        Me.unitBeitragsatzIII.Size = New System.Drawing.Size(19, 17)
+        Me.unitBeitragsatzIII.TabIndex = 26
+        Me.unitBeitragsatzIII.Text = "‰"
+        '
+        'lblGesamtnachlass
+        '
+        Me.lblGesamtnachlass.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblGesamtnachlass.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblGesamtnachlass.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblGesamtnachlass.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.lblGesamtnachlass.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblGesamtnachlass.Location = New System.Drawing.Point(29, 213)
+        Me.lblGesamtnachlass.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblGesamtnachlass.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblGesamtnachlass.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblGesamtnachlass.Name = "lblGesamtnachlass"
+        Me.lblGesamtnachlass.Size = New System.Drawing.Size(103, 14)
+        Me.lblGesamtnachlass.TabIndex = 6
+        Me.lblGesamtnachlass.Text = "Tarifabweichung"
+        Me.lblGesamtnachlass.Visible = False
+        '
+        'curEinschlussWerbeanlagen
+        '
+        Me.curEinschlussWerbeanlagen.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curEinschlussWerbeanlagen.EditValue = ""
+        Me.curEinschlussWerbeanlagen.Fehlermeldung = Nothing
+        Me.curEinschlussWerbeanlagen.HideValueByDisabling = False
+        Me.curEinschlussWerbeanlagen.IsError = False
+        Me.curEinschlussWerbeanlagen.IsPflichtfeld = False
+        Me.curEinschlussWerbeanlagen.IsReadOnly = True
+        Me.curEinschlussWerbeanlagen.KillValueByDisabling = True
+        Me.curEinschlussWerbeanlagen.Location = New System.Drawing.Point(815, 57)
+        Me.curEinschlussWerbeanlagen.Margin = New System.Windows.Forms.Padding(4)
+        Me.curEinschlussWerbeanlagen.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curEinschlussWerbeanlagen.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curEinschlussWerbeanlagen.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curEinschlussWerbeanlagen.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curEinschlussWerbeanlagen.Name = "curEinschlussWerbeanlagen"
+        Me.curEinschlussWerbeanlagen.NullByDisabled = True
+        Me.curEinschlussWerbeanlagen.NumericFormat = "n2"
+        Me.curEinschlussWerbeanlagen.Precision = 2
+        Me.curEinschlussWerbeanlagen.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.Options.UseBackColor = True
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.Options.UseFont = True
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.Options.UseForeColor = True
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.Options.UseTextOptions = True
+        Me.curEinschlussWerbeanlagen.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curEinschlussWerbeanlagen.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curEinschlussWerbeanlagen.Properties.AutoHeight = False
+        Me.curEinschlussWerbeanlagen.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curEinschlussWerbeanlagen.Properties.DisplayFormat.FormatString = "c2"
+        Me.curEinschlussWerbeanlagen.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curEinschlussWerbeanlagen.Properties.EditFormat.FormatString = "c2"
+        Me.curEinschlussWerbeanlagen.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curEinschlussWerbeanlagen.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curEinschlussWerbeanlagen.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curEinschlussWerbeanlagen.Properties.ReadOnly = True
+        Me.curEinschlussWerbeanlagen.Round1000 = False
+        Me.curEinschlussWerbeanlagen.ShowErrorMsg = True
+        Me.curEinschlussWerbeanlagen.ShowZeroValue = False
+        Me.curEinschlussWerbeanlagen.Size = New System.Drawing.Size(90, 25)
+        Me.curEinschlussWerbeanlagen.TabIndex = 9
+        Me.curEinschlussWerbeanlagen.TabStop = False
+        '
+        'curErhoehungWerbeanlagen
+        '
+        Me.curErhoehungWerbeanlagen.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curErhoehungWerbeanlagen.EditValue = ""
+        Me.curErhoehungWerbeanlagen.Enabled = False
+        Me.curErhoehungWerbeanlagen.Fehlermeldung = Nothing
+        Me.curErhoehungWerbeanlagen.HideValueByDisabling = True
+        Me.curErhoehungWerbeanlagen.IsError = False
+        Me.curErhoehungWerbeanlagen.IsPflichtfeld = False
+        Me.curErhoehungWerbeanlagen.IsReadOnly = False
+        Me.curErhoehungWerbeanlagen.KillValueByDisabling = False
+        Me.curErhoehungWerbeanlagen.Location = New System.Drawing.Point(565, 57)
+        Me.curErhoehungWerbeanlagen.Margin = New System.Windows.Forms.Padding(4)
+        Me.curErhoehungWerbeanlagen.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curErhoehungWerbeanlagen.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curErhoehungWerbeanlagen.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curErhoehungWerbeanlagen.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curErhoehungWerbeanlagen.Name = "curErhoehungWerbeanlagen"
+        Me.curErhoehungWerbeanlagen.NullByDisabled = True
+        Me.curErhoehungWerbeanlagen.NumericFormat = "n0"
+        Me.curErhoehungWerbeanlagen.Precision = 0
+        Me.curErhoehungWerbeanlagen.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.Options.UseFont = True
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.Options.UseForeColor = True
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.Options.UseTextOptions = True
+        Me.curErhoehungWerbeanlagen.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curErhoehungWerbeanlagen.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curErhoehungWerbeanlagen.Properties.AutoHeight = False
+        Me.curErhoehungWerbeanlagen.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.curErhoehungWerbeanlagen.Properties.DisplayFormat.FormatString = "c2"
+        Me.curErhoehungWerbeanlagen.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curErhoehungWerbeanlagen.Properties.EditFormat.FormatString = "c2"
+        Me.curErhoehungWerbeanlagen.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curErhoehungWerbeanlagen.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curErhoehungWerbeanlagen.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curErhoehungWerbeanlagen.Round1000 = False
+        Me.curErhoehungWerbeanlagen.ShowErrorMsg = True
+        Me.curErhoehungWerbeanlagen.ShowZeroValue = False
+        Me.curErhoehungWerbeanlagen.Size = New System.Drawing.Size(80, 25)
+        Me.curErhoehungWerbeanlagen.TabIndex = 4
+        Me.curErhoehungWerbeanlagen.Tag = "Save"
+        Me.curErhoehungWerbeanlagen.ToolTip = "Wiederherstellungskosten zum Zeitpunkt der Antragstellung"
+        Me.curErhoehungWerbeanlagen.ToolTipTitle = "Versicherungssumme"
+        '
+        'bsEinschlussWerbeanlagen
+        '
+        Me.bsEinschlussWerbeanlagen.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.bsEinschlussWerbeanlagen.EditValue = ""
+        Me.bsEinschlussWerbeanlagen.Fehlermeldung = Nothing
+        Me.bsEinschlussWerbeanlagen.HideValueByDisabling = False
+        Me.bsEinschlussWerbeanlagen.IsError = False
+        Me.bsEinschlussWerbeanlagen.IsPflichtfeld = False
+        Me.bsEinschlussWerbeanlagen.IsReadOnly = True
+        Me.bsEinschlussWerbeanlagen.KillValueByDisabling = True
+        Me.bsEinschlussWerbeanlagen.Location = New System.Drawing.Point(690, 57)
+        Me.bsEinschlussWerbeanlagen.Margin = New System.Windows.Forms.Padding(4)
+        Me.bsEinschlussWerbeanlagen.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.bsEinschlussWerbeanlagen.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+    End Sub
+
+End Class

@@ -1,0 +1,510 @@
+Partial Class panelSparteGlas
+    Inherits System.Windows.Forms.UserControl
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart9()
+        '
+        'chkGlasII
+        '
+        Me.chkGlasII.Location = New System.Drawing.Point(7, 94)
+        Me.chkGlasII.Margin = New System.Windows.Forms.Padding(4, 12, 4, 4)
+        Me.chkGlasII.Name = "chkGlasII"
+        Me.chkGlasII.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkGlasII.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasII.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasII.Properties.Appearance.Options.UseBackColor = True
+        Me.chkGlasII.Properties.Appearance.Options.UseFont = True
+        Me.chkGlasII.Properties.Appearance.Options.UseForeColor = True
+        Me.chkGlasII.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkGlasII.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasII.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasII.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasII.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkGlasII.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkGlasII.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkGlasII.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasII.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasII.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasII.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkGlasII.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkGlasII.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkGlasII.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasII.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasII.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasII.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkGlasII.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkGlasII.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkGlasII.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasII.Properties.AutoWidth = True
+        Me.chkGlasII.Properties.Caption = "II. Berechnung nach Nutzfläche der Geschäfts-/Lagerräume"
+        Me.chkGlasII.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkGlasII.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkGlasII.Size = New System.Drawing.Size(397, 19)
+        Me.chkGlasII.TabIndex = 9
+        Me.chkGlasII.Tag = "Save"
+        '
+        'lblBeitragI
+        '
+        Me.lblBeitragI.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblBeitragI.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblBeitragI.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblBeitragI.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.lblBeitragI.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblBeitragI.Location = New System.Drawing.Point(815, 37)
+        Me.lblBeitragI.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblBeitragI.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblBeitragI.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblBeitragI.Name = "lblBeitragI"
+        Me.lblBeitragI.Size = New System.Drawing.Size(45, 14)
+        Me.lblBeitragI.TabIndex = 7
+        Me.lblBeitragI.Text = "Beitrag"
+        '
+        'unitFlaecheI
+        '
+        Me.unitFlaecheI.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.unitFlaecheI.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.unitFlaecheI.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.unitFlaecheI.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.unitFlaecheI.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.unitFlaecheI.Location = New System.Drawing.Point(508, 62)
+        Me.unitFlaecheI.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.unitFlaecheI.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.unitFlaecheI.Margin = New System.Windows.Forms.Padding(0, 4, 4, 4)
+        Me.unitFlaecheI.Name = "unitFlaecheI"
+        Me.unitFlaecheI.Size = New System.Drawing.Size(19, 14)
+        Me.unitFlaecheI.TabIndex = 4
+        Me.unitFlaecheI.Text = "qm"
+        '
+        'lblBeitragsatzI
+        '
+        Me.lblBeitragsatzI.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblBeitragsatzI.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblBeitragsatzI.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblBeitragsatzI.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.lblBeitragsatzI.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblBeitragsatzI.Location = New System.Drawing.Point(565, 37)
+        Me.lblBeitragsatzI.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblBeitragsatzI.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblBeitragsatzI.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblBeitragsatzI.Name = "lblBeitragsatzI"
+        Me.lblBeitragsatzI.Size = New System.Drawing.Size(79, 14)
+        Me.lblBeitragsatzI.TabIndex = 5
+        Me.lblBeitragsatzI.Text = "Beitragssatz"
+        '
+        'lblFlaecheI
+        '
+        Me.lblFlaecheI.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.lblFlaecheI.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.lblFlaecheI.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.lblFlaecheI.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.lblFlaecheI.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblFlaecheI.Location = New System.Drawing.Point(439, 37)
+        Me.lblFlaecheI.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.lblFlaecheI.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblFlaecheI.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblFlaecheI.Name = "lblFlaecheI"
+        Me.lblFlaecheI.Size = New System.Drawing.Size(64, 14)
+        Me.lblFlaecheI.TabIndex = 2
+        Me.lblFlaecheI.Text = "Glasfläche"
+        '
+        'curBeitragI
+        '
+        Me.curBeitragI.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curBeitragI.EditValue = ""
+        Me.curBeitragI.Fehlermeldung = Nothing
+        Me.curBeitragI.HideValueByDisabling = False
+        Me.curBeitragI.IsError = False
+        Me.curBeitragI.IsPflichtfeld = False
+        Me.curBeitragI.IsReadOnly = True
+        Me.curBeitragI.KillValueByDisabling = True
+        Me.curBeitragI.Location = New System.Drawing.Point(815, 57)
+        Me.curBeitragI.Margin = New System.Windows.Forms.Padding(4)
+        Me.curBeitragI.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curBeitragI.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curBeitragI.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curBeitragI.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curBeitragI.Name = "curBeitragI"
+        Me.curBeitragI.NullByDisabled = True
+        Me.curBeitragI.NumericFormat = "n2"
+        Me.curBeitragI.Precision = 2
+        Me.curBeitragI.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curBeitragI.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curBeitragI.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragI.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragI.Properties.Appearance.Options.UseBackColor = True
+        Me.curBeitragI.Properties.Appearance.Options.UseFont = True
+        Me.curBeitragI.Properties.Appearance.Options.UseForeColor = True
+        Me.curBeitragI.Properties.Appearance.Options.UseTextOptions = True
+        Me.curBeitragI.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curBeitragI.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curBeitragI.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragI.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragI.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curBeitragI.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curBeitragI.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curBeitragI.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curBeitragI.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curBeitragI.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragI.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragI.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curBeitragI.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curBeitragI.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curBeitragI.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragI.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragI.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curBeitragI.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curBeitragI.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curBeitragI.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curBeitragI.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curBeitragI.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curBeitragI.Properties.AutoHeight = False
+        Me.curBeitragI.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curBeitragI.Properties.DisplayFormat.FormatString = "c2"
+        Me.curBeitragI.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curBeitragI.Properties.EditFormat.FormatString = "c2"
+        Me.curBeitragI.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curBeitragI.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curBeitragI.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curBeitragI.Properties.ReadOnly = True
+        Me.curBeitragI.Round1000 = False
+        Me.curBeitragI.ShowErrorMsg = True
+        Me.curBeitragI.ShowZeroValue = False
+        Me.curBeitragI.Size = New System.Drawing.Size(90, 25)
+        Me.curBeitragI.TabIndex = 8
+        Me.curBeitragI.TabStop = False
+        '
+        'intFlaecheI
+        '
+        Me.intFlaecheI.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.intFlaecheI.EditValue = ""
+        Me.intFlaecheI.Enabled = False
+        Me.intFlaecheI.Fehlermeldung = Nothing
+        Me.intFlaecheI.HideValueByDisabling = True
+        Me.intFlaecheI.IsError = False
+        Me.intFlaecheI.IsPflichtfeld = False
+        Me.intFlaecheI.IsReadOnly = False
+        Me.intFlaecheI.KillValueByDisabling = False
+        Me.intFlaecheI.Location = New System.Drawing.Point(439, 57)
+        Me.intFlaecheI.Margin = New System.Windows.Forms.Padding(4)
+        Me.intFlaecheI.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.intFlaecheI.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.intFlaecheI.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.intFlaecheI.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.intFlaecheI.Name = "intFlaecheI"
+        Me.intFlaecheI.NullByDisabled = True
+        Me.intFlaecheI.NumericFormat = "n0"
+        Me.intFlaecheI.Precision = 0
+        Me.intFlaecheI.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.intFlaecheI.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.intFlaecheI.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.intFlaecheI.Properties.Appearance.Options.UseFont = True
+        Me.intFlaecheI.Properties.Appearance.Options.UseForeColor = True
+        Me.intFlaecheI.Properties.Appearance.Options.UseTextOptions = True
+        Me.intFlaecheI.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.intFlaecheI.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.intFlaecheI.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.intFlaecheI.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.intFlaecheI.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.intFlaecheI.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.intFlaecheI.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.intFlaecheI.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.intFlaecheI.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.intFlaecheI.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.intFlaecheI.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.intFlaecheI.Properties.AppearanceFocused.Options.UseFont = True
+        Me.intFlaecheI.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.intFlaecheI.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.intFlaecheI.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.intFlaecheI.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.intFlaecheI.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.intFlaecheI.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.intFlaecheI.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.intFlaecheI.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.intFlaecheI.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.intFlaecheI.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.intFlaecheI.Properties.AutoHeight = False
+        Me.intFlaecheI.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.intFlaecheI.Properties.DisplayFormat.FormatString = "c2"
+        Me.intFlaecheI.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.intFlaecheI.Properties.EditFormat.FormatString = "c2"
+        Me.intFlaecheI.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.intFlaecheI.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.intFlaecheI.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.intFlaecheI.Round1000 = False
+        Me.intFlaecheI.ShowErrorMsg = True
+        Me.intFlaecheI.ShowZeroValue = False
+        Me.intFlaecheI.Size = New System.Drawing.Size(65, 25)
+        Me.intFlaecheI.TabIndex = 3
+        Me.intFlaecheI.Tag = "Save"
+        '
+        'curBeitragsatzI
+        '
+        Me.curBeitragsatzI.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curBeitragsatzI.EditValue = ""
+        Me.curBeitragsatzI.Fehlermeldung = Nothing
+        Me.curBeitragsatzI.HideValueByDisabling = False
+        Me.curBeitragsatzI.IsError = False
+        Me.curBeitragsatzI.IsPflichtfeld = False
+        Me.curBeitragsatzI.IsReadOnly = True
+        Me.curBeitragsatzI.KillValueByDisabling = True
+        Me.curBeitragsatzI.Location = New System.Drawing.Point(565, 57)
+        Me.curBeitragsatzI.Margin = New System.Windows.Forms.Padding(4)
+        Me.curBeitragsatzI.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.curBeitragsatzI.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.curBeitragsatzI.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.curBeitragsatzI.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.curBeitragsatzI.Name = "curBeitragsatzI"
+        Me.curBeitragsatzI.NullByDisabled = True
+        Me.curBeitragsatzI.NumericFormat = "n2"
+        Me.curBeitragsatzI.Precision = 2
+        Me.curBeitragsatzI.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.curBeitragsatzI.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.curBeitragsatzI.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragsatzI.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragsatzI.Properties.Appearance.Options.UseBackColor = True
+        Me.curBeitragsatzI.Properties.Appearance.Options.UseFont = True
+        Me.curBeitragsatzI.Properties.Appearance.Options.UseForeColor = True
+        Me.curBeitragsatzI.Properties.Appearance.Options.UseTextOptions = True
+        Me.curBeitragsatzI.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.curBeitragsatzI.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curBeitragsatzI.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragsatzI.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragsatzI.Properties.AppearanceFocused.Options.UseFont = True
+        Me.curBeitragsatzI.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.curBeitragsatzI.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.curBeitragsatzI.Properties.AutoHeight = False
+        Me.curBeitragsatzI.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.curBeitragsatzI.Properties.DisplayFormat.FormatString = "c2"
+        Me.curBeitragsatzI.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curBeitragsatzI.Properties.EditFormat.FormatString = "c2"
+        Me.curBeitragsatzI.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.curBeitragsatzI.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.curBeitragsatzI.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.curBeitragsatzI.Properties.ReadOnly = True
+        Me.curBeitragsatzI.Round1000 = False
+        Me.curBeitragsatzI.ShowErrorMsg = True
+        Me.curBeitragsatzI.ShowZeroValue = False
+        Me.curBeitragsatzI.Size = New System.Drawing.Size(65, 25)
+        Me.curBeitragsatzI.TabIndex = 6
+        Me.curBeitragsatzI.TabStop = False
+        '
+        'chkGlasI
+        '
+        Me.chkGlasI.Fehlermeldung = Nothing
+        Me.chkGlasI.IsError = False
+        Me.chkGlasI.IsPflichtfeld = False
+        Me.chkGlasI.KillCheckByDisabling = False
+        Me.chkGlasI.Location = New System.Drawing.Point(7, 35)
+        Me.chkGlasI.Margin = New System.Windows.Forms.Padding(4, 12, 4, 4)
+        Me.chkGlasI.Name = "chkGlasI"
+        Me.chkGlasI.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkGlasI.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasI.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasI.Properties.Appearance.Options.UseBackColor = True
+        Me.chkGlasI.Properties.Appearance.Options.UseFont = True
+        Me.chkGlasI.Properties.Appearance.Options.UseForeColor = True
+        Me.chkGlasI.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkGlasI.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasI.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasI.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasI.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkGlasI.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkGlasI.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkGlasI.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasI.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasI.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasI.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkGlasI.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkGlasI.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkGlasI.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasI.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkGlasI.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkGlasI.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkGlasI.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkGlasI.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkGlasI.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkGlasI.Properties.AutoWidth = True
+        Me.chkGlasI.Properties.Caption = "I. Berechnung nach Glasfläche"
+        Me.chkGlasI.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkGlasI.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkGlasI.Size = New System.Drawing.Size(213, 19)
+        Me.chkGlasI.TabIndex = 0
+        Me.chkGlasI.Tag = "Save"
+        '
+        'perGlasDauernachlass
+        '
+        Me.perGlasDauernachlass.DecimalValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perGlasDauernachlass.EditValue = 0
+        Me.perGlasDauernachlass.Fehlermeldung = Nothing
+        Me.perGlasDauernachlass.HideValueByDisabling = False
+        Me.perGlasDauernachlass.IsError = False
+        Me.perGlasDauernachlass.IsPflichtfeld = False
+        Me.perGlasDauernachlass.IsReadOnly = True
+        Me.perGlasDauernachlass.KillValueByDisabling = True
+        Me.perGlasDauernachlass.Location = New System.Drawing.Point(673, 665)
+        Me.perGlasDauernachlass.Margin = New System.Windows.Forms.Padding(12, 3, 3, 3)
+        Me.perGlasDauernachlass.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
+        Me.perGlasDauernachlass.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.perGlasDauernachlass.MsgNotNumeric = "Bitte geben Sie einen nummerischen Wert ein!"
+        Me.perGlasDauernachlass.MsgOutOfRange = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
+        Me.perGlasDauernachlass.Name = "perGlasDauernachlass"
+        Me.perGlasDauernachlass.NullByDisabled = True
+        Me.perGlasDauernachlass.NumericFormat = "n2"
+        Me.perGlasDauernachlass.Precision = 2
+        Me.perGlasDauernachlass.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[True]
+        Me.perGlasDauernachlass.Properties.Appearance.BackColor = System.Drawing.Color.LemonChiffon
+        Me.perGlasDauernachlass.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perGlasDauernachlass.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.perGlasDauernachlass.Properties.Appearance.Options.UseBackColor = True
+        Me.perGlasDauernachlass.Properties.Appearance.Options.UseFont = True
+        Me.perGlasDauernachlass.Properties.Appearance.Options.UseForeColor = True
+        Me.perGlasDauernachlass.Properties.Appearance.Options.UseTextOptions = True
+        Me.perGlasDauernachlass.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.perGlasDauernachlass.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perGlasDauernachlass.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perGlasDauernachlass.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.perGlasDauernachlass.Properties.AppearanceFocused.Options.UseFont = True
+        Me.perGlasDauernachlass.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(237, Byte), Integer))
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.Options.UseBackColor = True
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.perGlasDauernachlass.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.perGlasDauernachlass.Properties.AutoHeight = False
+        Me.perGlasDauernachlass.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.perGlasDauernachlass.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.perGlasDauernachlass.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.perGlasDauernachlass.Properties.ReadOnly = True
+        Me.perGlasDauernachlass.Round1000 = False
+        Me.perGlasDauernachlass.ShowErrorMsg = True
+        Me.perGlasDauernachlass.ShowZeroValue = False
+        Me.perGlasDauernachlass.Size = New System.Drawing.Size(24, 20)
+        Me.perGlasDauernachlass.TabIndex = 323
+        Me.perGlasDauernachlass.TabStop = False
+        '
+        'chkEinschluss1
+        '
+        Me.chkEinschluss1.Fehlermeldung = Nothing
+        Me.chkEinschluss1.IsError = False
+        Me.chkEinschluss1.IsPflichtfeld = False
+        Me.chkEinschluss1.KillCheckByDisabling = False
+        Me.chkEinschluss1.Location = New System.Drawing.Point(7, 64)
+        Me.chkEinschluss1.Margin = New System.Windows.Forms.Padding(4)
+        Me.chkEinschluss1.Name = "chkEinschluss1"
+        Me.chkEinschluss1.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkEinschluss1.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss1.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss1.Properties.Appearance.Options.UseBackColor = True
+        Me.chkEinschluss1.Properties.Appearance.Options.UseFont = True
+        Me.chkEinschluss1.Properties.Appearance.Options.UseForeColor = True
+        Me.chkEinschluss1.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkEinschluss1.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss1.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss1.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss1.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkEinschluss1.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkEinschluss1.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkEinschluss1.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss1.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss1.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss1.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkEinschluss1.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkEinschluss1.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkEinschluss1.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkEinschluss1.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss1.Properties.AutoWidth = True
+        Me.chkEinschluss1.Properties.Caption = "1. Sonderkosten für Gerüste, Kräne, Beseitigung von Hindernissen"
+        Me.chkEinschluss1.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkEinschluss1.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkEinschluss1.Size = New System.Drawing.Size(442, 19)
+        Me.chkEinschluss1.TabIndex = 1
+        Me.chkEinschluss1.Tag = "Save"
+        '
+        'chkEinschluss2
+        '
+        Me.chkEinschluss2.Fehlermeldung = Nothing
+        Me.chkEinschluss2.IsError = False
+        Me.chkEinschluss2.IsPflichtfeld = False
+        Me.chkEinschluss2.KillCheckByDisabling = False
+        Me.chkEinschluss2.Location = New System.Drawing.Point(7, 96)
+        Me.chkEinschluss2.Margin = New System.Windows.Forms.Padding(4)
+        Me.chkEinschluss2.Name = "chkEinschluss2"
+        Me.chkEinschluss2.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.chkEinschluss2.Properties.Appearance.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss2.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss2.Properties.Appearance.Options.UseBackColor = True
+        Me.chkEinschluss2.Properties.Appearance.Options.UseFont = True
+        Me.chkEinschluss2.Properties.Appearance.Options.UseForeColor = True
+        Me.chkEinschluss2.Properties.Appearance.Options.UseTextOptions = True
+        Me.chkEinschluss2.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss2.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss2.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss2.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.chkEinschluss2.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.chkEinschluss2.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.chkEinschluss2.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss2.Properties.AppearanceFocused.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss2.Properties.AppearanceFocused.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss2.Properties.AppearanceFocused.Options.UseFont = True
+        Me.chkEinschluss2.Properties.AppearanceFocused.Options.UseForeColor = True
+        Me.chkEinschluss2.Properties.AppearanceFocused.Options.UseTextOptions = True
+        Me.chkEinschluss2.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.ForeColor = System.Drawing.Color.Black
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.Options.UseForeColor = True
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.Options.UseTextOptions = True
+        Me.chkEinschluss2.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
+        Me.chkEinschluss2.Properties.AutoWidth = True
+        Me.chkEinschluss2.Properties.Caption = "2. Entschädigung für Anstriche, Malereien, Schriften, Verzierungen, Folien"
+        Me.chkEinschluss2.Properties.LookAndFeel.SkinName = "RentadorSkin"
+        Me.chkEinschluss2.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.chkEinschluss2.Size = New System.Drawing.Size(484, 19)
+        Me.chkEinschluss2.TabIndex = 9
+        Me.chkEinschluss2.Tag = "Save"
+        '
+        'chkEinschluss3
+        '
+        Me.chkEinschluss3.Fehlermeldung = Nothing
+        Me.chkEinschluss3.IsError = False
+        Me.chkEinschluss3.IsPflichtfeld = False
+        Me.chkEinschluss3.KillCheckByDisabling = False
+        Me.chkEinschluss3.Location = New System.Drawing.Point(7, 128)
+        Me.chkEinschluss3.Margin = New System.Windows.Forms.Padding(4)
+    End Sub
+
+End Class

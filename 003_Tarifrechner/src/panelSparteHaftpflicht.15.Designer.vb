@@ -1,0 +1,57 @@
+Partial Class panelSparteHaftpflicht
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents curBSPHV As genNumericEdit
+    Friend WithEvents intMengePHV As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisPHV As Tarifrechner.genTextEdit
+    Friend WithEvents lblHaftPrivatVN As genLabel
+    Friend WithEvents curBSHundeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents intMengeHundeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisHundeHV As Tarifrechner.genTextEdit
+    Friend WithEvents curBeitragHundeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents chkHundeHV As Tarifrechner.genCheckEdit
+    Friend WithEvents curBSPferdeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents intMengePferdeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisPferdeHV As Tarifrechner.genTextEdit
+    Friend WithEvents curBeitragPferdeHV As Tarifrechner.genNumericEdit
+    Friend WithEvents chkPferdeHV As Tarifrechner.genCheckEdit
+    Friend WithEvents LabelControl4 As Tarifrechner.genLabel
+    Friend WithEvents curExistenzgründernachlass As Tarifrechner.genNumericEdit
+    Friend WithEvents curZwischensumme0b As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl5 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl6 As Tarifrechner.genLabel
+    Friend WithEvents perExistenzgründernachlass As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl1 As Tarifrechner.genLabel
+    Friend WithEvents curBündelnachlass As Tarifrechner.genNumericEdit
+    Friend WithEvents curZwischensumme0a As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl2 As Tarifrechner.genLabel
+    Friend WithEvents LabelControl3 As Tarifrechner.genLabel
+    Friend WithEvents perBündelnachlass As Tarifrechner.genNumericEdit
+    Friend WithEvents lblHinweisMBLGS As Tarifrechner.genLabel
+    Friend WithEvents perDauernachlass As Tarifrechner.genNumericEdit
+    Friend WithEvents intAnzFilialen As Tarifrechner.genNumericEdit
+    Friend WithEvents LabelControl7 As Tarifrechner.genLabel
+    Friend WithEvents curBSKfz1 As Tarifrechner.genNumericEdit
+    Friend WithEvents intMengeKfz1 As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisKfz1 As Tarifrechner.genTextEdit
+    Friend WithEvents curBeitragKfz1 As Tarifrechner.genNumericEdit
+    Friend WithEvents curBSKfz2 As Tarifrechner.genNumericEdit
+    Friend WithEvents intMengeKfz2 As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisKfz2 As Tarifrechner.genTextEdit
+    Friend WithEvents curBeitragKfz2 As Tarifrechner.genNumericEdit
+    Friend WithEvents curBSKfz3 As Tarifrechner.genNumericEdit
+    Friend WithEvents intMengeKfz3 As Tarifrechner.genNumericEdit
+    Friend WithEvents txtWagnisKfz3 As Tarifrechner.genTextEdit
+    Friend WithEvents curBeitragKfz3 As Tarifrechner.genNumericEdit
+    Friend WithEvents grp01Versicherungsumfang As genGroupBox
+    Friend WithEvents infoUSV04Umweltschadensversicherung As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTransport As Tarifrechner.genLabel
+    Friend WithEvents grp02PrivateRisiken As genGroupBox
+    Friend WithEvents GenLabel1 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel2 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel3 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel4 As Tarifrechner.genLabel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents grp03Zusatzrisiken As genGroupBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+End Class

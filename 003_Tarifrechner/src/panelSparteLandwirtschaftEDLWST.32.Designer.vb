@@ -1,0 +1,64 @@
+Partial Class panelSparteLandwirtschaftEDLWST
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkCalc341_ST As genCheckEdit
+    Friend WithEvents unitCalc341_ED As genLabel
+    Friend WithEvents bsCalc341_ED As genNumericEdit
+    Friend WithEvents chkCalc341_LW As genCheckEdit
+    Friend WithEvents chkCalc341_ED As genCheckEdit
+    Friend WithEvents grp05_Bruchteilrabatt As genGroupBox
+    Friend WithEvents GenLabelEUR22 As genLabelEUR
+    Friend WithEvents GenLabelEUR23 As genLabelEUR
+    Friend WithEvents GenLabelEUR24 As genLabelEUR
+    Friend WithEvents curBTVSeST As genNumericEdit
+    Friend WithEvents curBTVSeLW As genNumericEdit
+    Friend WithEvents lblBruchteilVSe As genLabel
+    Friend WithEvents curBTVSeED As genNumericEdit
+    Friend WithEvents cmbCalc_BTR_ST As genComboBox
+    Friend WithEvents lblBruchteilrabatt As genLabel
+    Friend WithEvents cmbCalc_BTR_LW As genComboBox
+    Friend WithEvents cmbCalc_BTR_ED As genComboBox
+    Friend WithEvents LabelControl10 As genLabel
+    Friend WithEvents LabelControl13 As genLabel
+
+    Friend WithEvents LabelControl14 As genLabel
+    Friend WithEvents unitCalc_BTR_ST As genLabel
+    Friend WithEvents perCalc_BTR_ST As genNumericEdit
+    Friend WithEvents unitCalc_BTR_LW As genLabel
+    Friend WithEvents perCalc_BTR_LW As genNumericEdit
+    Friend WithEvents unitCalc_BTR_ED As genLabel
+    Friend WithEvents perCalc_BTR_ED As genNumericEdit
+    Friend WithEvents lblBruchteil As genLabel
+    Friend WithEvents grp06_Sicherungsmassnahmen As genGroupBox
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents unitCalc_Rabatt_ED As genLabel
+    Friend WithEvents msgCalc_Rabatt6_ED As genLabel
+    Friend WithEvents lblCalc_Rabatt_ED As genLabel
+    Friend WithEvents perCalc_Rabatt_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt7_ED As genLabel
+    Friend WithEvents perCalc_Rabatt6_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt6_ED As genLabel
+    Friend WithEvents perCalc_Rabatt5_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt5_ED As genLabel
+    Friend WithEvents perCalc_Rabatt4_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt3_ED As genLabel
+    Friend WithEvents perCalc_Rabatt3_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt2_ED As genLabel
+    Friend WithEvents perCalc_Rabatt2_ED As genNumericEdit
+    Friend WithEvents unitCalc_Rabatt1_ED As genLabel
+    Friend WithEvents perCalc_Rabatt1_ED As genNumericEdit
+    Friend WithEvents lblCalc_5_ED As genLabel
+    Friend WithEvents chkCalc_Rabatt6_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt5_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt4_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt3_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt2_ED As genCheckEdit
+    Friend WithEvents chkCalc_Rabatt1_ED As genCheckEdit
+    Friend WithEvents grp07_ZuschlagGefahren As genGroupBox
+    Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+End Class

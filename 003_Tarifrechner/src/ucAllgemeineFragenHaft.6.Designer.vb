@@ -1,0 +1,49 @@
+Partial Class ucAllgemeineFragenHaft
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents grp01AllgemeineFragen As genGroupBox
+    Friend WithEvents lblFrage01_06 As genLabel
+    Friend WithEvents lblFrage01_05 As genLabel
+    Friend WithEvents lblFrage01_04 As genLabel
+    Friend WithEvents lblFrage01_03 As genLabel
+    Friend WithEvents info03AntragAblehnung As System.Windows.Forms.PictureBox
+    Friend WithEvents optFrage01_03 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents lblFrage01_01 As genLabel
+    Friend WithEvents memoFrage01_01 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents memoFrage01_06 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents curFrage01_05 As genNumericEdit
+    Friend WithEvents GenLabelEUR1 As genLabelEUR
+    Friend WithEvents perFrage01_04 As genNumericEdit
+    Friend WithEvents suffixBS As genLabelEUR
+    Friend WithEvents grp02Filialen As genGroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents objDetailFilialen1 As ucDetailFilialen
+    Friend WithEvents grp03Produkthaftpflichtversicherung As genGroupBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdAddDetailFilialen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblFrage03_02 As genLabel
+    Friend WithEvents optFrage03_02 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents memoFrage03_01a As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblFrage03_01a As genLabel
+    Friend WithEvents lblFrage03_01 As genLabel
+    Friend WithEvents optFrage03_01 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents perFrage03_02a3 As genNumericEdit
+    Friend WithEvents GenLabelEUR2 As genLabelEUR
+    Friend WithEvents lblFrage03_02a3 As genLabel
+    Friend WithEvents lblFrage03_02a2 As genLabel
+    Friend WithEvents txtFrage03_02a2 As genTextEdit
+    Friend WithEvents lblFrage03_02a1 As genLabel
+    Friend WithEvents lblFrage03_02a As genLabel
+    Friend WithEvents txtFrage03_02a1 As genTextEdit
+    Friend WithEvents GenLabel1 As genLabel
+    Friend WithEvents grp04Umweltrisiken As genGroupBox
+    Friend WithEvents lblFrage04_03a As genLabel
+    Friend WithEvents lblFrage04_03 As genLabel
+    Friend WithEvents txtFrage04_03a As genTextEdit
+    Friend WithEvents optFrage04_03 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents lblFrage04_02a As genLabel
+    Friend WithEvents lblFrage04_02 As genLabel
+    Friend WithEvents txtFrage04_02a As genTextEdit
+    Friend WithEvents lblFrage04_01 As genLabel
+    Friend WithEvents optFrage04_02 As DevExpress.XtraEditors.RadioGroup
+End Class

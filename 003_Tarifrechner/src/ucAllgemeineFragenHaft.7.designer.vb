@@ -1,0 +1,50 @@
+Partial Class ucAllgemeineFragenHaft
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents optFrage04_01 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents objErrorProvider As System.Windows.Forms.ErrorProvider
+    Friend WithEvents objToolTipController As DevExpress.Utils.ToolTipController
+    Friend WithEvents infoFrage04_01 As System.Windows.Forms.PictureBox
+    Friend WithEvents grp00LaufzeitZahlweise As Tarifrechner.genGroupBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblZahlweise As Tarifrechner.genLabel
+    Friend WithEvents optZahlweise As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents lblVertragsdauer As Tarifrechner.genLabel
+    Friend WithEvents optVertragsdauer As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents dtmVertragsende As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents sufVertragsende As Tarifrechner.genLabel
+    Friend WithEvents dtmVertragsbeginn As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents sufVertragsbeginn As Tarifrechner.genLabel
+    Friend WithEvents lblVertragsbeginn As Tarifrechner.genLabel
+    Friend WithEvents GenLabel4 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel3 As Tarifrechner.genLabel
+    Friend WithEvents grp00bRisikoanschrift As Tarifrechner.genGroupBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel6 As Tarifrechner.genLabel
+    Friend WithEvents GenLabel7 As Tarifrechner.genLabel
+    Friend WithEvents txtVertrag As Tarifrechner.genTextEdit
+    Friend WithEvents GenLabel8 As Tarifrechner.genLabel
+    Friend WithEvents optVertrag As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents txtPLZ As Tarifrechner.genTextEdit
+    Friend WithEvents txtOrt As Tarifrechner.genTextEdit
+    Friend WithEvents txtStrasse As Tarifrechner.genTextEdit
+    Friend WithEvents lblStrasse As Tarifrechner.genLabel
+    Friend WithEvents lblPLZOrt As genLabel
+    Friend WithEvents cmdAnschriftUebernehmen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grp00cVereinbarungen As genGroupBox
+    Friend WithEvents memoVereinbarungen As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel11 As genLabel
+    Friend WithEvents lblEinmalig As Tarifrechner.genLabel
+    Friend WithEvents grp00aJagdhaftpflicht As Tarifrechner.genGroupBox
+    Friend WithEvents GenLabel10 As Tarifrechner.genLabel
+    Friend WithEvents optJagdKünftig As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents optJagdBestätigung As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents GenLabel2 As genLabel
+    Friend WithEvents lblJährlich As genLabel
+    Friend WithEvents grp01bVereinbarungenGSO As genGroupBox
+    Friend WithEvents txtVereinbarung2 As genTextEdit
+    Friend WithEvents txtVereinbarung1 As genTextEdit
+End Class

@@ -126,7 +126,7 @@ Public Class clsInstall
                      If sTyp = "START" Then
                         Shell($"{Me.ApplicationFolder}{sDestinationDir}\{sDestinationFile}", AppWinStyle.MinimizedFocus)
                      Else
-                        DelFile(sDestinationDir & sDestinationFile)
+                        DelFile($"{Me.ApplicationFolder}{sDestinationDir}\{sDestinationFile}")
                      End If
                   End If
                End If

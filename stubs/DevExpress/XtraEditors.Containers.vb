@@ -1,0 +1,491 @@
+' Stand-in for DevExpress WinForms (DevExpress.XtraEditors): forms, labels, buttons, panels, split containers, message box.
+Imports System.ComponentModel
+Imports DevExpress.LookAndFeel
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+
+Namespace Global.DevExpress.XtraEditors
+
+    Public Enum LabelAutoSizeMode
+        [Default] = 0
+        None = 1
+        Horizontal = 2
+        Vertical = 3
+    End Enum
+
+    Public Enum ImageLocation
+        [Default] = 0
+        TopCenter = 1
+        TopLeft = 2
+        TopRight = 3
+        MiddleCenter = 4
+        MiddleLeft = 5
+        MiddleRight = 6
+        BottomCenter = 7
+        BottomLeft = 8
+        BottomRight = 9
+    End Enum
+
+    Public Enum SplitPanelVisibility
+        Both = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    Public Enum SplitFixedPanel
+        None = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    ''' <summary>The inner text box of a text editor.</summary>
+    Public Class TextBoxMaskBox
+        Inherits TextBox
+    End Class
+
+    Public Class XtraForm
+        Inherits Form
+        Private ReadOnly _appearance As New AppearanceObject
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public Property AllowFormSkin As Boolean = True
+        Public Property AllowMdiBar As Boolean
+        Public Property FormBorderEffect As Integer
+    End Class
+
+    Public Class XtraUserControl
+        Inherits UserControl
+        Private ReadOnly _appearance As New AppearanceObject
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A label whose Appearance (font, colours, alignment, wrap) is applied to a WinForms Label.</summary>
+    Public Class LabelControl
+        Inherits Label
+        Private ReadOnly _appearance As New AppearanceObject
+        Private _sizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+        Public Sub New()
+            AutoSize = True
+            AddHandler _appearance.Changed, Sub() ApplyAppearance()
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property AllowHtmlString As Boolean
+        Public Property LineVisible As Boolean
+        Public Property ShowLineShadow As Boolean
+        Public Property LineLocation As Integer
+        Public Property LineOrientation As Integer
+        Public Property ImageAlignToText As Integer
+        Public Property ToolTip As String
+        Public Property ToolTipTitle As String
+        Public Property ToolTipIconType As ToolTipIconType
+        Public Property ToolTipController As ToolTipController
+        Public Property SuperTip As SuperToolTip
+        Public Shadows Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _sizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                _sizeMode = value
+                AutoSize = value = LabelAutoSizeMode.Horizontal OrElse value = LabelAutoSizeMode.Default
+                ApplyAppearance()
+            End Set
+        End Property
+        Private Sub ApplyAppearance()
+            _appearance.ApplyTo(Me)
+            If _appearance.Image IsNot Nothing Then Image = _appearance.Image
+            Dim t As TextOptions = _appearance.TextOptions
+            If t.HAlignment <> HorzAlignment.Default OrElse t.VAlignment <> VertAlignment.Default Then
+                If t.VAlignment = VertAlignment.Default Then t.VAlignment = VertAlignment.Top
+                TextAlign = t.ToContentAlignment()
+            End If
+        End Sub
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            ApplyAppearance()
+        End Sub
+        ''' <summary>Vertical mode: the label keeps its width and grows to the wrapped text's height.</summary>
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If _sizeMode = LabelAutoSizeMode.Vertical AndAlso Width > 0 Then
+                Height = TextRenderer.MeasureText(Text, Font, New Size(Width, Integer.MaxValue), TextFormatFlags.WordBreak).Height
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>A button whose Appearance, Image and ImageLocation are applied to a WinForms Button.</summary>
+    Public Class SimpleButton
+        Inherits Button
+        Private ReadOnly _appearance As New AppearanceObject
+        Private _imageLocation As ImageLocation
+        Private _toolTip As String, _tipControl As ToolTip
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property ButtonStyle As BorderStyles
+        Public Property AllowFocus As Boolean = True
+        Public Property AllowHtmlDraw As DefaultBoolean
+        Public Property ToolTipTitle As String
+        Public Property ToolTipIconType As ToolTipIconType
+        Public Property ToolTipController As ToolTipController
+        Public Property SuperTip As SuperToolTip
+        Public Property ImageList As Object
+        Public Property ToolTip As String
+            Get
+                Return _toolTip
+            End Get
+            Set(value As String)
+                _toolTip = value
+                If _tipControl Is Nothing Then _tipControl = New ToolTip
+                _tipControl.SetToolTip(Me, value)
+            End Set
+        End Property
+        Public Property ImageLocation As ImageLocation
+            Get
+                Return _imageLocation
+            End Get
+            Set(value As ImageLocation)
+                _imageLocation = value
+                Select Case value
+                    Case ImageLocation.TopCenter, ImageLocation.TopLeft, ImageLocation.TopRight
+                        ImageAlign = ContentAlignment.TopCenter : TextImageRelation = TextImageRelation.ImageAboveText
+                    Case ImageLocation.MiddleRight
+                        ImageAlign = ContentAlignment.MiddleRight : TextImageRelation = TextImageRelation.TextBeforeImage
+                    Case ImageLocation.MiddleCenter
+                        ImageAlign = ContentAlignment.MiddleCenter : TextImageRelation = TextImageRelation.Overlay
+                    Case Else
+                        ImageAlign = ContentAlignment.MiddleLeft : TextImageRelation = TextImageRelation.ImageBeforeText
+                End Select
+            End Set
+        End Property
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _tipControl IsNot Nothing Then _tipControl.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    Public Class PanelControl
+        Inherits Panel
+        Private ReadOnly _appearance As New AppearanceObject
+        Private _border As BorderStyles
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property ContentImage As Image
+        Public Property ContentImageAlignment As ContentAlignment
+        Public Shadows Property BorderStyle As BorderStyles
+            Get
+                Return _border
+            End Get
+            Set(value As BorderStyles)
+                _border = value
+                MyBase.BorderStyle = If(value = BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None, If(value = BorderStyles.Style3D, System.Windows.Forms.BorderStyle.Fixed3D, System.Windows.Forms.BorderStyle.FixedSingle))
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>A captioned group: a WinForms GroupBox whose caption is Text.</summary>
+    Public Class GroupControl
+        Inherits GroupBox
+        Private ReadOnly _appearance As New AppearanceObject
+        Private ReadOnly _caption As New AppearanceObject
+        Private _showCaption As Boolean = True, _text As String = ""
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property AppearanceCaption As AppearanceObject
+            Get
+                Return _caption
+            End Get
+        End Property
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property CaptionLocation As Integer
+        Public Property CaptionImage As Image
+        Public Property BorderStyle As BorderStyles
+        Public Property ContentImage As Image
+        Public Overrides Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = If(value, "")
+                MyBase.Text = If(_showCaption, _text, "")
+            End Set
+        End Property
+        Public Property ShowCaption As Boolean
+            Get
+                Return _showCaption
+            End Get
+            Set(value As Boolean)
+                _showCaption = value : Text = _text
+            End Set
+        End Property
+    End Class
+
+    Public Class XtraScrollableControl
+        Inherits ScrollableControl
+        Private ReadOnly _appearance As New AppearanceObject
+        Public Sub New()
+            AutoScroll = True
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property FireScrollEventOnMouseWheel As Boolean
+    End Class
+
+    ''' <summary>A panel of a split container, with a caption kept as Text.</summary>
+    Public Class SplitGroupPanel
+        Inherits Panel
+        Private ReadOnly _appearance As New AppearanceObject
+        Public Sub New()
+            AddHandler _appearance.Changed, Sub() _appearance.ApplyTo(Me)
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property AppearanceCaption As New AppearanceObject
+        Public Property ShowCaption As Boolean
+        <Browsable(True)>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Two panels with a movable splitter between them; Horizontal puts them side by side.</summary>
+    Public Class SplitContainerControl
+        Inherits Control
+        Private ReadOnly _split As New SplitContainer With {.Dock = DockStyle.Fill}
+        Private _visibility As SplitPanelVisibility, _fixed As SplitFixedPanel = SplitFixedPanel.Panel1
+        Public Sub New()
+            Panel1 = New SplitGroupPanel With {.Dock = DockStyle.Fill}
+            Panel2 = New SplitGroupPanel With {.Dock = DockStyle.Fill}
+            _split.Panel1.Controls.Add(Panel1)
+            _split.Panel2.Controls.Add(Panel2)
+            _split.FixedPanel = FixedPanel.Panel1
+            Controls.Add(_split)
+            AddHandler _split.SplitterMoved, Sub() RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+        End Sub
+        Public Event SplitterPositionChanged As EventHandler
+        Public ReadOnly Property Panel1 As SplitGroupPanel
+        Public ReadOnly Property Panel2 As SplitGroupPanel
+        Public ReadOnly Property Appearance As New AppearanceObject
+        Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
+        Public Property ShowCaption As Boolean
+        Public Property CollapsePanel As SplitCollapsePanel
+        Public Property Horizontal As Boolean
+            Get
+                Return _split.Orientation = Orientation.Vertical
+            End Get
+            Set(value As Boolean)
+                _split.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
+            End Set
+        End Property
+        Public Property SplitterPosition As Integer
+            Get
+                Return _split.SplitterDistance
+            End Get
+            Set(value As Integer)
+                Try
+                    _split.SplitterDistance = value
+                Catch ex As InvalidOperationException
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
+        Public Property FixedPanel As SplitFixedPanel
+            Get
+                Return _fixed
+            End Get
+            Set(value As SplitFixedPanel)
+                _fixed = value
+                _split.FixedPanel = CType(value, FixedPanel)
+            End Set
+        End Property
+        Public Property PanelVisibility As SplitPanelVisibility
+            Get
+                Return _visibility
+            End Get
+            Set(value As SplitPanelVisibility)
+                _visibility = value
+                _split.Panel1Collapsed = value = SplitPanelVisibility.Panel2
+                _split.Panel2Collapsed = value = SplitPanelVisibility.Panel1
+            End Set
+        End Property
+        Public Property IsSplitterFixed As Boolean
+            Get
+                Return _split.IsSplitterFixed
+            End Get
+            Set(value As Boolean)
+                _split.IsSplitterFixed = value
+            End Set
+        End Property
+    End Class
+
+    Public Enum SplitCollapsePanel
+        None = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    ''' <summary>The message box: a WinForms MessageBox.</summary>
+    Public NotInheritable Class XtraMessageBox
+        Private Sub New()
+        End Sub
+        Public Shared Property AllowCustomLookAndFeel As Boolean
+        Public Shared Function Show(text As String) As DialogResult
+            Return MessageBox.Show(text)
+        End Function
+        Public Shared Function Show(text As String, caption As String) As DialogResult
+            Return MessageBox.Show(text, caption)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(text, caption, buttons)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
+            Return MessageBox.Show(owner, text)
+        End Function
+    End Class
+
+    ''' <summary>The file-open dialog: a WinForms OpenFileDialog.</summary>
+    Public Class XtraOpenFileDialog
+        Inherits Component
+        Private ReadOnly _dlg As New OpenFileDialog
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+        Public Property FileName As String
+            Get
+                Return _dlg.FileName
+            End Get
+            Set(value As String)
+                _dlg.FileName = value
+            End Set
+        End Property
+        Public ReadOnly Property FileNames As String()
+            Get
+                Return _dlg.FileNames
+            End Get
+        End Property
+        Public Property Filter As String
+            Get
+                Return _dlg.Filter
+            End Get
+            Set(value As String)
+                _dlg.Filter = value
+            End Set
+        End Property
+        Public Property FilterIndex As Integer
+            Get
+                Return _dlg.FilterIndex
+            End Get
+            Set(value As Integer)
+                _dlg.FilterIndex = value
+            End Set
+        End Property
+        Public Property InitialDirectory As String
+            Get
+                Return _dlg.InitialDirectory
+            End Get
+            Set(value As String)
+                _dlg.InitialDirectory = value
+            End Set
+        End Property
+        Public Property Title As String
+            Get
+                Return _dlg.Title
+            End Get
+            Set(value As String)
+                _dlg.Title = value
+            End Set
+        End Property
+        Public Property Multiselect As Boolean
+            Get
+                Return _dlg.Multiselect
+            End Get
+            Set(value As Boolean)
+                _dlg.Multiselect = value
+            End Set
+        End Property
+        Public Property RestoreDirectory As Boolean
+            Get
+                Return _dlg.RestoreDirectory
+            End Get
+            Set(value As Boolean)
+                _dlg.RestoreDirectory = value
+            End Set
+        End Property
+        Public Function ShowDialog() As DialogResult
+            Return _dlg.ShowDialog()
+        End Function
+        Public Function ShowDialog(owner As IWin32Window) As DialogResult
+            Return _dlg.ShowDialog(owner)
+        End Function
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _dlg.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+End Namespace

@@ -36,7 +36,6 @@ Namespace Global.DevExpress.XtraPrinting
 
     Public Class TextExportOptions
         Public Property Encoding As Text.Encoding = Text.Encoding.UTF8
-        Public Property Separator As String = vbTab
     End Class
 
     Public Class XpsExportOptions
@@ -44,16 +43,12 @@ Namespace Global.DevExpress.XtraPrinting
 
     Public Class EmailOptions
         Public Property RecipientAddress As String = ""
-        Public Property RecipientName As String = ""
         Public Property Subject As String = ""
         Public Property Body As String = ""
     End Class
 
     Public Class ExportOptions
         Public ReadOnly Property Pdf As New PdfExportOptions
-        Public ReadOnly Property Text As New TextExportOptions
-        Public ReadOnly Property Xps As New XpsExportOptions
-        Public ReadOnly Property Email As New EmailOptions
     End Class
 
     ''' <summary>The links of a printing system; a link added here prints into it.</summary>
@@ -124,9 +119,6 @@ Namespace Global.DevExpress.XtraPrinting
             For Each c In IO.Path.GetInvalidFileNameChars() : name = name.Replace(c, "_"c) : Next
             ExportToPdf(IO.Path.Combine(IO.Path.GetTempPath(), String.Format("Druck_{0}_{1:yyyyMMdd_HHmmss_fff}.pdf", name, Date.Now)))
         End Sub
-        Public Sub PrintDlg()
-            Print()
-        End Sub
 
         ''' <summary>A preview window showing the document.</summary>
         Public ReadOnly Property PreviewFormEx As Form
@@ -163,7 +155,6 @@ Namespace Global.DevExpress.XtraPrinting
 
         Public Property Component As Object
         Public Property PaperKind As Drawing.Printing.PaperKind = Drawing.Printing.PaperKind.A4
-        Public Property Landscape As Boolean
         Public Property EnablePageDialog As Boolean = True
         Public ReadOnly Property ImageCollection As New LinkImageCollection
         Public Property PrintingSystem As PrintingSystem
@@ -200,9 +191,6 @@ Namespace Global.DevExpress.XtraPrinting
         End Sub
         Public Sub ShowPreview()
             CreateDocument() : PrintingSystem.PreviewFormEx.Show()
-        End Sub
-        Public Sub ShowPreviewDialog()
-            CreateDocument() : PrintingSystem.PreviewFormEx.ShowDialog()
         End Sub
     End Class
 

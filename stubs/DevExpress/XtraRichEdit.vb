@@ -17,7 +17,6 @@ Namespace Global.DevExpress.XtraRichEdit
     Public Class RichEditMailMergeOptions
         Public Property DataSource As Object
         Public Property DataMember As String = ""
-        Public Property ViewMergedData As Boolean
 
         ''' <summary>The records of DataSource: a DataTable, DataView or DataSet (DataMember or its first table).</summary>
         Friend Shared Function Records(o As RichEditMailMergeOptions) As List(Of DataRow)
@@ -138,8 +137,15 @@ Namespace Global.DevExpress.XtraRichEdit
         Friend FileName As String = ""
 
         Public Sub New()
+            ' An own font keeps the form's font from reaching the box, which would reformat all its text.
+            Box.Font = New Font("Arial", 10.0F)
             Controls.Add(Box)
             AddHandler Box.TextChanged, Sub() If Not mSyncing Then mBoxChanged = True
+            ' Mono's RichTextBox drops the formatting when its window is made: show the document again then.
+            AddHandler Box.HandleCreated, Sub()
+                                              Dim shown = Not mBoxChanged
+                                              Box.BeginInvoke(New MethodInvoker(Sub() If shown Then ShowModel()))
+                                          End Sub
             AddHandler mServer.Model.Changed, AddressOf ModelChanged
         End Sub
 

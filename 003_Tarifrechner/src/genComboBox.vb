@@ -4,13 +4,15 @@ Imports System.ComponentModel
 
 ''' <summary>
 ''' Auswahlfeld mit Pflichtfeld- und Fehlerzustand. Mit OnlyListentries ist nur ein Eintrag der
-''' Liste zulässig; ein anderer Text setzt den Fehlerzustand und hält beim Verlassen den Fokus.
+''' Liste zulässig; ein anderer Text setzt den Fehlerzustand und hält beim Verlassen den Fokus
+''' (bei ShowErrorMsg mit der Meldung).
 ''' </summary>
 Public Class genComboBox
     Inherits DevExpress.XtraEditors.ComboBoxEdit
 
     Private Const MSG_PFLICHTFELD As String = "Bitte wählen Sie einen Eintrag aus!"
     Private Const MSG_NUR_LISTE As String = "Bitte wählen Sie einen Eintrag aus der Liste aus!"
+    Private Const MSG_TITEL As String = "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!"
 
     Private m_bEigenerFehler As Boolean = False
 
@@ -60,7 +62,7 @@ Public Class genComboBox
                 m_bEigenerFehler = True
                 Fehlermeldung = sFehler
                 IsError = True
-                If ShowErrorMsg Then ErrorText = sFehler
+                ErrorText = sFehler
             End If
         Catch ex As Exception
             Debug.Print(ex.Message)
@@ -71,7 +73,12 @@ Public Class genComboBox
     Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
         Pruefen()
         MyBase.OnValidating(e)
-        If m_bEigenerFehler AndAlso Not IstLeer() Then e.Cancel = True
+        If m_bEigenerFehler AndAlso Not IstLeer() Then
+            e.Cancel = True
+            If ShowErrorMsg AndAlso FindForm() IsNot Nothing AndAlso FindForm().Visible Then
+                MsgBox(Fehlermeldung, MsgBoxStyle.Exclamation, MSG_TITEL)
+            End If
+        End If
     End Sub
 
     ''' <summary>Eine Zuweisung im Programm wird sofort geprüft.</summary>

@@ -7,8 +7,8 @@ Imports System.Globalization
 ''' Eingabefeld für Beträge, Summen und Sätze. Der Wert steht als Text in NumericFormat im Feld
 ''' (gerundet auf Precision Stellen, bei Round1000 auf volle Tausend) und ist als DecimalValue zu
 ''' lesen. Ein nicht numerischer Text, ein Wert außerhalb MinValue..MaxValue oder ein leeres
-''' Pflichtfeld setzen den Fehlerzustand (IsError, Fehlermeldung; bei ShowErrorMsg die Meldung am
-''' Feld) und lösen FeldeingabeFehlerhaft aus, eine fehlerfreie Eingabe FeldeingabeFehlerfrei.
+''' Pflichtfeld setzen den Fehlerzustand (IsError, Fehlermeldung, ErrorText am Feld) und lösen
+''' FeldeingabeFehlerhaft aus, eine fehlerfreie Eingabe FeldeingabeFehlerfrei.
 ''' </summary>
 Public Class genNumericEdit
     Inherits hiTextbox
@@ -17,7 +17,9 @@ Public Class genNumericEdit
     Public Event FeldeingabeFehlerhaft(ByVal sender As Object, ByVal sFehler As String)
 
     Private Const MSG_PFLICHTFELD As String = "Bitte füllen Sie dieses Pflichtfeld aus!"
+    Private Const MSG_NICHT_NUMERISCH As String = "Bitte geben Sie einen nummerischen Wert ein!"
     Private Const MSG_BEREICH As String = "Der Wert liegt außerhalb des zulässigen Bereichs."
+    Private Const MSG_TITEL As String = "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!"
 
     Private m_sNumericFormat As String = "n2"
     Private m_iPrecision As Integer = 2
@@ -30,7 +32,7 @@ Public Class genNumericEdit
 #Region "Eigenschaften"
     Public Property MinValue As Decimal = Decimal.MinValue
     Public Property MaxValue As Decimal = Decimal.MaxValue
-    Public Property MsgNotNumeric As String = "Bitte geben Sie einen nummerischen Wert ein!"
+    Public Property MsgNotNumeric As String = MSG_NICHT_NUMERISCH
     Public Property MsgOutOfRange As String = "Bitte geben Sie einen Wert zwischem {0} und {1} ein!"
     Public Property ShowErrorMsg As Boolean = True
     Public Property IsError As Boolean
@@ -189,7 +191,7 @@ Public Class genNumericEdit
             If m_bIsPflichtfeld Then Return MSG_PFLICHTFELD
             Return ""
         End If
-        If Not LeseZahl(MyBase.EditValue, dWert) Then Return If(MsgNotNumeric = "", MSG_BEREICH, MsgNotNumeric)
+        If Not LeseZahl(MyBase.EditValue, dWert) Then Return If(String.IsNullOrEmpty(MsgNotNumeric), MSG_NICHT_NUMERISCH, MsgNotNumeric)
         dWert = Runden(dWert)
         If dWert < MinValue OrElse dWert > MaxValue Then
             If String.IsNullOrEmpty(MsgOutOfRange) Then Return MSG_BEREICH
@@ -218,7 +220,7 @@ Public Class genNumericEdit
                 m_bEigenerFehler = True
                 Fehlermeldung = sFehler
                 IsError = True
-                If ShowErrorMsg Then ErrorText = sFehler
+                ErrorText = sFehler
                 RaiseEvent FeldeingabeFehlerhaft(Me, sFehler)
             End If
         Catch ex As Exception
@@ -235,12 +237,18 @@ Public Class genNumericEdit
     ''' <summary>
     ''' Beim Verlassen: eine zulässige Eingabe wird im NumericFormat dargestellt (aus "12345,6" wird
     ''' "12.345,60"). Die Validating-Behandlung der Aufrufer folgt; besteht danach ein unzulässiger
-    ''' Wert, bleibt der Fokus im Feld. Ein leeres Pflichtfeld wird nur markiert.
+    ''' Wert, bleibt der Fokus im Feld, bei ShowErrorMsg mit der Meldung. Ein leeres Pflichtfeld
+    ''' wird nur markiert.
     ''' </summary>
     Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
         If Pruefen() = "" Then NeuFormatieren()
         MyBase.OnValidating(e)
-        If m_bEigenerFehler AndAlso Not IstLeer() Then e.Cancel = True
+        If m_bEigenerFehler AndAlso Not IstLeer() Then
+            e.Cancel = True
+            If ShowErrorMsg AndAlso FindForm() IsNot Nothing AndAlso FindForm().Visible Then
+                MsgBox(Fehlermeldung, MsgBoxStyle.Exclamation, MSG_TITEL)
+            End If
+        End If
     End Sub
 #End Region
 

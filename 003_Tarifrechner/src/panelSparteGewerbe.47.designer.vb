@@ -48,4 +48,7 @@ Partial Class panelSparteGewerbe
     Friend WithEvents GenNumericEdit2 As Tarifrechner.genNumericEdit
     Friend WithEvents GenNumericEdit3 As Tarifrechner.genNumericEdit
     Friend WithEvents GenNumericEdit4 As Tarifrechner.genNumericEdit
+    Friend WithEvents chkVSeKlausel2 As Tarifrechner.genCheckEdit
+    Friend WithEvents chkVSeKlausel3 As Tarifrechner.genCheckEdit
+    Friend WithEvents perCalc_RiZ_F As Tarifrechner.genNumericEdit
 End Class

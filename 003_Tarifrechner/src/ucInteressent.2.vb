@@ -183,6 +183,7 @@ Partial Public Class ucInteressent
                 Me.InteressentAusDatenbank = False
             Else
                 Me.InteressentAusDatenbank = True
+                Interessent = iSucheErgebnis
             End If
         Else
             sName = txtFirma1.Text
@@ -203,6 +204,7 @@ Partial Public Class ucInteressent
                     Me.InteressentAusDatenbank = False
                 Else
                     Me.InteressentAusDatenbank = True
+                    Interessent = iSucheFirmaErgebnis
                 End If
 
             End If

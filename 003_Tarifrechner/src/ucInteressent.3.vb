@@ -282,7 +282,7 @@ L0:
     End Sub
 #End Region
 
-    Private Sub ucInteressent_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub ucInteressent_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         InitRechtsform()
         InitLaender()
     End Sub

@@ -249,9 +249,9 @@ Partial Public Class ucInteressent
     Public Property InteressentAusDatenbank As Boolean
     Public ReadOnly Property InteressentMindestdaten As Boolean
         Get
-            ' Both first name and surname must be non-empty. Text made only of spaces counts as
-            ' filled.
-            Return txtVorname.Text <> "" And txtName.Text <> ""
+            ' Both first name and surname must be non-empty, for a company the first company line.
+            ' Text made only of spaces counts as filled.
+            Return (txtVorname.Text <> "" And txtName.Text <> "") Or (Not IstPrivatKunde And txtFirma1.Text <> "")
         End Get
     End Property
 

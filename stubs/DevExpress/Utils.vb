@@ -169,6 +169,8 @@ Namespace Global.DevExpress.Utils
         Implements IDisposable
         Private _font As Font, _fore As Color = Color.Empty, _back As Color = Color.Empty
         Public Event Changed As EventHandler
+        ''' <summary>The shared default appearance of controls.</summary>
+        Public Shared ReadOnly Property ControlAppearance As New AppearanceObject
         Public Sub New()
             AddHandler TextOptions.Changed, Sub() OnChanged()
         End Sub

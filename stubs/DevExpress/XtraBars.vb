@@ -77,9 +77,6 @@ Namespace Global.DevExpress.XtraBars
             Me.Key = key
         End Sub
         Public ReadOnly Property Key As Keys
-        Public Overrides Function ToString() As String
-            Return New KeysConverter().ConvertToString(Key)
-        End Function
     End Class
 
     Public Class ItemClickEventArgs
@@ -168,11 +165,8 @@ Namespace Global.DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Property Id As Integer
         Public Property Name As String
-        Public Property Tag As Object
-        Public Property Description As String
         Public Property MergeOrder As Integer
         Public Property MergeType As BarMenuMerge
-        Public Property PaintStyle As BarItemPaintStyle
         Public Property ImageIndex As Integer = -1
         Public Property CaptionAlignment As BarItemCaptionAlignment
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -233,7 +227,7 @@ Namespace Global.DevExpress.XtraBars
             End Set
         End Property
         ''' <summary>True while the item shows at run time (Visibility Always or OnlyInRuntime).</summary>
-        Public ReadOnly Property IsVisibleAtRuntime As Boolean
+        Friend ReadOnly Property IsVisibleAtRuntime As Boolean
             Get
                 Return _visibility = BarItemVisibility.Always OrElse _visibility = BarItemVisibility.OnlyInRuntime
             End Get
@@ -243,9 +237,7 @@ Namespace Global.DevExpress.XtraBars
             OnClick(Nothing)
         End Sub
         Protected Overridable Sub OnClick(link As LinkPersistInfo)
-            Dim e As New ItemClickEventArgs(Me, link)
-            RaiseEvent ItemClick(Me, e)
-            If Manager IsNot Nothing Then Manager.OnItemClick(Me, e)
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
         End Sub
 
         Friend Function MakeStripItem(inMenu As Boolean, link As LinkPersistInfo) As ToolStripItem
@@ -300,16 +292,6 @@ Namespace Global.DevExpress.XtraBars
 
     Public Class BarButtonItem
         Inherits BarItem
-        Public Sub New()
-        End Sub
-        Public Sub New(manager As BarManager, caption As String)
-            Me.Caption = caption
-            If manager IsNot Nothing Then manager.Items.Add(Me)
-        End Sub
-        Public Property ButtonStyle As Integer
-        Public Property ActAsDropDown As Boolean
-        Public Property AllowAllUp As Boolean
-        Public Property GroupIndex As Integer
     End Class
 
     Public Class BarLargeButtonItem
@@ -326,7 +308,6 @@ Namespace Global.DevExpress.XtraBars
     Public Class BarCheckItem
         Inherits BarItem
         Private _checked As Boolean
-        Public Event CheckedChanged As ItemClickEventHandler
         Public Property Checked As Boolean
             Get
                 Return _checked
@@ -334,10 +315,8 @@ Namespace Global.DevExpress.XtraBars
             Set(value As Boolean)
                 If _checked = value Then Return
                 _checked = value : Changed()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property
-        Public Property GroupIndex As Integer
         Protected Overrides Sub OnClick(link As LinkPersistInfo)
             Checked = Not Checked
             MyBase.OnClick(link)
@@ -354,7 +333,6 @@ Namespace Global.DevExpress.XtraBars
         Public Property AutoSize As BarStaticItemSize = BarStaticItemSize.Content
         Public Property TextAlignment As StringAlignment
         Public Property Width As Integer
-        Public Property Border As Integer
         Protected Overrides Function CreateStripItem(inMenu As Boolean, link As LinkPersistInfo) As ToolStripItem
             Return New ToolStripStatusLabel()
         End Function
@@ -376,9 +354,6 @@ Namespace Global.DevExpress.XtraBars
         End Sub
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Public Property MenuCaption As String
-        Public Sub AddItem(item As BarItem)
-            LinksPersistInfo.Add(New LinkPersistInfo(item))
-        End Sub
         Protected Overrides Function CreateStripItem(inMenu As Boolean, link As LinkPersistInfo) As ToolStripItem
             Dim d As ToolStripDropDownItem = If(inMenu, New ToolStripMenuItem(), CType(New ToolStripDropDownButton(), ToolStripDropDownItem))
             LinksPersistInfo.Fill(d.DropDownItems, True)
@@ -431,9 +406,6 @@ Namespace Global.DevExpress.XtraBars
         Public Property DrawDragBorder As Boolean = True
         Public Property UseWholeRow As Boolean
         Public Property MultiLine As Boolean
-        Public Property DisableClose As Boolean
-        Public Property AllowDelete As Boolean
-        Public Property DrawSizeGrip As Boolean
     End Class
 
     ''' <summary>A tool bar, main menu or status bar; the manager puts its strip on the form.</summary>
@@ -445,11 +417,6 @@ Namespace Global.DevExpress.XtraBars
             LinksPersistInfo = New LinksInfo(AddressOf Rebuild)
             AddHandler Appearance.Changed, Sub() If _strip IsNot Nothing Then Appearance.ApplyTo(_strip)
         End Sub
-        Public Sub New(manager As BarManager, name As String)
-            Me.New()
-            BarName = name : Text = name
-            If manager IsNot Nothing Then manager.Bars.Add(Me)
-        End Sub
         Public Property Manager As BarManager
         Public Property BarName As String
         Public Property Text As String
@@ -459,20 +426,19 @@ Namespace Global.DevExpress.XtraBars
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
         Public Property Offset As Integer
         Public Property FloatLocation As Point
-        Public Property FloatSize As Size
         Public ReadOnly Property OptionsBar As New BarOptions
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LinksPersistInfo As LinksInfo
-        Public Sub AddItem(item As BarItem)
-            LinksPersistInfo.Add(New LinkPersistInfo(item))
-        End Sub
         Public Property Visible As Boolean
             Get
                 Return _visible
             End Get
             Set(value As Boolean)
                 _visible = value
-                If _strip IsNot Nothing Then _strip.Visible = value
+                If _strip Is Nothing Then Return
+                _strip.Visible = value
+                Dim host As BarDockControl = TryCast(_strip.Parent, BarDockControl)
+                If host IsNot Nothing Then host.FitToStrips()
             End Set
         End Property
         ''' <summary>The strip that shows the bar (made when the manager places it).</summary>
@@ -495,7 +461,7 @@ Namespace Global.DevExpress.XtraBars
                 Else
                     _strip = New ToolStrip() With {.GripStyle = If(OptionsBar.DrawDragBorder, ToolStripGripStyle.Visible, ToolStripGripStyle.Hidden)}
                 End If
-                _strip.Text = Text : _strip.Visible = _visible
+                _strip.Text = Text : _strip.Visible = _visible : _strip.Tag = Me
                 _strip.Dock = If(DockStyle = BarDockStyle.Bottom, System.Windows.Forms.DockStyle.Bottom, System.Windows.Forms.DockStyle.Top)
                 Appearance.ApplyTo(_strip)
                 Rebuild()
@@ -528,7 +494,8 @@ Namespace Global.DevExpress.XtraBars
         Friend Sub FitToStrips()
             Dim total As Integer = 0
             For Each c As Control In Controls
-                If c.Visible Then total += If(Dock = DockStyle.Left OrElse Dock = DockStyle.Right, c.Width, c.Height)
+                Dim b As Bar = TryCast(c.Tag, Bar)
+                If If(b Is Nothing, c.Visible, b.Visible) Then total += If(Dock = DockStyle.Left OrElse Dock = DockStyle.Right, c.Width, c.Height)
             Next
             If Dock = DockStyle.Left OrElse Dock = DockStyle.Right Then Width = total Else Height = total
         End Sub
@@ -543,14 +510,10 @@ Namespace Global.DevExpress.XtraBars
 
     Public Class BarAndDockingAppearances
         Public ReadOnly Property Bar As New AppearanceObject
-        Public ReadOnly Property MainMenu As New AppearanceObject
-        Public ReadOnly Property StatusBar As New AppearanceObject
-        Public ReadOnly Property ItemsFont As Font = Control.DefaultFont
     End Class
 
     Public Class BackstageViewAppearances
         Public ReadOnly Property ButtonHover As New AppearanceObject
-        Public ReadOnly Property Button As New AppearanceObject
     End Class
 
     Public Class BarManagerProperties
@@ -587,11 +550,6 @@ Namespace Global.DevExpress.XtraBars
                 Add(b)
             Next
         End Sub
-        Default Public Overloads ReadOnly Property Item(name As String) As Bar
-            Get
-                Return Me.FirstOrDefault(Function(b) b.BarName = name)
-            End Get
-        End Property
         Protected Overrides Sub InsertItem(index As Integer, item As Bar)
             item.Manager = _owner
             MyBase.InsertItem(index, item)
@@ -622,8 +580,6 @@ Namespace Global.DevExpress.XtraBars
         Implements ISupportInitialize
         Private _form As Control
         Private _initCount As Integer
-        Public Event ItemClick As ItemClickEventHandler
-
         Public Sub New()
             Bars = New BarCollection(Me)
             Items = New BarItems(Me)
@@ -644,15 +600,18 @@ Namespace Global.DevExpress.XtraBars
         Public Property AllowMoveBarOnToolbar As Boolean = True
         Public Property AllowQuickCustomization As Boolean = True
         Public Property AllowShowToolbarsPopup As Boolean = True
-        Public Property ShowFullMenus As Boolean
-        Public Property Images As Object
-        Public Property LargeImages As Object
         Public Property Form As Control
             Get
                 Return _form
             End Get
             Set(value As Control)
-                _form = value : PlaceBars()
+                If TypeOf _form Is Form Then RemoveHandler DirectCast(_form, Form).KeyDown, AddressOf Form_KeyDown
+                _form = value
+                If TypeOf value Is Form Then
+                    DirectCast(value, Form).KeyPreview = True
+                    AddHandler DirectCast(value, Form).KeyDown, AddressOf Form_KeyDown
+                End If
+                PlaceBars()
             End Set
         End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -661,12 +620,6 @@ Namespace Global.DevExpress.XtraBars
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initCount = Math.Max(0, _initCount - 1)
             PlaceBars()
-        End Sub
-        Public Sub BeginUpdate()
-            BeginInit()
-        End Sub
-        Public Sub EndUpdate()
-            EndInit()
         End Sub
 
         ''' <summary>Puts each bar's strip into the dock control of its edge, rows in order.</summary>
@@ -693,8 +646,12 @@ Namespace Global.DevExpress.XtraBars
                 b.Appearance.ApplyTo(strip)
             Next
         End Sub
-        Friend Sub OnItemClick(sender As Object, e As ItemClickEventArgs)
-            RaiseEvent ItemClick(sender, e)
+        ''' <summary>An item's shortcut clicks it (menu items take theirs before this).</summary>
+        Private Sub Form_KeyDown(sender As Object, e As KeyEventArgs)
+            Dim hit As BarItem = Items.FirstOrDefault(Function(i) i.ItemShortcut IsNot Nothing AndAlso i.ItemShortcut.Key = e.KeyData AndAlso i.Enabled AndAlso i.IsVisibleAtRuntime)
+            If hit Is Nothing Then Return
+            e.Handled = True : e.SuppressKeyPress = True
+            hit.PerformClick()
         End Sub
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then
@@ -706,13 +663,4 @@ Namespace Global.DevExpress.XtraBars
         End Sub
     End Class
 
-End Namespace
-
-Namespace Global.DevExpress.XtraBars.Docking
-End Namespace
-Namespace Global.DevExpress.XtraBars.Alerter
-End Namespace
-Namespace Global.DevExpress.XtraBars.ViewInfo
-End Namespace
-Namespace Global.DevExpress.XtraBars.Controls
 End Namespace

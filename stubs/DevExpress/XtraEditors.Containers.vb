@@ -237,6 +237,7 @@ Namespace Global.DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
         Public Property CaptionLocation As Integer
         Public Property CaptionImage As Image
+        Public Property UseDisabledStatePainter As Boolean = True
         Public Property BorderStyle As BorderStyles
         Public Property ContentImage As Image
         Public Overrides Property Text As String
@@ -317,6 +318,7 @@ Namespace Global.DevExpress.XtraEditors
         Public ReadOnly Property Panel1 As SplitGroupPanel
         Public ReadOnly Property Panel2 As SplitGroupPanel
         Public ReadOnly Property Appearance As New AppearanceObject
+        Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
         Public Property ShowCaption As Boolean
         Public Property CollapsePanel As SplitCollapsePanel

@@ -655,6 +655,19 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub ApplyReadOnly(value As Boolean)
             Box.Enabled = Not value
         End Sub
+
+        Public Sub Copy()
+            If DisplayText <> "" Then Clipboard.SetText(DisplayText)
+        End Sub
+
+        Public Sub Cut()
+            Copy()
+            If Not Properties.ReadOnly Then EditValue = Nothing
+        End Sub
+
+        Public Sub Paste()
+            If Not Properties.ReadOnly AndAlso Clipboard.ContainsText() Then Text = Clipboard.GetText()
+        End Sub
     End Class
 
     ''' <summary>A track bar; EditValue and Value are its position.</summary>

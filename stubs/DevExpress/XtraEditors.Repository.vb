@@ -284,6 +284,7 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Property ShowFooter As Boolean = True
         Public Property ShowLines As Boolean = True
         Public Property PopupWidth As Integer
+        Public Property BestFitWidth As Integer = -1
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject
         ''' <summary>The rows of the data source as a list.</summary>
         Public Function GetRows() As IList
@@ -381,6 +382,7 @@ Namespace Global.DevExpress.XtraEditors.Repository
         End Sub
         Public ReadOnly Property Items As New RadioGroupItemCollection
         Public Property EnableFocusRect As Boolean
+        Public Property BestFitWidth As Integer = -1
         Public Property GlyphAlignment As HorzAlignment
         Public Property ItemsLayout As Integer
         Public Property Columns As Integer

@@ -43,10 +43,28 @@ Namespace Global.DevExpress.XtraEditors
             AddHandler Inner.LostFocus, AddressOf Inner_FocusChanged
         End Sub
 
+        Private _fromInner As Boolean, _innerFocused As Boolean
+
+        ''' <summary>GotFocus/LostFocus are raised for the inner control's focus only.</summary>
         Private Sub Inner_FocusChanged(sender As Object, e As EventArgs)
-            If Inner.Focused Then OnGotFocus(e) Else OnLostFocus(e)
+            If Inner.Focused = _innerFocused Then Return
+            _innerFocused = Inner.Focused
+            _fromInner = True
+            Try
+                If Inner.Focused Then OnGotFocus(e) Else OnLostFocus(e)
+            Finally
+                _fromInner = False
+            End Try
             ShowValue()
             ApplyAppearance()
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            If _fromInner Then MyBase.OnGotFocus(e)
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            If _fromInner Then MyBase.OnLostFocus(e)
         End Sub
 
         Protected Overridable Function CreateProperties() As RepositoryItem
@@ -225,15 +243,13 @@ Namespace Global.DevExpress.XtraEditors
             If state IsNot Nothing Then state.ApplyTo(Inner)
             If TypeOf Inner Is TextBox AndAlso a.Options.UseTextOptions Then
                 Dim h As HorzAlignment = a.TextOptions.HAlignment
-                CType(Inner, TextBox).TextAlign = If(h = HorzAlignment.Far, HorizontalAlignment.Right, If(h = HorzAlignment.Center, HorizontalAlignment.Center, HorizontalAlignment.Left))
+                Dim al As HorizontalAlignment = If(h = HorzAlignment.Far, HorizontalAlignment.Right, If(h = HorzAlignment.Center, HorizontalAlignment.Center, HorizontalAlignment.Left))
+                If CType(Inner, TextBox).TextAlign <> al Then CType(Inner, TextBox).TextAlign = al
             End If
             Dim tb As TextBoxBase = TryCast(Inner, TextBoxBase)
             If tb IsNot Nothing Then
-                Select Case _props.BorderStyle
-                    Case BorderStyles.NoBorder : tb.BorderStyle = BorderStyle.None
-                    Case BorderStyles.Default, BorderStyles.Style3D : tb.BorderStyle = BorderStyle.Fixed3D
-                    Case Else : tb.BorderStyle = BorderStyle.FixedSingle
-                End Select
+                Dim bs As BorderStyle = If(_props.BorderStyle = BorderStyles.NoBorder, BorderStyle.None, If(_props.BorderStyle = BorderStyles.Default OrElse _props.BorderStyle = BorderStyles.Style3D, BorderStyle.Fixed3D, BorderStyle.FixedSingle))
+                If tb.BorderStyle <> bs Then tb.BorderStyle = bs
             End If
         End Sub
 

@@ -53,7 +53,6 @@ Namespace Global.DevExpress.XtraGrid
         End Sub
         Public ReadOnly Property ViewCollection As ViewCollection
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel(Me)
-        Public Property UseEmbeddedNavigator As Boolean
         Public Property MainView As BaseView
             Get
                 Return _mainView
@@ -81,9 +80,6 @@ Namespace Global.DevExpress.XtraGrid
         Public Sub RefreshDataSource()
             If _mainView IsNot Nothing Then _mainView.Bind()
         End Sub
-        Public Sub ForceInitialize()
-            RefreshDataSource()
-        End Sub
         Public Sub BeginUpdate()
             SuspendLayout()
         End Sub
@@ -108,11 +104,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
 
     Public Class OptionsColumn
         Public Property AllowEdit As Boolean = True
-        Public Property [ReadOnly] As Boolean
-        Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowFocus As Boolean = True
-        Public Property AllowSize As Boolean = True
-        Public Property FixedWidth As Boolean
     End Class
 
     ''' <summary>A column of a grid view, bound to a field of the data source.</summary>
@@ -125,11 +116,9 @@ Namespace Global.DevExpress.XtraGrid.Columns
         Public Property Name As String
         Public Property FieldName As String
         Public Property VisibleIndex As Integer
-        Public Property Tag As Object
         Public Property ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public ReadOnly Property OptionsColumn As New OptionsColumn
         Public ReadOnly Property AppearanceCell As New AppearanceObject
-        Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public Property Caption As String
             Get
@@ -161,7 +150,7 @@ Namespace Global.DevExpress.XtraGrid.Columns
         ''' <summary>Puts the column's settings on the DataGridView column that shows it.</summary>
         Friend Sub ApplyTo(c As DataGridViewColumn)
             c.HeaderText = Caption : c.Visible = _visible : c.Width = Math.Max(5, _width) : c.FillWeight = Math.Max(1, _width)
-            c.ReadOnly = Not OptionsColumn.AllowEdit OrElse OptionsColumn.ReadOnly
+            c.ReadOnly = Not OptionsColumn.AllowEdit
             Dim st As DataGridViewCellStyle = c.DefaultCellStyle
             If AppearanceCell.Options.UseBackColor AndAlso AppearanceCell.BackColor.A = 255 Then st.BackColor = AppearanceCell.BackColor
             If AppearanceCell.Options.UseForeColor Then st.ForeColor = AppearanceCell.ForeColor
@@ -194,7 +183,7 @@ Namespace Global.DevExpress.XtraGrid.Columns
             Add(c)
             Return c
         End Function
-        Public Function AddField(fieldName As String) As GridColumn
+        Friend Function AddField(fieldName As String) As GridColumn
             Dim c As New GridColumn() With {.FieldName = fieldName, .Name = "col" & fieldName}
             Add(c)
             Return c
@@ -209,9 +198,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
                 Add(c)
             Next
         End Sub
-        Public Function ColumnByFieldName(fieldName As String) As GridColumn
-            Return Item(fieldName)
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
             item.View = _view
             If item.VisibleIndex = 0 Then item.VisibleIndex = Count
@@ -285,35 +271,25 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
     Public Class GridOptionsView
         Public Property ShowGroupPanel As Boolean = True
         Public Property ShowVertLines As Boolean = True
-        Public Property ShowHorzLines As Boolean = True
-        Public Property ShowIndicator As Boolean = True
-        Public Property ShowColumnHeaders As Boolean = True
         Public Property ShowViewCaption As Boolean
         Public Property RowAutoHeight As Boolean
-        Public Property ColumnAutoWidth As Boolean = True
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
     End Class
 
     Public Class GridOptionsBehavior
         Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
         Public Property Editable As Boolean = True
-        Public Property [ReadOnly] As Boolean
     End Class
 
     Public Class GridOptionsCustomization
         Public Property AllowFilter As Boolean = True
         Public Property AllowGroup As Boolean = True
         Public Property AllowRowSizing As Boolean
-        Public Property AllowSort As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
     End Class
 
     Public Class GridOptionsSelection
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property MultiSelect As Boolean
     End Class
 
     Public Class GridViewAppearances
@@ -324,11 +300,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property Row As New AppearanceObject
         Public ReadOnly Property RowSeparator As New AppearanceObject
         Public ReadOnly Property ViewCaption As New AppearanceObject
-        Public ReadOnly Property EvenRow As New AppearanceObject
-        Public ReadOnly Property OddRow As New AppearanceObject
-        Public ReadOnly Property FocusedRow As New AppearanceObject
-        Public ReadOnly Property SelectedRow As New AppearanceObject
-        Public ReadOnly Property Empty As New AppearanceObject
     End Class
 
     ''' <summary>Rows of the grid control's data source by row handle (the shown order), edited in place.</summary>
@@ -339,7 +310,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public Event RowUpdated As RowObjectEventHandler
         Public Event ValidatingEditor As BaseContainerValidateEditorEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event FocusedRowChanged As EventHandler
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -355,7 +325,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection
         Public ReadOnly Property Appearance As New GridViewAppearances
         Public Property FixedLineWidth As Integer = 2
-        Public Property RowHeight As Integer = -1
 
         ''' <summary>The list behind the rows: a DataTable's default view, a DataView or any IList.</summary>
         Public ReadOnly Property DataSource As Object
@@ -393,7 +362,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                     If col IsNot Nothing Then g.CurrentCell = g.Rows(value).Cells(col.Index)
                 End If
                 _focused = value
-                RaiseEvent FocusedRowChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
@@ -456,9 +424,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If TypeOf row Is DataRowView Then DirectCast(row, DataRowView).Delete() Else List.RemoveAt(rowHandle)
             Refresh()
         End Sub
-        Public Sub DeleteSelectedRows()
-            DeleteRow(FocusedRowHandle)
-        End Sub
         ''' <summary>Adds an empty row at the end and focuses it.</summary>
         Public Sub AddNewRow()
             If TypeOf DataSource Is DataView Then
@@ -482,34 +447,19 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If IsValidRowHandle(h) Then RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, GetRow(h)))
             Return True
         End Function
-        Public Function PostEditor() As Boolean
-            If GridControl IsNot Nothing Then GridControl.Grid.EndEdit()
-            Return True
-        End Function
         Public Sub ClearSorting()
             If TypeOf DataSource Is DataView Then DirectCast(DataSource, DataView).Sort = ""
             Refresh()
         End Sub
-        Public Sub PopulateColumns()
+        Private Sub PopulateColumns()
             Columns.Clear()
             Dim props As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(DataSource)
             For Each p As PropertyDescriptor In props
                 Columns.AddField(p.Name).Caption = p.DisplayName
             Next
         End Sub
-        Public Sub BestFitColumns()
-            If GridControl IsNot Nothing Then GridControl.Grid.AutoResizeColumns()
-        End Sub
         Public Sub Refresh()
             If GridControl IsNot Nothing Then GridControl.Grid.Refresh()
-        End Sub
-        Public Sub RefreshData()
-            Bind()
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-            Refresh()
         End Sub
 
         ''' <summary>Binds the grid control's DataGridView to the data source; columns come from it when none are set.</summary>
@@ -534,7 +484,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             AddHandler g.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler g.CellValueChanged, AddressOf Grid_CellValueChanged
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
-            AddHandler g.CurrentCellChanged, Sub() If g.CurrentCell IsNot Nothing Then _focused = g.CurrentCell.RowIndex : RaiseEvent FocusedRowChanged(Me, EventArgs.Empty)
+            AddHandler g.CurrentCellChanged, Sub() _focused = If(g.CurrentCell Is Nothing, 0, g.CurrentCell.RowIndex)
         End Sub
         Private _editOld As Object, _editing As Boolean
         Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
@@ -587,18 +537,16 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                     If dc Is Nothing Then
                         dc = If(boolField(c.FieldName), CType(New DataGridViewCheckBoxColumn(), DataGridViewColumn), New DataGridViewTextBoxColumn())
                         dc.DataPropertyName = c.FieldName : dc.Name = If(c.Name, c.FieldName)
-                        dc.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
-                        g.Columns.Add(dc)
+                                                g.Columns.Add(dc)
                     End If
                     c.ApplyTo(dc)
                 Next
                 g.AllowUserToAddRows = OptionsBehavior.AllowAddRows = DefaultBoolean.True
                 g.AllowUserToDeleteRows = OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False
-                g.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
+                g.ReadOnly = Not OptionsBehavior.Editable
                 g.AllowUserToResizeRows = OptionsCustomization.AllowRowSizing
-                g.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
-                g.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
-                g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+                                g.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
+                g.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
                 g.CellBorderStyle = If(OptionsView.ShowVertLines, DataGridViewCellBorderStyle.Single, DataGridViewCellBorderStyle.SingleHorizontal)
                 If Appearance.HorzLine.BorderColor.A = 255 Then g.GridColor = Appearance.HorzLine.BorderColor
                 If Appearance.Row.Options.UseFont Then g.DefaultCellStyle.Font = Appearance.Row.Font
@@ -625,11 +573,4 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         End Sub
     End Module
 
-End Namespace
-
-Namespace Global.DevExpress.XtraGrid.Views.Grid.ViewInfo
-End Namespace
-Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
-End Namespace
-Namespace Global.DevExpress.XtraGrid.Views.Layout
 End Namespace

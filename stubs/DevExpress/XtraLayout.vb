@@ -66,14 +66,6 @@ Namespace Global.DevExpress.XtraLayout
                 _owner.AutoScrollPosition = New Point(-_owner.AutoScrollPosition.X, Math.Max(0, value))
             End Set
         End Property
-        Public Property HScrollPos As Integer
-            Get
-                Return -_owner.AutoScrollPosition.X
-            End Get
-            Set(value As Integer)
-                _owner.AutoScrollPosition = New Point(Math.Max(0, value), -_owner.AutoScrollPosition.Y)
-            End Set
-        End Property
     End Class
 
     Public Interface ILayoutControl
@@ -83,13 +75,10 @@ Namespace Global.DevExpress.XtraLayout
 
     Public Class OptionsItemText
         Public Property TextToControlDistance As Integer = 5
-        Public Property TextAlignMode As Integer
     End Class
 
     Public Class TabPageAppearances
         Public ReadOnly Property PageClient As New AppearanceObject
-        Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
     End Class
 
     ''' <summary>An item of a layout group; changes lay the owning layout control out again.</summary>
@@ -106,10 +95,8 @@ Namespace Global.DevExpress.XtraLayout
         Public Property MinSize As Size
         Public Property MaxSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType
-        Public Property Spacing As Padding
         Public Property TextSize As Size
         Public Property TextToControlDistance As Integer = 5
-        Public Property Tag As Object
         Public ReadOnly Property AppearanceItemCaption As New AppearanceObject
         Public Property Parent As LayoutGroup
         Public Overridable ReadOnly Property Owner As LayoutControl
@@ -196,14 +183,7 @@ Namespace Global.DevExpress.XtraLayout
     Public Class LayoutControlItem
         Inherits BaseLayoutItem
         Private _control As Control
-        Public Sub New()
-        End Sub
-        Public Sub New(owner As LayoutControl, control As Control)
-            Me.Control = control
-            If owner IsNot Nothing Then owner.Root.AddItem(Me)
-        End Sub
         Public Property FillControlToClientArea As Boolean = True
-        Public Property ControlAlignment As ContentAlignment
         Public Property Control As Control
             Get
                 Return _control
@@ -431,13 +411,10 @@ Namespace Global.DevExpress.XtraLayout
 
     Public Class LayoutControlOptionsView
         Public Property AlwaysScrollActiveControlIntoView As Boolean = True
-        Public Property UseDefaultDragAndDropRendering As Boolean = True
-        Public Property ShareLookAndFeelWithChildren As Boolean = True
     End Class
 
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle
-        Public Property ShowPropertyGrid As Boolean
     End Class
 
     ''' <summary>Holds a tree of layout groups (Root) and places the items' controls as the groups say.</summary>
@@ -486,9 +463,6 @@ Namespace Global.DevExpress.XtraLayout
                 If TypeOf it Is LayoutGroup Then Collect(DirectCast(it, LayoutGroup), all)
             Next
         End Sub
-        Public Function GetItemByControl(c As Control) As LayoutControlItem
-            Return Items.OfType(Of LayoutControlItem).FirstOrDefault(Function(i) i.Control Is c)
-        End Function
         Public Sub BeginUpdate()
             _update += 1
         End Sub
@@ -604,7 +578,4 @@ Namespace Global.DevExpress.XtraLayout
         End Sub
     End Class
 
-End Namespace
-
-Namespace Global.DevExpress.XtraLayout.Customization
 End Namespace

@@ -9,8 +9,6 @@ Namespace Global.DevExpress.XtraTreeList
         Public ReadOnly Property OddRow As New AppearanceObject
         Public ReadOnly Property HeaderPanel As New AppearanceObject
         Public ReadOnly Property SelectedRow As New AppearanceObject
-        Public ReadOnly Property FocusedNode As New AppearanceObject
-        Public ReadOnly Property Row As New AppearanceObject
     End Class
 
     Public Class TreeListOptionsBehavior
@@ -21,8 +19,6 @@ Namespace Global.DevExpress.XtraTreeList
         Public Property EnableAppearanceEvenRow As Boolean
         Public Property EnableAppearanceOddRow As Boolean
         Public Property ShowRoot As Boolean = True
-        Public Property ShowColumns As Boolean = True
-        Public Property ShowIndicator As Boolean = True
     End Class
 
     ''' <summary>A tree of nodes; the columns' captions and the nodes show as the tree view's text.</summary>
@@ -57,7 +53,4 @@ Namespace Global.DevExpress.XtraTreeList.Columns
         Public Property Visible As Boolean = True
         Public Property Width As Integer
     End Class
-End Namespace
-
-Namespace Global.DevExpress.XtraTreeList.Nodes
 End Namespace

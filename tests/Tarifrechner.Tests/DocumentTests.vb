@@ -1,0 +1,248 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports Microsoft.VisualBasic.ApplicationServices
+Imports Tarifrechner
+
+''' <summary>
+''' The shared forms: sales staff, prospects (enter, search, pick), the document output dialog and
+''' the own logo, each driven through its form as the main window opens it.
+''' </summary>
+Public Class DocumentTests
+
+    Public Sub New()
+        ' The program reads its files below My.Application.Info.DirectoryPath (per thread): the folder of Tarifrechner.dll.
+        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
+        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(frmVertriebsmitarbeiter).Assembly))
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        gDlg = New dlgBitteWarten
+    End Sub
+
+    ''' <summary>Runs pAktion with the file put aside, and puts it back afterwards.</summary>
+    Private Shared Sub MitLeererDatei(sDatei As String, pAktion As Action)
+        Dim sSicherung As String = sDatei & ".doctest"
+        If File.Exists(sDatei) Then File.Move(sDatei, sSicherung)
+        Try
+            pAktion()
+        Finally
+            If File.Exists(sDatei) Then File.Delete(sDatei)
+            If File.Exists(sSicherung) Then File.Move(sSicherung, sDatei)
+        End Try
+    End Sub
+
+    ''' <summary>Once a form of type T is open and visible, pAktion gets it (answers a modal dialog).</summary>
+    Private Shared Sub BeiDialog(Of T As Form)(pAktion As Action(Of T))
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                    If frm Is Nothing Then Return
+                                    oTimer.Dispose()
+                                    pAktion(frm)
+                                End Sub
+        oTimer.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box of the host (MsgBox) with its first button (OK, Ja).</summary>
+    Private Shared Sub MeldungBestaetigen()
+        BeiDialog(Of Form)(Sub(f) f.Controls.OfType(Of Button)().First().PerformClick())
+    End Sub
+
+    Private Shared Function InteressentenDatei() As String
+        Return ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Interessenten) & "Interessentenverwaltung.xml"
+    End Function
+
+#Region "Vertriebsmitarbeiter"
+    <Fact>
+    Public Sub Vertriebsmitarbeiter_AnlegenBlaetternAendernLoeschen()
+        Dim sDatei As String = ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Vertriebsmitarbeiter) & "VERTRIEBSMITARBEITER.XML"
+        MitLeererDatei(sDatei,
+            Sub()
+                gcVM = New clsVertriebsmitarbeiter
+                gcVM.LoadFromXML()
+                Dim frm As New frmVertriebsmitarbeiter
+                frm.Show()
+                frm.cmdNew.PerformClick()
+                frm.txtName.Text = "Muster" : frm.txtVorname.Text = "Max" : frm.txtAgentur.Text = "123456"
+                frm.cmdAdd.PerformClick()
+                frm.txtName.Text = "Beispiel" : frm.txtVorname.Text = "Erika"
+
+                frm.cmdFirst.PerformClick()
+                Assert.Equal("Muster", frm.txtName.Text)
+                Assert.Equal("Beispiel, Erika", frm.objTreeList.Nodes(1).Text)
+                ' Next stops at the last one and adds none.
+                frm.cmdNext.PerformClick() : frm.cmdNext.PerformClick()
+                Assert.Equal(2, gcVM.Anzahl)
+                Assert.Equal("Erika", frm.txtVorname.Text)
+
+                ' "Nein" keeps the record, "Ja" deletes it.
+                BeiDialog(Of dlgMessage)(Sub(d) d.cmdCancel.PerformClick())
+                frm.cmdDelete.PerformClick()
+                Assert.Equal(2, gcVM.Anzahl)
+                BeiDialog(Of dlgMessage)(Sub(d) d.cmdOK.PerformClick())
+                frm.cmdDel.PerformClick()
+                Assert.Equal("Muster", frm.txtName.Text)
+                frm.Close()
+
+                Dim oGeladen As New clsVertriebsmitarbeiter
+                oGeladen.LoadFromXML()
+                Assert.Equal(1, oGeladen.Anzahl)
+                Assert.Equal("Muster, Max", oGeladen.Vertriebsmitarbeiter(1))
+                Assert.Equal("123456", oGeladen.Agentur(1))
+            End Sub)
+    End Sub
+#End Region
+
+#Region "Interessenten"
+    <Fact>
+    Public Sub Interessent_ErfassenSuchenUndInDenAntragUebernehmen()
+        MitLeererDatei(InteressentenDatei(),
+            Sub()
+                goInteressenten = New clsInteressentenDatenbank
+                BeiDialog(Of dlgInteressentErfassen)(
+                    Sub(d)
+                        With d.objInteressent
+                            .cmbAnrede.SelectedIndex = 1
+                            .txtVorname.Text = "Erika" : .txtName.Text = "Musterfrau"
+                            .txtStrasse.Text = "Hauptstr. 1" : .txtPLZ.Text = "20095" : .txtOrt.Text = "Hamburg"
+                        End With
+                        d.cmdOK.PerformClick()
+                    End Sub)
+                Using dlg As New dlgInteressentErfassen
+                    Assert.Equal(DialogResult.OK, dlg.ShowDialog())
+                End Using
+
+                Using frm As New Form, uc As New ucInteressent
+                    frm.Controls.Add(uc)
+                    frm.Show()
+                    uc.IsPrivat = True
+                    BeiDialog(Of dlgSearchInteressent)(
+                        Sub(d)
+                            d.txtSuche.Text = "Bremen"
+                            Assert.Equal(0, d.gvInteressenten.RowCount)
+                            d.txtSuche.Text = "hamburg"
+                            d.gvInteressenten.FocusedRowHandle = 0
+                            d.cmdOK.PerformClick()
+                        End Sub)
+                    uc.cmdInteressentSuchen.PerformClick()
+
+                    Assert.True(uc.InteressentAusDatenbank)
+                    Assert.Equal("Erika", uc.txtVorname.Text)
+                    Assert.Equal("Hamburg", uc.txtOrt.Text)
+                    ' A change is stored on the same entry, not as a new one.
+                    uc.txtOrt.Text = "Bremen"
+                    uc.InteressentSpeichern()
+                End Using
+                Dim oGeladen As New clsInteressentenDatenbank
+                Assert.Equal(1, oGeladen.AnzahlInteressenten)
+                Assert.Equal("Bremen", oGeladen.GetInteressent(1).AnschriftOrt)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Interessent_OhnePflichtangabenWirdNichtsGespeichert()
+        MitLeererDatei(InteressentenDatei(),
+            Sub()
+                goInteressenten = New clsInteressentenDatenbank
+                Dim sMeldung As String = "", bOffen As Boolean
+                BeiDialog(Of dlgInteressentErfassen)(
+                    Sub(d)
+                        d.objInteressent.txtName.Text = "Musterfrau"
+                        BeiDialog(Of dlgMessage)(Sub(m)
+                                                     sMeldung = m.lblMessage.Text
+                                                     m.cmdOK.PerformClick()
+                                                 End Sub)
+                        d.cmdOK.PerformClick()
+                        bOffen = d.Visible
+                        d.cmdCancel.PerformClick()
+                    End Sub)
+                Using dlg As New dlgInteressentErfassen
+                    Assert.Equal(DialogResult.Cancel, dlg.ShowDialog())
+                End Using
+                Assert.True(bOffen)
+                Assert.Contains("Pflichtfelder", sMeldung)
+                Assert.Equal(0, goInteressenten.AnzahlInteressenten)
+                Assert.False(File.Exists(InteressentenDatei()))
+            End Sub)
+    End Sub
+#End Region
+
+#Region "Dokumentausgabe"
+    <Fact>
+    Public Sub Dokumentausgabe_SpeichertUndVersendetDieGewaehltenDateien()
+        Dim sOrdner As String = Path.Combine(Path.GetTempPath(), "Dokumentausgabe_" & Guid.NewGuid().ToString("N"))
+        Dim sQuelle As String = Path.Combine(sOrdner, "Quelle")
+        Directory.CreateDirectory(sQuelle)
+        Dim sHaupt = Path.Combine(sQuelle, "haupt.tmp"), sPerson = Path.Combine(sQuelle, "person.tmp"), sLeer = Path.Combine(sQuelle, "leer.tmp")
+        Dim sGewaehlt = Path.Combine(sQuelle, "Kundeninformation.pdf"), sWaehlbar = Path.Combine(sQuelle, "Tarif.pdf")
+        File.WriteAllText(sHaupt, "%PDF-1.4 Antrag") : File.WriteAllText(sPerson, "%PDF-1.4 Person") : File.WriteAllText(sLeer, "")
+        File.WriteAllText(sGewaehlt, "%PDF-1.4 K") : File.WriteAllText(sWaehlbar, "%PDF-1.4 T")
+        Dim dVorher As Date = Date.Now
+
+        Using dlg As New dlgDokumentausgabe2
+            dlg.NewFileName = "Muster Antrag.pdf"
+            dlg.AddFile2(sGewaehlt) : dlg.AddFile(sWaehlbar) : dlg.AddFile(sGewaehlt)
+            dlg.chkSave.Checked = True : dlg.chkMail.Checked = True
+            dlg.BaseFolder = sOrdner
+            dlg.Vorgangsnummer = "ABC123"
+            dlg.PDFTempFile = sHaupt : dlg.PDFTempFile2 = sLeer : dlg.PDFTempFile3 = ""
+            ReDim dlg.PDFTempFiles(1) : dlg.PDFTempFiles(1) = sPerson
+            ReDim dlg.Personen(1) : dlg.Personen(1) = "Max Muster"
+            dlg.DoDocument()
+        End Using
+
+        Assert.Equal("%PDF-1.4 Antrag", File.ReadAllText(Path.Combine(sOrdner, "Muster Antrag.pdf")))
+        Assert.True(File.Exists(Path.Combine(sOrdner, "Muster Antrag Max Muster.pdf")))
+        Assert.True(File.Exists(Path.Combine(sOrdner, "Kundeninformation.pdf")))
+        Assert.False(File.Exists(Path.Combine(sOrdner, "Tarif.pdf")))
+        Assert.False(File.Exists(Path.Combine(sOrdner, "Muster Antrag (2).pdf")))
+
+        ' The mail client gets one message with the three files attached.
+        Dim sMail As String = New DirectoryInfo(Path.GetTempPath()).GetDirectories("SendFileTO_*").Where(Function(d) d.CreationTime >= dVorher.AddSeconds(-1)).SelectMany(Function(d) d.GetFiles("*.eml")).Single().FullName
+        Dim sText As String = File.ReadAllText(sMail)
+        Assert.Contains("Vorgang ABC123", sText)
+        Assert.Contains("Muster Antrag Max Muster.pdf", sText)
+        Assert.Contains("Kundeninformation.pdf", sText)
+        Assert.DoesNotContain("Tarif.pdf", sText)
+        Directory.Delete(sOrdner, True)
+    End Sub
+#End Region
+
+#Region "Logo"
+    <Fact>
+    Public Sub Logo_ImportierenUndZuruecksetzen()
+        Dim sOrdner As String = Tarifrechner.My.Application.Info.DirectoryPath
+        Dim sLogo As String = Path.Combine(sOrdner, "Logo.png"), sOriginal As String = Path.Combine(sOrdner, "Rentador.png")
+        Dim sEigenes As String = Path.Combine(Path.GetTempPath(), "EigenesLogo.png")
+        Using bmp As New Bitmap(8, 4)
+            bmp.Save(sEigenes, Imaging.ImageFormat.Png)
+        End Using
+        Dim abVorher As Byte() = File.ReadAllBytes(sLogo)
+        Try
+            ' OK on the hint, then the file dialog: file name and "Öffnen".
+            BeiDialog(Of Form)(Sub(f)
+                                   BeiDialog(Of Form)(Sub(dlg)
+                                                          dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = sEigenes
+                                                          dlg.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.None).PerformClick()
+                                                      End Sub)
+                                   f.Controls.OfType(Of Button)().First().PerformClick()
+                               End Sub)
+            ImportLogo()
+            Assert.Equal(File.ReadAllBytes(sEigenes), File.ReadAllBytes(sLogo))
+            ApplicationLevel = 2
+            Assert.True(CompareLogo())
+
+            MeldungBestaetigen()
+            ResetLogo()
+            Assert.Equal(File.ReadAllBytes(sOriginal), File.ReadAllBytes(sLogo))
+            Assert.False(CompareLogo())
+        Finally
+            ApplicationLevel = 1
+            File.WriteAllBytes(sLogo, abVorher)
+            File.Delete(sEigenes)
+        End Try
+    End Sub
+#End Region
+
+End Class

@@ -284,31 +284,78 @@ Namespace Global.DevExpress.XtraEditors
                     _buttons.Controls.Add(btn)
                 Next
             End If
-            Box.ReadOnly = Properties.ReadOnly OrElse Properties.TextEditStyle <> TextEditStyles.Standard
+            _buttons.Visible = ShowsButtons
             MyBase.OnPropertiesChanged()
-            If Properties.TextEditStyle <> TextEditStyles.Standard Then Box.ReadOnly = True
+            If Box IsNot Nothing AndAlso Properties.TextEditStyle <> TextEditStyles.Standard Then Box.ReadOnly = True
+        End Sub
+    End Class
+
+    ''' <summary>An editor with a drop-down (combo box, look-up, date): a ButtonEdit whose inner control opens the popup.</summary>
+    Public Class PopupBaseEdit
+        Inherits ButtonEdit
+        Public Event QueryPopUp As CancelEventHandler
+        Public Event Popup As EventHandler
+        Public Event Closed As EventHandler
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemPopupBase
+            Get
+                Return CType(MyBase.Properties, RepositoryItemPopupBase)
+            End Get
+        End Property
+
+        Public Property IsPopupOpen As Boolean
+            Get
+                Dim cb As ComboBox = TryCast(Inner, ComboBox)
+                Return cb IsNot Nothing AndAlso cb.DroppedDown
+            End Get
+            Set(value As Boolean)
+                If value Then ShowPopup() Else ClosePopup()
+            End Set
+        End Property
+
+        Public Sub ShowPopup()
+            Dim e As New CancelEventArgs
+            RaiseEvent QueryPopUp(Me, e)
+            Dim cb As ComboBox = TryCast(Inner, ComboBox)
+            If Not e.Cancel AndAlso cb IsNot Nothing Then cb.DroppedDown = True
+        End Sub
+
+        Public Sub ClosePopup()
+            Dim cb As ComboBox = TryCast(Inner, ComboBox)
+            If cb IsNot Nothing Then cb.DroppedDown = False
+        End Sub
+
+        Protected Sub OnPopup()
+            RaiseEvent Popup(Me, EventArgs.Empty)
+            Properties.RaisePopup(Me)
+        End Sub
+
+        Protected Sub OnClosed()
+            Properties.RaiseCloseUp(Me)
+            RaiseEvent Closed(Me, EventArgs.Empty)
         End Sub
     End Class
 
     ''' <summary>A combo box over Properties.Items; EditValue is the chosen item or the typed text.</summary>
     <DefaultEvent("SelectedIndexChanged")>
     Public Class ComboBoxEdit
-        Inherits BaseEdit
+        Inherits PopupBaseEdit
         Private _index As Integer = -1
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
-        Public Event Closed As EventHandler
 
         Public Sub New()
             AddHandler Box.SelectedIndexChanged, AddressOf Box_SelectedIndexChanged
             AddHandler Box.TextChanged, AddressOf Box_TextChanged
             AddHandler Box.KeyPress, Sub(s, e) If Properties.ReadOnly OrElse Properties.TextEditStyle <> TextEditStyles.Standard Then e.Handled = True
-            AddHandler Box.DropDown, Sub() Properties.RaisePopup(Me)
-            AddHandler Box.DropDownClosed, Sub()
-                                               Properties.RaiseCloseUp(Me)
-                                               RaiseEvent Closed(Me, EventArgs.Empty)
-                                           End Sub
+            AddHandler Box.DropDown, Sub() OnPopup()
+            AddHandler Box.DropDownClosed, Sub() OnClosed()
         End Sub
 
         Protected Overrides Function CreateProperties() As RepositoryItem
@@ -325,7 +372,7 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
-        Protected ReadOnly Property Box As ComboBox
+        Protected Shadows ReadOnly Property Box As ComboBox
             Get
                 Return CType(Inner, ComboBox)
             End Get
@@ -348,25 +395,6 @@ Namespace Global.DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-
-        Public Property IsPopupOpen As Boolean
-            Get
-                Return Box.DroppedDown
-            End Get
-            Set(value As Boolean)
-                Box.DroppedDown = value
-            End Set
-        End Property
-
-        Public Sub ShowPopup()
-            Dim e As New CancelEventArgs
-            RaiseEvent QueryPopUp(Me, e)
-            If Not e.Cancel Then Box.DroppedDown = True
-        End Sub
-
-        Public Sub ClosePopup()
-            Box.DroppedDown = False
-        End Sub
 
         Private Sub Box_SelectedIndexChanged(sender As Object, e As EventArgs)
             If Updating OrElse Box.SelectedIndex < 0 OrElse Box.SelectedIndex >= Properties.Items.Count Then Return
@@ -422,18 +450,6 @@ Namespace Global.DevExpress.XtraEditors
             If Properties.TextEditStyle <> TextEditStyles.Standard AndAlso Not Properties.ReadOnly AndAlso Enabled Then ShowPopup()
         End Sub
 
-        Public Sub Copy()
-            If Box.SelectedText <> "" Then Clipboard.SetText(Box.SelectedText)
-        End Sub
-
-        Public Sub Cut()
-            Copy()
-            If Not Properties.ReadOnly Then Box.SelectedText = ""
-        End Sub
-
-        Public Sub Paste()
-            If Not Properties.ReadOnly AndAlso Clipboard.ContainsText() Then Box.SelectedText = Clipboard.GetText()
-        End Sub
     End Class
 
     ''' <summary>A font-name combo box.</summary>
@@ -446,7 +462,7 @@ Namespace Global.DevExpress.XtraEditors
 
     ''' <summary>A look-up over Properties.DataSource: shows DisplayMember, EditValue is the ValueMember of the chosen row.</summary>
     Public Class LookUpEdit
-        Inherits BaseEdit
+        Inherits PopupBaseEdit
 
         Public Sub New()
             AddHandler Box.SelectedIndexChanged, AddressOf Box_SelectedIndexChanged
@@ -468,7 +484,7 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
-        Private ReadOnly Property Box As ComboBox
+        Private Shadows ReadOnly Property Box As ComboBox
             Get
                 Return CType(Inner, ComboBox)
             End Get
@@ -547,7 +563,7 @@ Namespace Global.DevExpress.XtraEditors
 
     ''' <summary>A date editor on a DateTimePicker; EditValue is a Date or Nothing (Delete clears it).</summary>
     Public Class DateEdit
-        Inherits BaseEdit
+        Inherits PopupBaseEdit
 
         Public Sub New()
             AddHandler Box.ValueChanged, AddressOf Box_ValueChanged
@@ -569,7 +585,7 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
-        Private ReadOnly Property Box As DateTimePicker
+        Private Shadows ReadOnly Property Box As DateTimePicker
             Get
                 Return CType(Inner, DateTimePicker)
             End Get
@@ -656,16 +672,16 @@ Namespace Global.DevExpress.XtraEditors
             Box.Enabled = Not value
         End Sub
 
-        Public Sub Copy()
+        Public Overrides Sub Copy()
             If DisplayText <> "" Then Clipboard.SetText(DisplayText)
         End Sub
 
-        Public Sub Cut()
+        Public Overrides Sub Cut()
             Copy()
             If Not Properties.ReadOnly Then EditValue = Nothing
         End Sub
 
-        Public Sub Paste()
+        Public Overrides Sub Paste()
             If Not Properties.ReadOnly AndAlso Clipboard.ContainsText() Then Text = Clipboard.GetText()
         End Sub
     End Class

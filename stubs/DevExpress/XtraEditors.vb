@@ -276,11 +276,13 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A text editor on a WinForms TextBox; typing sets EditValue (a string, or a number/date under a mask).</summary>
+    ''' <summary>A text editor on a WinForms TextBox; typing sets EditValue (a string, or a number/date under a mask).
+    ''' The popup editors derive from it with their own inner control.</summary>
     Public Class TextEdit
         Inherits BaseEdit
 
         Public Sub New()
+            If Box Is Nothing Then Return
             AddHandler Box.TextChanged, AddressOf Box_TextChanged
             AddHandler Box.KeyPress, AddressOf Box_KeyPress
         End Sub
@@ -299,9 +301,10 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The inner text box (Nothing for editors with another inner control).</summary>
         Protected ReadOnly Property Box As TextBox
             Get
-                Return CType(Inner, TextBox)
+                Return TryCast(Inner, TextBox)
             End Get
         End Property
 
@@ -357,7 +360,7 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
-            If Not Properties.Mask.IsMatch(Box.Text) Then
+            If Box IsNot Nothing AndAlso Not Properties.Mask.IsMatch(Box.Text) Then
                 ErrorText = "Die Eingabe ist unvollständig."
                 e.Cancel = True
                 Return
@@ -366,57 +369,65 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub ApplyReadOnly(value As Boolean)
-            Box.ReadOnly = value
+            If Box IsNot Nothing Then Box.ReadOnly = value
         End Sub
 
         Protected Overrides Sub OnPropertiesChanged()
-            Box.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
-            Box.CharacterCasing = Properties.CharacterCasing
-            Box.PasswordChar = Properties.PasswordChar
-            Box.UseSystemPasswordChar = Properties.UseSystemPasswordChar
+            If Box IsNot Nothing Then
+                Box.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
+                Box.CharacterCasing = Properties.CharacterCasing
+                Box.PasswordChar = Properties.PasswordChar
+                Box.UseSystemPasswordChar = Properties.UseSystemPasswordChar
+            End If
             MyBase.OnPropertiesChanged()
         End Sub
 
-        Public Sub Copy()
-            Box.Copy()
+        ''' <summary>The selected text of the inner control.</summary>
+        Public Property SelectedText As String
+            Get
+                If Box IsNot Nothing Then Return Box.SelectedText
+                Dim cb As ComboBox = TryCast(Inner, ComboBox)
+                Return If(cb Is Nothing, If(DisplayText, ""), cb.SelectedText)
+            End Get
+            Set(value As String)
+                If Box IsNot Nothing Then Box.SelectedText = value : Return
+                Dim cb As ComboBox = TryCast(Inner, ComboBox)
+                If cb IsNot Nothing AndAlso cb.DropDownStyle <> ComboBoxStyle.DropDownList Then cb.SelectedText = value Else Text = value
+            End Set
+        End Property
+
+        Public Overridable Sub Copy()
+            If SelectedText <> "" Then Clipboard.SetText(SelectedText)
         End Sub
 
-        Public Sub Cut()
-            Box.Cut()
+        Public Overridable Sub Cut()
+            Copy()
+            If Not Properties.ReadOnly Then SelectedText = ""
         End Sub
 
-        Public Sub Paste()
-            Box.Paste()
+        Public Overridable Sub Paste()
+            If Not Properties.ReadOnly AndAlso Clipboard.ContainsText() Then SelectedText = Clipboard.GetText()
         End Sub
 
         Public Sub DeselectAll()
-            Box.DeselectAll()
+            If Box IsNot Nothing Then Box.DeselectAll()
         End Sub
 
         Public Property SelectionStart As Integer
             Get
-                Return Box.SelectionStart
+                Return If(Box Is Nothing, 0, Box.SelectionStart)
             End Get
             Set(value As Integer)
-                Box.SelectionStart = value
+                If Box IsNot Nothing Then Box.SelectionStart = value
             End Set
         End Property
 
         Public Property SelectionLength As Integer
             Get
-                Return Box.SelectionLength
+                Return If(Box Is Nothing, 0, Box.SelectionLength)
             End Get
             Set(value As Integer)
-                Box.SelectionLength = value
-            End Set
-        End Property
-
-        Public Property SelectedText As String
-            Get
-                Return Box.SelectedText
-            End Get
-            Set(value As String)
-                Box.SelectedText = value
+                If Box IsNot Nothing Then Box.SelectionLength = value
             End Set
         End Property
     End Class

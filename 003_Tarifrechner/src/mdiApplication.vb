@@ -6,16 +6,16 @@ Public Class mdiApplication
 
 #Region "Formular"
     Private Sub mdiApplication_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        'Me.Text = APPL_TITLE
-        'lblStatus.Caption = String.Format("{0} - Version {1}", APPL_TITLE, My.Application.Info.Version)
-        'mnuGewerbe.Caption = RENTADOR_GEWERBE
-        'EintragEinrichten(cmdGeschaeft, String.Format(GEWERBE_1_NAME, " "), GEWERBE_1_AKTIV)
-        'EintragEinrichten(cmdGebaeude, String.Format(GEWERBE_2_NAME, " "), GEWERBE_2_AKTIV)
-        'EintragEinrichten(cmdLandwirtschaft, GEWERBE_3_NAME, GEWERBE_3_AKTIV)
-        'EintragEinrichten(cmdGruppenunfall, GEWERBE_4_NAME, GEWERBE_4_AKTIV)
-        'EintragEinrichten(cmdInteressentenverwaltung, GEWERBE_5_NAME, GEWERBE_5_AKTIV)
-        'EintragEinrichten(cmdHaftpflicht, GEWERBE_6_NAME, GEWERBE_6_AKTIV)
-        'EintragEinrichten(cmdInteressentErfassen, GEWERBE_10_NAME, GEWERBE_10_AKTIV)
+        Me.Text = APPL_TITLE
+        lblStatus.Caption = String.Format("{0} - Version {1}", APPL_TITLE, My.Application.Info.Version)
+        mnuGewerbe.Caption = RENTADOR_GEWERBE
+        EintragEinrichten(cmdGeschaeft, String.Format(GEWERBE_1_NAME, " "), GEWERBE_1_AKTIV)
+        EintragEinrichten(cmdGebaeude, String.Format(GEWERBE_2_NAME, " "), GEWERBE_2_AKTIV)
+        EintragEinrichten(cmdLandwirtschaft, GEWERBE_3_NAME, GEWERBE_3_AKTIV)
+        EintragEinrichten(cmdGruppenunfall, GEWERBE_4_NAME, GEWERBE_4_AKTIV)
+        EintragEinrichten(cmdInteressentenverwaltung, GEWERBE_5_NAME, GEWERBE_5_AKTIV)
+        EintragEinrichten(cmdHaftpflicht, GEWERBE_6_NAME, GEWERBE_6_AKTIV)
+        EintragEinrichten(cmdInteressentErfassen, GEWERBE_10_NAME, GEWERBE_10_AKTIV)
     End Sub
 
     ''' <summary>
@@ -96,21 +96,21 @@ Public Class mdiApplication
     End Sub
 
     Private Sub cmdLogoImportieren_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLogoImportieren.ItemClick
-        'ImportLogo()
+        ImportLogo()
     End Sub
 
     Private Sub cmdLogoZuruecksetzen_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLogoZuruecksetzen.ItemClick
-        'ResetLogo()
+        ResetLogo()
     End Sub
 
     Private Sub cmdAktualisieren_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdAktualisieren.ItemClick
-        'UpdateApplication()
+        UpdateApplication()
     End Sub
 #End Region
 
 #Region "Menü ?"
     Private Sub cmdInfo_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdInfo.ItemClick
-        'RentadorMsgBox(String.Format(COPYRIGHTHINWEIS, vbCrLf) & String.Format("Version {0}", My.Application.Info.Version), MsgBoxStyle.Information, APPL_TITLE)
+        RentadorMsgBox(String.Format(COPYRIGHTHINWEIS, vbCrLf) & String.Format("Version {0}", My.Application.Info.Version), MsgBoxStyle.Information, APPL_TITLE)
     End Sub
 #End Region
 

@@ -1446,7 +1446,7 @@ errorHandler:
                 If MsgBox(String.Format("Für die Aktualisierung der Anwendung wird diese kurzzeitig geschlossen!{0}{0}Möchten Sie fortfahren?", vbNewLine), MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Yes Then
                     My.Settings.Updateprüfung = Date.Today
                     Dim prcBrowser As New System.Diagnostics.Process
-                    System.Diagnostics.Process.Start("IExplore.exe", "http://www.update-server.example/gewerbe/upd_gso/Upd_v3.2.24.exe")
+                    System.Diagnostics.Process.Start(sUpdater)
                     Application.Exit()
                 End If
             Else

@@ -11,17 +11,17 @@ Module mdlMain
 
         SkinsRegistrieren()
 
-        'gDlg = New dlgBitteWarten
+        gDlg = New dlgBitteWarten
         Try
-            'gcVM.LoadFromXML()
-            'gTarifwerk = New clsTarifwerk2014
-            'gInhaltBetriebsarten = New clsInhaltBetriebsarten
-            'gHaftBetriebsarten = New clsHaftBetriebsarten
-            'gGebaeudeBetriebsarten = New clsGebaeudeBetriebsarten
-            'gGebaeudeBetriebsartenLW = New clsGebauedeBetriebsartenNurLandwirtschaft
-            'gLWBetriebsarten = New clsLandwirtschaftBetriebsarten
-            'gUnfallBetriebsarten = New clsUnfallBetriebsarten
-            'gUnfallTarif = New clsUnfall
+            gcVM.LoadFromXML()
+            gTarifwerk = New clsTarifwerk2014
+            gInhaltBetriebsarten = New clsInhaltBetriebsarten
+            gHaftBetriebsarten = New clsHaftBetriebsarten
+            gGebaeudeBetriebsarten = New clsGebaeudeBetriebsarten
+            gGebaeudeBetriebsartenLW = New clsGebauedeBetriebsartenNurLandwirtschaft
+            gLWBetriebsarten = New clsLandwirtschaftBetriebsarten
+            gUnfallBetriebsarten = New clsUnfallBetriebsarten
+            gUnfallTarif = New clsUnfall
         Catch ex As Exception
             MsgBox(String.Format("Die Tarifdaten konnten nicht geladen werden: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try

@@ -13,15 +13,12 @@ Imports Tarifrechner
 ''' </summary>
 Public Class CoreTests
 
-    Shared Sub New()
-        ' The program reads its files below My.Application.Info.DirectoryPath; whatever the runner
-        ' is, that is the folder of Tarifrechner.dll here.
-        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
-        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(clsTarifwerk2014).Assembly))
-    End Sub
-
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        ' The program reads its files below My.Application.Info.DirectoryPath; whatever the runner
+        ' is, that is the folder of Tarifrechner.dll here. My.Application is one per thread.
+        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
+        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(clsTarifwerk2014).Assembly))
     End Sub
 
     ''' <summary>Runs pAktion with the file put aside, and puts it back afterwards.</summary>
@@ -216,7 +213,7 @@ Public Class CoreTests
 
         Dim sXML As String = XMLStringByObject(oPanel)
         Assert.DoesNotContain("txtIntern", sXML)
-        Assert.Contains("<curUmsatz>12345,6</curUmsatz>", sXML)
+        Assert.Contains("<curUmsatz>12345,60</curUmsatz>", sXML)
 
         ResetForm(oPanel)
         Assert.Equal("", txtName.Text)

@@ -11,6 +11,19 @@ Module mdlMain
 
         SkinsRegistrieren()
 
+        TarifdatenLaden()
+
+        ' CheckUpdate läuft im Shown-Ereignis des Hauptfensters, also innerhalb dieser Schleife.
+        Application.Run(mdiApplication)
+
+        ' Ohne Anwendungsframework speichert niemand sonst die Benutzereinstellungen (Updateprüfung).
+        My.Settings.Save()
+    End Sub
+
+    ''' <summary>
+    ''' Legt die globalen Objekte an: Wartedialog, Vertriebsmitarbeiter, Tarifwerk und Betriebsarten.
+    ''' </summary>
+    Friend Sub TarifdatenLaden()
         gDlg = New dlgBitteWarten
         Try
             gcVM.LoadFromXML()
@@ -25,12 +38,6 @@ Module mdlMain
         Catch ex As Exception
             MsgBox(String.Format("Die Tarifdaten konnten nicht geladen werden: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try
-
-        ' CheckUpdate läuft im Shown-Ereignis des Hauptfensters, also innerhalb dieser Schleife.
-        Application.Run(mdiApplication)
-
-        ' Ohne Anwendungsframework speichert niemand sonst die Benutzereinstellungen (Updateprüfung).
-        My.Settings.Save()
     End Sub
 
     ''' <summary>

@@ -218,6 +218,11 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>A captioned group: a WinForms GroupBox whose caption is Text.</summary>
     Public Class GroupControl
         Inherits GroupBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _appearance As New AppearanceObject
         Private ReadOnly _caption As New AppearanceObject
         Private _showCaption As Boolean = True, _text As String = ""
@@ -303,6 +308,11 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>Two panels with a movable splitter between them; Horizontal puts them side by side.</summary>
     Public Class SplitContainerControl
         Inherits Control
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _split As New SplitContainer With {.Dock = DockStyle.Fill}
         Private _visibility As SplitPanelVisibility, _fixed As SplitFixedPanel = SplitFixedPanel.Panel1
         Public Sub New()

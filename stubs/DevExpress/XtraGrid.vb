@@ -244,6 +244,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
     ''' <summary>A view of a grid control; the grid view shows the data source in the control.</summary>
     <DesignTimeVisible(False)> Public Class BaseView
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private _grid As GridControl
         Public Property Name As String
         Public Property Tag As Object

@@ -407,6 +407,11 @@ Namespace Global.DevExpress.XtraLayout
 
     Public Class LayoutControlGroup
         Inherits LayoutGroup
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class LayoutControlOptionsView

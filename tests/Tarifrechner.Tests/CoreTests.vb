@@ -14,11 +14,7 @@ Imports Tarifrechner
 Public Class CoreTests
 
     Public Sub New()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
-        ' The program reads its files below My.Application.Info.DirectoryPath; whatever the runner
-        ' is, that is the folder of Tarifrechner.dll here. My.Application is one per thread.
-        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
-        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(clsTarifwerk2014).Assembly))
+        Programm.Starten()
     End Sub
 
     ''' <summary>Runs pAktion with the file put aside, and puts it back afterwards.</summary>

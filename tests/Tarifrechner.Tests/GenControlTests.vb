@@ -1,12 +1,10 @@
-Imports System.Globalization
-Imports System.Threading
 Imports Tarifrechner
 
 ''' <summary>The gen* input controls' rules as the program's own helpers (mdlCommonFunction) read them.</summary>
 Public Class GenControlTests
 
     Public Sub New()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Programm.Starten()
     End Sub
 
     <Fact>

@@ -22,9 +22,9 @@ Partial Public Class panelSparteGewerbe
     Friend WithEvents GenLabel11 As genLabel
     Friend WithEvents curJNB_ED As genNumericEdit
 
-    Public TarifierungFEBU As clsGewerbeFEBU
-    Public TarifierungEDBU As clsGewerbeBU
-    Public TarifierungLWBU As clsGewerbeBU
+    Public TarifierungFEBU As New clsGewerbeFEBU
+    Public TarifierungEDBU As New clsGewerbeBU
+    Public TarifierungLWBU As New clsGewerbeBU
 
     ''' <summary>
     ''' Stacks the annual premium rows below the discount field in steps of 33 pixels, the JNB edits

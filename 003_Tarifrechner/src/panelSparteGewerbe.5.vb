@@ -10,13 +10,13 @@ Partial Public Class panelSparteGewerbe
     Friend WithEvents curJBB_ST As Tarifrechner.genNumericEdit
     Friend WithEvents curJNB_ST As Tarifrechner.genNumericEdit
 
-    Public VSU As clsVSU
-    Public TarifierungFE As clsGewerbeFE
-    Public TarifierungED As clsGewerbeED
-    Public TarifierungLW As clsGewerbeLW
-    Public TarifierungST As clsGewerbeST   'ermöglicht den Zugriff von GUI (result) auf die Rechenfunktionen
-    Public TarifierungSTBU As clsGewerbeBU
-    Public TarifierungElementarBU As clsGewerbeBU
+    Public VSU As New clsVSU
+    Public TarifierungFE As New clsGewerbeFE
+    Public TarifierungED As New clsGewerbeED
+    Public TarifierungLW As New clsGewerbeLW
+    Public TarifierungST As New clsGewerbeST   'ermöglicht den Zugriff von GUI (result) auf die Rechenfunktionen
+    Public TarifierungSTBU As New clsGewerbeBU
+    Public TarifierungElementarBU As New clsGewerbeBU
 
 #Region " Statemachine Daten und Methoden"
     Private mbSparteAusgewaehlt As Boolean

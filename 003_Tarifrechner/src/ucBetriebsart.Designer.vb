@@ -58,7 +58,7 @@ Partial Class ucBetriebsart
         Me.txtAFKlasse.Properties.ReadOnly = True
         Me.perZuschlag.Location = New System.Drawing.Point(756, 3)
         Me.perZuschlag.Size = New System.Drawing.Size(70, 24)
-        Me.perZuschlag.ReadOnly = True
+        Me.perZuschlag.IsReadOnly = True
         Me.cmdEdit.Location = New System.Drawing.Point(832, 3)
         Me.cmdEdit.Size = New System.Drawing.Size(40, 24)
         Me.cmdEdit.Text = "..."

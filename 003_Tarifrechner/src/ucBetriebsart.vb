@@ -18,7 +18,18 @@ Public Class ucBetriebsart
     Public Property LfdNummer() As Short
     Public Property BANR() As String
     Public Property FEAnfrageOderVerbot() As Boolean
-    Public Property HinweisText() As String = ""
+    Private mHinweisText As String = ""
+
+    ''' <summary>Text, den die leere Zeile anstelle einer Betriebsart zeigt.</summary>
+    Public Property HinweisText() As String
+        Get
+            Return mHinweisText
+        End Get
+        Set(ByVal value As String)
+            If Not Me.DatensatzErfasst Then Me.cmbBetriebsart.Text = value
+            mHinweisText = value
+        End Set
+    End Property
 
     Public Property AllowEdit() As Boolean
         Get

@@ -69,6 +69,11 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Friend Sub RaiseEditValueChanging(sender As Object, e As ChangingEventArgs)
             RaiseEvent EditValueChanging(sender, e)
         End Sub
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return _init > 0
+            End Get
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _init += 1
         End Sub

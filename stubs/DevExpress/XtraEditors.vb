@@ -152,6 +152,7 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
+            If _props.IsLoading Then Return
             RaiseEvent EditValueChanged(Me, e)
             _props.RaiseEditValueChanged(Me, e)
         End Sub

@@ -1,0 +1,5 @@
+Partial Class panelSparteTransport
+
+    ' Steuerelemente, die der Designer erzeugt, aber kein Teil deklariert
+    Private components As System.ComponentModel.IContainer
+End Class

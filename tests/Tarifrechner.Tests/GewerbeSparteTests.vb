@@ -1,0 +1,144 @@
+Imports System.Xml
+Imports Tarifrechner
+
+''' <summary>
+''' Gewerbe/Inhalt, job 2: the Sparte panels and their calculation classes price a business type
+''' and sums from the tariff files in 003_Tarifrechner/src/Tarife; the questionnaires save and load.
+''' Test values: BANR 10710 "Bäckerei" (FE 1,9 x (VSU/1 Mio)^-0,12; ED zone 1 1,1 x ^-0,2;
+''' LW 0,55 x ^-0,1; ST 0,3 x ^-0,05).
+''' </summary>
+Public Class GewerbeSparteTests
+
+    Public Sub New()
+        Programm.Starten()
+    End Sub
+
+    <Fact>
+    Public Sub Panel_FeuerBeitragAusBetriebsartUndSumme()
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.SparteAusgewaehlt = True
+            oPanel.chkCalc_F.Checked = True
+            oPanel.curCalc_GG_VSU1.DecimalValue = 100000
+            oPanel.Calc_FE()
+            ' 1,9 x 0,1^-0,12 = 2,50469 per mille of 100.000
+            Assert.Equal(2.50469D, oPanel.TarifierungFE.BS)
+            Assert.Equal(250.47D, oPanel.TarifierungFE.NettoPraemie)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Feuer_StichtagsversicherungZaehltVorraeteZurHaelfte()
+        Dim oFE As New clsGewerbeFE With {.ProduktAktiv = True, .BANR = "10710", .VSU_Betriebseinrichtung = 600000, .VSU_Vorraete = 800000, .Stichtagsversicherung = True}
+        Assert.Equal(1000000D, oFE.VSU)
+        Assert.Equal(1900D, oFE.NettoPraemie)
+    End Sub
+
+    <Fact>
+    Public Sub Einbruch_BeitragssatzNachZoneDesRisikoorts()
+        Dim oED As New clsGewerbeED With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000}
+        oED.Risikozone = "2"
+        Assert.Equal(1650D, oED.NettoPraemie)
+        oED.Risikozone = "1"
+        Assert.Equal(1100D, oED.NettoPraemie)
+    End Sub
+
+    <Fact>
+    Public Sub Leitungswasser_SpartenmindestbeitragBeiKleinerSumme()
+        Dim oLW As New clsGewerbeLW With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000}
+        Assert.Equal(550D, oLW.NettoPraemie)
+        oLW.VSU_InEinerPosition = 10000
+        ' Unter der Untergrenze gilt der Satz der Untergrenze; der Beitrag fällt auf den Spartenmindestbeitrag.
+        Assert.True(oLW.NettoPraemie >= oLW.Spartenmindestbeitrag)
+    End Sub
+
+    <Fact>
+    Public Sub Sturm_BeitragAusTarifwerk()
+        Dim oST As New clsGewerbeST With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000}
+        Assert.Equal(300D, oST.NettoPraemie)
+    End Sub
+
+    <Fact>
+    Public Sub BU_HaftzeitnachlassUndStaffelmindestbeitrag()
+        Dim oBU As New clsGewerbeBU With {.ProduktAktiv = True, .BUNachlassHaftzeit = 0.1D, .BUZuschlagsatz = 10, .StaffelMindestBeitragTarif = 100}
+        oBU.SetBSTarif(2)
+        oBU.VSU = 10000
+        Assert.Equal(1.8D, oBU.BSTarif)
+        Assert.Equal(18D, oBU.NettoPraemie)
+        ' 5.000 x 1,8 = 9 liegt unter 10 % des Staffelmindestbeitrags.
+        oBU.VSU = 5000
+        Assert.Equal(10D, oBU.NettoPraemie)
+    End Sub
+
+    <Fact>
+    Public Sub Glas_NutzflaecheNachStaffelDerBetriebsart()
+        Dim oGL As New clsGewerbeGL With {.ProduktAktiv = True, .Betriebsart = "Bäckerei", .Glas2 = True, .VSU2 = 100}
+        Assert.Equal(1.5D, oGL.BS2Tarif)
+        Assert.Equal(150D, oGL.Beitrag2)
+        oGL.VSU2 = 50
+        Assert.Equal(1.8D, oGL.BS2Tarif)
+    End Sub
+
+    <Fact>
+    Public Sub FragebogenElementar_FolgefragenUndSpeichernLaden()
+        Using oFB As New panelFragebogenElem
+            oFB.optFB_FrageC1.SelectedIndex = 1
+            Assert.False(oFB.txtFB_FrageC1_1.Enabled)
+            oFB.optFB_FrageC1.SelectedIndex = 0
+            Assert.True(oFB.txtFB_FrageC1_1.Enabled)
+            Assert.False(oFB.Ausgefuellt)
+            oFB.txtFB_FrageC1_1.EditValue = "Fluss"
+            Dim oDoc As New XmlDocument
+            oDoc.LoadXml("<RENTADOR><Antrag><Elementar>" & oFB.GetSaveXML() & "</Elementar></Antrag></RENTADOR>")
+            Using oNeu As New panelFragebogenElem
+                oNeu.LoadFromXML(oDoc, "Elementar/")
+                Assert.Equal(0, oNeu.optFB_FrageC1.SelectedIndex)
+                Assert.Equal("Fluss", oNeu.txtFB_FrageC1_1.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FragebogenGaststaetten_SpeichernLadenNachGruppen()
+        Using oFB As New panelFragebogenGaststaetten
+            oFB.txtFB_NameKonzession.EditValue = "Zum Anker"
+            oFB.optFB_Veranstaltungen.SelectedIndex = 1
+            Assert.False(oFB.txtFB_VeranstaltungenAnzahl.Enabled)
+            Dim oDoc As New XmlDocument
+            oDoc.LoadXml("<RENTADOR><Antrag>" & oFB.GetSaveXML() & "</Antrag></RENTADOR>")
+            Assert.Equal("Zum Anker", oDoc.SelectSingleNode("/RENTADOR/Antrag/Konzession/NameErlaubnis").InnerText)
+            Using oNeu As New panelFragebogenGaststaetten
+                oNeu.LoadFromXML(oDoc)
+                Assert.Equal("Zum Anker", oNeu.txtFB_NameKonzession.Text)
+                Assert.Equal(1, oNeu.optFB_Veranstaltungen.SelectedIndex)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Elektronik_SummenstaffelUndHoechstsumme()
+        Dim oEL As New clsGewerbeEL With {.ProduktAktiv = True, .VSU = 100000}
+        Assert.Equal(350D, oEL.NettoPraemie)
+        ' 20.000 x 4,5 = 90 liegt unter dem Spartenmindestbeitrag von 100.
+        oEL.VSU = 20000
+        Assert.Equal(100D, oEL.NettoPraemie)
+        oEL.VSU = 600000
+        Assert.ThrowsAny(Of Exception)(Function() oEL.BSTarif)
+    End Sub
+
+    <Fact>
+    Public Sub Transport_SatzNachDeckungsumfang()
+        Dim oTR As New clsGewerbeTR With {.ProduktAktiv = True, .VSU = 200000}
+        oTR.Deckungsumfang = clsGewerbeTR.DeckungsumfangTransport.KomfortdeckungDomizil
+        Assert.Equal(400D, oTR.NettoPraemie)
+    End Sub
+
+    <Fact>
+    Public Sub Haftpflicht_LohnsummeMitMindestbeitragDerBetriebsart()
+        Dim oHP As New clsGewerbeBHV With {.ProduktAktiv = True, .Betriebsart = "Bäckerei", .Deckungssumme = 0, .RisikoGrundlage = "Lohnsumme", .WagnisNummer = "10710", .VSU1 = 100000}
+        Assert.Equal(240D, oHP.Beitrag1)
+        oHP.VSU1 = 20000
+        Assert.Equal(150D, oHP.Beitrag1)
+    End Sub
+
+End Class

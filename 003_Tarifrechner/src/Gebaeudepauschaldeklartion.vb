@@ -8,9 +8,9 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class panelGebäudePauschaldeklaration
     Inherits System.Windows.Forms.UserControl
 
-    Private oDT_F As DataTable
-    Private oDT_LW As DataTable
-    Private oDT_ST As DataTable
+    Private oDT_F As New DataTable
+    Private oDT_LW As New DataTable
+    Private oDT_ST As New DataTable
 
 #Region "Pauschaldeklaration"
 

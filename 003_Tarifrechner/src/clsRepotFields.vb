@@ -13,14 +13,18 @@ Public Class clsRepotFields
     'Standard Print Handler für alle Ausdrucke
     Public Shared Sub EditRTF(ByRef oForm As Object, ByVal sRTFFile As String, ByVal sCaption As String)
 
-        ' oForm is passed on to ProcessDocument, so it must be a frmAntragInhalt, and it must
+        ' oForm is a frmAntragInhalt or a frmAntragLWFeuer (each has its own pipeline), and it must
         ' expose MdiParent. The server is disposed when the Using block ends, also on Exit Sub,
         ' and the editor takes over its RTF text before that.
         Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
             Dim sVorgangsnummer As String
 
             sVorgangsnummer = ""
-            If Not ProcessDocument(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            If TypeOf oForm Is frmAntragLWFeuer Then
+                If Not ProcessDocumentLandwirtschaft(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            ElseIf Not ProcessDocument(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then
+                Exit Sub
+            End If
 
             Dim objRichText As frmRichTextEditor = New frmRichTextEditor()
 

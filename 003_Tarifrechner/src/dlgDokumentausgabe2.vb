@@ -66,8 +66,8 @@ Public Class dlgDokumentausgabe2
 
 #Region "Ausgabe"
     ''' <summary>
-    ''' Legt die erzeugten PDF-Dateien unter ihrem Namen im gewählten Ordner ab (ohne Speichern in
-    ''' einem temporären Ordner) und druckt bzw. versendet sie, wie angehakt.
+    ''' Legt die erzeugten PDF-Dateien unter ihrem Namen ab (beim Speichern im gewählten Ordner, sonst
+    ''' in einem temporären) und druckt bzw. versendet sie, wie angehakt.
     ''' </summary>
     Public Sub DoDocument()
         Dim sOrdner As String
@@ -99,8 +99,12 @@ Public Class dlgDokumentausgabe2
             End If
 
             If chkPrint.Checked Then
-                For Each sDatei As String In m_lstAusgabe
-                    PrintPDF(sDatei)
+                Dim iKopien As Integer
+                Dim sDrucker As String = GetPrinterDevice(iKopien)
+                For iKopie As Integer = 1 To iKopien
+                    For Each sDatei As String In m_lstAusgabe
+                        PrintPDF(sDatei, , sDrucker)
+                    Next
                 Next
             End If
 

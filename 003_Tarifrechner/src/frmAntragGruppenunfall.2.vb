@@ -18,7 +18,6 @@ Partial Public Class frmAntragGruppenunfall
     Private m_iAnzBetriebe As Short = 1
     Private m_iAnzVereine As Short = 1
     Private m_iModell As Integer
-    Private Initialisiert As Boolean = False
 
 #End Region
 
@@ -139,7 +138,7 @@ Partial Public Class frmAntragGruppenunfall
         ElseIf Modell2 Or Modell3 Then
             objAllgemeineFragen.ShowGruppe(sender.Gruppennummer + 20) = sender.ShowGruppe
             objAllgemeineFragen.PersonenInGruppe(sender.Gruppennummer + 20) = sender.AnzahlPersonen
-            objAllgemeineFragen.ShowGesundheitsfragen(sender.Gruppennummer) = True
+            objAllgemeineFragen.ShowGesundheitsfragen(sender.Gruppennummer + 20) = True
         End If
     End Sub
 

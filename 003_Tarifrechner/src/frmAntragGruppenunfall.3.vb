@@ -136,7 +136,7 @@ Partial Public Class frmAntragGruppenunfall
     ''' <summary>
     ''' All 20 Verein groups are toggled whether they are in use or not.
     ''' </summary>
-    Private Sub expandVereine(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd12Auf.Click, cmd23Auf.Click
+    Private Sub expandVereine(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd12Auf.Click, cmd22Auf.Click
         For i As Int16 = 0 To 19
             CType(m_arrTarifierungVerein(i).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Expanded = True
         Next

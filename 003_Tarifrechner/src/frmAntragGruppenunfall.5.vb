@@ -66,10 +66,9 @@ Partial Public Class frmAntragGruppenunfall
             cmbBauhelferDauer.Text = GetXMLValueCombo(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/DauerBauvorhaben"))
             txtBauhelferAnzVP.Text = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/BauPersonen"))
             optBauhelferNamentlich.SelectedIndex = GetXMLOptionValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/NamentlicheErfassung"))
-            ' These editors get the stored value as saved, without the * 100 used for the editors
-            ' below.
-            perBauhelferRisikozuschlag.DecimalValue = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Risikozuschlagssatz")))
-            perBauhelferSondernachlass.DecimalValue = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Sondernachlasssatz")))
+            ' The stored rates are fractions; the percent editors show them times 100.
+            perBauhelferRisikozuschlag.DecimalValue = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Risikozuschlagssatz"))) * 100
+            perBauhelferSondernachlass.DecimalValue = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Sondernachlasssatz"))) * 100
         End If
         Risikozuschlagssatz = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Risikozuschlagssatz")))
         Sondernachlasssatz = CDec(GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Sondernachlasssatz")))

@@ -189,6 +189,8 @@ Partial Class frmAntragGruppenunfall
     Private Sub CreateGruppeUnfallBetrieb(ByVal iGruppe As Short)
         Dim lc As DevExpress.XtraLayout.LayoutControlItem
 
+        ' A group that is already shown keeps its panel (the lists raise GruppeHinzugefügt again after loading).
+        If m_arrTarifierungBetrieb(iGruppe - 1).GruppenUnfall.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always AndAlso TypeOf CType(m_arrTarifierungBetrieb(iGruppe - 1).GruppenUnfall.Items(0), DevExpress.XtraLayout.LayoutControlItem).Control Is panelGUVKalkulationBetrieb Then Exit Sub
         m_arrTarifierungBetrieb(iGruppe - 1).GruppenUnfall.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
         lc = m_arrTarifierungBetrieb(iGruppe - 1).GruppenUnfall.Items(0)
 
@@ -402,6 +404,8 @@ Partial Class frmAntragGruppenunfall
 
         Dim lc As DevExpress.XtraLayout.LayoutControlItem
 
+        ' A group that is already shown keeps its panel (the lists raise GruppeHinzugefügt again after loading).
+        If m_arrTarifierungVerein(iGruppe - 1).GruppenUnfall.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always AndAlso TypeOf CType(m_arrTarifierungVerein(iGruppe - 1).GruppenUnfall.Items(0), DevExpress.XtraLayout.LayoutControlItem).Control Is panelGUVKalkulationVerein Then Exit Sub
         m_arrTarifierungVerein(iGruppe - 1).GruppenUnfall.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
         lc = m_arrTarifierungVerein(iGruppe - 1).GruppenUnfall.Items(0)
 

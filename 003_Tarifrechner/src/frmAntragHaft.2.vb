@@ -292,7 +292,7 @@ Partial Public Class frmAntragHaft
                 Case "2.000.000 € für Personen-, 1.000.000 € pauschal für Sach- und Vermögensschäden", "5.000.000 € für Personen-, 1.000.000 € pauschal für Sach- und Vermögensschäden"
                     objPanelProdukthaftpflicht.Grundversicherungssumme = 1000000
                 Case "2.000.000 € pauschal für Personen-, Sach- und Vermögensschäden"
-                    objPanelProdukthaftpflicht.Grundversicherungssumme = 3000000
+                    objPanelProdukthaftpflicht.Grundversicherungssumme = 2000000
                 Case "5.000.000 € für Personen-, 3.000.000 € pauschal für Sach- und Vermögensschäden", "3.000.000 € pauschal für Personen-, Sach- und Vermögensschäden"
                     objPanelProdukthaftpflicht.Grundversicherungssumme = 3000000
                 Case "5.000.000 € für Personen-, 5.000.000 € pauschal für Sach- und Vermögensschäden", "5.000.000 € pauschal für Personen-, Sach- und Vermögensschäden"
@@ -397,7 +397,7 @@ Partial Public Class frmAntragHaft
         curBruttoBeitragGesamt.DecimalValue = curBruttoBeitragBHV.DecimalValue + curBruttoBeitragUHV.DecimalValue + curBruttoBeitragPrivateRisiken.DecimalValue
     End Sub
 
-    Private Sub infoHauptwagnis_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub infoHauptwagnis_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles infoHauptwagnis.DoubleClick
         objHaftVersicherungsumfang.Innendienst = Not objHaftVersicherungsumfang.Innendienst
     End Sub
 #End Region

@@ -25,11 +25,6 @@ Partial Public Class frmAntragHaft
     Public oHaft As New clsHaft
     Public oUHV As New clsPraemien
     Public oPHV As New clsPraemien
-    Public Property IsGID As Boolean = False
-    Private Property IsLoading As Boolean
-    Public Property KonditionenStand As String
-    Private Property ParameterLoaded As Boolean
-    Private Property FormInitialized As Boolean = False
     Private m_bIsCalicing As Boolean = False
 
 #End Region
@@ -88,7 +83,6 @@ Partial Public Class frmAntragHaft
 #Region " Vorgangsnummer/Name "
 
     Private Property VORGANG_FILE_NAME As String
-    Private Property FORM_CAPTION As String
     Public Property Vorgang As String
     Public Property Title As String
     Public Property FileName As String
@@ -423,6 +417,7 @@ Partial Public Class frmAntragHaft
         LoadAntrag = True
 ' Every GoTo lands here, leaving the return value False.
 result:
+        IsLoading = False
         Exit Function
     End Function
 

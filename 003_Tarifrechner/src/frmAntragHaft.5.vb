@@ -1,8 +1,6 @@
 Partial Public Class frmAntragHaft
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IsGID As Boolean
-    Private Property AnlagenOK As Boolean
 
 
     Private Sub doScroll(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles objHaftVersicherungsumfang.ClassMouseWheel, _
@@ -63,11 +61,11 @@ Partial Public Class frmAntragHaft
             ' Negative means the 18th birthday is still ahead. The day before it gives -1 and is
             ' rejected, and the birthday itself gives 0 and passes.
             If DateDiff(DateInterval.Day, DateAdd(DateInterval.Year, 18, CDate(Me.objInteressent.dtmGeburtsdatum.EditValue)), Today) < 0 Then
-                SetValidationError(True, Me.objInteressent.dtmGeburtsdatum.EditValue)
+                SetValidationError(True, Me.objInteressent.dtmGeburtsdatum)
                 RentadorMsgBox(String.Format("Bitte beachten Sie, dass Verträge nur mit volljährigen Geschäftspartnern geschlossen werden können!"), MsgBoxStyle.Exclamation, "Fehlerhafte Tarifierung")
                 Return False
             ElseIf DatePart(DateInterval.Year, CDate(Me.objInteressent.dtmGeburtsdatum.EditValue)) < 1900 Then
-                SetValidationError(True, Me.objInteressent.dtmGeburtsdatum.EditValue)
+                SetValidationError(True, Me.objInteressent.dtmGeburtsdatum)
                 RentadorMsgBox(String.Format("Das Geburtsjahr des Geschäftspartners darf nicht vor 1900 liegen." & vbCrLf & _
                                              "Bitte korrigieren Sie das Geburtsdatum des Geschäftspartners!"), MsgBoxStyle.Exclamation, "Fehlerhafte Tarifierung")
                 Return False

@@ -246,7 +246,7 @@ Partial Public Class frmAntragHaft
                 objPanelProdukthaftpflicht.Grundversicherungssumme = 1000000
 
             Case "2.000.000 € pauschal für Personen-, Sach- und Vermögensschäden"
-                objPanelProdukthaftpflicht.Grundversicherungssumme = 3000000
+                objPanelProdukthaftpflicht.Grundversicherungssumme = 2000000
 
             Case "5.000.000 € für Personen-, 3.000.000 € pauschal für Sach- und Vermögensschäden", _
                 "3.000.000 € pauschal für Personen-, Sach- und Vermögensschäden"

@@ -399,7 +399,7 @@ L0:
         txtCalcRisikoPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Tarifierungsmerkmale/RisikoPLZ"))
         ' This postcode comes from the property section of VersicherungsumfangBetrieb, not from
         ' the tariff features.
-        objAllgemeineFragen.txtPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/VersicherungsumfangBetrieb/Versicherungsgrundstueck/PLZ"))
+        objAllgemeineFragen.txtPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/VersicherungsumfangBetrieb/RisikoPLZ"))
 
 
         txtRisikozone.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Tarifierungsmerkmale/Risikozone"))

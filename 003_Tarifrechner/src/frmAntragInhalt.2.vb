@@ -58,7 +58,6 @@ Partial Public Class frmAntragInhalt
     Public Property Aufsichtsrat As String
     Public Property Vorstand1 As String
     Public Property Vorstand2 As String
-    Private Property ClickOnce As Boolean
 
     Public Property DokumentType As String
     Public Property SELEKTASpezialGastro() As Boolean
@@ -121,7 +120,6 @@ Partial Public Class frmAntragInhalt
 
     Public Property Annahmehinweis As String
     Public Property SicherungsanforderungED As String
-    Private Property HinweiseRKZ As String
 
     Public Property IsGaststaette As Boolean
     Private Property EMA As Boolean
@@ -212,7 +210,6 @@ Partial Public Class frmAntragInhalt
             objSparteGlas.IsLoading = value
         End Set
     End Property
-    Private Property Initialisiert As Boolean
 
 
     Public Property KonditionenStand As String
@@ -231,8 +228,6 @@ Partial Public Class frmAntragInhalt
         End Get
     End Property
 
-    Private Property RISIKO_TR_MOEGLICH As Boolean
-    Private Property RISIKO_EL_MOEGLICH As Boolean
     Private Property RISIKO_HP_MOEGLICH As Boolean
 
     Public Property SK As Short
@@ -250,12 +245,6 @@ Partial Public Class frmAntragInhalt
     End Property
 
 
-    Private Property Fussnote1 As Boolean
-    Private Property Fussnote2 As Boolean
-    Private Property Fussnote3 As Boolean
-    Private Property Fussnote4 As Boolean
-    Private Property Fussnote5 As Boolean
-    Private Property Fussnote6 As Boolean
 
     Public ReadOnly Property VSU As Decimal
         Get
@@ -323,7 +312,8 @@ Partial Public Class frmAntragInhalt
         ' These handlers are wired only to CheckEdit controls. Any other sender would make
         ' DirectCast throw.
         Dim checkBox As DevExpress.XtraEditors.CheckEdit = DirectCast(sender, DevExpress.XtraEditors.CheckEdit)
-        If checkBox.Enabled = False Then
+        ' A modal dialog disables the whole form under Mono; that must not clear the choice.
+        If checkBox.Enabled = False And Me.Enabled Then
             checkBox.Checked = False
         End If
     End Sub

@@ -39,13 +39,14 @@ Partial Public Class frmAntragInhalt
         ResetForm(objGewerbeFragebogenGaststaetten)
         ResetForm(objVorversicherungenVorschaeden)
         objAllgemeineFragen.ResetValues()
-        InitPauschaldeklaration("Geschäftsversicherung", False)
         ResetAntragsform(bByChangeRisiko)
 
-        AktiviereTarife()
         SetTitle()
         SetFormCaption()
         IsLoading = False
+        ' Both return at once while loading, so they run after the flag is cleared.
+        InitPauschaldeklaration("Geschäftsversicherung", False)
+        AktiviereTarife()
     End Sub
 #End Region
 

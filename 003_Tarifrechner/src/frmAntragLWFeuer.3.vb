@@ -13,24 +13,6 @@ Imports DevExpress.Utils
 Partial Public Class frmAntragLWFeuer
     Inherits DevExpress.XtraEditors.XtraForm
 
-#Region "Membervariablen"
-    'Name der Datei beim Laden oder Speichern einer Vorgangsdatei
-    Private VORGANG_FILE_NAME As String
-    Private FORM_CAPTION As String
-    'Merker, ob mit aktuellem Vorgang bereits gearbeitet wird
-    Public Vorgang As String
-    Public Title As String
-    'Formulardaten
-    Public FileName As String
-
-    Private Initialisiert As Boolean
-    'Konditionierungsmonat zur Info
-    Public KonditionenStand As String
-
-    Private IsLoading As Boolean
-    Private ParameterLoaded As Boolean
-    Private AnlagenOK As Boolean
-#End Region
     ''' <summary>
     ''' Sets which controls each user level may use; only the internal sales level can add or delete
     ''' flat declarations.
@@ -65,7 +47,7 @@ Partial Public Class frmAntragLWFeuer
 
     End Sub
 
-    Private Sub frmAntragLWFeuer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAntragLWFeuer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         FORM_CAPTION = String.Format("Landwirtschaftliche Versicherung", "")
 

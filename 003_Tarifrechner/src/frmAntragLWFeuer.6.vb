@@ -139,9 +139,9 @@ Partial Public Class frmAntragLWFeuer
         ' While loading, this returns False without touching any table.
         If Me.IsLoading Then Exit Function
 
-        ' The column count of oDT_F decides between adding columns to the six tables and resetting
+        ' The column count of oDT_ED decides between adding columns to the six tables and resetting
         ' them.
-        If Me.oDT_F.Columns.Count = 0 Then
+        If Me.oDT_ED.Columns.Count = 0 Then
             InitPDDatatable(Me.oDT_ED)
             InitPDDatatable(Me.oDT_LW)
             InitPDDatatable(Me.oDT_ST)

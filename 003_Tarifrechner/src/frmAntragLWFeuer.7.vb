@@ -186,7 +186,7 @@ Partial Public Class frmAntragLWFeuer
         If Not IsDBNull(e.Value) Then sValue = System.Convert.ToString(e.Value)
 
         ' Eingegebenes aufrunden (bzw. abrunden, wenn kleiner als 0,50 €)
-        tempEndbetrag = Round(MyDec(sValue), 0, MidpointRounding.AwayFromZero)
+        tempEndbetrag = Math.Round(MyDec(sValue), 0, MidpointRounding.AwayFromZero)
         ' The input is rounded to whole euros with midpoint away from zero, so 1234.5 becomes 1235
         ' and 0.4 becomes 0. A negative result is treated as 0.
         If tempEndbetrag < 0 Then tempEndbetrag = 0

@@ -18,15 +18,15 @@ Partial Public Class frmGewerbeGebäude
 
     '#########################################################################################
 
-    Private Sub objAllgemeineFragen_AnlagenNotOK()
+    Private Sub objAllgemeineFragen_AnlagenNotOK() Handles objAllgemeineFragen.AnlagenNotOK
         AnlagenOK = False
     End Sub
 
-    Private Sub objAllgemeineFragen_ClassMouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub objAllgemeineFragen_ClassMouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles objAllgemeineFragen.ClassMouseWheel
         doScroll(sender, e)
     End Sub
 
-    Private Sub objAllgemeineFragen_Laufzeit(ByVal bHatDauernachlass As Boolean, ByVal bLaufzeitBis12Monate As Boolean)
+    Private Sub objAllgemeineFragen_Laufzeit(ByVal bHatDauernachlass As Boolean, ByVal bLaufzeitBis12Monate As Boolean) Handles objAllgemeineFragen.Laufzeit
         Dim lci As LayoutControlItem
         Dim i As Short
 
@@ -66,7 +66,7 @@ Partial Public Class frmGewerbeGebäude
         Next
     End Sub
 
-    Private Sub objAllgemeineFragen_Zahlweise(ByVal iZW_Index As Short)
+    Private Sub objAllgemeineFragen_Zahlweise(ByVal iZW_Index As Short) Handles objAllgemeineFragen.Zahlweise
         Dim enZahlweise As clsPraemien.enumZahlweise = clsPraemien.enumZahlweise.jährlich
 
         ' Index order 0 to 3 is annual, half-yearly, quarterly and monthly. Ratenzuschlag and

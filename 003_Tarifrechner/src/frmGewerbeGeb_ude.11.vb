@@ -528,7 +528,7 @@ Partial Public Class frmGewerbeGebäude
         End If
     End Sub
 
-    Private Sub cmdEditAnschreiben_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub cmdEditAnschreiben_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdEditAnschreiben.ItemClick, cmdEditAnschreiben2.ItemClick
         EditAnschreiben()
     End Sub
 

@@ -75,7 +75,7 @@ Partial Public Class frmGewerbeGebäude
             cmdAddRisikoort.Visible = False
         End If
 
-        AddHandler objVersicherungsort.DoDelete, AddressOf objVersicherungsort1_DoDelete
+        AddHandler objVersicherungsort.DoDelete, AddressOf HandlerDoDelete
         AddHandler objVersicherungsort.SizeChanged, AddressOf objVersicherungsort1_SizeChanged
         AddHandler objVersicherungsort.RisikoOrtValidated, AddressOf objVersicherungsort_RisikoOrtValidated
 
@@ -222,8 +222,10 @@ Partial Public Class frmGewerbeGebäude
                     layoutItem.Control = layoutItem2.Control
 
                     'Versicherungs.Größe des zu verschiebenden Items umrechnen
+                    layoutItem = CType(m_arrTarifierung(shAlterIndex).Gebäude.Items(0), LayoutControlItem)
                     LayoutControl = CType(layoutItem.Control, panelGebäudeVersicherung)
-                    newHeight = LayoutControl.SollHoehe
+                    newHeight = If(LayoutControl Is Nothing, 0, LayoutControl.SollHoehe)
+                    If LayoutControl IsNot Nothing Then LayoutControl.IndexImArray = shAlterIndex
 
                     layoutItem.MinSize = (New Size(928, newHeight))
                     layoutItem.MaxSize = (New Size(928, newHeight))
@@ -414,7 +416,7 @@ err_:
     End Sub
 
     'Close all Gebäude
-    Private Sub cmdGBZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGBZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGBZu.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Gebäude.Expanded = False
@@ -422,7 +424,7 @@ err_:
     End Sub
 
     'Open all Pauschaldeklarationen
-    Private Sub cmdPDAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPDAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPDAuf.Click
         Dim shI As Short
         ' There are four blanket-declaration groups, one for each possible location.
         For shI = 0 To 3
@@ -431,7 +433,7 @@ err_:
     End Sub
 
     'Close all Pauschaldeklarationen
-    Private Sub cmdPDZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPDZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPDZu.Click
         Dim shI As Short
         For shI = 0 To 3
             m_arrVersicherungsorte(shI).Pauschaldeklaration.Expanded = False
@@ -439,7 +441,7 @@ err_:
     End Sub
 
     'Open all Mietverlust
-    Private Sub cmdMVAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMVAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMVAuf.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Mietverlust.Expanded = True
@@ -447,7 +449,7 @@ err_:
     End Sub
 
     'Close all Mietverlust
-    Private Sub cmdMVZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMVZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMVZu.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Mietverlust.Expanded = False
@@ -455,7 +457,7 @@ err_:
     End Sub
 
     'Open all Glas
-    Private Sub cmdGLAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGLAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGLAuf.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Glas.Expanded = True
@@ -463,7 +465,7 @@ err_:
     End Sub
 
     'Close all Glas
-    Private Sub cmdGLZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGLZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGLZu.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Glas.Expanded = False
@@ -471,7 +473,7 @@ err_:
     End Sub
 
     'Open all Rechenweg
-    Private Sub cmdRWAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRWAuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRWAuf.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Rechenweg.Expanded = True
@@ -479,7 +481,7 @@ err_:
     End Sub
 
     'Close all Rechenweg
-    Private Sub cmdRWZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRWZu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRWZu.Click
         Dim shI As Short
         For shI = 0 To 19
             m_arrTarifierung(shI).Rechenweg.Expanded = False

@@ -582,6 +582,7 @@ Partial Public Class frmGewerbeGebäude
             myGroup3 = CType(m_arrTarifierung(iGebäudeVersicherungsortIndex + i + 1).Gebäude(0), LayoutControlItem)
 
             myGroup2.Control = myGroup3.Control
+            If myGroup2.Control IsNot Nothing Then CType(myGroup2.Control, panelGebäudeVersicherung).IndexImArray = iGebäudeVersicherungsortIndex + i
 
             myGroup2 = CType(m_arrTarifierung(iGebäudeVersicherungsortIndex + i).Mietverlust(0), LayoutControlItem)
             myGroup3 = CType(m_arrTarifierung(iGebäudeVersicherungsortIndex + i + 1).Mietverlust(0), LayoutControlItem)
@@ -593,6 +594,7 @@ Partial Public Class frmGewerbeGebäude
 
             myGroup2.Control = myGroup3.Control
 
+            myGroup2 = CType(m_arrTarifierung(iGebäudeVersicherungsortIndex + i).Gebäude(0), LayoutControlItem)
             If m_arrTarifierung(iGebäudeVersicherungsortIndex + i).RisikoFeuerrohbau Then
                 myGroup2.MinSize = New System.Drawing.Size(928, 1571)
                 myGroup2.MaxSize = New System.Drawing.Size(928, 1571)

@@ -260,7 +260,7 @@ Partial Public Class frmGewerbeGebäude
 
         Exit Sub
 Err_MietverlustCalculated:
-        Resume
+        Resume Next
 
     End Sub
 #End Region 'Ereignisse

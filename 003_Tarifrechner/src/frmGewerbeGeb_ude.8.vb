@@ -90,7 +90,7 @@ Partial Public Class frmGewerbeGebäude
                 ' derzeit noch keine Kundendienst-Funktionen zur
                 ' Bearbeitung von Anträgen hat.
                 If (oXMLDoc.SelectSingleNode("/RENTADOR/Version/Interface").InnerText = "gid") And _
-                    (ApplicationLevel <> eDienstZugang.ieKundendienst) Then
+                    (ApplicationLevel <> ApplicationLevels.GID) Then
                     If RentadorMsgBox(String.Format("Der Antrag wurde mit der Innendienst-Version erstellt!{0}Es können nicht alle Informationen vollständig dargestellt werden.", vbNewLine), _
                                       MsgBoxStyle.Exclamation, _
                                       "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
@@ -691,7 +691,7 @@ ErrorHandler:
     End Sub
 
 
-    Private Sub optDruckprozess_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optDruckprozess_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optDruckprozess.SelectedIndexChanged
         AnlagenOK = False
         Call SetAnlagen(Me.optDruckprozess.SelectedIndex <> 0)
     End Sub
@@ -699,7 +699,7 @@ ErrorHandler:
     ''' <summary>
     ''' Keeps objVertrieb below the document list after that list changes size.
     ''' </summary>
-    Private Sub objAnlagenauswahl_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub objAnlagenauswahl_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objAnlagenauswahl.SizeChanged
 
         ' 29.02.2008: Bearbeitermappe.. .
 

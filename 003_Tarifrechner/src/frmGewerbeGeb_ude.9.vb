@@ -300,7 +300,7 @@ Partial Public Class frmGewerbeGebäude
     ''' <summary>
     ''' Prints the calculation path as a PDF without running ValidateAntrag.
     ''' </summary>
-    Private Sub cmdRechenweg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRechenweg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRechenweg.Click
         Dim bKundenkopie As Boolean
         Dim bAntrag As Boolean
         Dim strTitle As String

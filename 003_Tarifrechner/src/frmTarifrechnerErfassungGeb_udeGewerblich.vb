@@ -346,7 +346,7 @@ Partial Public Class frmGewerbeGebäude
     ''' The model is applied before switching to tab 1. Focus goes to the location control first,
     ''' then to its postcode field.
     ''' </summary>
-    Private Sub cmdModell1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdModell1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModell1.Click
         Me.Modell1 = True
         With Me
             .tabControlHaft.SelectedTabPageIndex = 1
@@ -354,7 +354,7 @@ Partial Public Class frmGewerbeGebäude
             .objVersicherungsort1.objRisikoOrt.txtRisikoPLZ.Focus()
         End With
     End Sub
-    Private Sub cmdModell2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdModell2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModell2.Click
         Me.Modell2 = True
         With Me
             .tabControlHaft.SelectedTabPageIndex = 1
@@ -363,7 +363,7 @@ Partial Public Class frmGewerbeGebäude
         End With
     End Sub
 
-    Private Sub cmdModell3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdModell3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModell3.Click
         Me.Modell3 = True
         With Me
             .tabControlHaft.SelectedTabPageIndex = 1
@@ -385,6 +385,7 @@ Partial Public Class frmGewerbeGebäude
         InitVersicherungsortePauschaldeklaration()
         InitRisiko()
         InitToolTipTexte()
+        AddHandler chkTerror.CheckedChanged, AddressOf chkTerror_CheckedChanged
 
     End Sub
     ''' <summary>

@@ -17,9 +17,13 @@ Partial Public Class frmVertriebsmitarbeiter
         InitializeComponent()
 
         ' Die Navigationsschaltflächen stehen in keiner Leiste des Designers: eigene Symbolleiste.
-        barNavigation = New DevExpress.XtraBars.Bar(objBarManager, "Navigation")
+        barNavigation = New DevExpress.XtraBars.Bar()
+        barNavigation.BarName = "Navigation"
+        barNavigation.Text = "Navigation"
         barNavigation.DockRow = 1
+        barNavigation.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
         barNavigation.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(cmdFirst), New DevExpress.XtraBars.LinkPersistInfo(cmdPrevious), New DevExpress.XtraBars.LinkPersistInfo(cmdNext), New DevExpress.XtraBars.LinkPersistInfo(cmdLast), New DevExpress.XtraBars.LinkPersistInfo(cmdNew, True), New DevExpress.XtraBars.LinkPersistInfo(cmdDelete)})
+        objBarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {barNavigation})
         objTreeList.Columns.Add(New DevExpress.XtraTreeList.Columns.TreeListColumn With {.Caption = "Vertriebsmitarbeiter", .FieldName = "Vertriebsmitarbeiter", .Visible = True})
     End Sub
 

@@ -60,10 +60,10 @@ Partial Public Class panelGUVAllgemeineFragen
   ''' The array below is sized with this value times two. VB bounds are inclusive, so 20 gives an
   ''' upper bound of 40, which is 41 slots.
   ''' </summary>
-  Dim MAX_ANZ_GRUPPEN As Integer = 20
+  Friend MAX_ANZ_GRUPPEN As Integer = 20
 
   '// PRKZ + Gefahrenstufe
-  Dim m_arrTarifierungBetrieb(MAX_ANZ_GRUPPEN * 2) As strcGruppenUnfall
+  Dim m_arrTarifierungBetrieb(MAX_ANZ_GRUPPEN * 2) As frmAntragGruppenunfall.strcGruppenUnfall
 
   ''' <summary>
   ''' SetDefault needs the controls that InitializeComponent creates.

@@ -95,7 +95,7 @@ Partial Class panelGUVKalkulationBetrieb
     Private Sub grp05ErweiterterLeistungsumfang_LocationChanged(sender As Object, e As System.EventArgs) Handles grp05ErweiterterLeistungsumfang.SizeChanged, grp05ErweiterterLeistungsumfang.LocationChanged
         ' SollHoehe depends on both Top and Height of this box. Both events are handled so the
         ' host learns of every change in the required height.
-        RaiseEvent PanelSizedChanged()
+        RaiseEvent PanelSizedChanged(Me)
     End Sub
 
     Public ReadOnly Property SollHoehe() As Short

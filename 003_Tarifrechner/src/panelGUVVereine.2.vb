@@ -37,9 +37,9 @@ Partial Public Class panelGUVVereine
         ElseIf (cmbVerein.EditValue = "Berufsgenossenschaft" Or cmbVerein.EditValue = "Fachverband" Or cmbVerein.EditValue = "IHK" Or cmbVerein.EditValue = "Innung" Or cmbVerein.EditValue = "Wirtschaftsverband" Or cmbVerein.EditValue = "Sonstige Vereinigung") And sStatus = "Vorsitzende" Then
             GetGefahrengruppeVerein = 31
         ElseIf (cmbVerein.EditValue = "Berufsgenossenschaft" Or cmbVerein.EditValue = "Fachverband" Or cmbVerein.EditValue = "IHK" Or cmbVerein.EditValue = "Innung" Or cmbVerein.EditValue = "Wirtschaftsverband" Or cmbVerein.EditValue = "Sonstige Vereinigung") And sStatus = "Prüflinge" Then
-            GetGefahrengruppeVerein = 32
-        ElseIf (cmbVerein.EditValue = "Berufsgenossenschaft" Or cmbVerein.EditValue = "Fachverband" Or cmbVerein.EditValue = "IHK" Or cmbVerein.EditValue = "Innung" Or cmbVerein.EditValue = "Wirtschaftsverband" Or cmbVerein.EditValue = "Sonstige Vereinigung") And sStatus = "Alle Übrigen" Then
             GetGefahrengruppeVerein = 33
+        ElseIf (cmbVerein.EditValue = "Berufsgenossenschaft" Or cmbVerein.EditValue = "Fachverband" Or cmbVerein.EditValue = "IHK" Or cmbVerein.EditValue = "Innung" Or cmbVerein.EditValue = "Wirtschaftsverband" Or cmbVerein.EditValue = "Sonstige Vereinigung") And sStatus = "Alle Übrigen" Then
+            GetGefahrengruppeVerein = 32
         Else
             GetGefahrengruppeVerein = sSenderGefahrengruppe
         End If

@@ -276,7 +276,7 @@ Partial Public Class panelGebäudeMietverlust
         Ratenzuschlag = True
 
         ' IsGID is true only at the Rentador application level.
-        Me.IsGID = ApplicationLevel = enumApplicationLevel.Rentador
+        Me.IsGID = ApplicationLevel = ApplicationLevels.RentadorID
 
         ' Outside that level, the third entry of both radio groups is removed and the groups are
         ' narrowed. This has to happen after InitializeComponent, which creates the items.

@@ -1,7 +1,7 @@
 Partial Public Class panelGebäudeMietverlust
     Inherits System.Windows.Forms.UserControl
 
-    Public TarifierungFE As clsGebäudeMVFE
+    Public TarifierungFE As New clsGebäudeMVFE
 
     Public Function ValidateGebäudeverischerung(ByVal bAntragsprozess As Boolean) As Boolean
         Dim bIsValid As Boolean = True

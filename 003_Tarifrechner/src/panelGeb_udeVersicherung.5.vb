@@ -4,9 +4,9 @@ Imports DevExpress.XtraEditors
 Partial Public Class panelGebäudeVersicherung
     Inherits UserControl
 
-    Private TarifierungFE As New clsGebäudeFE
-    Private TarifierungLW As New clsGebäudeLW
-    Private TarifierungST As New clsGebäudeST
+    Public TarifierungFE As New clsGebäudeFE
+    Public TarifierungLW As New clsGebäudeLW
+    Public TarifierungST As New clsGebäudeST
     Private m_iModell As Integer = 1
     ''' <summary>
     ''' Field initializers run each time a panel is created, so Bauindex and Baupreisindex are read
@@ -30,7 +30,7 @@ Partial Public Class panelGebäudeVersicherung
         InitSilo()
         Ratenzuschlag = True
         ' IsGID must be set before the check below, which depends on it.
-        IsGID = (ApplicationLevel = enumApplicationLevel.GID)
+        IsGID = (ApplicationLevel = ApplicationLevels.GID)
         If Not IsGID Then
             ' Outside GID the third option of both business option groups is removed and both
             ' groups are narrowed to 147 px. This needs the items created by InitializeComponent,
@@ -268,7 +268,7 @@ Partial Public Class panelGebäudeVersicherung
     End Property
 
     Private Sub panelGebäudeVersicherung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        SetAussendienstVersion(ApplicationLevel <> enumApplicationLevel.GID)
+        SetAussendienstVersion(ApplicationLevel <> ApplicationLevels.GID)
     End Sub
 
     Private Sub bsCalc_ABS_F_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsCalc_ABS_F.EditValueChanged

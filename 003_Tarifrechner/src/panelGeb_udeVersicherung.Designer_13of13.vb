@@ -86,7 +86,6 @@ Partial Public Class panelGebäudeVersicherung
     Public Delegate Sub GebäudeOffenChangedEventHandler(ByVal sender As panelGebäudeVersicherung)
     Public Delegate Sub GebäudePhotovoltaikChangedEventHandler(ByVal sender As panelGebäudeVersicherung)
     Public Delegate Sub RisikenChangedEventHandler(ByVal sender As panelGebäudeVersicherung)
-    Public Delegate Sub SollHoeheChangedEventHandler(ByVal sender As panelGebäudeVersicherung)
     Public Delegate Sub SyncroRisikenEventHandler(ByVal sender As panelGebäudeVersicherung)
     Public Delegate Sub VSUChangedEventHandler()
     Public Delegate Sub ZusGefahrenChangedEventHandler(ByVal sender As panelGebäudeVersicherung)

@@ -466,9 +466,7 @@ Partial Public Class panelGebäudeVersicherung
     Public Property PD_Beitrag_ST As Decimal
 
 
-    Public Property Bauindex As Object
 
-    Public Property Baupreisindex As Object
 
     Public ReadOnly Property IsMark1914 As Boolean
         Get

@@ -83,7 +83,7 @@ Partial Public Class panelSparteLandwirtschaftEDLWST
     Private Sub Calc_EDLWST()
 
         ' The sum is recalculated after every delete and on every Recalculate from a detail entry.
-        VSU.VSU_InEinerPosition = GetVSU()
+        eingaben_VSU_EditValueChanged(Me, EventArgs.Empty)
 
     End Sub
 
@@ -194,7 +194,6 @@ Partial Public Class panelSparteLandwirtschaftEDLWST
     Public Delegate Sub Calculated_EDEventHandler()
     Public Delegate Sub Calculated_LWEventHandler()
     Public Delegate Sub Calculated_STEventHandler()
-    Public Delegate Sub ClassMouseWheelEventHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
     Public Delegate Sub RisikoEDBUSelectedChangedEventHandler(ByVal bRisikoBUaktiv As Boolean)
     Public Delegate Sub RisikoEDSelectedChangedEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Delegate Sub RisikoElementarSelectedChangedEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)

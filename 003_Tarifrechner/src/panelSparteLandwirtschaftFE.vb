@@ -193,7 +193,7 @@ errhdl:
         Next
     End Sub
     Public Event ClassMouseWheel As ClassMouseWheelEventHandler
-    Private Sub doScroll(sender As Object, e As MouseEventArgs)
+    Private Sub doScroll(sender As Object, e As MouseEventArgs) Handles grp01_VSU.MouseWheel, grp02_Maschinen.MouseWheel, grp03_Terror.MouseWheel, grp04_ZuschlagGefahren.MouseWheel, grp05_Tierhaltung.MouseWheel, grp06_BesGefahrenFeuer.MouseWheel, grp07_Ertragsausfall.MouseWheel, grp08_Pauschaldeklaration.MouseWheel, grp09_Beitragsermittlung.MouseWheel
         Try
             ' Errors thrown by wheel handlers are swallowed so scrolling never breaks the panel.
             RaiseEvent ClassMouseWheel(Me, e)
@@ -362,7 +362,7 @@ errhdl:
             End If
         End If
     End Sub
-    Private Sub optVSeKlauselTerror_EnabledChanged(sender As Object, e As EventArgs)
+    Private Sub optVSeKlauselTerror_EnabledChanged(sender As Object, e As EventArgs) Handles chkVSeKlauselTerror.EnabledChanged
         ' And binds tighter than Or, so this reads (Not IsLoading And Enabled) Or VSUohneTiere >
         ' 25 Mio. While loading, the box is checked unless VSUohneTiere is above 25 Mio, which
         ' always unchecks it. The test uses VSUohneTiere, not VSU.
@@ -373,7 +373,7 @@ errhdl:
         End If
         AktiviereTerror()
     End Sub
-    Private Sub optVSeKlauselTerror_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub optVSeKlauselTerror_SelectedIndexChanged(sender As Object, e As EventArgs) Handles chkVSeKlauselTerror.CheckedChanged
         AktiviereTerror()
     End Sub
     Private Sub AktiviereTerror()

@@ -84,7 +84,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
   Private Property AnzBetriebsartenNachbarschaft As Short
 
-  Private Sub cmdAddBetriebsartUmgebung_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+  Private Sub cmdAddBetriebsartUmgebung_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles cmdAddBetriebsartUmgebung.Click
     ' ---------- Neues Zusatzgebäudelistenelement anfügen
     AddBetriebsartNachbarschaft()
   End Sub
@@ -323,7 +323,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
 #Region "VSU"
 
-  Private Sub intFläche_ha_Validated(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub intFläche_ha_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles intFläche_ha.Validated
     CalcVSUha()
     enable_optVSeKlauselTerror()
 
@@ -357,7 +357,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
 
   Private Sub optFeuerEA_EditValueChanged( _
-      ByVal sender As Object, ByVal e As EventArgs)
+      ByVal sender As Object, ByVal e As EventArgs) Handles optFeuerEA.EditValueChanged
     curVSUEA.Enabled = optFeuerEA.SelectedIndex = 0 And optFeuerEA.Enabled
 
     CalcLWFE()
@@ -369,7 +369,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
 
   Private Sub optProduktvariante_SelectedIndexChanged( _
-      ByVal sender As Object, ByVal e As EventArgs)
+      ByVal sender As Object, ByVal e As EventArgs) Handles optProduktvariante.SelectedIndexChanged, optCalcGefahren_Zuschlag1.SelectedIndexChanged, optCalcGefahren_Zuschlag4.SelectedIndexChanged
 
     CalcLWFE()
 
@@ -694,9 +694,9 @@ Partial Public Class panelSparteLandwirtschaftFE
           perRatenzuschlagssatz = 0
         Case clsPraemien.enumZahlweise.halbjährlich
           perRatenzuschlagssatz = 3
-        Case clsPraemien.enumZahlweise.vierteljährlich
+        Case clsPraemien.enumZahlweise.quartalsweise
           perRatenzuschlagssatz = 5
-        Case clsPraemien.enumZahlweise.VollziehungsMonatlich
+        Case clsPraemien.enumZahlweise.monatlich
           perRatenzuschlagssatz = 5
       End Select
 
@@ -761,7 +761,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 #Region "Event-Handler"
 
   Private Sub optBetriebUmgebung_SelectedIndexChanged( _
-      ByVal sender As Object, ByVal e As EventArgs)
+      ByVal sender As Object, ByVal e As EventArgs) Handles optBetriebUmgebung.SelectedIndexChanged
     objListeBetriebsartUmgebung.Enabled = (optBetriebUmgebung.SelectedIndex = 0) And optBetriebUmgebung.Enabled
     cmdAddBetriebsartUmgebung.Enabled = objListeBetriebsartUmgebung.Enabled
 
@@ -799,13 +799,13 @@ Partial Public Class panelSparteLandwirtschaftFE
 #End Region
 
 #Region "Validation"
-  Private Sub curVSUabweichend_Validated(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub curVSUabweichend_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles curVSUabweichend.Validated, curVSUMaschinen.Validated, curVSUEA.Validated, perCalc_SN_F.Validated, perCalc_RiZ_F.Validated, bsTerrorWE.Validated, bsTerrorWEBU.Validated
     enable_optVSeKlauselTerror()
     CalcLWFE()
   End Sub
 
   Private Sub curVSUabweichend_Validating( _
-      ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+      ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles curVSUabweichend.Validating
 
     ' Equal to the computed sum is accepted; only values between 0 and the computed sum are
     ' rejected. Cancel keeps the focus in the field.
@@ -824,7 +824,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
 #Region "Landwirtschaft"
   Private Sub intFläche_ha_Validating( _
-      ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+      ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles intFläche_ha.Validating
 
     ' Exactly 500 ha is still accepted.
     If intFläche_ha.DecimalValue > 500D Then

@@ -76,7 +76,7 @@ Partial Public Class panelVersicherungsumfangBetrieb
             If optVertrag.SelectedIndex = 0 Then bRet = bRet And ValidateText(txtVertrag)
 
             ' The stock text is not required at the DIREKT application level.
-            If bGG And bVorräte And ApplicationLevel <> mdlGlobalConst.eApplicationLevel.DIREKT Then bRet = bRet And ValidateText(txtVorräte)
+            If bGG And bVorräte And ApplicationLevel <> eApplicationLevel.DIREKT Then bRet = bRet And ValidateText(txtVorräte)
 
             'Angaben zum Versicherer
             bRet = bRet And ValidateOption(optBesitzBetrieb)

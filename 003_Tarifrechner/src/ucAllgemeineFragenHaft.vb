@@ -27,8 +27,6 @@ Partial Public Class ucAllgemeineFragenHaft
     ''' Number of branch and boat rows shown. These are also the upper bounds of the 1-based
     ''' marrFilialen and marrBoote arrays.
     ''' </summary>
-    Private AnzFilialen As Short = 1
-    Private AnzBoote As Short = 1
 
 
 #Region "Boote"

@@ -35,7 +35,7 @@ Partial Public Class ucHaftVersicherungsumfang
     'Innendienstflag setzen
     Public Property Innendienst() As Boolean
         Get
-            Return lblVSUPersonenschäden.Visible
+            Return m_bInnendienst
         End Get
         Set(ByVal value As Boolean)
             m_bInnendienst = value

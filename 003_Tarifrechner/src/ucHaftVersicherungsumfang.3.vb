@@ -216,13 +216,9 @@ Partial Public Class ucHaftVersicherungsumfang
 
     Public Delegate Sub ClassMouseWheelEventHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
-    Public Delegate Sub FilialenChangedEventHandler()
 
-    Public Delegate Sub GrundversicherungssummeChangedEventHandler()
 
-    Public Delegate Sub NachlassChangedEventHandler()
 
-    Public Delegate Sub VersicherungsumfangChangedEventHandler()
 
 #End Region
 

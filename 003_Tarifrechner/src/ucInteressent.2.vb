@@ -48,9 +48,9 @@ Partial Public Class ucInteressent
                 .InteressentFirma1 = txtFirma1.Text
                 .InteressentFirma2 = txtFirma2.Text
                 .InteressentGeschaeftsfuehrer = txtGeschäftsführer.Text
-                .InteressentRechtsform = Me.cmbRechtsform.EditValue
+                .InteressentRechtsform = If(Me.cmbRechtsform.EditValue, "")
                 .InteressentHandelsregister = txtHandelsregistereintrag.Text
-                .InteressentBranche = Me.cmbBranche.EditValue
+                .InteressentBranche = If(Me.cmbBranche.EditValue, "")
             ElseIf bOhneAnrede Then
                 .InteressentFirma1 = txtFirma1.Text
                 .InteressentFirma2 = txtFirma2.Text

@@ -4,8 +4,6 @@ Option Explicit On
 
 Imports System.Xml
 Imports GdPicture
-Imports Tarifrechner.ucPanelProdukterweiterungen.stcRisiko021000
-Imports Tarifrechner.ucPanelProdukterweiterungen.stcRisiko873300
 
 #End Region
 
@@ -56,7 +54,6 @@ Partial Public Class ucPanelProdukterweiterungen
     ''' Used 1-based from 1 to AnzRisiko873300. Index 0 is not read here.
     ''' </summary>
     Dim marrRisiko873300() As ucPanelProdukterweiterungen.stcRisiko873300
-    Private Property AnzRisiko873300 As Short
 #End Region
 
 #Region "SB Risiken Wagnis 021000"
@@ -64,7 +61,6 @@ Partial Public Class ucPanelProdukterweiterungen
     ''' Used 1-based from 1 to AnzRisiko021000. Index 0 is not read here.
     ''' </summary>
     Dim marrRisiko021000() As ucPanelProdukterweiterungen.stcRisiko021000
-    Private Property AnzRisiko021000 As Short
 #End Region
 
 #End Region
@@ -244,10 +240,10 @@ Partial Public Class ucPanelProdukterweiterungen
                             With Me.Risiko873200_2000
                                 ' The quantity is fixed at 1 for both staffel objects.
                                 .Menge = 1
-                                .Beitragssatz(clsRisiko.TarifEnum.P2SV1) = nBS21
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV2) = nBS2
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV3) = nBS3
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV5) = nBS5
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = nBS21
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = nBS2
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = nBS3
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = nBS5
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = nMB21
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = nMB2
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV3) = nMB3
@@ -258,10 +254,10 @@ Partial Public Class ucPanelProdukterweiterungen
                         Case "3000"
                             With Me.Risiko873200_3000
                                 .Menge = 1
-                                .Beitragssatz(clsRisiko.TarifEnum.P2SV1) = nBS21
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV2) = nBS2
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV3) = nBS3
-                                .Beitragssatz(clsRisiko.TarifEnum.PSV5) = nBS5
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = nBS21
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = nBS2
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = nBS3
+                                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = nBS5
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = nMB21
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = nMB2
                                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV3) = nMB3
@@ -325,10 +321,10 @@ Partial Public Class ucPanelProdukterweiterungen
             .Skalierungsfaktor = nFaktorRisiko
             .Infotext = sInfo
 
-            .Risiko.Beitragssatz(clsRisiko.TarifEnum.P2SV1) = yBS1
-            .Risiko.Beitragssatz(clsRisiko.TarifEnum.PSV2) = yBS2
-            .Risiko.Beitragssatz(clsRisiko.TarifEnum.PSV3) = yBS3
-            .Risiko.Beitragssatz(clsRisiko.TarifEnum.PSV5) = yBS4
+            .Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = yBS1
+            .Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = yBS2
+            .Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = yBS3
+            .Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = yBS4
 
             .ShowMindestbeitrag = bMB
 

@@ -96,20 +96,20 @@ Partial Public Class ucPanelProdukterweiterungen
             ' Index -1 only comes from a sum of zero; every tariff rate and minimum is then reset
             ' so values from an earlier tier do not remain.
             If iIndex <> -1 Then
-                .Item(clsRisiko.TarifEnum.P2SV1) = m_arrRisiko197000(iIndex).BS21
-                .Item(clsRisiko.TarifEnum.PSV2) = m_arrRisiko197000(iIndex).BS2
-                .Item(clsRisiko.TarifEnum.PSV3) = m_arrRisiko197000(iIndex).BS3
-                .Item(clsRisiko.TarifEnum.PSV5) = m_arrRisiko197000(iIndex).BS5
+                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = m_arrRisiko197000(iIndex).BS21
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = m_arrRisiko197000(iIndex).BS2
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = m_arrRisiko197000(iIndex).BS3
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = m_arrRisiko197000(iIndex).BS5
 
                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = m_arrRisiko197000(iIndex).MB21
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = m_arrRisiko197000(iIndex).MB2
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV3) = m_arrRisiko197000(iIndex).MB3
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV5) = m_arrRisiko197000(iIndex).MB5
             Else
-                .Item(clsRisiko.TarifEnum.P2SV1) = 0
-                .Item(clsRisiko.TarifEnum.PSV2) = 0
-                .Item(clsRisiko.TarifEnum.PSV3) = 0
-                .Item(clsRisiko.TarifEnum.PSV5) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = 0
 
                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = 0
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = 0
@@ -181,10 +181,10 @@ Partial Public Class ucPanelProdukterweiterungen
             ' SelectedIndex indexes m_arrRisiko423200 directly, so the combo items must be in the
             ' same order as the array.
             If cmbStaffel423200.SelectedIndex <> -1 Then
-                .Item(clsRisiko.TarifEnum.P2SV1) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS21
-                .Item(clsRisiko.TarifEnum.PSV2) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS2
-                .Item(clsRisiko.TarifEnum.PSV3) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS3
-                .Item(clsRisiko.TarifEnum.PSV5) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS5
+                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS21
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS2
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS3
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).BS5
 
                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).MB21
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).MB2
@@ -196,10 +196,10 @@ Partial Public Class ucPanelProdukterweiterungen
                 chkRisiko423200.Text = Me.m_arrRisiko423200(cmbStaffel423200.SelectedIndex).Label
 
             Else
-                .Item(clsRisiko.TarifEnum.P2SV1) = 0
-                .Item(clsRisiko.TarifEnum.PSV2) = 0
-                .Item(clsRisiko.TarifEnum.PSV3) = 0
-                .Item(clsRisiko.TarifEnum.PSV5) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV2) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV3) = 0
+                .BeitragssatzTarif(clsRisiko.TarifEnum.PSV5) = 0
 
                 .MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = 0
                 .MindestbeitragTarif(clsRisiko.TarifEnum.PSV2) = 0
@@ -436,10 +436,10 @@ Partial Public Class ucPanelProdukterweiterungen
         CalcRisiko873200()
     End Sub
 
-    Private Sub lblRisiko877000_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblRisiko877000_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRisiko877000.Click
         chkRisiko877000.Checked = Not (chkRisiko877000.Checked) And chkRisiko877000.Enabled
     End Sub
-    Private Sub optRisiko873200_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optRisiko873200_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optRisiko873200.SelectedIndexChanged
         CalcRisiko873200()
     End Sub
 

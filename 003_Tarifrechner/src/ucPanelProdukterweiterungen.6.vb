@@ -109,15 +109,15 @@ Partial Public Class ucPanelProdukterweiterungen
         CalcRisiko877000()
     End Sub
 
-    Private Sub cmdAddRisiko877000_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdAddRisiko877000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddRisiko877000.Click
         AddRisiko877000()
     End Sub
 
-    Private Sub objDetailRisiko877000_BeitragChanged()
+    Private Sub objDetailRisiko877000_BeitragChanged() Handles objDetailRisiko877000.BeitragChanged
         CalcRisiko877000()
     End Sub
 
-    Private Sub objDetailRisiko877000_DoDelete(ByVal ObjektNummer As Short)
+    Private Sub objDetailRisiko877000_DoDelete(ByVal ObjektNummer As Short) Handles objDetailRisiko877000.DoDelete
         DelRisiko877000(ObjektNummer)
     End Sub
 
@@ -348,15 +348,15 @@ Partial Public Class ucPanelProdukterweiterungen
     End Sub
 
 
-    Private Sub cmdAddRisiko873300_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdAddRisiko873300_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddRisiko873300.Click
         AddRisiko873300()
     End Sub
 
-    Private Sub objDetailRisiko873300_BeitragChanged()
+    Private Sub objDetailRisiko873300_BeitragChanged() Handles objDetailRisiko873300.BeitragChanged
         CalcRisiko873300()
     End Sub
 
-    Private Sub objDetailRisiko873300_DoDelete(ByVal ObjektNummer As Short)
+    Private Sub objDetailRisiko873300_DoDelete(ByVal ObjektNummer As Short) Handles objDetailRisiko873300.DoDelete
         DelRisiko873300(ObjektNummer)
     End Sub
 
@@ -572,20 +572,20 @@ Partial Public Class ucPanelProdukterweiterungen
 
 #Region "Risiko021200"
 
-    Private Sub chkRisiko021000_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkRisiko021000_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRisiko021000.CheckedChanged
         EnableRisiko021000(chkRisiko021000.Checked)
         CalcRisiko021000()
     End Sub
 
-    Private Sub cmdAddRisiko021000_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdAddRisiko021000_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddRisiko021000.Click
         AddRisiko021000()
     End Sub
 
-    Private Sub objDetailRisiko021000_BeitragChanged()
+    Private Sub objDetailRisiko021000_BeitragChanged() Handles objDetailRisiko021000.BeitragChanged
         CalcRisiko021000()
     End Sub
 
-    Private Sub objDetailRisiko021000_DoDelete(ByVal ObjektNummer As Short)
+    Private Sub objDetailRisiko021000_DoDelete(ByVal ObjektNummer As Short) Handles objDetailRisiko021000.DoDelete
         DelRisiko021000(ObjektNummer)
     End Sub
 

@@ -257,7 +257,7 @@ Partial Public Class ucPanelProdukterweiterungen
     ''' Toggles only while enabled, so a label click cannot override the lock set in
     ''' chkLWAusschluss_CheckedChanged.
     ''' </summary>
-    Private Sub lblLWEinschluss_Click(sender As Object, e As EventArgs)
+    Private Sub lblLWEinschluss_Click(sender As Object, e As EventArgs) Handles lblLWEinschluss.Click
         If Me.chkLWEinschluss.Enabled Then
             Me.chkLWEinschluss.Checked = Not Me.chkLWEinschluss.Checked
         End If
@@ -272,7 +272,7 @@ Partial Public Class ucPanelProdukterweiterungen
     ''' The inclusion and the Gewahrsamsschäden exclusion lock each other: checking one disables the
     ''' other.
     ''' </summary>
-    Private Sub chkLWAusschluss_CheckedChanged(sender As Object, e As EventArgs) Handles chkLWAusschlussFlurschaeden.CheckedChanged, chkLWAusschlussGewahrsamsschaeden.CheckedChanged
+    Private Sub chkLWAusschluss_CheckedChanged(sender As Object, e As EventArgs) Handles chkLWAusschlussFlurschaeden.CheckedChanged, chkLWAusschlussGewahrsamsschaeden.CheckedChanged, chkLWEinschluss.CheckedChanged
         Me.chkLWEinschluss.Enabled = Not Me.chkLWAusschlussGewahrsamsschaeden.Checked
         Me.chkLWAusschlussGewahrsamsschaeden.Enabled = Not Me.chkLWEinschluss.Checked
 

@@ -36,7 +36,6 @@ Partial Public Class ucPanelProdukterweiterungen
 #End Region  'Properties nach Registerkarten
 
 #Region "Standardwerte und Variable für Deckungserweiterungen festlegen"
-    Private Property Reseting As Boolean
     ''' <summary>
     ''' Resets the layout and the risk entries inside the groups, but not the checkboxes and entries
     ''' placed directly on the panel. ResetValues clears those.

@@ -208,13 +208,13 @@ Partial Public Class ucPanelUmwelthaftpflicht
         ' With the box unchecked or no scale entry selected, nBS stays 0.
         If chkRisiko873200.Checked And cmbRisiko873200.SelectedIndex <> -1 Then
             Select Case Tarif
-                Case TarifEnum.Tarif8211
+                Case TarifEnum.P2SV1
                     nBS = m_arrRisiko873200(cmbRisiko873200.SelectedIndex).BS21
-                Case TarifEnum.Tarif82
+                Case TarifEnum.PSV2
                     nBS = m_arrRisiko873200(cmbRisiko873200.SelectedIndex).BS2
-                Case TarifEnum.Tarif83
+                Case TarifEnum.PSV3
                     nBS = m_arrRisiko873200(cmbRisiko873200.SelectedIndex).BS3
-                Case TarifEnum.Tarif85
+                Case TarifEnum.PSV5
                     nBS = m_arrRisiko873200(cmbRisiko873200.SelectedIndex).BS5
                 ' Tariffs without a scale column yield a base premium of 0.
                 Case Else
@@ -224,9 +224,9 @@ Partial Public Class ucPanelUmwelthaftpflicht
 
         ' Writes only into an enabled field that is read-only, still empty, or forced by bRecalc.
         ' Example: nBS 100, SonderNachlassSatz 0.1 and RisikoZuschlagSatz 0.05 give 100*0.9 = 90,
-        ' then 90*0.95 = 85.5. Each step is rounded to 3 places.
+        ' then 90*1.05 = 94.5. Each step is rounded to 3 places.
         If (curRisiko873200Beitrag.IsReadOnly Or curRisiko873200Beitrag.DecimalValue = 0 Or bRecalc) And curRisiko873200Beitrag.Enabled Then _
-                curRisiko873200Beitrag.DecimalValue = Round(Round(nBS * (1 - SonderNachlassSatz), 3) * (1 - RisikoZuschlagSatz), 3)
+                curRisiko873200Beitrag.DecimalValue = Round(Round(nBS * (1 - SonderNachlassSatz), 3) * (1 + RisikoZuschlagSatz), 3)
 
         ' Raised even when the field was left unchanged.
         RaiseEvent UHVUSVCalculated()

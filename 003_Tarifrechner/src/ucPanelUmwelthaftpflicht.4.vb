@@ -421,7 +421,6 @@ ErrHandler:
 
 
 #Region " Wert für BS pro Wert festlegen "
-    Public Property ManuellerBS As Boolean
     Private Sub curRisiko873200Beitrag_Validated(sender As Object, e As EventArgs) Handles curRisiko873200Beitrag.Validated
         ' A manual rate counts only when there was a previous value, the value changed and the new
         ' value is not 0.

@@ -220,7 +220,6 @@ Partial Public Class ucPanelUmwelthaftpflicht
     End Sub
 
 #Region "UHVWasser01"
-    Private Property AnzUHVWasser01() As Short
     Private Sub InitUHVWasser01()
         AnzUHVWasser01 = 1
         ' Entries start at index 1: ReDim with bound 1 creates slots 0 and 1, and slot 0 is not

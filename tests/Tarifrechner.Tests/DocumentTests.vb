@@ -1,9 +1,5 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Threading
 Imports System.Drawing
 Imports System.Windows.Forms
-Imports Microsoft.VisualBasic.ApplicationServices
 Imports Tarifrechner
 
 ''' <summary>
@@ -13,30 +9,28 @@ Imports Tarifrechner
 Public Class DocumentTests
 
     Public Sub New()
-        ' The program reads its files below My.Application.Info.DirectoryPath (per thread): the folder of Tarifrechner.dll.
-        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
-        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(frmVertriebsmitarbeiter).Assembly))
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
-        gDlg = New dlgBitteWarten
+        Programm.Starten()
     End Sub
 
-    ''' <summary>Runs pAktion with the file put aside, and puts it back afterwards.</summary>
+    ''' <summary>Runs pAktion with the file put aside, and puts it (and the staff and prospects in memory) back afterwards.</summary>
     Private Shared Sub MitLeererDatei(sDatei As String, pAktion As Action)
         Dim sSicherung As String = sDatei & ".doctest"
+        Dim oInteressenten As clsInteressentenDatenbank = goInteressenten, oVM As clsVertriebsmitarbeiter = gcVM
         If File.Exists(sDatei) Then File.Move(sDatei, sSicherung)
         Try
             pAktion()
         Finally
+            goInteressenten = oInteressenten : gcVM = oVM
             If File.Exists(sDatei) Then File.Delete(sDatei)
             If File.Exists(sSicherung) Then File.Move(sSicherung, sDatei)
         End Try
     End Sub
 
-    ''' <summary>Once a form of type T is open and visible, pAktion gets it (answers a modal dialog).</summary>
-    Private Shared Sub BeiDialog(Of T As Form)(pAktion As Action(Of T))
+    ''' <summary>Once a form of type T is open, visible and ready (pBereit), pAktion gets it (answers a modal dialog).</summary>
+    Private Shared Sub BeiDialog(Of T As Form)(pAktion As Action(Of T), Optional pBereit As Func(Of T, Boolean) = Nothing)
         Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler oTimer.Tick, Sub()
-                                    Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                    Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (pBereit Is Nothing OrElse pBereit(f)))
                                     If frm Is Nothing Then Return
                                     oTimer.Dispose()
                                     pAktion(frm)
@@ -44,9 +38,12 @@ Public Class DocumentTests
         oTimer.Start()
     End Sub
 
-    ''' <summary>Answers the next message box of the host (MsgBox) with its first button (OK, Ja).</summary>
-    Private Shared Sub MeldungBestaetigen()
-        BeiDialog(Of Form)(Sub(f) f.Controls.OfType(Of Button)().First().PerformClick())
+    ''' <summary>Answers the next message box of the host (MsgBox) with its first button (OK, Ja); pDanach arms the next step.</summary>
+    Private Shared Sub MeldungBestaetigen(Optional pDanach As Action = Nothing)
+        BeiDialog(Of Form)(Sub(f)
+                               If pDanach IsNot Nothing Then pDanach()
+                               f.Controls.OfType(Of Button)().First().PerformClick()
+                           End Sub, Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Controls.OfType(Of Button)().Any())
     End Sub
 
     Private Shared Function InteressentenDatei() As String
@@ -141,6 +138,29 @@ Public Class DocumentTests
     End Sub
 
     <Fact>
+    Public Sub Interessent_FirmaOhneBrancheNachDemLadenWiedererkannt()
+        MitLeererDatei(InteressentenDatei(),
+            Sub()
+                goInteressenten = New clsInteressentenDatenbank
+                For Each sStrasse As String In {"Hafenstr. 1", "Kai 2"}
+                    ' Each run is a case file loaded again: unknown the first time (stored), found the second time.
+                    Using frm As New Form, uc As New ucInteressent
+                        frm.Controls.Add(uc)
+                        frm.Show()
+                        uc.cmbAnrede.SelectedIndex = 2
+                        uc.txtFirma1.Text = "Muster Bau GmbH" : uc.txtOrt.Text = "Hamburg" : uc.txtStrasse.Text = sStrasse
+                        uc.InteressentenAbgleichNachLaden()
+                        Assert.True(uc.InteressentAusDatenbank)
+                        uc.InteressentSpeichern()
+                    End Using
+                Next
+                Dim oGeladen As New clsInteressentenDatenbank
+                Assert.Equal(1, oGeladen.AnzahlInteressenten)
+                Assert.Equal("Kai 2", oGeladen.GetInteressent(1).AnschriftStrasse)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Interessent_OhnePflichtangabenWirdNichtsGespeichert()
         MitLeererDatei(InteressentenDatei(),
             Sub()
@@ -221,13 +241,10 @@ Public Class DocumentTests
         Dim abVorher As Byte() = File.ReadAllBytes(sLogo)
         Try
             ' OK on the hint, then the file dialog: file name and "Öffnen".
-            BeiDialog(Of Form)(Sub(f)
-                                   BeiDialog(Of Form)(Sub(dlg)
-                                                          dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = sEigenes
-                                                          dlg.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.None).PerformClick()
-                                                      End Sub)
-                                   f.Controls.OfType(Of Button)().First().PerformClick()
-                               End Sub)
+            MeldungBestaetigen(Sub() BeiDialog(Of Form)(Sub(dlg)
+                                                            dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = sEigenes
+                                                            dlg.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.None).PerformClick()
+                                                        End Sub, Function(dlg) dlg.Text = "Bilddatei für Logo laden" AndAlso dlg.Controls.OfType(Of ComboBox)().Any()))
             ImportLogo()
             Assert.Equal(File.ReadAllBytes(sEigenes), File.ReadAllBytes(sLogo))
             ApplicationLevel = 2

@@ -1,0 +1,7 @@
+Partial Public Class panelGUVKalkulationBetrieb
+    Inherits System.Windows.Forms.UserControl
+
+    'Für den Windows Form-Designer erforderlich.
+    Private components As System.ComponentModel.IContainer
+
+End Class

@@ -1,0 +1,198 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Tarifrechner
+
+''' <summary>
+''' Gebäude calculator (jobs 4, 7, 8, 9): opened as mdlApplHandling.OpenGebäude does, model 1, one
+''' location (PLZ 20095, zone 1) with the building "Bäckerei" (BANR 10710), sum 1.000.000; premium,
+''' save and load, field table with the Rechenweg fields.
+''' </summary>
+Public Class GebaeudeTests
+
+    Public Sub New()
+        Programm.Starten()
+    End Sub
+
+    ''' <summary>Opens the form as OpenGebäude does.</summary>
+    Private Shared Function NeuesFormular() As frmGewerbeGebäude
+        Tarifrechner.My.Forms.mdiApplication.Show()
+        Dim frm As New frmGewerbeGebäude
+        frm.MdiParent = Tarifrechner.My.Forms.mdiApplication
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Model 1, one location and its first building, the sum entered in the building panel.</summary>
+    Private Shared Function NeueBerechnung(sHauptnutzung As String, yVSU As Decimal) As frmGewerbeGebäude
+        Dim frm = NeuesFormular()
+        frm.cmdModell1.PerformClick()
+        With frm.objVersicherungsort1
+            .objRisikoOrt.txtRisikoPLZ.Text = "20095"
+            .objRisikoOrt.txtRisikoOrt.Text = "Hamburg"
+            .objRisikoOrt.txtRisikoStrasse.Text = "Hauptstraße"
+            .objRisikoOrt.txtRisikoNr.Text = "1"
+            .objRisikoOrt.BestimmeZonen()
+            .objGebaeude1.cmbGebaeudeTyp.EditValue = "Gebäude"
+            .objGebaeude1.txtGebaeudeBaujahr.Text = "2000"
+            .objGebaeude1.cmbHauptwagnis.EditValue = sHauptnutzung
+        End With
+        Dim oPanel = Gebäudepanel(frm, 0)
+        ' Leaving the field as the user does (Validated) reloads the rates for the sum and calculates.
+        oPanel.curCalc_GG_VSU1.DecimalValue = yVSU
+        oPanel.ValidateChildren()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Shared Function Gebäudepanel(frm As frmGewerbeGebäude, i As Integer) As panelGebäudeVersicherung
+        Return CType(CType(frm.m_arrTarifierung(i).Gebäude, DevExpress.XtraLayout.LayoutGroup)(0), DevExpress.XtraLayout.LayoutControlItem).Control
+    End Function
+
+    <Fact>
+    Public Sub NeueBerechnung_BaeckereiBeitragAusSumme()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim p = Gebäudepanel(frm, 0)
+            Assert.True(frm.pg01Kalkulation.PageEnabled)
+            Assert.Equal("10710", p.BANR)
+            Assert.Equal(1, frm.objVersicherungsort1.ZoneLW)
+            ' Fire rate of BANR 10710 for 1.000.000 (Tarifwerk Gebäude FE), loaded when the sum is left.
+            Assert.Equal(0.9D, p.bsCalc_GBS_F.DecimalValue)
+            Assert.True(p.curBB_FE.DecimalValue > 0 And p.curBB_LW.DecimalValue > 0 And p.curBB_ST.DecimalValue > 0)
+            Assert.Equal(p.curBB_FE.DecimalValue, frm.curBruttoFE.DecimalValue)
+            Assert.Equal(p.curBB_FE.DecimalValue + p.curBB_LW.DecimalValue + p.curBB_ST.DecimalValue, frm.curBruttoSum.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernUndLaden_GibtDieselbeBerechnung()
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "GebaeudeTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Dim ySumme = frm.curBruttoSum.DecimalValue
+        GetType(frmGewerbeGebäude).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Baeckerei.xml", sOrdner, False})
+        frm.Close()
+        Dim sDatei = Path.Combine(sOrdner, "Baeckerei.xml")
+        Dim frm2 = NeuesFormular()
+        Try
+            Assert.True(frm2.LoadAntrag(sDatei))
+            Assert.True(frm2.Modell1)
+            Assert.Equal("20095", frm2.objVersicherungsort1.objRisikoOrt.txtRisikoPLZ.Text)
+            Assert.Equal("Bäckerei", frm2.objVersicherungsort1.objGebaeude1.cmbHauptwagnis.Text)
+            Assert.Equal(1000000D, Gebäudepanel(frm2, 0).curCalc_GG_VSU1.DecimalValue)
+            Assert.Equal(ySumme, frm2.curBruttoSum.DecimalValue)
+        Finally
+            frm2.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Dokument_FeldtabelleMitOrtGebaeudeUndRechenweg()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim dt As DataTable = clsRTFAusgabeGebaeude.FormData(frm)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("Hauptstraße 1, 20095 Hamburg", dt.Rows(0)("Versicherungsort_o1"))
+            Assert.Equal("Bäckerei", dt.Rows(0)("Gebäude_g01"))
+            Assert.Equal(Gebäudepanel(frm, 0).bsCalc_GBS_F.Text & " ‰", dt.Rows(0)("GG_FE_GBS_g01"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Hauptnutzung_MitAnfragepflichtMeldetSieMitTariflichemSelbstbehalt()
+        Dim frm = NeuesFormular()
+        Try
+            frm.cmdModell1.PerformClick()
+            Dim sMeldung As String = ""
+            MeldungBeantworten(Sub(dlg) sMeldung = dlg.lblMessage.Text)
+            frm.objVersicherungsort1.objGebaeude1.cmbHauptwagnis.EditValue = "Scheune"
+            Assert.Contains("Anfragepflicht", sMeldung)
+            Assert.Contains("Selbstbehalt gemäß Tarif: 500 EUR", sMeldung)
+            Assert.True(frm.objVersicherungsort1.objGebaeude1.Anfrage_LW)
+            Assert.Equal("01110", Gebäudepanel(frm, 0).BANR)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Gebaeude_HinzufuegenRichtetSlotEinUndEntfernenRaeumtIhn()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            With frm.objVersicherungsort1
+                .cmdAddGebäude.PerformClick()
+                Assert.Equal(2, .AnzGebaeude)
+                Assert.IsType(Of panelGebäudeVersicherung)(Gebäudepanel(frm, 1))
+                Assert.True(frm.m_arrTarifierung(1).RisikoGG)
+                ' The second building follows the first one's perils and cannot change them.
+                Assert.False(Gebäudepanel(frm, 1).chkCalc_F.Enabled)
+                Assert.False(.RisikoValid)
+                .marrGebaeude(1).cmdLöschen.PerformClick()
+                Assert.Equal(1, .AnzGebaeude)
+                Assert.Null(Gebäudepanel(frm, 1))
+                Assert.False(frm.m_arrTarifierung(1).RisikoGG)
+                Assert.True(.RisikoValid)
+            End With
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Laden_AntragEinesAnderenProduktsWirdAbgelehnt()
+        Dim sDatei = Path.Combine(Path.GetTempPath(), "GebaeudeTestsHaft.xml")
+        File.WriteAllText(sDatei, "<RENTADOR><Produkt>Haftpflichtversicherung</Produkt><Version><Anwendung>0.0.0</Anwendung><Tarif /></Version><Vorgang /></RENTADOR>")
+        Dim frm = NeuesFormular()
+        Try
+            Dim sMeldung As String = ""
+            MeldungBeantworten(Sub(dlg) sMeldung = dlg.lblMessage.Text)
+            Assert.False(frm.LoadAntrag(sDatei))
+            Assert.Contains("keinen Antrag", sMeldung)
+            Assert.False(frm.Modell1)
+        Finally
+            frm.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Versicherungsort_ErstenEntfernenRuecktDenZweitenNach()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            frm.cmdAddRisikoort.PerformClick()
+            Assert.Equal(2, frm.AnzRisikoorte)
+            Dim oOrt2 = frm.marrRisikoorte(1).Risiko
+            Dim oPanel2 = Gebäudepanel(frm, 5)
+            Assert.Equal(2, oOrt2.LfdNrRisikoort)
+            MeldungBeantworten(Sub(dlg) Return)
+            frm.objVersicherungsort1.cmdDelete.PerformClick()
+            Assert.Equal(1, frm.AnzRisikoorte)
+            Assert.Same(oOrt2, frm.marrRisikoorte(0).Risiko)
+            Assert.Equal(1, oOrt2.LfdNrRisikoort)
+            Assert.Same(oPanel2, Gebäudepanel(frm, 0))
+            Assert.Null(Gebäudepanel(frm, 5))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Answers the next RentadorMsgBox (dlgMessage) with OK after pPruefen has read it.</summary>
+    Private Shared Sub MeldungBeantworten(pPruefen As Action(Of dlgMessage))
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim dlg = Application.OpenForms.OfType(Of dlgMessage)().FirstOrDefault(Function(f) f.Visible)
+                                    If dlg Is Nothing Then Return
+                                    oTimer.Dispose()
+                                    pPruefen(dlg)
+                                    dlg.cmdOK.PerformClick()
+                                End Sub
+        oTimer.Start()
+    End Sub
+
+End Class

@@ -1,0 +1,195 @@
+Imports System.Data
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Microsoft.VisualBasic.ApplicationServices
+Imports Tarifrechner
+
+''' <summary>
+''' Gewerbe/Inhalt (frmAntragInhalt): a new calculation from business type, postcode and sum with
+''' its premiums and Beitragstableau, save and load, the document field table, the jeweller's
+''' stock dialog, hints, hand-entered flat-rate clauses. Test values: "Bäckerei" (BANR 10710), postcode 20095 (zone 1).
+''' </summary>
+Public Class GewerbeTests
+    Implements IDisposable
+
+    Public Sub New()
+        ' The program reads its files below My.Application.Info.DirectoryPath, which is kept per thread.
+        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
+        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(frmAntragInhalt).Assembly))
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        If gDlg Is Nothing Then gDlg = New dlgBitteWarten
+        If gTarifwerk Is Nothing Then gTarifwerk = New clsTarifwerk2014
+        If gInhaltBetriebsarten Is Nothing Then gInhaltBetriebsarten = New clsInhaltBetriebsarten
+    End Sub
+
+    Private ReadOnly m_lstMeldungen As New List(Of String)
+    Private m_oTimer As System.Windows.Forms.Timer
+
+    ''' <summary>Answers every message (dlgMessage, MsgBox) with its first button and notes its text.</summary>
+    Private Sub MeldungenBestaetigen()
+        m_oTimer = New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler m_oTimer.Tick, Sub()
+                                      For Each dlg In Application.OpenForms.OfType(Of dlgMessage)().Where(Function(f) f.Visible).ToList()
+                                          m_lstMeldungen.Add(dlg.lblHeader.Text & ": " & dlg.lblMessage.Text)
+                                          dlg.cmdOK.PerformClick()
+                                      Next
+                                      For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                                          m_lstMeldungen.Add(frm.Text & ": " & CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(frm)))
+                                          frm.Controls.OfType(Of Button)().First().PerformClick()
+                                      Next
+                                  End Sub
+        m_oTimer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If m_oTimer IsNot Nothing Then m_oTimer.Dispose()
+    End Sub
+
+    ''' <summary>Lets the window work (timers, messages) until pFertig holds, at most 5 seconds.</summary>
+    Private Shared Sub Warten(pFertig As Func(Of Boolean))
+        Dim dtmEnde As Date = Now.AddSeconds(5)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop Until pFertig() OrElse Now > dtmEnde
+    End Sub
+
+    ''' <summary>Opens the form as OpenGewerbe does and enters business type, postcode and sum.</summary>
+    Private Function NeueBerechnung(sBetriebsart As String, decVSU As Decimal) As frmAntragInhalt
+        MeldungenBestaetigen()
+        Dim frm As New frmAntragInhalt
+        frm.Show()
+        Application.DoEvents()
+        frm.cmbHauptwagnis.EditValue = sBetriebsart
+        Warten(Function() Not frm.objTimer.Enabled)
+        frm.cmbHauptwagnis.DoValidate()
+        frm.txtCalcRisikoPLZ.Text = "20095"
+        frm.txtCalcRisikoPLZ.DoValidate()
+        frm.objSparteGewerbe.curCalc_GG_VSU1.DecimalValue = decVSU
+        frm.objSparteGewerbe.curCalc_GG_VSU1.DoValidate()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub NeueBerechnung_BeitraegeUndTableau()
+        Using frm = NeueBerechnung("Bäckerei", 100000)
+            Assert.Equal("10710", frm.BANR)
+            Assert.Equal("I", frm.txtRisikozone.Text)
+            Assert.True(frm.objSparteGewerbe.TarifierungFE.NettoPraemie > 0)
+            Assert.True(frm.objBeitragsberechnung.curBB_GS_NB.DecimalValue > 0)
+            Assert.Equal(frm.objBeitragsberechnung.curBB_F_NB.DecimalValue + frm.objBeitragsberechnung.curBB_GG_NB.DecimalValue + frm.objBeitragsberechnung.curBB_GL_NB.DecimalValue,
+                         frm.objBeitragsberechnung.curBB_GS_NB.DecimalValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernUndLaden_GibtDieselbeBerechnung()
+        Dim sOrdner As String = Path.Combine(Path.GetTempPath(), "GewerbeTests") & "\"
+        Directory.CreateDirectory(sOrdner)
+        Dim decBeitrag As Decimal
+        Using frm = NeueBerechnung("Bäckerei", 250000)
+            decBeitrag = frm.curJBB_GS.DecimalValue
+            GetType(frmAntragInhalt).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Baeckerei.xml", sOrdner, False})
+        End Using
+        Dim sDatei As String = Path.Combine(sOrdner, "Baeckerei.xml")
+        Assert.Equal("Geschaeftsversicherung", Xml.Linq.XDocument.Load(sDatei).Root.Element("Produkt").Value)
+        Using frm2 As New frmAntragInhalt
+            Assert.True(frm2.LoadAntrag(sDatei))
+            frm2.Show()
+            Warten(Function() Not frm2.objTimer.Enabled)
+            Assert.Equal("Bäckerei", frm2.cmbHauptwagnis.EditValue)
+            Assert.Equal(250000D, frm2.objSparteGewerbe.VSU.VSU)
+            Assert.Equal("20095", frm2.objAllgemeineFragen.txtPLZ.Text)
+            Assert.Equal(decBeitrag, frm2.curJBB_GS.DecimalValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Dokument_FeldtabelleDerBerechnung()
+        Using frm = NeueBerechnung("Bäckerei", 100000)
+            Dim oDT As DataTable = clsRTFAusgabeInhalt.FormData(frm)
+            Assert.Equal("Geschaeftsversicherung", oDT.TableName)
+            Assert.Equal(1, oDT.Rows.Count)
+            Assert.NotEqual("", frm.objBeitragsberechnung.curBB_GS_GB.TextOhneEUR)
+            Assert.Equal(frm.objBeitragsberechnung.curBB_GS_GB.TextOhneEUR, oDT.Rows(0)("GS_BB"))
+            Assert.Empty(m_lstMeldungen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JuwelierVorraete_SummeInDieVersicherungssumme()
+        Using frm = NeueBerechnung("Bäckerei", 100000)
+            Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler oTimer.Tick, Sub()
+                                        Dim dlg = Application.OpenForms.OfType(Of dlgJuwelierVorräte)().FirstOrDefault(Function(f) f.Visible)
+                                        If dlg Is Nothing Then Return
+                                        oTimer.Stop()
+                                        dlg.curCalc_GG_VSU2_1.DecimalValue = 1000
+                                        dlg.curCalc_GG_VSU2_2.DecimalValue = 2500
+                                        dlg.cmdOK.PerformClick()
+                                    End Sub
+            oTimer.Start()
+            frm.tabKalkulation.SelectedTabPage = frm.pgKalkGG
+            frm.objSparteGewerbe.cmdEdit.PerformClick()
+            Assert.Equal(3500D, frm.objSparteGewerbe.curCalc_GG_VSU3.DecimalValue)
+            Assert.Equal(103500D, frm.objSparteGewerbe.VSU.VSU)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Hinweise_DerBetriebsartWerdenGeladen()
+        Using frm = NeueBerechnung("Bäckerei", 100000)
+            Assert.True(frm.objGewerbeHinweise.HinweiseVorhanden)
+            Assert.Contains("Backöfen", frm.objGewerbeHinweise.lblHinweise.Text)
+            Assert.True(frm.pgCalcHinweise.PageVisible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pauschaldeklaration_KlauselVonHandErstErfasstWennVollstaendig()
+        Using frm = NeueBerechnung("Bäckerei", 200000)
+            Dim iSchritt As Integer = 0
+            Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler oTimer.Tick, Sub()
+                                        Dim dlg = Application.OpenForms.OfType(Of dlgAddPauschaldeklaration)().FirstOrDefault(Function(f) f.Visible)
+                                        If dlg Is Nothing OrElse Application.OpenForms.OfType(Of dlgMessage)().Any(Function(f) f.Visible) Then Return
+                                        iSchritt += 1
+                                        If iSchritt = 1 Then
+                                            dlg.cmdOK.PerformClick()   ' incomplete: the dialog stays open with a message
+                                        Else
+                                            oTimer.Stop()
+                                            dlg.optKlausel.SelectedIndex = 0
+                                            dlg.txtZiffer.Text = "4.1" : dlg.txtKlartext.Text = "Vorsorge"
+                                            dlg.txtBisAuf.Text = "10" : dlg.txtBeitragssatz.Text = "2,5" : dlg.txtErhoehung.Text = "40000"
+                                            dlg.cmdOK.PerformClick()
+                                        End If
+                                    End Sub
+            oTimer.Start()
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEE
+            frm.tabPD.SelectedTabPageIndex = 0
+            Dim oDT As DataTable = frm.objGridControlPD_F.DataSource
+            Dim iZeilen As Integer = oDT.Rows.Count
+            frm.cmdPDAdd1.PerformClick()
+            Assert.Single(m_lstMeldungen.Where(Function(m) m.StartsWith("Pauschaldeklaration")))
+            Assert.Equal(iZeilen + 1, oDT.Rows.Count)
+            Dim oRow As DataRow = oDT.Rows(oDT.Rows.Count - 1)
+            Assert.Equal("100,00 €", oRow("cBeitrag"))
+            Assert.Equal("20.000 €", oRow("cVSe"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Laden_AntragEinesAnderenProduktsWirdAbgewiesen()
+        MeldungenBestaetigen()
+        Dim sDatei As String = Path.Combine(Path.GetTempPath(), "GewerbeTests_Haft.xml")
+        File.WriteAllText(sDatei, "<RENTADOR><Produkt>Haftpflichtversicherung</Produkt></RENTADOR>")
+        Using frm As New frmAntragInhalt
+            Assert.False(frm.LoadAntrag(sDatei))
+        End Using
+        Assert.Contains(m_lstMeldungen, Function(m) m.Contains("keinen Antrag"))
+    End Sub
+
+End Class

@@ -1,0 +1,218 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Microsoft.VisualBasic.ApplicationServices
+Imports Tarifrechner
+
+''' <summary>
+''' The liability calculator (jobs 3, 7, 8), opened in the main window as mdlApplHandling.OpenHaft
+''' does. Main risk "Bäckerei": tariff I-1, Lohnsumme x 0,001 x rate (2,8 at the first sum insured),
+''' minimum premium 180; gross premium = net + 19 % insurance tax.
+''' </summary>
+Public Class HaftTests
+
+    Public Sub New()
+        ' The program reads its files below My.Application.Info.DirectoryPath (per thread): the folder of Tarifrechner.dll.
+        Dim oFeld = GetType(ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(AssemblyInfo))
+        oFeld.SetValue(Tarifrechner.My.Application, New AssemblyInfo(GetType(frmAntragHaft).Assembly))
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        If gDlg Is Nothing Then gDlg = New dlgBitteWarten
+        If gHaftBetriebsarten Is Nothing Then gHaftBetriebsarten = New clsHaftBetriebsarten
+    End Sub
+
+    ''' <summary>A calculator form in the shown main window, as OpenHaft makes it.</summary>
+    Private Shared Function NeuesFormular() As frmAntragHaft
+        Tarifrechner.My.Forms.mdiApplication.Show()
+        Dim frm As New frmAntragHaft
+        frm.MdiParent = Tarifrechner.My.Forms.mdiApplication
+        Return frm
+    End Function
+
+    ''' <summary>Enters main risk, sum insured (list index) and wage sum, leaving the field as the user does.</summary>
+    Private Shared Function NeueBerechnung(sWagnis As String, iVersicherungssumme As Integer, yLohnsumme As Decimal) As frmAntragHaft
+        Dim frm = NeuesFormular()
+        frm.Show()
+        frm.cmbHauptwagnis.EditValue = sWagnis
+        With frm.objHaftVersicherungsumfang
+            .cmbVersicherungssumme.SelectedIndex = iVersicherungssumme
+            .curRisikosumme1.Text = yLohnsumme.ToString
+            .ValidateChildren()
+        End With
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub NeueBerechnung_BaeckereiBeitragAusLohnsumme()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            Assert.Equal("107100", frm.txtWagnisnummer.Text)
+            Assert.Equal("I-1", frm.txtTarifabschnitt.Text)
+            Assert.Equal(2.8D, frm.objHaftVersicherungsumfang.bsRisiko1.DecimalValue)
+            Assert.Equal(1400D, frm.objHaftVersicherungsumfang.curBeitrag1.DecimalValue)
+            Assert.Equal(1666D, frm.curBruttoBeitragBHV.DecimalValue)
+            Assert.Equal(1666D, frm.curBruttoBeitragGesamt.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NeueBerechnung_KleineLohnsummeGibtMindestbeitrag()
+        ' 30.000 x 0,001 x 2,8 = 84 is below the minimum premium of 180.
+        Dim frm = NeueBerechnung("Bäckerei", 0, 30000D)
+        Try
+            Assert.Equal(180D, frm.objHaftVersicherungsumfang.curBeitrag1.DecimalValue)
+            Assert.Equal(214.2D, frm.curBruttoBeitragBHV.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrivatesZusatzrisiko_EigenerBeitragMitMindestbeitrag()
+        ' Wagnis 300100: 12 EUR per flat, minimum 40 at the first sum insured; 3 flats give 36, so 40.
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            With frm.objHaftDeckungskonzept.risiko300100
+                Assert.True(.ShowControl)
+                .chkRisiko.Checked = True
+                .intMenge.Text = "3"
+            End With
+            Assert.Equal(40D, frm.objHaftDeckungskonzept.risiko300100.curBeitrag.DecimalValue)
+            Assert.Equal(47.6D, frm.curBruttoBeitragPrivateRisiken.DecimalValue)
+            Assert.Equal(1666D + 47.6D, frm.curBruttoBeitragGesamt.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernUndLaden_GibtDieselbeBerechnung()
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "HaftTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim frm = NeueBerechnung("Bäckerei", 1, 800000D)
+        Dim yBrutto = frm.curBruttoBeitragGesamt.DecimalValue
+        frm.objPanelProdukthaftpflicht.memoProdHaft01.Text = "Backwaren"
+        frm.objPanelProdukthaftpflicht.chkZiffer4_2.Checked = True
+        ' SaveAntrag without prompt, as EditAnschreiben saves its temporary file.
+        GetType(frmAntragHaft).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Baeckerei.xml", sOrdner, False})
+        frm.Close()
+        Dim sDatei = Path.Combine(sOrdner, "Baeckerei.xml")
+        Assert.Equal("Haftpflichtversicherung", GetNodeText(LadeXml(sDatei), "/RENTADOR/Produkt"))
+
+        Dim frm2 = NeuesFormular()
+        Try
+            Assert.True(frm2.LoadAntrag(sDatei))
+            Assert.Equal("Bäckerei", frm2.cmbHauptwagnis.Text)
+            Assert.Equal(1, frm2.objHaftVersicherungsumfang.cmbVersicherungssumme.SelectedIndex)
+            Assert.Equal(800000D, frm2.objHaftVersicherungsumfang.curRisikosumme1.DecimalValue)
+            Assert.Equal("Backwaren", frm2.objPanelProdukthaftpflicht.memoProdHaft01.Text)
+            Assert.True(frm2.objPanelProdukthaftpflicht.chkZiffer4_2.Checked)
+            ' 800.000 x 0,001 x 3,2 = 2.560 net.
+            Assert.Equal(2560D * 1.19D, yBrutto)
+            Assert.Equal(yBrutto, frm2.curBruttoBeitragGesamt.DecimalValue)
+        Finally
+            frm2.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Laden_AntragEinesAnderenProduktsWirdAbgelehnt()
+        Dim sDatei = Path.Combine(Path.GetTempPath(), "HaftTestsGewerbe.xml")
+        File.WriteAllText(sDatei, "<RENTADOR><Produkt>Gewerbeversicherung</Produkt><Version><Anwendung>0.0.0</Anwendung><Tarif /></Version><Vorgang /></RENTADOR>")
+        Dim frm = NeuesFormular()
+        Try
+            Dim sMeldung As String = ""
+            MeldungBeantworten(Sub(dlg) sMeldung = dlg.lblMessage.Text)
+            Assert.False(frm.LoadAntrag(sDatei))
+            Assert.Contains("keinen Antrag", sMeldung)
+            Assert.Null(frm.cmbHauptwagnis.EditValue)
+        Finally
+            frm.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Dokument_FeldtabelleEnthaeltWagnisUndBeitrag()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            Dim dt As DataTable = clsRTFAusgabeHaft.FormData(frm)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("Bäckerei", dt.Rows(0)("Betriebsart"))
+            Assert.Equal("I-1", dt.Rows(0)("Tarifabschnitt"))
+            Assert.Equal("1.666,00", dt.Rows(0)("Gesamtbeitrag"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Zusatzwagnis_BeitragNachMengeMitMindestbeitragUndFreibetrag()
+        Dim o As New ucHaftZusatzwagnis With {.ShowMenge = True}
+        o.Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = 12D
+        o.Risiko.MindestbeitragTarif(clsRisiko.TarifEnum.P2SV1) = 40D
+        o.Tarif = clsRisiko.TarifEnum.P2SV1
+        o.chkRisiko.Checked = True
+        o.SetMenge(2D)
+        Assert.Equal(40D, o.curBeitrag.DecimalValue)
+        o.SetMenge(5D)
+        Assert.Equal(60D, o.curBeitrag.DecimalValue)
+        ' Only the quantity above the free amount is rated; an unchecked risk has no premium.
+        o.BeitragsfreierBetrag = 1D
+        o.SetMenge(5D)
+        Assert.Equal(48D, o.curBeitrag.DecimalValue)
+        o.chkRisiko.Checked = False
+        Assert.Equal(0D, o.curBeitrag.DecimalValue)
+    End Sub
+
+    <Fact>
+    Public Sub Produkthaftpflicht_Ziffern43Bis46SetzenZiffer42Voraus()
+        Dim o As New ucPanelProdukthaftpflicht
+        o.chkZiffer4_6.Checked = True
+        Dim sMeldung As String = ""
+        MeldungBeantworten(Sub(dlg) sMeldung = dlg.lblMessage.Text)
+        Assert.False(o.ValidateZiffer46())
+        Assert.Contains("4.2", sMeldung)
+        o.chkZiffer4_2.Checked = True
+        Assert.True(o.ValidateZiffer46())
+        Assert.Equal("Ziffer 4.2 Verbindung, Vermischung, Verarbeitung: Selbstbehalt gemäß Tarif" & vbLf & "Ziffer 4.6 Prüf- und Sortierkosten: Selbstbehalt gemäß Tarif" & vbLf, o.GetSBListe(False, False))
+    End Sub
+
+    <Fact>
+    Public Sub WagnisSuche_FiltertNachTeilDerBezeichnung()
+        Dim dlg As New dlgSearchWagnis
+        Try
+            dlg.txtSuche.Text = "archi"
+            Assert.Equal("Architekturbüro", dlg.BetriebsartAuswahl())
+            dlg.txtSuche.Text = "xyz"
+            Assert.Equal("", dlg.BetriebsartAuswahl())
+            Assert.False(dlg.cmdOK.Enabled)
+        Finally
+            gHaftBetriebsarten.ResetFilter()
+            dlg.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Answers the next RentadorMsgBox (dlgMessage) with OK after pPruefen has read it.</summary>
+    Private Shared Sub MeldungBeantworten(pPruefen As Action(Of dlgMessage))
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim dlg = Application.OpenForms.OfType(Of dlgMessage)().FirstOrDefault(Function(f) f.Visible)
+                                    If dlg Is Nothing Then Return
+                                    oTimer.Dispose()
+                                    pPruefen(dlg)
+                                    dlg.cmdOK.PerformClick()
+                                End Sub
+        oTimer.Start()
+    End Sub
+
+    Private Shared Function LadeXml(sDatei As String) As Xml.XmlDocument
+        Dim oXML As New Xml.XmlDocument
+        oXML.Load(sDatei)
+        Return oXML
+    End Function
+
+End Class

@@ -1,0 +1,173 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Tarifrechner
+
+''' <summary>
+''' The Landwirtschaft calculator (jobs 5, 7, 8), switched off in this edition and opened behind the
+''' switch as mdlApplHandling.OpenLandwirtschaft does. Main risk "Ackerbau" (Komfort 1,21 ‰),
+''' 20 ha: sum 20 x 8.500 = 170.000, net 205,70, gross with 13,2 % tax 232,85.
+''' </summary>
+Public Class LandwirtschaftTests
+
+    Public Sub New()
+        Programm.Starten()
+    End Sub
+
+    ''' <summary>A blank calculator in the shown main window, as OpenLandwirtschaft makes it.</summary>
+    Private Shared Function NeuesFormular() As frmAntragLWFeuer
+        Tarifrechner.My.Forms.mdiApplication.Show()
+        Dim frm As New frmAntragLWFeuer
+        frm.MdiParent = Tarifrechner.My.Forms.mdiApplication
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Main risk, farm area in ha and product variant (0 = Komfort), entered as the user does.</summary>
+    Private Shared Function NeueBerechnung(sWagnis As String, yHektar As Decimal) As frmAntragLWFeuer
+        Dim frm = NeuesFormular()
+        frm.cmbHauptwagnis.EditValue = sWagnis
+        With frm.panelSparteLandwirtschaftFE
+            .intFläche_ha.DecimalValue = yHektar
+            Verlassen(.intFläche_ha)
+            .optProduktvariante.SelectedIndex = 0
+        End With
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Leaving a field: Validating, then Validated, as WinForms raises them.</summary>
+    Private Shared Function Verlassen(oControl As Control) As Boolean
+        Dim e As New System.ComponentModel.CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, {e})
+        If Not e.Cancel Then GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, {EventArgs.Empty})
+        Return Not e.Cancel
+    End Function
+
+    <Fact>
+    Public Sub NeueBerechnung_AckerbauFeuerBeitragAusFlaeche()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            Assert.Equal("3916", frm.cmbRKZ.Text)
+            Assert.True(frm.chkCalc_FE.Checked)
+            With frm.panelSparteLandwirtschaftFE
+                Assert.Equal(170000D, .VSU)
+                Assert.Equal(205.7D, .Nettojahresbeitrag)
+                Assert.Equal(232.85D, .curJBB_FE.DecimalValue)
+            End With
+            Assert.Equal(232.85D, frm.curJBB_F.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NeueBerechnung_EDLWSTObjektsummeGibtBeitrag()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            frm.chkCalc_EDLWST.Checked = True
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEDLWST
+            Application.DoEvents()
+            With frm.panelSparteLandwirtschaftEDLWST
+                .objDetailEDLWST.curVSU.DecimalValue = 50000D
+                .objDetailEDLWST.chkED.Checked = True
+                .objDetailEDLWST.chkLW.Checked = True
+                Application.DoEvents()
+                Assert.Equal(50000D, .Objekt_VSU(1, ucDetailEDLWST.Objekt_Risiko.ED))
+                Assert.Equal(0D, .Objekt_VSU(1, ucDetailEDLWST.Objekt_Risiko.ST))
+                Assert.True(.Hat_ED And .Hat_LW And Not .Hat_ST)
+            End With
+            Assert.True(frm.curJBB_ED.DecimalValue > 0)
+            Assert.True(frm.curJBB_LW.DecimalValue > 0)
+            Assert.Equal(frm.curJBB_F.DecimalValue + frm.curJBB_ED.DecimalValue + frm.curJBB_LW.DecimalValue + frm.curJBB_ST.DecimalValue, frm.curJBB_GS.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Speichern_UndLaden_ErgibtGleicheBerechnung()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "LandwirtschaftTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim sDatei = Path.Combine(sOrdner, "Ackerbau.xml")
+        Try
+            frm.panelSparteLandwirtschaftFE.AddTierbestand()
+            GetType(frmAntragLWFeuer).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Ackerbau.xml", sOrdner, False})
+            Assert.Contains("<Produkt>LandwirtschaftlicheVersicherung</Produkt>", File.ReadAllText(sDatei))
+        Finally
+            frm.Close()
+        End Try
+        Dim frm2 As New frmAntragLWFeuer
+        frm2.MdiParent = Tarifrechner.My.Forms.mdiApplication
+        Try
+            Assert.True(frm2.LoadAntrag(sDatei))
+            frm2.Show()
+            Application.DoEvents()
+            Assert.Equal("Ackerbau", frm2.cmbHauptwagnis.Text)
+            Assert.Equal(20D, frm2.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue)
+            Assert.Equal(232.85D, frm2.panelSparteLandwirtschaftFE.curJBB_FE.DecimalValue)
+        Finally
+            frm2.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Feldtabelle_EnthaeltBeitragUndZahlweise()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            Dim dt As DataTable = clsRTFAusgabeLandwirtschaft.FormData(frm)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("232,85", dt.Rows(0)("FE_BB").ToString.Trim)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>The ha model is allowed up to 500 ha; more is refused with a message and the field keeps the focus.</summary>
+    <Fact>
+    Public Sub Flaeche_UeberFuenfhundertHektarAbgewiesen()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            Dim sMeldung As String = ""
+            frm.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue = 501D
+            MeldungBeantworten(Sub(dlg) sMeldung = dlg.lblMessage.Text)
+            Assert.False(Verlassen(frm.panelSparteLandwirtschaftFE.intFläche_ha))
+            Assert.Contains("500 ha", sMeldung)
+            ' Closing validates again: a permitted area lets the window close.
+            frm.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue = 500D
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Above 20 ha the minimum sum per ha drops (8.500, 7.000, 6.000 EUR); a minimum premium of 60 applies.</summary>
+    <Fact>
+    Public Sub Staffel_UndMindestbeitrag()
+        Dim frm = NeueBerechnung("Ackerbau", 30D)
+        Try
+            Assert.Equal(210000D, frm.panelSparteLandwirtschaftFE.VSU)
+            frm.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue = 2D
+            Verlassen(frm.panelSparteLandwirtschaftFE.intFläche_ha)
+            Assert.Equal(17000D, frm.panelSparteLandwirtschaftFE.VSU)
+            Assert.Equal(60D, frm.panelSparteLandwirtschaftFE.Nettojahresbeitrag)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Answers the next RentadorMsgBox (dlgMessage) with OK (as its OK button does) after pPruefen has read it.</summary>
+    Private Shared Sub MeldungBeantworten(pPruefen As Action(Of dlgMessage))
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim dlg = Application.OpenForms.OfType(Of dlgMessage)().FirstOrDefault(Function(f) f.Visible)
+                                    If dlg Is Nothing Then Return
+                                    oTimer.Dispose()
+                                    pPruefen(dlg)
+                                    dlg.DialogResult = DialogResult.OK
+                                End Sub
+        oTimer.Start()
+    End Sub
+
+End Class

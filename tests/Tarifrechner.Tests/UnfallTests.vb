@@ -1,0 +1,143 @@
+Imports System.Reflection
+Imports Tarifrechner
+
+''' <summary>
+''' Gruppenunfall (jobs 6 to 8): a calculation per model through the form as mdlApplHandling opens
+''' it, saving to the application file and loading it again, and the document's field table. Rates
+''' from Tarife/Unfall Tarif.xml; Bäckerei is hazard group A, Fußball risk class 4.
+''' </summary>
+Public Class UnfallTests
+
+    Public Sub New()
+        Programm.Starten()
+    End Sub
+
+    Private Shared Function Privat(o As Object, sName As String, ParamArray arrArgs() As Object) As Object
+        Return o.GetType().InvokeMember(sName, BindingFlags.InvokeMethod Or BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, o, arrArgs)
+    End Function
+
+    ''' <summary>Model Betrieb: one group, Invalidität and Unfalltod, the coverage option recalculates.</summary>
+    Private Shared Function NeuBetrieb(iPersonen As Integer, nInvalidität As Decimal, nUnfalltod As Decimal) As frmAntragGruppenunfall
+        Dim frm As New frmAntragGruppenunfall
+        frm.Show()
+        frm.cmdModell1.PerformClick()
+        With frm.objGUVBetrieb.objDetailGruppeBetriebe
+            .cmbHauptwagnis.EditValue = "Bäckerei"
+            .cmbAltersgruppe.SelectedIndex = 0
+            .txtAnzahlPersonen.EditValue = CStr(iPersonen)
+        End With
+        frm.objGUVBetrieb.optGUB03_01.SelectedIndex = 1
+        frm.objGUVBetrieb.optGUB03_02.SelectedIndex = 0
+        With frm.GruppeBetrieb(1)
+            .curGUBInvaliditätGrundsumme.DecimalValue = nInvalidität
+            .curGUBUnfalltod.DecimalValue = nUnfalltod
+            .optGUBDeckungsumfang.SelectedIndex = 1
+            .optGUBDeckungsumfang.SelectedIndex = 0
+        End With
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Betrieb_BeitragAusGefahrengruppeUndPersonenzahl()
+        Using frm = NeuBetrieb(10, 100000D, 50000D)
+            Assert.Equal("A", frm.objGUVBetrieb.objDetailGruppeBetriebe.txtGefahrengruppe.Text)
+            ' 6 to 20 persons, group A: 0,95 ‰ of 100.000 plus 0,57 ‰ of 50.000 = 123,50 per person.
+            Assert.Equal(1235D, frm.NettoBeitragsSumme)
+            Assert.Equal(1235D, frm.curNettojahresbeitragB.DecimalValue)
+            Assert.Equal(1469.65D, frm.BruttoJahresBeitrag)
+            Assert.True(frm.page02Leistungsumfang.PageEnabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Betrieb_MindestbeitragUndMindestens3Personen()
+        Using frm = NeuBetrieb(3, 10000D, 0D)
+            ' 3 persons at 1 ‰ of 10.000 = 30, lifted to the minimum premium of 100.
+            Assert.Equal(30D, frm.NettoBeitragsSumme)
+            Assert.Equal(100D, frm.NettoJahresBeitrag)
+            Assert.Equal("Mindestbeitrag", frm.GenLabel9.Text)
+            frm.objGUVBetrieb.objDetailGruppeBetriebe.txtAnzahlPersonen.EditValue = "2"
+            Assert.False(CBool(Privat(frm, "ValidierungGültigkeitTarifierungskonzept", False)))
+            ' A new calculation ("Zurücksetzen") starts again without model and premium.
+            Privat(frm, "cmdResetInput_ItemClick", Nothing, Nothing)
+            Assert.False(frm.Modell1)
+            Assert.Equal(0D, frm.NettoBeitragsSumme)
+            Assert.False(frm.pg01KalkulationBetriebe.PageEnabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sportverein_BeitragNachRisikoklasseDerSportart()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell2.PerformClick()
+            With frm.objGUVSportvereine.objDetailSportverein
+                .cmbStatus.EditValue = "Aktives Mitglied"
+                .cmbAbteilung.EditValue = "Fußball"
+                .txtAnzahlPersonen.EditValue = "20"
+                Assert.Equal("4", .txtGefahrengruppe.Text)
+            End With
+            With frm(1)
+                .curGUBInvaliditätGrundsumme.DecimalValue = 10000D
+                .optGUBProgression.SelectedIndex = 0
+                .optGUBProgression.SelectedIndex = 1
+                Assert.Equal(clsUnfall.RisikoklasseEnum.RK4, .Risikoklasse)
+            End With
+            ' Risk class 4, no progression: 1,5 ‰ of 10.000 = 15 per member.
+            Assert.Equal(300D, frm.NettoBeitragsSumme)
+            Assert.True(frm.page12Leistungsumfang.PageEnabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Verein_PrueflingeUndAlleUebrigenNachIhrerTaetigkeit()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell3.PerformClick()
+            frm.objGUVVereine.cmbVerein.EditValue = "IHK"
+            With frm.objGUVVereine.objDetailVerein
+                .cmbStatus.EditValue = "Prüflinge"
+                .txtAnzahlPersonen.EditValue = "5"
+                Assert.Equal(clsUnfall.VersicherteTätigkeitEnum.Prüflinge, frm(1).VersicherteTätigkeit)
+                .cmbStatus.EditValue = "Alle Übrigen"
+                Assert.Equal(clsUnfall.VersicherteTätigkeitEnum.AlleÜbrigen, frm(1).VersicherteTätigkeit)
+            End With
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Antrag_SpeichernUndWiederLaden()
+        Dim sPfad = Path.Combine(Path.GetTempPath(), "GUV Test.xml")
+        Using frm = NeuBetrieb(10, 100000D, 50000D)
+            With frm.objAllgemeineFragen(0, 1)
+                .txtVorname.EditValue = "Erika"
+                .txtNachname.EditValue = "Muster"
+                .dtmGeburtsdatum.EditValue = "01.02.1980"
+                .Frage1 = 1
+            End With
+            Privat(frm, "SaveAntrag", Path.GetFileName(sPfad), Path.GetTempPath(), False)
+        End Using
+        Using frm As New frmAntragGruppenunfall
+            Assert.True(frm.LoadAntrag(sPfad))
+            frm.Show()
+            Assert.True(frm.Modell1)
+            Assert.Equal("Bäckerei", frm.objGUVBetrieb.objDetailGruppeBetriebe.cmbHauptwagnis.Text)
+            Assert.Equal(100000D, frm.GruppeBetrieb(1).curGUBInvaliditätGrundsumme.DecimalValue)
+            Assert.Equal(1235D, frm.NettoBeitragsSumme)
+            Assert.Equal("Erika Muster", frm.objAllgemeineFragen(0, 1).GetPersonName())
+            Assert.Equal(1S, frm.objAllgemeineFragen(0, 1).Frage1)
+        End Using
+        File.Delete(sPfad)
+    End Sub
+
+    <Fact>
+    Public Sub Dokument_FeldtabelleMitBeitragUndGruppe()
+        Using frm = NeuBetrieb(10, 100000D, 50000D)
+            Dim oRow As DataRow = clsRTFAusgabeUnfall.FormData(frm).Rows(0)
+            Assert.Equal(frm.KonditionenStand, oRow("Tarifstand"))
+            Assert.Equal("Bäckerei, Gefahrengruppe A", oRow("GUV_Tätigkeit_g01"))
+            Assert.Equal(FormatCurrency(1235D), oRow("Beitrag"))
+        End Using
+    End Sub
+
+End Class

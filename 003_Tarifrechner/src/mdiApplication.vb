@@ -23,7 +23,7 @@ Public Class mdiApplication
     ''' Application.Exit die Anwendung beendet.
     ''' </summary>
     Private Sub mdiApplication_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        'CheckUpdate()
+        CheckUpdate()
     End Sub
 
     ''' <summary>
@@ -52,7 +52,7 @@ Public Class mdiApplication
 
 #Region "Menü Datei"
     Private Sub cmdAntragOeffnen_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdAntragOeffnen.ItemClick
-        'OpenAntrag()
+        OpenAntrag()
     End Sub
 
     Private Sub cmdBeenden_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdBeenden.ItemClick
@@ -62,37 +62,37 @@ Public Class mdiApplication
 
 #Region "Menü Dialog Gewerbe"
     Private Sub cmdGeschaeft_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdGeschaeft.ItemClick
-        'OpenGewerbe()
+        OpenGewerbe()
     End Sub
 
     Private Sub cmdGebaeude_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdGebaeude.ItemClick
-        'OpenGebäude()
+        OpenGebäude()
     End Sub
 
     Private Sub cmdLandwirtschaft_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLandwirtschaft.ItemClick
-        'OpenLandwirtschaft()
+        OpenLandwirtschaft()
     End Sub
 
     Private Sub cmdGruppenunfall_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdGruppenunfall.ItemClick
-        'OpenGruppenunfall()
+        OpenGruppenunfall()
     End Sub
 
     Private Sub cmdHaftpflicht_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdHaftpflicht.ItemClick
-        'OpenHaft()
+        OpenHaft()
     End Sub
 
     Private Sub cmdInteressentenverwaltung_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdInteressentenverwaltung.ItemClick
-        'DialogZeigen(New dlgSearchInteressent, GEWERBE_5_NAME)
+        DialogZeigen(New dlgSearchInteressent, GEWERBE_5_NAME)
     End Sub
 
     Private Sub cmdInteressentErfassen_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdInteressentErfassen.ItemClick
-        'DialogZeigen(New dlgInteressentErfassen, GEWERBE_10_NAME)
+        DialogZeigen(New dlgInteressentErfassen, GEWERBE_10_NAME)
     End Sub
 #End Region
 
 #Region "Menü Extras"
     Private Sub cmdVertriebsmitarbeiter_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdVertriebsmitarbeiter.ItemClick
-        'KindZeigen(New frmVertriebsmitarbeiter)
+        KindZeigen(New frmVertriebsmitarbeiter)
     End Sub
 
     Private Sub cmdLogoImportieren_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLogoImportieren.ItemClick

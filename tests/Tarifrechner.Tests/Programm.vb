@@ -1,6 +1,7 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
+Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.ApplicationServices
 Imports Tarifrechner
 
@@ -22,3 +23,32 @@ Friend Module Programm
         End If
     End Sub
 End Module
+
+''' <summary>
+''' While it lives, answers every message of the program (RentadorMsgBox's dlgMessage with cmdOK, or
+''' cmdCancel where bOK is False; a plain MsgBox with its last button) and notes its text.
+''' </summary>
+Friend Class Meldungen
+    Implements IDisposable
+    Friend ReadOnly Texte As New List(Of String)
+    Private ReadOnly m_oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    Friend Sub New(Optional bOK As Boolean = True)
+        AddHandler m_oTimer.Tick,
+            Sub()
+                For Each dlg In Application.OpenForms.OfType(Of dlgMessage)().Where(Function(f) f.Visible).ToList()
+                    Texte.Add(dlg.lblMessage.Text)
+                    If bOK Then dlg.cmdOK.PerformClick() Else dlg.cmdCancel.PerformClick()
+                Next
+                For Each frm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                    Texte.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(frm)))
+                    frm.Controls.OfType(Of Button)().Last().PerformClick()
+                Next
+            End Sub
+        m_oTimer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_oTimer.Dispose()
+    End Sub
+End Class

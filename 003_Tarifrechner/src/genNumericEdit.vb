@@ -254,7 +254,8 @@ Public Class genNumericEdit
 
 #Region "Sperren"
     Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
-        If Not Enabled Then
+        ' Ein modaler Dialog sperrt unter Mono das ganze Fenster: das sperrt nicht das Feld.
+        If Not Enabled AndAlso (TopLevelControl Is Nothing OrElse TopLevelControl.Enabled) Then
             If KillValueByDisabling Then MyBase.EditValue = ""
             If m_bEigenerFehler Then Pruefen()
         End If

@@ -5,7 +5,7 @@ Imports Tarifrechner
 
 ''' <summary>
 ''' The Landwirtschaft calculator (jobs 5, 7, 8), switched off in this edition and opened behind the
-''' switch as mdlApplHandling.OpenLandwirtschaft does. Main risk "Ackerbau" (Komfort 1,21 ‰),
+''' switch through mdlApplHandling.OpenLandwirtschaft. Main risk "Ackerbau" (Komfort 1,21 ‰),
 ''' 20 ha: sum 20 x 8.500 = 170.000, net 205,70, gross with 13,2 % tax 232,85.
 ''' </summary>
 Public Class LandwirtschaftTests
@@ -14,14 +14,12 @@ Public Class LandwirtschaftTests
         Programm.Starten()
     End Sub
 
-    ''' <summary>A blank calculator in the shown main window, as OpenLandwirtschaft makes it.</summary>
-    Private Shared Function NeuesFormular() As frmAntragLWFeuer
+    ''' <summary>Opens the calculator behind the edition's switch through OpenLandwirtschaft (blank or with a file).</summary>
+    Private Shared Function NeuesFormular(Optional sDatei As String = "") As frmAntragLWFeuer
         Tarifrechner.My.Forms.mdiApplication.Show()
-        Dim frm As New frmAntragLWFeuer
-        frm.MdiParent = Tarifrechner.My.Forms.mdiApplication
-        frm.Show()
+        mdlApplHandling.OpenLandwirtschaft(sDatei)
         Application.DoEvents()
-        Return frm
+        Return Tarifrechner.My.Forms.mdiApplication.MdiChildren.OfType(Of frmAntragLWFeuer)().Last()
     End Function
 
     ''' <summary>Main risk, farm area in ha and product variant (0 = Komfort), entered as the user does.</summary>
@@ -95,16 +93,14 @@ Public Class LandwirtschaftTests
         Try
             frm.panelSparteLandwirtschaftFE.AddTierbestand()
             GetType(frmAntragLWFeuer).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Ackerbau.xml", sOrdner, False})
-            Assert.Contains("<Produkt>LandwirtschaftlicheVersicherung</Produkt>", File.ReadAllText(sDatei))
+            Dim sXML = File.ReadAllText(sDatei)
+            Assert.Contains("<Produkt>LandwirtschaftlicheVersicherung</Produkt>", sXML)
+            Assert.Equal(2, sXML.Split({"<Tierbestand>"}, StringSplitOptions.None).Length - 1)
         Finally
             frm.Close()
         End Try
-        Dim frm2 As New frmAntragLWFeuer
-        frm2.MdiParent = Tarifrechner.My.Forms.mdiApplication
+        Dim frm2 = NeuesFormular(sDatei)
         Try
-            Assert.True(frm2.LoadAntrag(sDatei))
-            frm2.Show()
-            Application.DoEvents()
             Assert.Equal("Ackerbau", frm2.cmbHauptwagnis.Text)
             Assert.Equal(20D, frm2.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue)
             Assert.Equal(232.85D, frm2.panelSparteLandwirtschaftFE.curJBB_FE.DecimalValue)

@@ -476,7 +476,7 @@ Partial Public Class frmAntragLWFeuer
         txtCalcRisikoPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Tarifierungsmerkmale/RisikoPLZ"))
         ' If setting this PLZ raises RisikoPLZChanged, the zones are looked up again; IsLoading
         ' suppresses the message and the storm calculation.
-        objAllgemeineFragen.txtPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/VersicherungsumfangBetrieb/Versicherungsgrundstueck/PLZ"))
+        objAllgemeineFragen.txtPLZ.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/VersicherungsumfangBetrieb/RisikoPLZ"))
         '---------------------------------------------------------------
         txtRisikozone.EditValue = GetXMLValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/Tarifierungsmerkmale/Risikozone"))
         '---------------------------------------------------------------

@@ -9,31 +9,7 @@
 ''' Titel mit "(GFS_" sind Fragebögen.
 ''' </summary>
 Public Class ucGewerbeDokumente
-    Inherits System.Windows.Forms.UserControl
-
-    ''' <summary>Eine Anlage: Gruppe, Titel, Formularnummer, PDF-Datei und Auswahl.</summary>
-    Public Class clsDokument
-        Public Property Gruppe As String
-        Public Property AnlageTitle As String
-        Public Property Formular As String
-        Public Property FileName As String
-        Public chkDocument As genCheckEdit
-        Public ReadOnly Property Gewählt As Boolean
-            Get
-                Return FileName <> "" And chkDocument.Checked
-            End Get
-        End Property
-        Public ReadOnly Property Wählbar As Boolean
-            Get
-                Return FileName <> "" And Not chkDocument.Checked
-            End Get
-        End Property
-    End Class
-
-    Public arrDokument() As clsDokument = {}
-
 #Region "Properties"
-    Public Property AnzDocs As Integer
     Public Property RKZ As String
     Public Property Antrag As Boolean
     Public Property Vorschlag As Boolean
@@ -78,16 +54,9 @@ Public Class ucGewerbeDokumente
     Public Property IsVDS2079 As Boolean
 #End Region
 
-    Public Sub New()
-        MyBase.New()
-        InitializeComponent()
-    End Sub
-
     ''' <summary>Leert die Liste und alle Merkmale.</summary>
-    Public Sub Reset()
-        grpAnlagen.Controls.Clear()
-        arrDokument = New clsDokument() {}
-        AnzDocs = 0
+    Public Overrides Sub Reset()
+        MyBase.Reset()
         For Each oProp As Reflection.PropertyInfo In Me.GetType.GetProperties
             If oProp.DeclaringType Is GetType(ucGewerbeDokumente) AndAlso oProp.PropertyType Is GetType(Boolean) AndAlso oProp.CanWrite Then oProp.SetValue(Me, False, Nothing)
         Next
@@ -96,32 +65,15 @@ Public Class ucGewerbeDokumente
     End Sub
 
     Public Sub LadeKlauseln(ByVal sTarif As String)
-        Dim lst As New List(Of clsDokument)
-        grpAnlagen.Controls.Clear()
-        Try
-            Dim oXML As New Xml.XmlDocument
-            oXML.XmlResolver = Nothing
-            oXML.LoadXml(GetEncryptedString(FileAnlagen()))
-            For Each oElem As Xml.XmlElement In oXML.DocumentElement.SelectNodes("*")
-                Dim bTarif As Boolean = (oElem.GetAttribute("Haupttarif") = "" And oElem.GetAttribute("SELEKTA") = "" And oElem.GetAttribute("Spezial") = "") Or _
-                    (IsHaupttarif And oElem.GetAttribute("Haupttarif") = "X") Or (IsSELEKTA And oElem.GetAttribute("SELEKTA") = "X") Or (IsSpezial And oElem.GetAttribute("Spezial") = "X")
-                Dim sBedingung As String = oElem.GetAttribute("Bedingung")
-                If bTarif AndAlso (sBedingung = "" OrElse CBool(CallByName(Me, sBedingung, CallType.Get))) Then
-                    Dim oDok As New clsDokument With {.Gruppe = oElem.GetAttribute("Gruppe"), .AnlageTitle = oElem.GetAttribute("Dokument"),
-                                                      .Formular = oElem.GetAttribute("Formular"), .FileName = oElem.GetAttribute("Datei")}
-                    oDok.chkDocument = New genCheckEdit With {.Text = String.Format("{0}: {1} ({2})", oDok.Gruppe, oDok.AnlageTitle, oDok.Formular), .Checked = True}
-                    oDok.chkDocument.SetBounds(15, 30 + 24 * lst.Count, 900, 20)
-                    grpAnlagen.Controls.Add(oDok.chkDocument)
-                    lst.Add(oDok)
-                End If
-            Next
-        Catch ex As Exception
-            RentadorMsgBox("Die Anlagen zur Geschäftsversicherung konnten nicht geladen werden: " & ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
-        End Try
-        arrDokument = lst.ToArray
-        AnzDocs = lst.Count
-        grpAnlagen.Height = 40 + 24 * lst.Count
+        LadeAnlagen(FileAnlagen(), "Geschäftsversicherung", AddressOf GiltAnlage, bNurMitDatei:=True)
         Me.Height = grpAnlagen.Height + 5
     End Sub
+
+    Private Function GiltAnlage(ByVal oElem As Xml.XmlElement) As Boolean
+        Dim bTarif As Boolean = (oElem.GetAttribute("Haupttarif") = "" And oElem.GetAttribute("SELEKTA") = "" And oElem.GetAttribute("Spezial") = "") Or _
+            (IsHaupttarif And oElem.GetAttribute("Haupttarif") = "X") Or (IsSELEKTA And oElem.GetAttribute("SELEKTA") = "X") Or (IsSpezial And oElem.GetAttribute("Spezial") = "X")
+        Dim sBedingung As String = oElem.GetAttribute("Bedingung")
+        Return bTarif AndAlso (sBedingung = "" OrElse CBool(CallByName(Me, sBedingung, CallType.Get)))
+    End Function
 
 End Class

@@ -3,29 +3,6 @@
 ''' zum Tarif passender Anlage ein Kästchen; ausgewählte Anlagen mit Datei werden dem Dokument beigefügt.
 ''' </summary>
 Public Class ucHaftDokumente
-    Inherits System.Windows.Forms.UserControl
-
-    ''' <summary>Eine Anlage: Gruppe, Titel, Formularnummer, PDF-Datei und Auswahl.</summary>
-    Public Class clsDokument
-        Public Property Gruppe As String
-        Public Property AnlageTitle As String
-        Public Property Formular As String
-        Public Property FileName As String
-        Friend chkAuswahl As genCheckEdit
-        Public ReadOnly Property Gewählt As Boolean
-            Get
-                Return chkAuswahl.Checked
-            End Get
-        End Property
-        Public ReadOnly Property Wählbar As Boolean
-            Get
-                Return FileName <> "" And Not chkAuswahl.Checked
-            End Get
-        End Property
-    End Class
-
-    Public arrDokument() As clsDokument = {}
-
 #Region "Properties"
     Public Property Tarif As String = ""
     Public Property Ziffer As String = ""
@@ -40,23 +17,14 @@ Public Class ucHaftDokumente
     Public Property Umweltfragebogen As Boolean
     Public Property Antrag As Boolean
     Public Property Vorschlag As Boolean
-    Public Property AnzDocs As Integer
 #End Region
 
-    Public Sub New()
-        MyBase.New()
-        InitializeComponent()
-    End Sub
-
     ''' <summary>Leert die Liste und alle Merkmale.</summary>
-    Public Sub Reset()
-        grpAnlagen.Controls.Clear()
-        arrDokument = New clsDokument() {}
-        AnzDocs = 0
+    Public Overrides Sub Reset()
+        MyBase.Reset()
         HatErwProdHaft = False : HatZiffer46 = False : HatZiffer43bis45 = False
         RisikoGewerblich = False : RisikoPrivat = False : PrivateZusatzrisiken = False
         Gewässerschaden = False : Umweltfragebogen = False
-        grpAnlagen.Height = 30
     End Sub
 
     ''' <summary>
@@ -84,39 +52,22 @@ Public Class ucHaftDokumente
             sTarif = "XII-" & If("1234".Contains(sZiffer.Substring(0, 1)) And sZiffer.Substring(0, 1) <> " ", sZiffer.Substring(0, 1), "1")
         End If
 
-        Dim lst As New List(Of clsDokument)
-        Try
-            Dim oXML As New Xml.XmlDocument
-            oXML.LoadXml(GetEncryptedString(FileHaftAnlagen))
-            For Each oElem As Xml.XmlElement In oXML.DocumentElement.SelectNodes("*")
-                Dim bAnlage As Boolean
-                Select Case oElem.GetAttribute(sTarif)
-                    Case "X" : bAnlage = True
-                    Case "P" : bAnlage = RisikoPrivat
-                    Case "G" : bAnlage = RisikoGewerblich Or Gewässerschaden
-                    Case "O" : bAnlage = PrivateZusatzrisiken
-                    Case "R1" : bAnlage = Not HatErwProdHaft
-                    Case "R2" : bAnlage = HatErwProdHaft And Not HatZiffer46
-                    Case "R3" : bAnlage = HatErwProdHaft And HatZiffer46
-                    Case "R4" : bAnlage = HatErwProdHaft And HatZiffer43bis45
-                    Case "R5" : bAnlage = HatErwProdHaft And Not HatZiffer43bis45
-                    Case Else : bAnlage = False
-                End Select
-                If bAnlage Then
-                    Dim oDok As New clsDokument With {.Gruppe = oElem.GetAttribute("Gruppe"), .AnlageTitle = oElem.GetAttribute("Dokument"),
-                                                      .Formular = oElem.GetAttribute("Formular"), .FileName = oElem.GetAttribute("Datei")}
-                    oDok.chkAuswahl = New genCheckEdit With {.Text = String.Format("{0}: {1} ({2})", oDok.Gruppe, oDok.AnlageTitle, oDok.Formular), .Checked = True}
-                    oDok.chkAuswahl.SetBounds(15, 30 + 24 * lst.Count, 900, 20)
-                    grpAnlagen.Controls.Add(oDok.chkAuswahl)
-                    lst.Add(oDok)
-                End If
-            Next
-        Catch ex As Exception
-            RentadorMsgBox("Die Anlagen zur Haftpflichtversicherung konnten nicht geladen werden: " & ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
-        End Try
-        arrDokument = lst.ToArray
-        AnzDocs = lst.Count
-        grpAnlagen.Height = 40 + 24 * lst.Count
+        LadeAnlagen(FileHaftAnlagen, "Haftpflichtversicherung", Function(oElem) GiltAnlage(oElem.GetAttribute(sTarif)))
     End Sub
+
+    Private Function GiltAnlage(ByVal sWert As String) As Boolean
+        Select Case sWert
+            Case "X" : Return True
+            Case "P" : Return RisikoPrivat
+            Case "G" : Return RisikoGewerblich Or Gewässerschaden
+            Case "O" : Return PrivateZusatzrisiken
+            Case "R1" : Return Not HatErwProdHaft
+            Case "R2" : Return HatErwProdHaft And Not HatZiffer46
+            Case "R3" : Return HatErwProdHaft And HatZiffer46
+            Case "R4" : Return HatErwProdHaft And HatZiffer43bis45
+            Case "R5" : Return HatErwProdHaft And Not HatZiffer43bis45
+            Case Else : Return False
+        End Select
+    End Function
 
 End Class

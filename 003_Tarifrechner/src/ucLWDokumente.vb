@@ -4,31 +4,17 @@
 ''' Anlagen mit Datei werden dem Dokument beigefügt.
 ''' </summary>
 Public Class ucLWDokumente
-    Inherits System.Windows.Forms.UserControl
-
-    ''' <summary>Eine Anlage: Gruppe, Titel, PDF-Datei und Auswahl.</summary>
-    Public Class clsDokument
-        Public Property Gruppe As String
-        Public Property AnlageTitle As String
-        Public Property FileName As String
-        Friend chkDocument As genCheckEdit
-        Public ReadOnly Property Gewählt As Boolean
-            Get
-                Return FileName <> "" And chkDocument.Checked
-            End Get
-        End Property
-        Public ReadOnly Property Wählbar As Boolean
-            Get
-                Return FileName <> "" And Not chkDocument.Checked
-            End Get
-        End Property
-    End Class
-
-    Public arrDokument() As clsDokument = {}
-
 #Region "Properties"
     Public Property RKZ As String = ""
-    Public Property AnzDocs As Short
+    ' Die Landwirtschaft zählt ihre Anlagen als Short.
+    Public Shadows Property AnzDocs As Short
+        Get
+            Return CShort(MyBase.AnzDocs)
+        End Get
+        Set(ByVal value As Short)
+            MyBase.AnzDocs = value
+        End Set
+    End Property
     Public Property Fragebogen As Boolean
     Public Property FragebogenPDF As Boolean
     Public Property IsF As Boolean
@@ -76,20 +62,12 @@ Public Class ucLWDokumente
     Public Property IsVDS2079 As Boolean
 #End Region
 
-    Public Sub New()
-        MyBase.New()
-        InitializeComponent()
-    End Sub
-
     ''' <summary>Leert die Liste und die Merkmale der Sparten.</summary>
-    Public Sub Reset()
-        grpAnlagen.Controls.Clear()
-        arrDokument = New clsDokument() {}
-        AnzDocs = 0
+    Public Overrides Sub Reset()
+        MyBase.Reset()
         Fragebogen = False : FragebogenPDF = False
         IsF = False : IsED = False : IsLW = False : IsST = False : IsELEM = False
         IsBUklein = False : IsBUmittel = False : IstKomfort = False : IstBasis = False : IstMehrkosten = False
-        grpAnlagen.Height = 30
     End Sub
 
     ''' <summary>
@@ -98,45 +76,27 @@ Public Class ucLWDokumente
     ''' Fragebogen, FragebogenPDF); eine ohne gilt immer.
     ''' </summary>
     Public Sub LadeKlauseln(ByVal sRKZ As String)
-        Dim lst As New List(Of clsDokument)
         RKZ = sRKZ
-        grpAnlagen.Controls.Clear()
-        Try
-            Dim oXML As New Xml.XmlDocument
-            oXML.LoadXml(GetEncryptedString(FileLWAnlagen))
-            For Each oElem As Xml.XmlElement In oXML.DocumentElement.SelectNodes("*")
-                Dim bAnlage As Boolean
-                Select Case oElem.GetAttribute("Sparte")
-                    Case "F" : bAnlage = IsF
-                    Case "ED" : bAnlage = IsED
-                    Case "LW" : bAnlage = IsLW
-                    Case "ST" : bAnlage = IsST
-                    Case "ELEM" : bAnlage = IsELEM
-                    Case "BUklein" : bAnlage = IsBUklein
-                    Case "BUmittel" : bAnlage = IsBUmittel
-                    Case "Komfort" : bAnlage = IstKomfort
-                    Case "Basis" : bAnlage = IstBasis
-                    Case "Mehrkosten" : bAnlage = IstMehrkosten
-                    Case "Fragebogen" : bAnlage = Fragebogen
-                    Case "FragebogenPDF" : bAnlage = FragebogenPDF
-                    Case Else : bAnlage = True
-                End Select
-                If bAnlage Then
-                    Dim oDok As New clsDokument With {.Gruppe = oElem.GetAttribute("Gruppe"), .AnlageTitle = oElem.GetAttribute("Dokument"),
-                                                      .FileName = oElem.GetAttribute("Datei")}
-                    oDok.chkDocument = New genCheckEdit With {.Text = String.Format("{0}: {1}", oDok.Gruppe, oDok.AnlageTitle), .Checked = True}
-                    oDok.chkDocument.SetBounds(15, 30 + 24 * lst.Count, 900, 20)
-                    grpAnlagen.Controls.Add(oDok.chkDocument)
-                    lst.Add(oDok)
-                End If
-            Next
-        Catch ex As Exception
-            RentadorMsgBox("Die Anlagen zur Landwirtschaftlichen Versicherung konnten nicht geladen werden: " & ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
-        End Try
-        arrDokument = lst.ToArray
-        AnzDocs = CShort(lst.Count)
-        grpAnlagen.Height = 40 + 24 * lst.Count
+        LadeAnlagen(FileLWAnlagen, "Landwirtschaftlichen Versicherung", AddressOf GiltAnlage, bNurMitDatei:=True, bMitFormular:=False)
         Me.Height = grpAnlagen.Height + 5
     End Sub
+
+    Private Function GiltAnlage(ByVal oElem As Xml.XmlElement) As Boolean
+        Select Case oElem.GetAttribute("Sparte")
+            Case "F" : Return IsF
+            Case "ED" : Return IsED
+            Case "LW" : Return IsLW
+            Case "ST" : Return IsST
+            Case "ELEM" : Return IsELEM
+            Case "BUklein" : Return IsBUklein
+            Case "BUmittel" : Return IsBUmittel
+            Case "Komfort" : Return IstKomfort
+            Case "Basis" : Return IstBasis
+            Case "Mehrkosten" : Return IstMehrkosten
+            Case "Fragebogen" : Return Fragebogen
+            Case "FragebogenPDF" : Return FragebogenPDF
+            Case Else : Return True
+        End Select
+    End Function
 
 End Class

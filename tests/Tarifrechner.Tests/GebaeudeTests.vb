@@ -182,17 +182,4 @@ Public Class GebaeudeTests
         End Try
     End Sub
 
-    ''' <summary>Answers the next RentadorMsgBox (dlgMessage) with OK after pPruefen has read it.</summary>
-    Private Shared Sub MeldungBeantworten(pPruefen As Action(Of dlgMessage))
-        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler oTimer.Tick, Sub()
-                                    Dim dlg = Application.OpenForms.OfType(Of dlgMessage)().FirstOrDefault(Function(f) f.Visible)
-                                    If dlg Is Nothing Then Return
-                                    oTimer.Dispose()
-                                    pPruefen(dlg)
-                                    dlg.cmdOK.PerformClick()
-                                End Sub
-        oTimer.Start()
-    End Sub
-
 End Class

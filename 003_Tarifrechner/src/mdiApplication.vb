@@ -97,10 +97,12 @@ Public Class mdiApplication
 
     Private Sub cmdLogoImportieren_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLogoImportieren.ItemClick
         ImportLogo()
+        FremdLogo = CompareLogo()
     End Sub
 
     Private Sub cmdLogoZuruecksetzen_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLogoZuruecksetzen.ItemClick
         ResetLogo()
+        FremdLogo = CompareLogo()
     End Sub
 
     Private Sub cmdAktualisieren_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdAktualisieren.ItemClick

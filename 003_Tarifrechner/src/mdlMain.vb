@@ -35,6 +35,7 @@ Module mdlMain
             gLWBetriebsarten = New clsLandwirtschaftBetriebsarten
             gUnfallBetriebsarten = New clsUnfallBetriebsarten
             gUnfallTarif = New clsUnfall
+            FremdLogo = CompareLogo()
         Catch ex As Exception
             MsgBox(String.Format("Die Tarifdaten konnten nicht geladen werden: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try

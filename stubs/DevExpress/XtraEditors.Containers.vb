@@ -322,7 +322,10 @@ Namespace Global.DevExpress.XtraEditors
             _split.Panel2.Controls.Add(Panel2)
             _split.FixedPanel = FixedPanel.Panel1
             Controls.Add(_split)
-            AddHandler _split.SplitterMoved, Sub() RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+            AddHandler _split.SplitterMoved, Sub()
+                                                 _position = _split.SplitterDistance
+                                                 RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+                                             End Sub
         End Sub
         Public Event SplitterPositionChanged As EventHandler
         Public ReadOnly Property Panel1 As SplitGroupPanel
@@ -340,18 +343,29 @@ Namespace Global.DevExpress.XtraEditors
                 _split.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
             End Set
         End Property
+        ''' <summary>A position set before the control has its size is kept and applied once it fits.</summary>
         Public Property SplitterPosition As Integer
             Get
                 Return _split.SplitterDistance
             End Get
             Set(value As Integer)
-                Try
-                    _split.SplitterDistance = value
-                Catch ex As InvalidOperationException
-                Catch ex As ArgumentException
-                End Try
+                _position = value
+                PositionAnwenden()
             End Set
         End Property
+        Private _position As Integer = -1
+        Private Sub PositionAnwenden()
+            If _position < 0 OrElse _split.SplitterDistance = _position Then Return
+            Try
+                _split.SplitterDistance = _position
+            Catch ex As InvalidOperationException
+            Catch ex As ArgumentException
+            End Try
+        End Sub
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            PositionAnwenden()
+        End Sub
         Public Property FixedPanel As SplitFixedPanel
             Get
                 Return _fixed

@@ -43,6 +43,14 @@ Public Class HaftTests
     End Function
 
     <Fact>
+    Public Sub Produktbeschreibung_ZeigtDenTextDesWagnisses()
+        Using frm As New infoProduktbeschreibungen With {.Produktbeschreibung = "AH1071", .Sachversicherungssumme = "3.000.000 €"}
+            frm.Show()
+            Assert.Contains("bis 3.000.000 € pauschal", frm.memoBeschreibung.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NeueBerechnung_BaeckereiBeitragAusLohnsumme()
         Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
         Try

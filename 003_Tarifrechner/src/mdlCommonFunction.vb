@@ -1440,7 +1440,7 @@ errorHandler:
     ''' </summary>
     Public Sub UpdateApplication()
         Try
-            Dim sUpdater As String = My.Application.Info.DirectoryPath & "\telraVo.exe"
+            Dim sUpdater As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "telraVo.exe")
 
             If My.Computer.FileSystem.FileExists(sUpdater) = True Then
                 If MsgBox(String.Format("Für die Aktualisierung der Anwendung wird diese kurzzeitig geschlossen!{0}{0}Möchten Sie fortfahren?", vbNewLine), MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Yes Then

@@ -42,13 +42,13 @@ Public Class clsInstallTests
         Dim sListe = String.Join(vbCrLf,
             "alt.txt;;;2020-01-01;ACTIVE;Veraltete Datei",
             "aktuell.txt;;;2020-01-01;ACTIVE;Aktuelle Datei",
-            "tarif.xml;\Tarife;;2020-01-01;ACTIVE;Tarif",
+            "Tarif Gebäude.xml;\Tarife;;2020-01-01;ACTIVE;Tarif",
             "programm.dll;;2.0.0.0;;ACTIVE;Programm",
             "einmal.txt;;;;INSTONLY;Vorlage",
             "vorhanden.txt;;;;INSTONLY;Vorlage",
             "weg.txt;;;;DELETE;Entfernen")
 
-        Using oServer As New UpdateServer(sListe, "alt.txt", "neu", "aktuell.txt", "neu", "tarif.xml", "<Tarif/>",
+        Using oServer As New UpdateServer(sListe, "alt.txt", "neu", "aktuell.txt", "neu", "Tarif Gebäude.xml", "<Tarif/>",
                                           "programm.dll", "neu", "einmal.txt", "neu", "vorhanden.txt", "neu"),
               oMeldungen As New Meldungen()
             Assert.True(Aktualisieren())
@@ -58,7 +58,7 @@ Public Class clsInstallTests
 
         Assert.Equal("neu", Inhalt("alt.txt"))
         Assert.Equal("lokal", Inhalt("aktuell.txt"))
-        Assert.Equal("<Tarif/>", Inhalt(Path.Combine("Tarife", "tarif.xml")))
+        Assert.Equal("<Tarif/>", Inhalt(Path.Combine("Tarife", "Tarif Gebäude.xml")))
         Assert.Equal("neu", Inhalt("programm.dll"))
         Assert.Equal("neu", Inhalt("einmal.txt"))
         Assert.Equal("lokal", Inhalt("vorhanden.txt"))

@@ -29,6 +29,9 @@ Namespace Global.DevExpress.Pdf.Native
                 objs.Add(String.Format(CultureInfo.InvariantCulture, "<< /Type /Page /Parent 2 0 R /MediaBox [0 0 {0:0.##} {1:0.##}] /Resources << /Font << /F1 3 0 R /F2 4 0 R /F3 5 0 R /F4 6 0 R >> >> /Contents {2} 0 R >>", pg.Width, pg.Height, 9 + 2 * k))
                 Dim c As New Text.StringBuilder()
                 For Each t In pg.Items
+                    ' A run of spaces alone (e.g. a narrow spacer between digits) stays a gap: a text reader
+                    ' takes every space glyph for a word break, however narrow.
+                    If t.Text.Trim() = "" Then Continue For
                     Dim fnt = 1 + If(t.Bold, 1, 0) + If(t.Italic, 2, 0)
                     c.AppendFormat(CultureInfo.InvariantCulture, "BT /F{0} {1:0.##} Tf {2:0.##} {3:0.##} Td ({4}) Tj ET" & vbLf, fnt, t.Size, t.X, pg.Height - t.Y, Str(t.Text))
                 Next

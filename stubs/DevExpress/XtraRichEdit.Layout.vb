@@ -24,11 +24,19 @@ Namespace Global.DevExpress.XtraRichEdit.Layout
             722, 278, 500, 667, 556, 833, 722, 778, 667, 778, 722, 667, 611, 722, 667, 944, 667, 667, 611, 278, 278, 278, 469, 556,
             333, 556, 556, 500, 556, 556, 278, 556, 556, 222, 222, 500, 222, 833, 556, 556, 556, 556, 333, 500, 278, 556, 500, 722,
             500, 500, 500, 334, 260, 334, 584}
+        ' Helvetica-Bold advance widths of the same characters: the PDF draws bold text in that font.
+        Private Shared ReadOnly WB As Integer() = {278, 333, 474, 556, 556, 889, 722, 238, 333, 333, 389, 584, 278, 333, 278, 278,
+            556, 556, 556, 556, 556, 556, 556, 556, 556, 556, 333, 333, 584, 584, 584, 611, 975, 722, 722, 722, 722, 667, 611, 778,
+            722, 278, 556, 722, 611, 833, 722, 778, 667, 778, 722, 667, 611, 722, 667, 944, 667, 667, 611, 333, 278, 333, 584, 556,
+            333, 556, 611, 556, 611, 556, 333, 611, 611, 278, 278, 556, 278, 889, 611, 611, 611, 611, 389, 556, 333, 611, 556, 778,
+            556, 556, 500, 389, 280, 389, 584}
 
         Public Shared Function CharWidth(c As Char, size As Single, bold As Boolean) As Single
+            ' A letter with umlaut or accent is as wide as its base letter.
+            If AscW(c) > 126 Then c = c.ToString().Normalize(Text.NormalizationForm.FormD)(0)
             Dim v = AscW(c)
-            Dim wd = If(v >= 32 AndAlso v <= 126, W(v - 32), If(Char.IsUpper(c), 700, 556))
-            Return wd * size / 1000.0F * If(bold, 1.06F, 1.0F)
+            Dim wd = If(v >= 32 AndAlso v <= 126, If(bold, WB, W)(v - 32), If(c = "ß"c, 611, If(Char.IsUpper(c), 700, 556)))
+            Return wd * size / 1000.0F
         End Function
 
         Private Shared Function Twips(header As String, word As String, def As Single) As Single

@@ -43,6 +43,22 @@ Public Class DocumentPipelineTests
     End Sub
 
     <Fact>
+    Public Sub Vorschlag_GemischtesDatumInDerSchriftDesFeldesUndZiffernAlsEinWort()
+        ' The program spaces the digits inside the bookmark "Dokument" (a 2 pt space after each); the date outside keeps its field's font.
+        Dim sVorlage As String = ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Vorlagen) & "Test_Dokument.rtf"
+        File.WriteAllText(sVorlage, "{\rtf1{\fonttbl{\f0 Arial;}}\pard\fs18 {\*\bkmkstart Dokument}Vorgang {\field{\*\fldinst MERGEFIELD Tarifierung}{\fldrslt x}}{\*\bkmkend Dokument}\par Datum: {\field{\*\fldinst MERGEFIELD Datum}{\fldrslt x}}\par}")
+        Using frm As frmAntragGruppenunfall = Antrag()
+            Dim sPdf As String = Path.GetTempFileName()
+            clsRepotFields.PrintRTFGruppenunfall(frm, "Test_Dokument.rtf", "Vorschlag", 2, sPdf)
+            Dim sText As String = File.ReadAllText(sPdf, Text.Encoding.GetEncoding(28591))
+            Assert.Contains(String.Format("(Datum: {0:dd.MM.yyyy})", Today), sText)
+            ' No space glyph between the spaced digits: a reader takes GUV4711 for one word.
+            Assert.DoesNotContain("( ) Tj", sText)
+            File.Delete(sPdf) : File.Delete(sVorlage)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Vorschlag_OhneAusgabeartInDerVorschau()
         Using frm As frmAntragGruppenunfall = Antrag()
             clsRepotFields.PrintRTFGruppenunfall(frm, "Vorlage_Angebot_Gruppenunfallversicherung.rtf", "Vorschlag", 0)

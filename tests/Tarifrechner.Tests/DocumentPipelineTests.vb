@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Tarifrechner
 
@@ -50,6 +51,53 @@ Public Class DocumentPipelineTests
             Using objPreview As frmPreview = Application.OpenForms.OfType(Of frmPreview)().Single(Function(f) f.Text = "Vorschau Vorschlag - Vorgang GUV4711")
                 Assert.True(objPreview.PrintControl1.PageCount > 0)
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>The merge fields of a template in Vorlagen (RTF's \'xx read as code page 1252).</summary>
+    Private Shared Function Felder(sVorlage As String) As HashSet(Of String)
+        Dim oKodierung = Text.Encoding.GetEncoding(1252)
+        Dim sText = File.ReadAllText(ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Vorlagen) & sVorlage, oKodierung)
+        sText = Regex.Replace(sText, "\\'([0-9a-f]{2})", Function(m) oKodierung.GetString({Convert.ToByte(m.Groups(1).Value, 16)}))
+        Return New HashSet(Of String)(Regex.Matches(sText, "MERGEFIELD ([^}\s]+)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value))
+    End Function
+
+    ''' <summary>Every column the product's FormData fills stands as a merge field in each of its templates.</summary>
+    Private Shared Sub AlleFelderIn(dt As DataTable, ParamArray arrVorlagen() As String)
+        For Each sVorlage In arrVorlagen
+            Dim oFelder = Felder(sVorlage)
+            Assert.Empty(dt.Columns.Cast(Of DataColumn)().Where(Function(c) Not oFelder.Contains(c.ColumnName)).Select(Function(c) sVorlage & ": " & c.ColumnName))
+        Next
+    End Sub
+
+    ''' <summary>Opens a product as the main window does (mdlApplHandling.Open...) and gives its form.</summary>
+    Private Shared Function Oeffnen(Of T As Form)(pOpen As Action(Of String)) As T
+        Tarifrechner.My.Forms.mdiApplication.Show()
+        pOpen("")
+        Application.DoEvents()
+        Return Tarifrechner.My.Forms.mdiApplication.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    <Fact>
+    Public Sub Vorlagen_EnthaltenJedesFeldIhresProdukts()
+        Dim arrDokumente = {"Angebot_{0}.rtf", "Antrag_{0}.rtf", "Antrag_vDZ_{0}.rtf", "vDeckungszusage_{0}.rtf"}
+        Dim Vorlagen = Function(sProdukt As String, arrWeitere As String()) arrDokumente.Select(Function(s) "Vorlage_" & String.Format(s, sProdukt)).Concat(arrWeitere).ToArray()
+        Using New Meldungen
+            Dim frmGewerbe = Oeffnen(Of frmAntragInhalt)(AddressOf OpenGewerbe), frmLW = Oeffnen(Of frmAntragLWFeuer)(AddressOf OpenLandwirtschaft)
+            Dim frmGebäude = Oeffnen(Of frmGewerbeGebäude)(AddressOf OpenGebäude), frmHaft = Oeffnen(Of frmAntragHaft)(AddressOf OpenHaft)
+            Dim frmUnfall = Oeffnen(Of frmAntragGruppenunfall)(AddressOf OpenGruppenunfall)
+            Try
+                AlleFelderIn(clsRTFAusgabeInhalt.FormData(frmGewerbe), Vorlagen("Geschäftsversicherung", {"Vorlage_Rechenweg.rtf", "Vorlage_Gesamtfragebogen_Sach.rtf", "Vorlage_Fragebogen_Gaststaetten.rtf", "Vorlage_Anschreiben_Kunde.rtf"}))
+                AlleFelderIn(clsRTFAusgabeLandwirtschaft.FormData(frmLW), Vorlagen("LandwirtschaftlVersicherung", {"Vorlage_Rechenweg.rtf", "Vorlage_Gesamtfragebogen_Sach.rtf", "Vorlage_Anschreiben_Kunde.rtf"}))
+                AlleFelderIn(clsRTFAusgabeGebaeude.FormData(frmGebäude), Vorlagen("Gebäudeversicherung", {"Vorlage_Rechenweg_Gebäude.rtf", "Vorlage_Anschreiben_Kunde_Gebäude.rtf"}))
+                AlleFelderIn(clsRTFAusgabeHaft.FormData(frmHaft), Vorlagen("Haftpflichtversicherung", {"Vorlage_Anschreiben_Kunde_BHV.rtf"}))
+                AlleFelderIn(clsRTFAusgabeUnfall.FormData(frmUnfall), Vorlagen("Gruppenunfallversicherung", {"Vorlage_Anschreiben_Unfall.rtf"}))
+                AlleFelderIn(clsRTFAusgabeUnfall.FormData2(frmUnfall, New ucDetailPersonen), "Zusatzerklärung_Gruppenunfall.rtf")
+            Finally
+                For Each frm As Form In {frmGewerbe, frmLW, frmGebäude, frmHaft, frmUnfall}
+                    frm.Close()
+                Next
+            End Try
         End Using
     End Sub
 

@@ -227,6 +227,25 @@ Public Class DocumentTests
         Assert.DoesNotContain("Tarif.pdf", sText)
         Directory.Delete(sOrdner, True)
     End Sub
+
+    <Fact>
+    Public Sub Dokumentausgabe_GruppenunfallVersendetDieKundeninformation()
+        Dim dVorher As Date = Date.Now
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.Vorgang = "GUV4712"
+            ' Choosing the document type loads the attachments from "Anlagen Unfall" (Kundeninformation ticked).
+            frm.optDruckprozess.SelectedIndex = 1
+            BeiDialog(Of dlgDokumentausgabe2)(Sub(d)
+                                                   d.chkMail.Checked = True
+                                                   d.cmdOK.PerformClick()
+                                               End Sub)
+            frm.Druckprozess("Vorlage_Antrag_Gruppenunfallversicherung.rtf", "Muster Antrag.pdf", "Antrag", False)
+        End Using
+        Dim oMail As FileInfo = New DirectoryInfo(Path.GetTempPath()).GetDirectories("SendFileTO_*").Where(Function(d) d.CreationTime >= dVorher.AddSeconds(-1)).SelectMany(Function(d) d.GetFiles("*.eml")).Single(Function(f) File.ReadAllText(f.FullName).Contains("Vorgang GUV4712"))
+        Assert.Contains("Kundeninformation.pdf", File.ReadAllText(oMail.FullName))
+        oMail.Directory.Delete(True)
+    End Sub
 #End Region
 
 #Region "Logo"

@@ -312,8 +312,7 @@ Partial Public Class frmAntragInhalt
         ' These handlers are wired only to CheckEdit controls. Any other sender would make
         ' DirectCast throw.
         Dim checkBox As DevExpress.XtraEditors.CheckEdit = DirectCast(sender, DevExpress.XtraEditors.CheckEdit)
-        ' A modal dialog disables the whole form under Mono; that must not clear the choice.
-        If checkBox.Enabled = False And Me.Enabled Then
+        If checkBox.Enabled = False Then
             checkBox.Checked = False
         End If
     End Sub

@@ -52,8 +52,7 @@ Public Class genCheckEdit
 
 #Region "Sperren"
     Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
-        ' Ein modaler Dialog sperrt unter Mono das ganze Fenster: das sperrt nicht das Feld.
-        If Not Enabled AndAlso (TopLevelControl Is Nothing OrElse TopLevelControl.Enabled) Then
+        If Not Enabled Then
             If KillCheckByDisabling AndAlso Checked Then Checked = False
             If m_bEigenerFehler Then Pruefen()
         End If

@@ -105,8 +105,7 @@ Public Class genTextEdit
 
 #Region "Sperren"
     Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
-        ' Ein modaler Dialog sperrt unter Mono das ganze Fenster: das sperrt nicht das Feld.
-        If Not Enabled AndAlso (TopLevelControl Is Nothing OrElse TopLevelControl.Enabled) Then
+        If Not Enabled Then
             If KillValueByDisabling Then MyBase.EditValue = ""
             If m_bEigenerFehler Then Pruefen()
         End If

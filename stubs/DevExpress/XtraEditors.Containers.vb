@@ -58,6 +58,70 @@ Namespace Global.DevExpress.XtraEditors
         Public Property AllowFormSkin As Boolean = True
         Public Property AllowMdiBar As Boolean
         Public Property FormBorderEffect As Integer
+
+        Private _modalGesperrt As Boolean, _schliessen As Boolean
+
+        ''' <summary>
+        ''' Mono's Form.ShowDialog sets Enabled = False on every other open form, so that each of their
+        ''' controls reads Enabled = False and raises EnabledChanged; .NET only disables the window.
+        ''' The form keeps Enabled here: Mono's modal loop still blocks its window.
+        ''' </summary>
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            If _modalGesperrt Then Return
+            If Not Enabled AndAlso VonShowDialog() Then
+                _modalGesperrt = True
+                Try
+                    Enabled = True
+                Finally
+                    _modalGesperrt = False
+                End Try
+                Return
+            End If
+            MyBase.OnEnabledChanged(e)
+        End Sub
+
+        ''' <summary>Whether the nearest Enabled setter on the stack was called by Form.ShowDialog.</summary>
+        Private Shared Function VonShowDialog() As Boolean
+            Dim frames As StackFrame() = New StackTrace().GetFrames()
+            Dim i As Integer = Array.FindIndex(frames, Function(f) f.GetMethod().Name = "set_Enabled")
+            If i < 0 OrElse i + 1 >= frames.Length Then Return False
+            Dim caller As Reflection.MethodBase = frames(i + 1).GetMethod()
+            Return caller.Name = "ShowDialog" AndAlso caller.DeclaringType Is GetType(Form)
+        End Function
+
+        ''' <summary>
+        ''' Closing under Mono validates every child (ValidateChildren); .NET validates only the active
+        ''' control and its containers, so a hidden or disabled editor the user never entered is not checked.
+        ''' </summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Dim vorher As Boolean = _schliessen
+            _schliessen = (m.Msg = &H10) ' WM_CLOSE
+            Try
+                MyBase.WndProc(m)
+            Finally
+                _schliessen = vorher
+            End Try
+        End Sub
+
+        Public Overrides Function ValidateChildren() As Boolean
+            If Not _schliessen Then Return MyBase.ValidateChildren()
+            _schliessen = False
+            Dim c As Control = ActiveControl
+            While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+                c = CType(c, ContainerControl).ActiveControl
+            End While
+            Const flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            While c IsNot Nothing AndAlso c IsNot Me
+                If c.CausesValidation Then
+                    Dim e As New CancelEventArgs
+                    GetType(Control).GetMethod("OnValidating", flags).Invoke(c, {e})
+                    If e.Cancel Then Return False
+                    GetType(Control).GetMethod("OnValidated", flags).Invoke(c, {EventArgs.Empty})
+                End If
+                c = c.Parent
+            End While
+            Return True
+        End Function
     End Class
 
     Public Class XtraUserControl

@@ -63,17 +63,17 @@ Namespace Global.DevExpress.XtraEditors.Mask
             Return "09#L?AaC&".IndexOf(maskChar) < 0
         End Function
 
-        ''' <summary>Whether a text matches the mask (complete unless blanks are ignored).</summary>
+        ''' <summary>Whether a text matches the mask: every required position filled (an empty text passes where blanks are ignored).</summary>
         Public Function IsMatch(text As String) As Boolean
             text = If(text, "")
             Select Case _type
                 Case MaskType.Simple, MaskType.Regular
-                    If text = "" Then Return IgnoreMaskBlank
+                    If text = "" AndAlso IgnoreMaskBlank Then Return True
                     If text.Length > _mask.Length Then Return False
                     For i As Integer = 0 To text.Length - 1
                         If Not Fits(_mask(i), text(i)) Then Return False
                     Next
-                    Return text.Length = _mask.Length OrElse _mask.Substring(text.Length).All(Function(m) m = "9"c OrElse m = "#"c OrElse m = "a"c OrElse m = "?"c OrElse m = "&"c)
+                    Return text.Length = _mask.Length OrElse _mask.Substring(text.Length).All(Function(m) IsLiteral(m) OrElse m = "9"c OrElse m = "#"c OrElse m = "a"c OrElse m = "?"c OrElse m = "&"c)
                 Case MaskType.RegEx
                     Return (text = "" AndAlso IgnoreMaskBlank) OrElse System.Text.RegularExpressions.Regex.IsMatch(text, "^(" & _mask & ")$")
                 Case MaskType.Numeric

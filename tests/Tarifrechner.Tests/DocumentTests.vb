@@ -89,6 +89,15 @@ Public Class DocumentTests
                 Assert.Equal("123456", oGeladen.Agentur(1))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Vertriebsmitarbeiter_SchliesstMitLeeremVerstecktemFeld()
+        ' The hidden, empty txtVDBezirk (mask "000 0000") was never entered: closing does not check it.
+        Dim frm As New frmVertriebsmitarbeiter
+        frm.Show()
+        frm.Close()
+        Assert.True(frm.IsDisposed)
+    End Sub
 #End Region
 
 #Region "Interessenten"

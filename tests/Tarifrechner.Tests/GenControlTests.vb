@@ -52,18 +52,6 @@ Public Class GenControlTests
     End Sub
 
     <Fact>
-    Public Sub Meldung_LaesstWerteImFensterStehen()
-        Using frm As New System.Windows.Forms.Form, oMeldungen As New Meldungen()
-            Dim n As New genNumericEdit With {.KillValueByDisabling = True}
-            frm.Controls.Add(n)
-            frm.Show()
-            n.EditValue = "250"
-            RentadorMsgBox("Hinweis", MsgBoxStyle.Information)
-            Assert.Equal(250D, n.DecimalValue)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub ValidationError_SetztUndLoestFehlerfarbe()
         Dim t As New genTextEdit
         Assert.False(SetValidationError(True, t))

@@ -158,6 +158,22 @@ Public Class HaftTests
     End Sub
 
     <Fact>
+    Public Sub Meldung_LaesstBeitragDesFormularsStehen()
+        ' Under Mono a modal dialog must not switch off the form behind it (nor its fields).
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            Dim bGesperrt As Boolean
+            MeldungBeantworten(Sub(dlg) bGesperrt = Not frm.objHaftVersicherungsumfang.cmbSachschadenSB.Enabled)
+            RentadorMsgBox("Hinweis", MsgBoxStyle.Information)
+            Assert.Equal(1666D, frm.curBruttoBeitragBHV.DecimalValue)
+            Assert.Equal(1666D, frm.curBruttoBeitragGesamt.DecimalValue)
+            Assert.False(bGesperrt)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Zusatzwagnis_BeitragNachMengeMitMindestbeitragUndFreibetrag()
         Dim o As New ucHaftZusatzwagnis With {.ShowMenge = True}
         o.Risiko.BeitragssatzTarif(clsRisiko.TarifEnum.P2SV1) = 12D

@@ -67,6 +67,20 @@ Namespace Global.DevExpress.XtraEditors
             If _fromInner Then MyBase.OnLostFocus(e)
         End Sub
 
+        ''' <summary>
+        ''' Mono's ContainerControl.Select goes on into the inner control even when the field being left
+        ''' refused its validation and kept the focus, so that field is validated (and its message shown)
+        ''' a second time; .NET stops there.
+        ''' </summary>
+        Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)
+            Dim c As IContainerControl = If(Parent Is Nothing, Nothing, Parent.GetContainerControl())
+            If c IsNot Nothing Then
+                c.ActiveControl = Me
+                If c.ActiveControl IsNot Me Then Return
+            End If
+            MyBase.Select(directed, forward)
+        End Sub
+
         Protected Overridable Function CreateProperties() As RepositoryItem
             Return New RepositoryItem
         End Function

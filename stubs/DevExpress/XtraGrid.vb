@@ -546,7 +546,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                     End If
                     c.ApplyTo(dc)
                 Next
-                g.AllowUserToAddRows = OptionsBehavior.AllowAddRows = DefaultBoolean.True
+                ' DevExpress shows its new item row only where NewItemRowPosition asks for it, which no view here does.
+                g.AllowUserToAddRows = False
                 g.AllowUserToDeleteRows = OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False
                 g.ReadOnly = Not OptionsBehavior.Editable
                 g.AllowUserToResizeRows = OptionsCustomization.AllowRowSizing

@@ -182,6 +182,23 @@ Public Class GewerbeTests
     End Sub
 
     <Fact>
+    Public Sub Betriebsartwechsel_PauschaldeklarationenNeuUndBeitragFolgt()
+        Using frm = NeueBerechnung("Bäckerei", 250000)
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEE
+            Application.DoEvents()
+            frm.cmbHauptwagnis.EditValue = "Einzelhandel Bekleidung"
+            Warten(Function() Not frm.objTimer.Enabled)
+            frm.cmbHauptwagnis.DoValidate()
+            Assert.Contains(m_lstMeldungen, Function(m) m.Contains("Hauptwagnis gewechselt"))
+            Assert.Equal("47710", frm.BANR)
+            Assert.Equal(CType(frm.objGridControlPD_ED.DataSource, DataTable).Rows.Count, frm.objGridViewPD_ED.RowCount)
+            frm.objSparteGewerbe.curCalc_GG_VSU1.DecimalValue = 250000
+            frm.objSparteGewerbe.curCalc_GG_VSU1.DoValidate()
+            Assert.True(frm.curJBB_GS.DecimalValue > 0)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Laden_AntragEinesAnderenProduktsWirdAbgewiesen()
         MeldungenBestaetigen()
         Dim sDatei As String = Path.Combine(Path.GetTempPath(), "GewerbeTests_Haft.xml")

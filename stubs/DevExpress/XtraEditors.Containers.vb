@@ -41,6 +41,12 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>The inner text box of a text editor.</summary>
     Public Class TextBoxMaskBox
         Inherits TextBox
+        ' A click focuses Mono's TextBox in its WndProc and selects it again in Control's: a field being left that refuses its
+        ' validation (with a message) is validated twice. .NET tries once, and so does the box here (&H201 = WM_LBUTTONDOWN).
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            If m.Msg = &H201 AndAlso Not Focused AndAlso Not Focus() Then Return
+            MyBase.WndProc(m)
+        End Sub
     End Class
 
     Public Class XtraForm

@@ -561,22 +561,26 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A date editor on a DateTimePicker; EditValue is a Date or Nothing (Delete clears it).</summary>
+    ''' <summary>
+    ''' A date editor as DevExpress' is: a text box that takes a typed date (dd.MM.yyyy) and its drop-down button
+    ''' opening a MonthCalendar; EditValue is a Date or Nothing (emptying the box clears it).
+    ''' </summary>
     Public Class DateEdit
         Inherits PopupBaseEdit
+        Private ReadOnly _calendar As New MonthCalendar With {.MaxSelectionCount = 1}
+        Private ReadOnly _popup As New ToolStripDropDown With {.Padding = Padding.Empty}
 
         Public Sub New()
-            AddHandler Box.ValueChanged, AddressOf Box_ValueChanged
-            AddHandler Box.CloseUp, Sub() If EditValue Is Nothing AndAlso Not Properties.ReadOnly Then SetValue(Box.Value.Date, True) : ShowValue()
-            AddHandler Box.KeyDown, AddressOf Box_KeyDown
+            _popup.Items.Add(New ToolStripControlHost(_calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
+            AddHandler _calendar.DateSelected, AddressOf Calendar_DateSelected
+            AddHandler _popup.Closed, Sub() OnClosed()
+            AddHandler ButtonClick, Sub() If _popup.Visible Then _popup.Close() Else ShowCalendar()
+            ' As under DevExpress' date mask, the box takes the digits and separators of a date only.
+            AddHandler Box.KeyPress, Sub(s, e) If Not (Char.IsControl(e.KeyChar) OrElse Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "."c) Then e.Handled = True
         End Sub
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemDateEdit
-        End Function
-
-        Protected Overrides Function CreateInner() As Control
-            Return New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}
         End Function
 
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
@@ -585,9 +589,10 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
-        Private Shadows ReadOnly Property Box As DateTimePicker
+        ''' <summary>The drop-down button of Properties.Buttons opens the calendar.</summary>
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
             Get
-                Return CType(Inner, DateTimePicker)
+                Return True
             End Get
         End Property
 
@@ -638,38 +643,39 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        Private Sub Box_ValueChanged(sender As Object, e As EventArgs)
-            If Updating OrElse Properties.ReadOnly Then Return
-            If SetValue(Box.Value.Date, True) Then OnTextChanged(e)
+        ''' <summary>A typed date becomes the value once it is complete (d.M.yyyy); an emptied box clears it.</summary>
+        Protected Overrides Function ParseText(s As String) As Object
+            Dim t As Date
+            If s.Trim() = "" Then Return If(Properties.AllowNullInput = DefaultBoolean.False, EditValue, Nothing)
+            If Date.TryParseExact(s.Trim(), {Pattern, "d.M.yyyy"}, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, t) Then Return t
+            Return EditValue
+        End Function
+
+        ''' <summary>On leaving, a shorter date ("13.12.80") is taken as well; text that is no date shows the value again.</summary>
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            Dim t As Date
+            If Box.Text.Trim() <> "" AndAlso Date.TryParse(Box.Text, t) Then SetValue(t.Date, True)
             ShowValue()
+            MyBase.OnValidating(e)
         End Sub
 
-        Private Sub Box_KeyDown(sender As Object, e As KeyEventArgs)
-            If (e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back) AndAlso Not Properties.ReadOnly AndAlso Properties.AllowNullInput <> DefaultBoolean.False Then
-                If SetValue(Nothing, True) Then OnTextChanged(e)
-                ShowValue()
-                e.Handled = True
-            End If
+        Private Sub ShowCalendar()
+            _calendar.SetDate(If(TypeOf EditValue Is Date, CDate(EditValue), Today))
+            _popup.Show(Me, New Point(0, Height))
+            OnPopup()
         End Sub
 
-        Protected Overrides Sub ShowValue()
-            If Updating OrElse Inner Is Nothing Then Return
-            Updating = True
-            Try
-                If TypeOf EditValue Is Date Then
-                    Dim d As Date = CDate(EditValue)
-                    If d >= Box.MinDate AndAlso d <= Box.MaxDate Then Box.Value = d
-                    Box.CustomFormat = Pattern
-                Else
-                    Box.CustomFormat = " "
-                End If
-            Finally
-                Updating = False
-            End Try
+        Private Sub Calendar_DateSelected(sender As Object, e As DateRangeEventArgs)
+            _popup.Close()
+            If Properties.ReadOnly Then Return
+            If SetValue(e.Start.Date, True) Then ShowValue()
+            Box.Focus()
+            Box.SelectAll()
         End Sub
 
-        Protected Overrides Sub ApplyReadOnly(value As Boolean)
-            Box.Enabled = Not value
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _popup.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         Public Overrides Sub Copy()

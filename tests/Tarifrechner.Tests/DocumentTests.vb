@@ -186,6 +186,39 @@ Public Class DocumentTests
                 Assert.False(File.Exists(InteressentenDatei()))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Interessent_GeburtsdatumGetipptUndNachDerMeldungKorrigiert()
+        Using oMeldungen As New Meldungen, dlg As New dlgInteressentErfassen
+            dlg.Show()
+            Dim oDatum = dlg.objInteressent.dtmGeburtsdatum
+            Dim oFeld As TextBox = oDatum.Controls.OfType(Of TextBox)().Single()
+            Dim oName As TextBox = dlg.objInteressent.txtName.Controls.OfType(Of TextBox)().Single()
+            Dim oWndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            ' Typed key by key into the field, then a click into the name field (mouse down and up).
+            Dim pTippen = Sub(sDatum As String)
+                              oFeld.Focus()
+                              oFeld.SelectAll()
+                              For Each c As Char In sDatum
+                                  oFeld.SelectedText = c
+                              Next
+                              For Each iMsg As Integer In {&H201, &H202}
+                                  oWndProc.Invoke(oName, {Message.Create(oName.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))})
+                              Next
+                              For i As Integer = 1 To 10
+                                  Application.DoEvents() : Threading.Thread.Sleep(20)
+                              Next
+                          End Sub
+            pTippen("13.12.1980")
+            Assert.Equal(#12/13/1980#, oDatum.EditValue)
+            pTippen(Today.AddYears(-10).ToString("dd.MM.yyyy"))
+            Assert.Equal({MSG_ERR_18}, oMeldungen.Texte)
+            pTippen("01.01.1990")
+            Assert.Single(oMeldungen.Texte)
+            Assert.Equal(#1/1/1990#, oDatum.EditValue)
+            Assert.True(oName.Focused)
+        End Using
+    End Sub
 #End Region
 
 #Region "Dokumentausgabe"

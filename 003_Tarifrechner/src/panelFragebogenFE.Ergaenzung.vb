@@ -68,7 +68,7 @@ Partial Public Class panelFragebogenFE
         Return True
     End Function
 
-    ''' <summary>Folgefragen ("Wenn ja, ...") sind nur bei "Ja" (Index 0) der übergeordneten Frage auszufüllen.</summary>
+    ''' <summary>Folgefragen ("Wenn ja, ...") sind nur bei "Ja" (Index 0) der übergeordneten Frage auszufüllen, "Wenn mehrere, welche?" nur bei "mehrere" (Index 3).</summary>
     Private Sub EnableFolgefragen() Handles optFB_Frage11.SelectedIndexChanged, optFB_Frage12.SelectedIndexChanged, optFB_Frage16.SelectedIndexChanged, optFB_Frage17.SelectedIndexChanged, optFB_Frage5.SelectedIndexChanged, optFB_Frage6.SelectedIndexChanged, optFB_Frage6_4.SelectedIndexChanged, optFB_Frage6_5.SelectedIndexChanged, optFB_Frage8.SelectedIndexChanged
         Me.optFB_Frage11_1.Enabled = (Me.optFB_Frage11.SelectedIndex = 0)
         Me.optFB_Frage11_2.Enabled = (Me.optFB_Frage11.SelectedIndex = 0)
@@ -84,7 +84,7 @@ Partial Public Class panelFragebogenFE
         Me.txtFB_Frage17_2.Enabled = (Me.optFB_Frage17.SelectedIndex = 0)
         Me.txtFB_Frage6_2.Enabled = (Me.optFB_Frage6.SelectedIndex = 0)
         Me.txtFB_Frage6_3.Enabled = (Me.optFB_Frage6.SelectedIndex = 0)
-        Me.txtFB_Frage8_1.Enabled = (Me.optFB_Frage8.SelectedIndex = 0)
+        Me.txtFB_Frage8_1.Enabled = (Me.optFB_Frage8.SelectedIndex = 3)
         Me.txtFB_Frage6_4_1.Enabled = Me.optFB_Frage6_4.Enabled And (Me.optFB_Frage6_4.SelectedIndex = 0)
         Me.txtFB_Frage6_5_1.Enabled = Me.optFB_Frage6_5.Enabled And (Me.optFB_Frage6_5.SelectedIndex = 0)
     End Sub

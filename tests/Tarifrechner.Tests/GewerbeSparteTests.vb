@@ -99,6 +99,16 @@ Public Class GewerbeSparteTests
     End Sub
 
     <Fact>
+    Public Sub FragebogenFeuer_WelcheLoeschanlagenNurBeiMehrere()
+        Using oFB As New panelFragebogenFE
+            oFB.optFB_Frage8.SelectedIndex = 3   ' "mehrere"
+            Assert.True(oFB.txtFB_Frage8_1.Enabled)
+            oFB.optFB_Frage8.SelectedIndex = 0   ' "keine"
+            Assert.False(oFB.txtFB_Frage8_1.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FragebogenGaststaetten_SpeichernLadenNachGruppen()
         Using oFB As New panelFragebogenGaststaetten
             oFB.txtFB_NameKonzession.EditValue = "Zum Anker"

@@ -14,13 +14,13 @@ Public Class dlgInteressentErfassen
         Try
             If Not objInteressent.ValidateInteressent(False) Then
                 RentadorMsgBox("Bitte füllen Sie die markierten Pflichtfelder aus!", MsgBoxStyle.Exclamation)
-                Me.DialogResult = Windows.Forms.DialogResult.None
                 Exit Sub
             End If
             objInteressent.InteressentSpeichern()
+            ' Only a passed check closes the dialog (cmdOK has no DialogResult of its own).
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
             RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical)
-            Me.DialogResult = Windows.Forms.DialogResult.None
         End Try
     End Sub
 

@@ -58,10 +58,11 @@ Public Class dlgSearchInteressent
         Dim oZeile As DataRow = gvInteressenten.GetFocusedDataRow()
         If oZeile Is Nothing Then
             RentadorMsgBox("Bitte wählen Sie einen Interessenten aus!", MsgBoxStyle.Exclamation)
-            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
         InteressentID = oZeile("ID").ToString
+        ' Only a chosen prospect closes the dialog (cmdOK has no DialogResult of its own).
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
 End Class

@@ -161,11 +161,11 @@ Public Class DocumentTests
     End Sub
 
     <Fact>
-    Public Sub Interessent_OhnePflichtangabenWirdNichtsGespeichert()
+    Public Sub Interessent_PflichtfeldFehltDialogBleibtOffenBisVollstaendig()
         MitLeererDatei(InteressentenDatei(),
             Sub()
                 goInteressenten = New clsInteressentenDatenbank
-                Dim sMeldung As String = "", bOffen As Boolean
+                Dim sMeldung As String = "", iVorher As Integer = -1, iLand As Integer = -1
                 BeiDialog(Of dlgInteressentErfassen)(
                     Sub(d)
                         d.objInteressent.txtName.Text = "Musterfrau"
@@ -174,16 +174,27 @@ Public Class DocumentTests
                                                      m.cmdOK.PerformClick()
                                                  End Sub)
                         d.cmdOK.PerformClick()
-                        bOffen = d.Visible
-                        d.cmdCancel.PerformClick()
+                        iVorher = goInteressenten.AnzahlInteressenten
+                        ' Still open on a later tick: the missing fields are completed and stored.
+                        BeiDialog(Of dlgInteressentErfassen)(
+                            Sub(d2)
+                                With d2.objInteressent
+                                    .cmbAnrede.SelectedIndex = 1 : .txtVorname.Text = "Erika"
+                                    .txtStrasse.Text = "Hauptstr. 1" : .txtPLZ.Text = "20095" : .txtOrt.Text = "Hamburg"
+                                    iLand = .cmbStaatsangehoerigkeit.SelectedIndex
+                                End With
+                                d2.cmdOK.PerformClick()
+                            End Sub)
                     End Sub)
                 Using dlg As New dlgInteressentErfassen
-                    Assert.Equal(DialogResult.Cancel, dlg.ShowDialog())
+                    Assert.Equal(DialogResult.OK, dlg.ShowDialog())
                 End Using
-                Assert.True(bOffen)
                 Assert.Contains("Pflichtfelder", sMeldung)
-                Assert.Equal(0, goInteressenten.AnzahlInteressenten)
-                Assert.False(File.Exists(InteressentenDatei()))
+                Assert.Equal(0, iVorher)
+                Assert.Equal("Musterfrau", goInteressenten.GetInteressent(1).InteressentName)
+                ' The preset nationality is an entry of its list (so the documents print it).
+                Assert.NotEqual(-1, iLand)
+                Assert.Equal("Deutschland", goInteressenten.GetInteressent(1).InteressentStaatsangehörigkeit)
             End Sub)
     End Sub
 #End Region

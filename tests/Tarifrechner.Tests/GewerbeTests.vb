@@ -192,4 +192,21 @@ Public Class GewerbeTests
         Assert.Contains(m_lstMeldungen, Function(m) m.Contains("keinen Antrag"))
     End Sub
 
+    <Fact>
+    Public Sub Zuruecksetzen_NachLaden()
+        Dim sDatei As String = Path.Combine(Path.GetTempPath(), "GewerbeTests_Reset.xml")
+        Using frm = NeueBerechnung("Bäckerei", 250000)
+            GetType(frmAntragInhalt).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {Path.GetFileName(sDatei), Path.GetTempPath(), False})
+        End Using
+        Using frm2 As New frmAntragInhalt
+            Assert.True(frm2.LoadAntrag(sDatei))
+            frm2.Show()
+            Warten(Function() Not frm2.objTimer.Enabled)
+            m_lstMeldungen.Clear()
+            frm2.cmdResetInput.PerformClick()
+            Assert.Single(m_lstMeldungen)   ' the question only, no processing error
+            Assert.Null(frm2.cmbHauptwagnis.EditValue)
+        End Using
+    End Sub
+
 End Class

@@ -419,7 +419,7 @@ Partial Public Class frmAntragLWFeuer
             sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("Betriebsart", cmbHauptwagnis)
             sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("RKZ", cmbRKZ)
             sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("RisikoPLZ", txtCalcRisikoPLZ)
-            sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("BANR", txtBANR)
+            sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtBANR.Text, "BANR")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikozone.Text, "Risikozone")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtSicherheitsklasse.Text, "Sicherheitsklasse")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikogruppe.Text, "Risikogruppe")

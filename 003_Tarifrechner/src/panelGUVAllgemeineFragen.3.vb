@@ -237,6 +237,14 @@ Partial Public Class panelGUVAllgemeineFragen
     Friend WithEvents objLayoutControl As DevExpress.XtraLayout.LayoutControl
     Friend WithEvents objLayoutControlGroup As DevExpress.XtraLayout.LayoutControlGroup
 
+    ''' <summary>
+    ''' Die Gruppenliste reicht bis an das Ende des Panels (CreateGruppePersonenliste: 3500 px); was
+    ''' darüber hinausgeht, blättert sie selbst.
+    ''' </summary>
+    Private Sub objLayoutControl_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objLayoutControl.SizeChanged
+        objLayoutControl.Height = Me.Height - objLayoutControl.Top
+    End Sub
+
 
     Private Sub InitLayoutcontrol(ByRef oLayoutcontrol As DevExpress.XtraLayout.LayoutControl, ByRef oRootGroup As DevExpress.XtraLayout.LayoutControlGroup)
         oLayoutcontrol.SuspendLayout()

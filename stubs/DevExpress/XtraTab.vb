@@ -78,7 +78,7 @@ Namespace Global.DevExpress.XtraTab
             End Get
             Set(value As Boolean)
                 _enabled = value
-                Enabled = value
+                ' Locks selecting the page only: its controls keep their own Enabled (no EnabledChanged).
                 If TabControl IsNot Nothing Then TabControl.RefreshHeaders()
             End Set
         End Property

@@ -182,4 +182,28 @@ Public Class GebaeudeTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A new location, incomplete at first, locks the building pages; building 1 keeps its perils
+    ''' (building and Mietverlust) and its premium, also when an empty third one is added and removed.
+    ''' </summary>
+    <Fact>
+    Public Sub Versicherungsort_HinzufuegenBehaeltGefahrenUndBeitrag()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim ySumme = frm.curBruttoSum.DecimalValue
+            frm.cmdAddRisikoort.PerformClick()
+            frm.cmdAddRisikoort.PerformClick()
+            MeldungBeantworten(Sub(dlg) Return)
+            frm.marrRisikoorte(2).Risiko.cmdDelete.PerformClick()
+            Assert.Equal(2, frm.AnzRisikoorte)
+            Dim p = Gebäudepanel(frm, 0)
+            Dim mv As panelGebäudeMietverlust = CType(frm.m_arrTarifierung(0).Mietverlust(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            Assert.True(p.chkCalc_F.Checked And p.chkCalc_LW.Checked And p.chkCalc_ST.Checked)
+            Assert.True(mv.chkCalc_F.Checked And mv.chkCalc_LW.Checked And mv.chkCalc_ST.Checked)
+            Assert.Equal(ySumme, frm.curBruttoSum.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
 End Class

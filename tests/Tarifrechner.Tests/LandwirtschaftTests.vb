@@ -102,6 +102,7 @@ Public Class LandwirtschaftTests
         Dim frm2 = NeuesFormular(sDatei)
         Try
             Assert.Equal("Ackerbau", frm2.cmbHauptwagnis.Text)
+            Assert.Equal("01110", frm2.txtBANR.Text)
             Assert.Equal(20D, frm2.panelSparteLandwirtschaftFE.intFläche_ha.DecimalValue)
             Assert.Equal(232.85D, frm2.panelSparteLandwirtschaftFE.curJBB_FE.DecimalValue)
         Finally

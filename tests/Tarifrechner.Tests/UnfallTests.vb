@@ -140,4 +140,12 @@ Public Class UnfallTests
         End Using
     End Sub
 
+    ''' <summary>The list of named persons (Antragsfragen) reaches to the end of its panel and scrolls the rest itself.</summary>
+    <Fact>
+    Public Sub Antragsfragen_PersonenlisteReichtBisZumEndeDesPanels()
+        Using frm = NeuBetrieb(25, 100000D, 50000D)
+            Assert.Equal(frm.objAllgemeineFragen.Height, frm.objAllgemeineFragen.objLayoutControl.Bottom)
+        End Using
+    End Sub
+
 End Class

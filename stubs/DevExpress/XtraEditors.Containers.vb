@@ -79,9 +79,13 @@ Namespace Global.DevExpress.XtraEditors
         Inherits Label
         Private ReadOnly _appearance As New AppearanceObject
         Private _sizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+        ''' <summary>Mono's Label draws with LineLimit and so leaves a label lower than one line blank; DevExpress draws it clipped.</summary>
+        Private Shared ReadOnly _format As Reflection.FieldInfo = GetType(Label).GetField("string_format", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Public Sub New()
             AutoSize = True
             AddHandler _appearance.Changed, Sub() ApplyAppearance()
+            Dim sf As StringFormat = TryCast(_format?.GetValue(Me), StringFormat)
+            If sf IsNot Nothing Then sf.FormatFlags = sf.FormatFlags And Not StringFormatFlags.LineLimit
         End Sub
         Public ReadOnly Property Appearance As AppearanceObject
             Get
@@ -123,12 +127,30 @@ Namespace Global.DevExpress.XtraEditors
             MyBase.OnCreateControl()
             ApplyAppearance()
         End Sub
-        ''' <summary>Vertical mode: the label keeps its width and grows to the wrapped text's height.</summary>
+        ''' <summary>
+        ''' Vertical mode: the label keeps its width and grows to the height of the text as it wraps it
+        ''' when drawn (TextRenderer measures wider on Mono and so gave a line too many).
+        ''' </summary>
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
+            ZeileAnpassen()
             If _sizeMode = LabelAutoSizeMode.Vertical AndAlso Width > 0 Then
-                Height = TextRenderer.MeasureText(Text, Font, New Size(Width, Integer.MaxValue), TextFormatFlags.WordBreak).Height
+                Height = GetPreferredSize(New Size(Width, 0)).Height
             End If
+        End Sub
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            ZeileAnpassen()
+        End Sub
+        ''' <summary>
+        ''' A label sized for one line (None or Vertical) widens to its unwrapped text, or to its widest
+        ''' word where it wraps, when that is at most a fifth wider: the designer fitted it to Verdana,
+        ''' and the font that stands in for Verdana here is wider.
+        ''' </summary>
+        Private Sub ZeileAnpassen()
+            If _sizeMode <> LabelAutoSizeMode.None AndAlso _sizeMode <> LabelAutoSizeMode.Vertical OrElse Height >= 2 * Font.Height OrElse Text = "" Then Return
+            Dim iBreite As Integer = If(_appearance.TextOptions.WordWrap = WordWrap.NoWrap, PreferredWidth, Text.Split(" "c).Max(Function(w) TextRenderer.MeasureText(w, Font).Width))
+            If iBreite > Width AndAlso iBreite <= Width * 1.2 Then Width = iBreite
         End Sub
     End Class
 
@@ -323,9 +345,10 @@ Namespace Global.DevExpress.XtraEditors
             _split.FixedPanel = FixedPanel.Panel1
             Controls.Add(_split)
             AddHandler _split.SplitterMoved, Sub()
-                                                 _position = _split.SplitterDistance
+                                                 _position = SplitterPosition
                                                  RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
                                              End Sub
+            AddHandler _split.SizeChanged, Sub() PositionAnwenden()
         End Sub
         Public Event SplitterPositionChanged As EventHandler
         Public ReadOnly Property Panel1 As SplitGroupPanel
@@ -343,10 +366,13 @@ Namespace Global.DevExpress.XtraEditors
                 _split.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
             End Set
         End Property
-        ''' <summary>A position set before the control has its size is kept and applied once it fits.</summary>
+        ''' <summary>
+        ''' The size of the fixed panel (Panel2's from the right or bottom when it is fixed). A position set
+        ''' before the inner split has its size is kept and applied once the split is docked to it.
+        ''' </summary>
         Public Property SplitterPosition As Integer
             Get
-                Return _split.SplitterDistance
+                Return If(_fixed = SplitFixedPanel.Panel2, Länge() - _split.SplitterWidth - _split.SplitterDistance, _split.SplitterDistance)
             End Get
             Set(value As Integer)
                 _position = value
@@ -354,17 +380,27 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
         Private _position As Integer = -1
+        Private Function Länge() As Integer
+            Return If(Horizontal, _split.Width, _split.Height)
+        End Function
         Private Sub PositionAnwenden()
-            If _position < 0 OrElse _split.SplitterDistance = _position Then Return
+            Dim d As Integer = If(_fixed = SplitFixedPanel.Panel2, Länge() - _split.SplitterWidth - _position, _position)
+            ' Mono's SplitContainer does not refuse a distance that does not fit: it moves the splitter
+            ' to a negative place, and SplitterMoved would keep that as the position.
+            If _position < 0 OrElse _split.SplitterDistance = d OrElse d < _split.Panel1MinSize OrElse Länge() - _split.SplitterWidth - d < _split.Panel2MinSize Then Return
             Try
-                _split.SplitterDistance = _position
+                _split.SplitterDistance = d
             Catch ex As InvalidOperationException
             Catch ex As ArgumentException
             End Try
         End Sub
+        ''' <summary>
+        ''' The inner split takes the new size at once, also while the designer holds the layout: the
+        ''' children that the designer then places in a panel anchor to the panel's real size.
+        ''' </summary>
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
             MyBase.OnSizeChanged(e)
-            PositionAnwenden()
+            _split.Size = ClientSize
         End Sub
         Public Property FixedPanel As SplitFixedPanel
             Get
@@ -373,6 +409,7 @@ Namespace Global.DevExpress.XtraEditors
             Set(value As SplitFixedPanel)
                 _fixed = value
                 _split.FixedPanel = CType(value, FixedPanel)
+                PositionAnwenden()
             End Set
         End Property
         Public Property PanelVisibility As SplitPanelVisibility

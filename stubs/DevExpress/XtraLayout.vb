@@ -508,7 +508,10 @@ Namespace Global.DevExpress.XtraLayout
             _captions.Add(Tuple.Create(text, r, isGroup, item))
         End Sub
 
-        ''' <summary>Places every control of the visible items; hidden or collapsed ones are hidden.</summary>
+        ''' <summary>
+        ''' Places every control of the visible items; hidden or collapsed ones are hidden. The layout
+        ''' that ResumeLayout then performs sets the scroll bar to the new AutoScrollMinSize.
+        ''' </summary>
         Public Sub ArrangeItems()
             If _update > 0 OrElse _arranging OrElse _root Is Nothing OrElse IsDisposed Then Return
             _arranging = True
@@ -528,7 +531,7 @@ Namespace Global.DevExpress.XtraLayout
                 Next
                 AutoScrollMinSize = New Size(If(wMax > ClientSize.Width, wMax, 0), h)
             Finally
-                ResumeLayout(False)
+                ResumeLayout(True)
                 _arranging = False
             End Try
             Invalidate()

@@ -132,6 +132,7 @@ Namespace Global.DevExpress.XtraTab
             AddHandler _strip.Selecting, AddressOf Strip_Selecting
             AddHandler _strip.SelectedIndexChanged, AddressOf Strip_SelectedIndexChanged
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+            AddHandler _strip.Layout, Sub() If _strip.Height <> KopfHöhe() Then KopfAnordnen()
             Controls.Add(_strip)
         End Sub
 
@@ -256,7 +257,19 @@ Namespace Global.DevExpress.XtraTab
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            Dim h As Integer = If(_showHeader = DefaultBoolean.False, 0, _strip.ItemSize.Height + 4)
+            KopfAnordnen()
+        End Sub
+
+        Private Function KopfHöhe() As Integer
+            Return If(_showHeader = DefaultBoolean.False, 0, _strip.ItemSize.Height + 4)
+        End Function
+
+        ''' <summary>
+        ''' Places the header strip and the selected page below it. The strip knows its ItemSize only
+        ''' once its handle exists: its own layout then places both again.
+        ''' </summary>
+        Private Sub KopfAnordnen()
+            Dim h As Integer = KopfHöhe()
             _strip.Visible = h > 0
             _strip.Bounds = New Rectangle(0, 0, ClientSize.Width, h)
             If _selected IsNot Nothing Then _selected.Bounds = New Rectangle(0, h, ClientSize.Width, Math.Max(0, ClientSize.Height - h))

@@ -162,6 +162,37 @@ Public Class GebaeudeTests
     End Sub
 
     <Fact>
+    Public Sub Mietverlust_BeschriftungenLesbar()
+        ' Captions of one line's height (AutoSizeMode None) are drawn and hold their whole text.
+        Using p As New panelGebäudeMietverlust
+            For Each lbl In {p.lblCalc_GG_VSU1, p.lblCalc_GG_VSU}
+                Assert.True(lbl.PreferredWidth <= lbl.Width, lbl.Text)
+                Using bmp As New Drawing.Bitmap(lbl.Width, lbl.Height)
+                    lbl.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, lbl.Width, lbl.Height))
+                    Assert.True(Enumerable.Range(0, bmp.Width).Any(Function(x) bmp.GetPixel(x, bmp.Height \ 2).GetBrightness() < 0.5), lbl.Text)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Rechenweg_ZuklappenAmEndeZeigtDenAnfang()
+        ' Collapsing all buildings while scrolled to the end sets the scroll range to what is left.
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            frm.objTabKalkulation.SelectedTabPage = frm.page06Rechenweg
+            Application.DoEvents()
+            frm.objLCRechenweg.AutoScrollPosition = New Drawing.Point(0, 5000)
+            Assert.True(frm.objLCRechenweg.AutoScrollPosition.Y < 0)
+            frm.cmdRWZu.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(0, frm.objLCRechenweg.AutoScrollPosition.Y)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Versicherungsort_ErstenEntfernenRuecktDenZweitenNach()
         Dim frm = NeueBerechnung("Bäckerei", 1000000D)
         Try

@@ -182,6 +182,20 @@ Public Class GewerbeTests
     End Sub
 
     <Fact>
+    Public Sub InnereSeiten_BeimErstenZeigenVollstaendig()
+        ' The Pauschaldeklaration's split keeps its fixed lower panel (SplitterPosition 25) for the
+        ' buttons; an inner tab control shown for the first time puts its page below a full header.
+        Using frm = NeueBerechnung("Bäckerei", 200000)
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEE
+            Application.DoEvents()
+            Assert.Equal(25, frm.objSplitContainerControlPD.Panel2.Height)
+            frm.objTabControl.SelectedTabPage = frm.pgFrageboegen
+            Application.DoEvents()
+            Assert.True(frm.objTabControlFragen.SelectedTabPage.Top > 15)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Laden_AntragEinesAnderenProduktsWirdAbgewiesen()
         MeldungenBestaetigen()
         Dim sDatei As String = Path.Combine(Path.GetTempPath(), "GewerbeTests_Haft.xml")

@@ -82,6 +82,17 @@ Public Class VertriebTests
     End Sub
 
     <Fact>
+    Public Sub Fenster_ZeigtListeUndKnoepfe()
+        ' The split stands where the designer put it, and the buttons lie inside the right panel.
+        Using frm As New frmVertriebsmitarbeiter
+            frm.Show()
+            Application.DoEvents()
+            Assert.Equal(283, frm.objSplitter.SplitterPosition)
+            Assert.True(frm.cmdDel.Right <= frm.objSplitter.Panel2.ClientSize.Width)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Pruefung_AntragVerlangtVermittlerUndSchadenangaben()
         Using oV As New ucVertrieb, oVV As New ucVorversicherungenVorschaeden
             oV.cmbVermittler1.EditValue = Nothing

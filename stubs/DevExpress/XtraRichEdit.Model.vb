@@ -149,14 +149,16 @@ Namespace Global.DevExpress.XtraRichEdit.Model
         ''' <summary>Replaces a span with text in the span's own format.</summary>
         Public Sub Replace(start As Integer, length As Integer, text As String)
             If String.IsNullOrEmpty(text) Then Delete(start, length) : Return
-            Dim f = If(start < Chars.Count, Chars(start).F, "")
+            Dim f = If(start < Chars.Count, Chars(start).F, ""), k = Chars.Count
             Insert(start, text)
-            For i = start To start + text.Length - 1
+            ' Insert makes one paragraph mark of CR LF: the new text is as long as the document grew.
+            k = Chars.Count - k
+            For i = start To start + k - 1
                 If i < Chars.Count AndAlso Chars(i).C <> ParaMark Then
                     Dim c = Chars(i) : c.F = f : Chars(i) = c
                 End If
             Next
-            Delete(start + text.Length, length)
+            Delete(start + k, length)
         End Sub
 
         ''' <summary>Replaces every match inside [start, start+length); returns the count.</summary>

@@ -60,6 +60,31 @@ Public Class DocumentPipelineTests
     End Sub
 
     <Fact>
+    Public Sub Angebot_GewerbeDatumAlsEinWort()
+        ' The template's bookmark "Dokument" holds its title only, so the digit spacing leaves the merged date alone.
+        Using New Meldungen
+            Dim frm = Oeffnen(Of frmAntragInhalt)(AddressOf OpenGewerbe)
+            Dim sPdf As String = Path.GetTempFileName()
+            clsRepotFields.PrintRTFInhalt(frm, "Vorlage_Angebot_Geschäftsversicherung.rtf", "Vorschlag", 2, sPdf)
+            Assert.Contains(String.Format("(Datum: {0:dd.MM.yyyy})", Today), File.ReadAllText(sPdf, Text.Encoding.GetEncoding(28591)))
+            File.Delete(sPdf) : frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Zusatzerklaerung_MehrzeiligerWertLaesstDasNaechsteFeldStehen()
+        Using frm As frmAntragGruppenunfall = Antrag()
+            Dim sPdf As String = Path.GetTempFileName()
+            ' A new person's first answer is a statement, CR LF and the (empty) illnesses; "\253" would be a field's stray "«".
+            clsRepotFields.PrintRTFGruppenunfallAnlagePerson(frm, New ucDetailPersonen, "Zusatzerklärung_Gruppenunfall.rtf", "Zusatzerklärung", 2, sPdf)
+            Dim sText As String = File.ReadAllText(sPdf, Text.Encoding.GetEncoding(28591))
+            Assert.Contains("(VersPersonFrage2: Die zu versichernde", sText)
+            Assert.DoesNotContain("\253", sText)
+            File.Delete(sPdf)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Vorschlag_OhneAusgabeartInDerVorschau()
         Using frm As frmAntragGruppenunfall = Antrag()
             clsRepotFields.PrintRTFGruppenunfall(frm, "Vorlage_Angebot_Gruppenunfallversicherung.rtf", "Vorschlag", 0)

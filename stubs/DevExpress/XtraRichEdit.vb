@@ -136,6 +136,24 @@ Namespace Global.DevExpress.XtraRichEdit
         ''' <summary>The file the document was last opened from or saved to.</summary>
         Friend FileName As String = ""
 
+        ''' <summary>
+        ''' Mono's line layout (System.Windows.Forms.Line) adds a font to its shared kerning table a second
+        ''' time when a line holds a tab, as a table row does, and throws; the table here takes it once.
+        ''' </summary>
+        Shared Sub New()
+            Dim f = GetType(TextBoxBase).Assembly.GetType("System.Windows.Forms.Line")?.GetField("kerning_fonts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            If f IsNot Nothing AndAlso TypeOf f.GetValue(Nothing) Is Hashtable Then f.SetValue(Nothing, New KerningTable(CType(f.GetValue(Nothing), Hashtable)))
+        End Sub
+        Private Class KerningTable
+            Inherits Hashtable
+            Public Sub New(t As Hashtable)
+                MyBase.New(t)
+            End Sub
+            Public Overrides Sub Add(key As Object, value As Object)
+                Me(key) = value
+            End Sub
+        End Class
+
         Public Sub New()
             ' An own font keeps the form's font from reaching the box, which would reformat all its text.
             Box.Font = New Font("Arial", 10.0F)

@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports DevExpress.XtraRichEdit
 Imports Tarifrechner
 
@@ -29,5 +30,24 @@ Public Class RichEditTests
             Assert.DoesNotContain("Entf", sText)
             File.Delete(sRtf) : File.Delete(sPdf)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Anschreiben_MitTabelleOeffnetImEditor()
+        Programm.Starten()
+        ' The cover letter holds the Rechenweg table: its rows must not break the box when the editor's window is made.
+        Dim lstFehler As New List(Of Exception)
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) lstFehler.Add(e.Exception)
+        AddHandler Application.ThreadException, h
+        Try
+            Using frm As New frmRichTextEditor()
+                frm.objRTFEdit.RtfText = File.ReadAllText(ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Vorlagen) & "Vorlage_Anschreiben_Kunde.rtf", Text.Encoding.GetEncoding(1252))
+                frm.Show()
+                Application.DoEvents()
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, h
+        End Try
+        Assert.Empty(lstFehler)
     End Sub
 End Class

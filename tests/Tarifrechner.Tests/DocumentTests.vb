@@ -334,4 +334,27 @@ Public Class DocumentTests
     End Sub
 #End Region
 
+#Region "Gruppenunfall-Vorschlag"
+    ''' <summary>The building-helper offer (model 4) lists the persons, sums and single premium of the chosen option.</summary>
+    <Fact>
+    Public Sub Vorschlag_BauhelferMitPersonenSummenUndBeitrag()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell4.PerformClick()
+            frm.optModellBauhelfer.SelectedIndex = 0
+            frm.txtBauhelferAnzVP.EditValue = "5"
+            frm.CalcBauhelfer()
+            Dim sPdf As String = Path.GetTempFileName()
+            clsRepotFields.PrintRTFGruppenunfall(frm, "Vorlage_Angebot_Gruppenunfallversicherung.rtf", "Vorschlag", 2, sPdf)
+            Dim sText As String = File.ReadAllText(sPdf, System.Text.Encoding.GetEncoding(28591))
+            Assert.Contains("(GUV AnzPersonen: 5 Personen)", sText)
+            Assert.Contains(String.Format("(GUV IG: {0:#,##0} EUR)", frm.BauhelferInvaliditätGrundsumme), sText)
+            Assert.Contains(String.Format("(GUV JNB: {0:#,##0.00} EUR)", frm.NettoJahresBeitrag), sText)
+            ' A single premium: the recurring-payment wording goes with its section.
+            Assert.DoesNotContain("wiederkehrende Zahlungen", sText)
+            File.Delete(sPdf)
+        End Using
+    End Sub
+#End Region
+
 End Class

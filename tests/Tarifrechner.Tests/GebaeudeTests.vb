@@ -237,4 +237,38 @@ Public Class GebaeudeTests
         End Try
     End Sub
 
+#Region "Vorlagen: Abschnitte, die der Druck entfernt"
+
+    ''' <summary>
+    ''' The offer prints the Elementar answers (txt07_1 flood area, txt07_2 natural hazards) only
+    ''' when Elementar is chosen: without it the code removes "Fragen_ELEM", which holds them.
+    ''' </summary>
+    <Fact>
+    Public Sub Angebot_ElementarAngabenNurMitElementar()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim Angebot = Function() As String
+                              Dim sPdf As String = Path.GetTempFileName()
+                              clsRepotFields.PrintRTFGebäude(frm, "Vorlage_Angebot_Gebäudeversicherung.rtf", "Vorschlag", 2, sPdf)
+                              Dim sText As String = File.ReadAllText(sPdf, Text.Encoding.GetEncoding(28591))
+                              File.Delete(sPdf)
+                              Return sText
+                          End Function
+            Dim sOhne = Angebot()
+            Assert.DoesNotContain("berschwemmungsgebiet", sOhne)
+            Assert.DoesNotContain("Elementarsch", sOhne)
+
+            Dim oPD As panelGebäudePauschaldeklaration = CType(frm.m_arrVersicherungsorte(0).Pauschaldeklaration(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            oPD.chkCalc_Opt3_Elementar.Checked = True
+            Application.DoEvents()
+            Dim sMit = Angebot()
+            Assert.Contains("berschwemmungsgebiet", sMit)
+            Assert.Contains("Elementarsch", sMit)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+#End Region
+
 End Class

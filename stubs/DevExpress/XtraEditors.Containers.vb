@@ -65,16 +65,18 @@ Namespace Global.DevExpress.XtraEditors
         Public Property AllowMdiBar As Boolean
         Public Property FormBorderEffect As Integer
 
-        Private _modalGesperrt As Boolean, _schliessen As Boolean
+        Private _modalGesperrt As Boolean, _schliessen As Boolean, _dialogeDavor As Integer = -1
 
         ''' <summary>
         ''' Mono's Form.ShowDialog sets Enabled = False on every other open form, so that each of their
         ''' controls reads Enabled = False and raises EnabledChanged; .NET only disables the window.
-        ''' The form keeps Enabled here: Mono's modal loop still blocks its window.
+        ''' The form keeps Enabled here and notes how many modal dialogs were open before this one: while
+        ''' more are open, it stands behind a dialog and takes no mouse input (WndProc).
         ''' </summary>
         Protected Overrides Sub OnEnabledChanged(e As EventArgs)
             If _modalGesperrt Then Return
             If Not Enabled AndAlso VonShowDialog() Then
+                If Not HinterDialog() Then _dialogeDavor = OffeneDialoge()
                 _modalGesperrt = True
                 Try
                     Enabled = True
@@ -95,11 +97,22 @@ Namespace Global.DevExpress.XtraEditors
             Return caller.Name = "ShowDialog" AndAlso caller.DeclaringType Is GetType(Form)
         End Function
 
+        Private Function HinterDialog() As Boolean
+            Return _dialogeDavor >= 0 AndAlso OffeneDialoge() > _dialogeDavor
+        End Function
+
+        Private Shared Function OffeneDialoge() As Integer
+            Return Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Modal AndAlso f.Visible)
+        End Function
+
         ''' <summary>
         ''' Closing under Mono validates every child (ValidateChildren); .NET validates only the active
         ''' control and its containers, so a hidden or disabled editor the user never entered is not checked.
+        ''' Mono hands a click on a form behind a modal dialog to the form's own window, where the enabled
+        ''' form would select a field (validating the one it leaves); .NET gives that form no input.
         ''' </summary>
         Protected Overrides Sub WndProc(ByRef m As Message)
+            If m.Msg >= &H200 AndAlso m.Msg <= &H20E AndAlso HinterDialog() Then Return ' WM_MOUSEFIRST..WM_MOUSELAST
             Dim vorher As Boolean = _schliessen
             _schliessen = (m.Msg = &H10) ' WM_CLOSE
             Try
@@ -112,6 +125,14 @@ Namespace Global.DevExpress.XtraEditors
         Public Overrides Function ValidateChildren() As Boolean
             If Not _schliessen Then Return MyBase.ValidateChildren()
             _schliessen = False
+            Return Validate()
+        End Function
+
+        ''' <summary>
+        ''' Mono's ContainerControl.Validate only logs "not yet implemented"; .NET validates the active control
+        ''' and its containers, so that a form's Me.Validate() takes the value being typed.
+        ''' </summary>
+        Public Shadows Function Validate() As Boolean
             Dim c As Control = ActiveControl
             While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
                 c = CType(c, ContainerControl).ActiveControl

@@ -573,7 +573,12 @@ Namespace Global.DevExpress.XtraEditors
         Public Sub New()
             _popup.Items.Add(New ToolStripControlHost(_calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
             AddHandler _calendar.DateSelected, AddressOf Calendar_DateSelected
-            AddHandler _popup.Closed, Sub() OnClosed()
+            ' Mono's ToolStripDropDown.Close, unlike its own dismissal, leaves the keyboard captured by the hidden
+            ' drop-down, so that keys reach no field; .NET lets go on every close.
+            AddHandler _popup.Closed, Sub()
+                                          GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(_popup, False)
+                                          OnClosed()
+                                      End Sub
             AddHandler ButtonClick, Sub() If _popup.Visible Then _popup.Close() Else ShowCalendar()
             ' As under DevExpress' date mask, the box takes the digits and separators of a date only.
             AddHandler Box.KeyPress, Sub(s, e) If Not (Char.IsControl(e.KeyChar) OrElse Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "."c) Then e.Handled = True

@@ -139,6 +139,25 @@ Public Class LandwirtschaftTests
         End Try
     End Sub
 
+    ''' <summary>An area typed and not left by Tab is the one that Drucken calculates with (its Me.Validate takes the field).</summary>
+    <Fact>
+    Public Sub Drucken_NimmtDieGetippteFlaecheOhneVerlassen()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            Dim oFeld As TextBox = frm.panelSparteLandwirtschaftFE.intFläche_ha.Controls.OfType(Of TextBox)().Single()
+            oFeld.Focus()
+            oFeld.SelectAll()
+            oFeld.SelectedText = "30"
+            Using New Meldungen
+                frm.cmdPrintAll.PerformClick()
+            End Using
+            Assert.Equal(210000D, frm.panelSparteLandwirtschaftFE.VSU)
+            Assert.Equal(287.64D, frm.curJBB_F.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>Above 20 ha the minimum sum per ha drops (8.500, 7.000, 6.000 EUR); a minimum premium of 60 applies.</summary>
     <Fact>
     Public Sub Staffel_UndMindestbeitrag()

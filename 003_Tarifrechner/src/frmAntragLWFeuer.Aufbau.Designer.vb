@@ -30,6 +30,7 @@ Partial Public Class frmAntragLWFeuer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         InitializeComponentPart1()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         InitializeComponentPart2()
         InitializeComponentPart3()

@@ -269,7 +269,8 @@ Namespace Global.DevExpress.XtraEditors
                     Case ImageLocation.MiddleRight
                         ImageAlign = ContentAlignment.MiddleRight : TextImageRelation = TextImageRelation.TextBeforeImage
                     Case ImageLocation.MiddleCenter
-                        ImageAlign = ContentAlignment.MiddleCenter : TextImageRelation = TextImageRelation.Overlay
+                        ' Overlay only over an image: Mono's Overlay layout leaves a low button's text out.
+                        ImageAlign = ContentAlignment.MiddleCenter : TextImageRelation = If(Image Is Nothing, TextImageRelation.ImageBeforeText, TextImageRelation.Overlay)
                     Case Else
                         ImageAlign = ContentAlignment.MiddleLeft : TextImageRelation = TextImageRelation.ImageBeforeText
                 End Select

@@ -108,7 +108,7 @@ Namespace Global.DevExpress.XtraEditors
     <DefaultEvent("SelectedIndexChanged")>
     Public Class RadioGroup
         Inherits BaseEdit
-        Private _index As Integer = -1
+        Private _index As Integer = -1, _wanted As Integer?
         Public Event SelectedIndexChanged As EventHandler
 
         Protected Overrides Function CreateProperties() As RepositoryItem
@@ -125,16 +125,37 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The chosen index is kept, also among items that share a value (items without a value).</summary>
         Public Property SelectedIndex As Integer
             Get
-                Return IndexOf(EditValue)
+                Return _index
             End Get
             Set(value As Integer)
-                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
+                SelectIndex(value, False)
             End Set
         End Property
 
+        Private Sub SelectIndex(i As Integer, fromUser As Boolean)
+            If i < 0 OrElse i >= Properties.Items.Count Then i = -1
+            _wanted = i
+            Try
+                If Not SetValue(If(i < 0, Nothing, Properties.Items(i).Value), fromUser) Then Return
+            Finally
+                _wanted = Nothing
+            End Try
+            IndexChanged(i)
+        End Sub
+
+        Private Sub IndexChanged(i As Integer)
+            If i = _index Then Return
+            _index = i
+            ShowValue()
+            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+            Properties.RaiseSelectedIndexChanged(Me)
+        End Sub
+
         Private Function IndexOf(value As Object) As Integer
+            If _index >= 0 AndAlso _index < Properties.Items.Count AndAlso SameValue(Properties.Items(_index).Value, value) Then Return _index
             Dim i As Integer = Properties.Items.GetItemIndexByValue(value)
             If i >= 0 OrElse value Is Nothing OrElse Not IsNumeric(value) Then Return i
             For j As Integer = 0 To Properties.Items.Count - 1
@@ -146,12 +167,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Protected Overrides Sub OnEditValueChanged(e As EventArgs)
             MyBase.OnEditValueChanged(e)
-            Dim i As Integer = SelectedIndex
-            If i <> _index Then
-                _index = i
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                Properties.RaiseSelectedIndexChanged(Me)
-            End If
+            IndexChanged(If(_wanted.HasValue, _wanted.Value, IndexOf(EditValue)))
         End Sub
 
         Protected Overrides ReadOnly Property DisplayText As String
@@ -185,7 +201,7 @@ Namespace Global.DevExpress.XtraEditors
                     Inner.Controls.Add(rb)
                 Next
             End If
-            _index = SelectedIndex
+            _index = IndexOf(EditValue)
             MyBase.OnPropertiesChanged()
             LayoutItems()
         End Sub
@@ -193,7 +209,7 @@ Namespace Global.DevExpress.XtraEditors
         Private Sub Radio_Click(sender As Object, e As EventArgs)
             If Properties.ReadOnly Then Return
             Dim i As Integer = CInt(CType(sender, RadioButton).Tag)
-            If i < Properties.Items.Count AndAlso Properties.Items(i).Enabled Then SetValue(Properties.Items(i).Value, True)
+            If i < Properties.Items.Count AndAlso Properties.Items(i).Enabled Then SelectIndex(i, True)
             ShowValue()
             OnClick(e)
         End Sub

@@ -189,7 +189,7 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Private _sorted As Boolean
         Public Event SelectedIndexChanged As EventHandler
         Public Sub New()
-            AddHandler Items.CollectionChanged, AddressOf OnChanged
+            AddHandler Items.CollectionChanged, AddressOf Items_Changed
         End Sub
         Public ReadOnly Property Items As New ComboBoxItemCollection
         Public Property DropDownRows As Integer = 7
@@ -202,9 +202,20 @@ Namespace Global.DevExpress.XtraEditors.Repository
                 Return _sorted
             End Get
             Set(value As Boolean)
-                _sorted = value : Changed()
+                _sorted = value : Items_Changed(Items, EventArgs.Empty)
             End Set
         End Property
+        ''' <summary>With Sorted the items stand in ascending order; putting them in order raises the change again.</summary>
+        Private Sub Items_Changed(sender As Object, e As EventArgs)
+            If _sorted Then
+                Dim order As Object() = Items.OrderBy(Function(x) Convert.ToString(x), StringComparer.CurrentCultureIgnoreCase).ToArray()
+                If Not order.SequenceEqual(Items) Then
+                    Items.BeginUpdate() : Items.Clear() : Items.AddRange(order) : Items.EndUpdate()
+                    Return
+                End If
+            End If
+            OnChanged(sender, e)
+        End Sub
         Friend Sub RaiseSelectedIndexChanged(sender As Object)
             RaiseEvent SelectedIndexChanged(sender, EventArgs.Empty)
         End Sub

@@ -82,6 +82,24 @@ Namespace Global.DevExpress.XtraTab
                 If TabControl IsNot Nothing Then TabControl.RefreshHeaders()
             End Set
         End Property
+        ''' <summary>
+        ''' Under Mono a hidden page's scroll bar drops to 0 (on hiding and at each layout) while its content
+        ''' stays, and VerticalScroll.Value set meanwhile moves only the bar. So the bar keeps the content's
+        ''' place while the page is hidden, and on showing the content follows the bar.
+        ''' </summary>
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Not AutoScroll Then Return
+            If Not Visible Then
+                VerticalScroll.Value = -AutoScrollPosition.Y
+            ElseIf -AutoScrollPosition.Y <> VerticalScroll.Value Then
+                AutoScrollPosition = New Point(-AutoScrollPosition.X, VerticalScroll.Value)
+                PerformLayout()
+            End If
+        End Sub
+        Protected Overrides Sub AdjustFormScrollbars(displayScrollbars As Boolean)
+            If Visible OrElse Not AutoScroll Then MyBase.AdjustFormScrollbars(displayScrollbars)
+        End Sub
     End Class
 
     ''' <summary>All pages of a tab control in order, hidden ones included.</summary>

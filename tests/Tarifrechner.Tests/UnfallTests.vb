@@ -106,6 +106,21 @@ Public Class UnfallTests
     End Sub
 
     <Fact>
+    Public Sub Bauhelfer_GeklicktesModellBestimmtDenBeitrag()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell4.PerformClick()
+            frm.txtBauhelferAnzVP.EditValue = "5"
+            frm.cmbBauhelferDauer.EditValue = "1 Jahr"
+            ' The user clicks the third of the six options (the designer's items have no value).
+            frm.optModellBauhelfer.Controls(0).Controls.OfType(Of System.Windows.Forms.RadioButton)().ElementAt(2).PerformClick()
+            Assert.Equal(2, frm.optModellBauhelfer.SelectedIndex)
+            ' 5 persons at model 3's 39,80 a person, not model 1's 29,10.
+            Assert.Equal(199D, frm.NettoBeitragsSumme)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Antrag_SpeichernUndWiederLaden()
         Dim sPfad = Path.Combine(Path.GetTempPath(), "GUV Test.xml")
         Using frm = NeuBetrieb(10, 100000D, 50000D)

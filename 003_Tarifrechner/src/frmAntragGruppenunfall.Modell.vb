@@ -72,6 +72,9 @@ Partial Public Class frmAntragGruppenunfall
         If Not objLayoutControlBetrieb Is Nothing Then objLayoutControlBetrieb.Dispose()
         If Not objLayoutControlVerein Is Nothing Then objLayoutControlVerein.Dispose()
         InitRisiko()
+        ' Die Namensliste 21 gehört zur Mitarbeitergruppe 1 (Betrieb_g01) der Vereinsmodelle; nur das
+        ' Modell Verein zeigt Mitarbeitergruppen (die des Sportvereins sind ausgeblendet).
+        objAllgemeineFragen.ShowGruppe(21) = (iModell = 3)
 
         Dim arrSeiten() As XtraTabPage = {pg01KalkulationBetriebe, pg01KalkulationSportverein, pg01KalkulationVerein, pg01KalkulationBauhelfer}
         For i As Integer = 0 To 3

@@ -13,11 +13,9 @@ Public Class ucDokumente
         Public Property Formular As String
         Public Property FileName As String
         Public chkDocument As genCheckEdit
-        ' Gewerbe und Landwirtschaft zählen eine Anlage nur mit Datei als gewählt.
-        Friend NurMitDatei As Boolean
         Public ReadOnly Property Gewählt As Boolean
             Get
-                Return (Not NurMitDatei Or FileName <> "") And chkDocument.Checked
+                Return FileName <> "" And chkDocument.Checked
             End Get
         End Property
         Public ReadOnly Property Wählbar As Boolean
@@ -55,7 +53,7 @@ Public Class ucDokumente
     ''' angehaktes Kästchen "Gruppe: Dokument (Formular)" (ohne Formular, wenn bMitFormular False ist).
     ''' </summary>
     Protected Sub LadeAnlagen(ByVal sDatei As String, ByVal sSparte As String, ByVal fGilt As Func(Of Xml.XmlElement, Boolean),
-                              Optional ByVal bNurMitDatei As Boolean = False, Optional ByVal bMitFormular As Boolean = True)
+                              Optional ByVal bMitFormular As Boolean = True)
         Dim lst As New List(Of clsDokument)
         grpAnlagen.Controls.Clear()
         Try
@@ -65,7 +63,7 @@ Public Class ucDokumente
             For Each oElem As Xml.XmlElement In oXML.DocumentElement.SelectNodes("*")
                 If fGilt(oElem) Then
                     Dim oDok As New clsDokument With {.Gruppe = oElem.GetAttribute("Gruppe"), .AnlageTitle = oElem.GetAttribute("Dokument"),
-                                                      .Formular = oElem.GetAttribute("Formular"), .FileName = oElem.GetAttribute("Datei"), .NurMitDatei = bNurMitDatei}
+                                                      .Formular = oElem.GetAttribute("Formular"), .FileName = oElem.GetAttribute("Datei")}
                     Dim sText As String = String.Format("{0}: {1}", oDok.Gruppe, oDok.AnlageTitle)
                     If bMitFormular Then sText &= String.Format(" ({0})", oDok.Formular)
                     oDok.chkDocument = New genCheckEdit With {.Text = sText, .Checked = True}

@@ -65,7 +65,7 @@ Public Class ucGewerbeDokumente
     End Sub
 
     Public Sub LadeKlauseln(ByVal sTarif As String)
-        LadeAnlagen(FileAnlagen(), "Geschäftsversicherung", AddressOf GiltAnlage, bNurMitDatei:=True)
+        LadeAnlagen(FileAnlagen(), "Geschäftsversicherung", AddressOf GiltAnlage)
         Me.Height = grpAnlagen.Height + 5
     End Sub
 

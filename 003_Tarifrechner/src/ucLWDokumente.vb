@@ -77,7 +77,7 @@ Public Class ucLWDokumente
     ''' </summary>
     Public Sub LadeKlauseln(ByVal sRKZ As String)
         RKZ = sRKZ
-        LadeAnlagen(FileLWAnlagen, "Landwirtschaftlichen Versicherung", AddressOf GiltAnlage, bNurMitDatei:=True, bMitFormular:=False)
+        LadeAnlagen(FileLWAnlagen, "Landwirtschaftlichen Versicherung", AddressOf GiltAnlage, bMitFormular:=False)
         Me.Height = grpAnlagen.Height + 5
     End Sub
 

@@ -148,4 +148,18 @@ Public Class UnfallTests
         End Using
     End Sub
 
+    ''' <summary>Model Betrieb saves the name list of its own group only: no unnamed group 21 with an empty person.</summary>
+    <Fact>
+    Public Sub Betrieb_SpeichertKeineNamenloseGruppe()
+        Dim sPfad = Path.Combine(Path.GetTempPath(), "GUV Gruppen.xml")
+        Using frm = NeuBetrieb(10, 100000D, 50000D)
+            Privat(frm, "SaveAntrag", Path.GetFileName(sPfad), Path.GetTempPath(), False)
+        End Using
+        Dim oXML As New Xml.XmlDocument
+        oXML.Load(sPfad)
+        File.Delete(sPfad)
+        Dim lstGruppen = oXML.SelectNodes("//Personenliste").Cast(Of Xml.XmlElement).Select(Function(n) n.GetAttribute("Gruppe") & " " & n("Gruppenname").InnerText)
+        Assert.Equal({"1 Bäckerei"}, lstGruppen)
+    End Sub
+
 End Class

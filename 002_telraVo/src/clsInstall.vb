@@ -124,7 +124,7 @@ Public Class clsInstall
                      End If
                   Else
                      If sTyp = "START" Then
-                        Shell($"{Me.ApplicationFolder}{sDestinationDir}\{sDestinationFile}", AppWinStyle.MinimizedFocus)
+                        Shell($"{Me.ApplicationFolder}{sDestinationDir}\{sDestinationFile}".Replace("\"c, IO.Path.DirectorySeparatorChar), AppWinStyle.MinimizedFocus)
                      Else
                         DelFile($"{Me.ApplicationFolder}{sDestinationDir}\{sDestinationFile}")
                      End If

@@ -78,4 +78,23 @@ Public Class clsInstallTests
         Assert.True(File.Exists(Path.Combine(sOrdner, "weg.txt")))
     End Sub
 
+    <Fact>
+    Public Sub Update_StartStartetProgrammInSeinemOrdner()
+        Chilkat.Ftp2.UnlockedByTest = True
+        Using oCompiler As New Microsoft.CSharp.CSharpCodeProvider()
+            oCompiler.CompileAssemblyFromSource(New CodeDom.Compiler.CompilerParameters() With {.GenerateExecutable = True, .OutputAssembly = Path.Combine(sOrdner, "start.exe")},
+                "class P { static void Main() { System.IO.File.WriteAllText(System.AppDomain.CurrentDomain.BaseDirectory + ""gestartet.txt"", ""ja""); } }")
+        End Using
+        Using oServer As New UpdateServer("start.exe;;;;START;Tarifrechner"), oMeldungen As New Meldungen()
+            Assert.True(Aktualisieren())
+        End Using
+
+        Dim sGestartet = Path.Combine(sOrdner, "gestartet.txt")
+        For i = 1 To 100
+            If File.Exists(sGestartet) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(File.Exists(sGestartet))
+    End Sub
+
 End Class

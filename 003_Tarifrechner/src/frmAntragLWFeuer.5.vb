@@ -29,6 +29,26 @@ Partial Public Class frmAntragLWFeuer
             End If
 
             ' ------------------------------------------------------------------------------
+            ' Beitragstableau, Spalte Feuer (0 wie der Jahresbeitrag, wenn Feuer nicht gewählt ist)
+            '
+            With .objBeitragsberechnung
+                .curBB_F_NB.DecimalValue = If(chkCalc_FE.Checked, panelSparteLandwirtschaftFE.Nettobeitrag, 0D)
+                .curBB_F_SN.DecimalValue = If(chkCalc_FE.Checked, panelSparteLandwirtschaftFE.Sondernachlass, 0D)
+                .curBB_F_RZ.DecimalValue = If(chkCalc_FE.Checked, panelSparteLandwirtschaftFE.Risikozuschlag, 0D)
+                ' The fire tariff has no bundle or start-up discount, so ZS3 and ZS4 equal ZS.
+                .curBB_F_ZS.DecimalValue = If(chkCalc_FE.Checked, panelSparteLandwirtschaftFE.Zwischensumme2, 0D)
+                .curBB_F_ZS3.DecimalValue = .curBB_F_ZS.DecimalValue
+                .curBB_F_ZS4.DecimalValue = .curBB_F_ZS.DecimalValue
+                .curBB_F_DN.DecimalValue = If(chkCalc_FE.Checked, panelSparteLandwirtschaftFE.Dauernachlass, 0D)
+                ' ZS2 leaves out the terror premiums, which the documents add on their own.
+                .curBB_F_ZS2.DecimalValue = .curBB_F_ZS4.DecimalValue - .curBB_F_DN.DecimalValue
+                ' Per instalment, with the instalment surcharge, as the other columns.
+                .curBB_F_ZW.DecimalValue = If(chkCalc_FE.Checked, Round((panelSparteLandwirtschaftFE.Nettojahresbeitrag + panelSparteLandwirtschaftFE.Ratenzuschlag) / panelSparteLandwirtschaftFE.Zahlweise, 2), 0D)
+                .curBB_F_VS.DecimalValue = Round(.curBB_F_ZW.DecimalValue * panelSparteLandwirtschaftFE.VST_FE / 100, 2)
+                .curBB_F_GB.DecimalValue = .curBB_F_ZW.DecimalValue + .curBB_F_VS.DecimalValue
+            End With
+
+            ' ------------------------------------------------------------------------------
             ' Rechenweg Nebenanschlüsse
             '
             ' ------------------------------------------------------------------------------

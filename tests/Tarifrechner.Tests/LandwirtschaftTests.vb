@@ -122,6 +122,19 @@ Public Class LandwirtschaftTests
         End Try
     End Sub
 
+    ''' <summary>The offer's premium table and its Gesamtbeitrag hold the fire premium, as the screen's total does.</summary>
+    <Fact>
+    Public Sub Feldtabelle_GesamtbeitragEnthaeltFeuer()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            Dim oRow As DataRow = clsRTFAusgabeLandwirtschaft.FormData(frm).Rows(0)
+            Assert.Equal("232,85", oRow("GG_BB").ToString.Trim)
+            Assert.Equal(Format(frm.curJBB_GS.DecimalValue, "#,##0.00"), oRow("Gesamtbeitrag").ToString.Trim)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>The ha model is allowed up to 500 ha; more is refused with a message and the field keeps the focus.</summary>
     <Fact>
     Public Sub Flaeche_UeberFuenfhundertHektarAbgewiesen()

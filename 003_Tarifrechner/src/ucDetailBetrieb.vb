@@ -190,8 +190,9 @@ Public Class ucDetailBetrieb
     Private Sub txtAnzahlPersonen_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAnzahlPersonen.EditValueChanged
         If txtAnzahlPersonen.Text <> "" Then txtAnzahlPersonen.BackColor = Color.White
         If m_bLaden Then Exit Sub
-        RaiseEvent AnzahlPersonenChanged()
+        ' Erst RisikoChanged: der Hinweis zu AnzahlPersonenChanged gibt den Leistungsumfang nach der so gemeldeten Personenzahl frei.
         RaiseEvent RisikoChanged(Me)
+        RaiseEvent AnzahlPersonenChanged()
     End Sub
 
     Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.Click

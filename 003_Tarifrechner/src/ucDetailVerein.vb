@@ -169,8 +169,9 @@ Public Class ucDetailVerein
     End Sub
 
     Private Sub txtAnzahlPersonen_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAnzahlPersonen.EditValueChanged
-        RaiseEvent AnzahlPersonenChanged()
+        ' Erst RisikoChanged: der Hinweis zu AnzahlPersonenChanged gibt den Leistungsumfang nach der so gemeldeten Personenzahl frei.
         Eingabe_EditValueChanged(sender, e)
+        RaiseEvent AnzahlPersonenChanged()
     End Sub
 
     Private Sub Eingabe_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGefahrengruppe.EditValueChanged

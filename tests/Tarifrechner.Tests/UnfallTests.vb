@@ -177,4 +177,19 @@ Public Class UnfallTests
         Assert.Equal({"1 Bäckerei"}, lstGruppen)
     End Sub
 
+    ''' <summary>Model Verein: the member page opens once the person count is typed, without a further answer.</summary>
+    <Fact>
+    Public Sub Verein_LeistungsumfangNachEingabeDerPersonenzahl()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell3.PerformClick()
+            frm.objGUVVereine.cmbVerein.EditValue = "Gesangsverein"
+            With frm.objGUVVereine.objDetailVerein
+                .cmbStatus.EditValue = "Aktives Mitglied"
+                .txtAnzahlPersonen.EditValue = "12"
+            End With
+            Assert.True(frm.page22Leistungsumfang.PageEnabled)
+        End Using
+    End Sub
+
 End Class

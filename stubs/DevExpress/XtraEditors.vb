@@ -81,6 +81,18 @@ Namespace Global.DevExpress.XtraEditors
             MyBase.Select(directed, forward)
         End Sub
 
+        ''' <summary>
+        ''' When the field being left refuses a click into the inner control, Mono keeps that field (outside this editor)
+        ''' as this editor's active control, and the focus coming into the editor (WM_SETFOCUS, e.g. by Tab) throws
+        ''' "Cannot activate invisible or disabled control"; .NET keeps only the editor's own children active.
+        ''' </summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            If m.Msg = &H7 AndAlso ActiveControl IsNot Nothing AndAlso Not Contains(ActiveControl) Then
+                GetType(ContainerControl).GetField("active_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, Nothing)
+            End If
+            MyBase.WndProc(m)
+        End Sub
+
         Protected Overridable Function CreateProperties() As RepositoryItem
             Return New RepositoryItem
         End Function

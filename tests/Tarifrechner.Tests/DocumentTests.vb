@@ -239,6 +239,35 @@ Public Class DocumentTests
             Assert.True(oName.Focused)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Interessent_NachAbgewiesenemKlickAufDieStaatsangehoerigkeit_FuehrtTabDorthin()
+        Using oMeldungen As New Meldungen, dlg As New dlgInteressentErfassen
+            dlg.Show()
+            Dim oFeld As TextBox = dlg.objInteressent.dtmGeburtsdatum.Controls.OfType(Of TextBox)().Single()
+            Dim oLand As ComboBox = dlg.objInteressent.cmbStaatsangehoerigkeit.Controls.OfType(Of ComboBox)().Single()
+            Dim pWarten = Sub()
+                              For i As Integer = 1 To 10
+                                  Application.DoEvents() : Threading.Thread.Sleep(20)
+                              Next
+                          End Sub
+            ' A date under 18, then a click on the nationality (mouse down and up): the date refuses.
+            oFeld.Focus()
+            oFeld.Text = Today.AddYears(-10).ToString("dd.MM.yyyy")
+            For Each iMsg As Integer In {&H201, &H202}
+                GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oLand, {Message.Create(oLand.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))})
+            Next
+            pWarten()
+            Assert.Equal({MSG_ERR_18}, oMeldungen.Texte)
+            ' Corrected, Tab leads into the nationality.
+            oFeld.Focus()
+            oFeld.Text = "01.01.1980"
+            oFeld.PreProcessMessage(Message.Create(oFeld.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+            pWarten()
+            Assert.Single(oMeldungen.Texte)
+            Assert.True(oLand.Focused)
+        End Using
+    End Sub
 #End Region
 
 #Region "Dokumentausgabe"

@@ -313,6 +313,21 @@ Namespace Global.DevExpress.XtraEditors
         Public Event Popup As EventHandler
         Public Event Closed As EventHandler
 
+        ' A click into a combo box's text part focuses Mono's own ComboTextBox in its WndProc and selects it again in Control's:
+        ' a field being left that refuses its validation (with a message) is validated twice. .NET tries once, and so does the
+        ' combo box here before its text box sees the click (&H201 = WM_LBUTTONDOWN), as TextBoxMaskBox does.
+        Private NotInheritable Class ComboTextClick
+            Implements IMessageFilter
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                Dim c As Control = If(m.Msg = &H201, Control.FromHandle(m.HWnd), Nothing)
+                Return TypeOf c Is TextBox AndAlso TypeOf c.Parent Is ComboBox AndAlso TypeOf c.Parent.Parent Is PopupBaseEdit AndAlso Not c.Parent.Focused AndAlso Not c.Parent.Focus()
+            End Function
+        End Class
+
+        Shared Sub New()
+            Application.AddMessageFilter(New ComboTextClick)
+        End Sub
+
         Protected Overrides ReadOnly Property ShowsButtons As Boolean
             Get
                 Return False

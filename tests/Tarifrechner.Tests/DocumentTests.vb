@@ -268,6 +268,27 @@ Public Class DocumentTests
             Assert.True(oLand.Focused)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Interessent_KlickInDenTextDerStaatsangehoerigkeit_MeldetDasAlterEinmal()
+        Using oMeldungen As New Meldungen, dlg As New dlgInteressentErfassen
+            dlg.Show()
+            Dim oFeld As TextBox = dlg.objInteressent.dtmGeburtsdatum.Controls.OfType(Of TextBox)().Single()
+            Dim oLand As ComboBox = dlg.objInteressent.cmbStaatsangehoerigkeit.Controls.OfType(Of ComboBox)().Single()
+            Dim oText = CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oLand), TextBox)
+            ' A date under 18, then a click into the nationality's text, handed on as the message loop does.
+            oFeld.Focus()
+            oFeld.Text = Today.AddYears(-10).ToString("dd.MM.yyyy")
+            For Each iMsg As Integer In {&H201, &H202}
+                Dim m As Message = Message.Create(oText.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))
+                If Not Application.FilterMessage(m) Then GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oText, {m})
+            Next
+            For i As Integer = 1 To 10
+                Application.DoEvents() : Threading.Thread.Sleep(20)
+            Next
+            Assert.Equal({MSG_ERR_18}, oMeldungen.Texte)
+        End Using
+    End Sub
 #End Region
 
 #Region "Dokumentausgabe"

@@ -101,6 +101,25 @@ Public Class DocumentTests
 #End Region
 
 #Region "Interessenten"
+    ''' <summary>
+    ''' A click (mouse down and up) handed on as the message loop does: the message filters first, then the
+    ''' window of type tFenster; then the program's answers (messages) get their turn.
+    ''' </summary>
+    Private Shared Sub Klicken(oControl As Control, tFenster As Type)
+        Dim oWndProc = tFenster.GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each iMsg As Integer In {&H201, &H202}
+            Dim m As Message = Message.Create(oControl.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))
+            If Not Application.FilterMessage(m) Then oWndProc.Invoke(oControl, {m})
+        Next
+        Warten()
+    End Sub
+
+    Private Shared Sub Warten()
+        For i As Integer = 1 To 10
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Next
+    End Sub
+
     <Fact>
     Public Sub Interessent_ErfassenSuchenUndInDenAntragUebernehmen()
         MitLeererDatei(InteressentenDatei(),
@@ -214,7 +233,6 @@ Public Class DocumentTests
             Dim oDatum = dlg.objInteressent.dtmGeburtsdatum
             Dim oFeld As TextBox = oDatum.Controls.OfType(Of TextBox)().Single()
             Dim oName As TextBox = dlg.objInteressent.txtName.Controls.OfType(Of TextBox)().Single()
-            Dim oWndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             ' Typed key by key into the field, then a click into the name field (mouse down and up).
             Dim pTippen = Sub(sDatum As String)
                               oFeld.Focus()
@@ -222,12 +240,7 @@ Public Class DocumentTests
                               For Each c As Char In sDatum
                                   oFeld.SelectedText = c
                               Next
-                              For Each iMsg As Integer In {&H201, &H202}
-                                  oWndProc.Invoke(oName, {Message.Create(oName.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))})
-                              Next
-                              For i As Integer = 1 To 10
-                                  Application.DoEvents() : Threading.Thread.Sleep(20)
-                              Next
+                              Klicken(oName, GetType(TextBox))
                           End Sub
             pTippen("13.12.1980")
             Assert.Equal(#12/13/1980#, oDatum.EditValue)
@@ -246,24 +259,16 @@ Public Class DocumentTests
             dlg.Show()
             Dim oFeld As TextBox = dlg.objInteressent.dtmGeburtsdatum.Controls.OfType(Of TextBox)().Single()
             Dim oLand As ComboBox = dlg.objInteressent.cmbStaatsangehoerigkeit.Controls.OfType(Of ComboBox)().Single()
-            Dim pWarten = Sub()
-                              For i As Integer = 1 To 10
-                                  Application.DoEvents() : Threading.Thread.Sleep(20)
-                              Next
-                          End Sub
             ' A date under 18, then a click on the nationality (mouse down and up): the date refuses.
             oFeld.Focus()
             oFeld.Text = Today.AddYears(-10).ToString("dd.MM.yyyy")
-            For Each iMsg As Integer In {&H201, &H202}
-                GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oLand, {Message.Create(oLand.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))})
-            Next
-            pWarten()
+            Klicken(oLand, GetType(ComboBox))
             Assert.Equal({MSG_ERR_18}, oMeldungen.Texte)
             ' Corrected, Tab leads into the nationality.
             oFeld.Focus()
             oFeld.Text = "01.01.1980"
             oFeld.PreProcessMessage(Message.Create(oFeld.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
-            pWarten()
+            Warten()
             Assert.Single(oMeldungen.Texte)
             Assert.True(oLand.Focused)
         End Using
@@ -276,16 +281,10 @@ Public Class DocumentTests
             Dim oFeld As TextBox = dlg.objInteressent.dtmGeburtsdatum.Controls.OfType(Of TextBox)().Single()
             Dim oLand As ComboBox = dlg.objInteressent.cmbStaatsangehoerigkeit.Controls.OfType(Of ComboBox)().Single()
             Dim oText = CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oLand), TextBox)
-            ' A date under 18, then a click into the nationality's text, handed on as the message loop does.
+            ' A date under 18, then a click into the nationality's text.
             oFeld.Focus()
             oFeld.Text = Today.AddYears(-10).ToString("dd.MM.yyyy")
-            For Each iMsg As Integer In {&H201, &H202}
-                Dim m As Message = Message.Create(oText.Handle, iMsg, New IntPtr(1), New IntPtr(&H50005))
-                If Not Application.FilterMessage(m) Then GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oText, {m})
-            Next
-            For i As Integer = 1 To 10
-                Application.DoEvents() : Threading.Thread.Sleep(20)
-            Next
+            Klicken(oText, GetType(TextBox))
             Assert.Equal({MSG_ERR_18}, oMeldungen.Texte)
         End Using
     End Sub

@@ -50,6 +50,10 @@ Public Class clsFTP
         End Try
         Return True
     End Function
+    Protected Overrides Sub Finalize()
+        Disconnect()
+        MyBase.Finalize()
+    End Sub
     Public Function Download(sCompany As String, sFamily As String, sProduct As String, sSubFolder As String, sSourceFile As String, sDestFile As String) As Boolean
         Dim bSuccess As Boolean
 

@@ -1,5 +1,6 @@
 Module mdlMain
     Private WithEvents moInstall As clsInstall
+    Private mbInstallError As Boolean
 
     <STAThread()>
     Public Sub Main()
@@ -17,7 +18,9 @@ Module mdlMain
             moInstall.Install()
             moInstall = Nothing
 
-            MsgBox($"Die Anwendung hat den aktuellen Stand!{vbNewLine}{vbNewLine}Sie können den Tarifrechner jetzt wieder starten.", MsgBoxStyle.Critical, APPL_TITLE)
+            If Not mbInstallError Then
+               MsgBox($"Die Anwendung hat den aktuellen Stand!{vbNewLine}{vbNewLine}Sie können den Tarifrechner jetzt wieder starten.", MsgBoxStyle.Critical, APPL_TITLE)
+            End If
          End If
       End If
 
@@ -26,6 +29,7 @@ Module mdlMain
 
 
    Private Sub moInstall_InstallError(sMessage As String) Handles moInstall.InstallError
+      mbInstallError = True
       MsgBox($"Die Aktualisierung wird vorzeitig abgebrochen!{vbNewLine}{vbNewLine}{sMessage}", MsgBoxStyle.Critical, APPL_TITLE)
    End Sub
 End Module

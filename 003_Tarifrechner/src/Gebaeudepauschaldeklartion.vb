@@ -264,8 +264,6 @@ Partial Public Class panelGebäudePauschaldeklaration
                 .AppearanceCell.TextOptions.VAlignment = VertAlignment.Top
                 .AppearanceCell.BorderColor = Color.Black
                 .AppearanceCell.Options.UseBorderColor = True
-                AppearanceObject.ControlAppearance.BorderColor = Color.Black
-                AppearanceObject.ControlAppearance.Options.UseBorderColor = True
             End With
 
             With .Columns("cMaximal")
@@ -471,6 +469,7 @@ Partial Public Class panelGebäudePauschaldeklaration
 
             End If
 
+            e.Value = Format(Wert, "#,##0 €")
             oDV.SetFocusedRowCellValue("cErhoehung", Format(Wert, "#,##0 €"))
 
             Beitragssatz = 0
@@ -561,7 +560,7 @@ Partial Public Class panelGebäudePauschaldeklaration
             ' Catch block.
             If CBool(grid.GetFocusedRowCellValue("bManuell")) Then
 
-                grid.DeleteRow(grid.GetFocusedDataSourceRowIndex)
+                grid.DeleteRow(grid.FocusedRowHandle)
 
             Else
 

@@ -337,7 +337,7 @@ Public Class clsGebäudeFE
     Public Overrides ReadOnly Property GesamtbeitragTarif() As Decimal
         Get
             If Not ProduktAktiv Then Return 0D
-            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzen
         End Get
     End Property
 

@@ -111,7 +111,7 @@ Public Class clsGebäudeLW
             ' Any text not listed here, including an empty or unset value, gets slot 0 and so no
             ' discount.
             Select Case Selbstbehalt
-                Case "500 €", "500 EUR"
+                Case "500 €", "500 EUR", "500"
                     Return SELBSTBEHALTRABATTE(1)
                 Case "1.000 €", "1.000 EUR", "1.000", "1000"
                     Return SELBSTBEHALTRABATTE(2)

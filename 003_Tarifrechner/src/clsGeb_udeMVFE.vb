@@ -372,7 +372,7 @@ Public Class clsGebäudeMVFE
 	Overrides ReadOnly Property GesamtbeitragTarif() As Decimal
 		Get
 			If Not ProduktAktiv Then Return 0
-			Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+			Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzen
 		End Get
 	End Property
 	''' <summary>Gesamtbeitrag</summary>

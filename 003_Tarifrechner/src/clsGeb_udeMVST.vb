@@ -405,7 +405,7 @@ Public Class clsGebäudeMVST
             If Not ProduktAktiv Then
                 Return 0D
             End If
-            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzen
         End Get
     End Property
 

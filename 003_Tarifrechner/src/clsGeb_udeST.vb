@@ -343,7 +343,7 @@ Public Class clsGebäudeST
     Public Overrides ReadOnly Property GesamtbeitragTarif As Decimal
         Get
             If Not ProduktAktiv Then Return 0
-            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzen
         End Get
     End Property
 

@@ -233,7 +233,7 @@ Public Class clsGebäudeMVLW
         Get
             If Not ProduktAktiv Then Return 0
 
-            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzen
         End Get
     End Property
 

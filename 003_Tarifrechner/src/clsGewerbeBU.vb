@@ -94,7 +94,7 @@ Public Class clsGewerbeBU
     Public Overrides ReadOnly Property GesamtbeitragTarif As Decimal
         Get
             If ProduktAktiv = False Then Return 0
-            Return GrundbeitragTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + If(PauschaldeklarationBeruecksichtigen, ErhoehungEntschaedigungsgrenzenTarif, 0D)
         End Get
     End Property
     Public Overrides ReadOnly Property Gesamtbeitrag As Decimal

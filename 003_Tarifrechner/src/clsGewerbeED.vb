@@ -386,8 +386,8 @@ Public Class clsGewerbeED
         ' setters loads nothing. An empty zone string is not Nothing and still proceeds.
         If (IsNothing(Risikozone) Or IsNothing(Risikogruppe)) Then Exit Sub
 
-        ' Only MIN_VSU is cleared in this branch; BS_VSU keeps whatever an earlier load placed
-        ' there.
+        ' Both MIN_VSU and BS_VSU are cleared in this branch, so no band from an earlier load
+        ' remains.
         If (BeitragssatzDurchBetriebsartFixiert Or Risikogruppe = "-") Then
             'Für Risikogruppe - entfällt die Mindesttbeitragsstaffel: Gruppen  (I/II/III/IV/V / -
             MIN_VSU(0) = 0
@@ -400,6 +400,7 @@ Public Class clsGewerbeED
             MIN_VSU(7) = 0
             MIN_VSU(8) = 0
             MIN_VSU(9) = 0
+            Array.Clear(BS_VSU, 0, BS_VSU.Length)
         Else
             ' Index k reads the band whose vsu attribute is the band's upper limit, matching
             ' Staffelindex. Index 9 reads the node with vsu='99999999' and covers every VSU above
@@ -1045,11 +1046,12 @@ Public Class clsGewerbeED
     ''' </summary>
     ''' <returns>Beitragssatz nach Abzug des Sicherungs-, Zuschlags- und des Selbstbehaltsrabattes</returns>
     ''' <remarks></remarks>
-    Public Function GetBS(nBS As Decimal, Optional ByVal bNachlass As Boolean = False) As Decimal
-        ' The rate is scaled by Tariffaktor and rounded to Genauigkeit places first. Every later
-        ' step works on this scaled value, so the rebates and the surcharge scale with the factor
-        ' as well.
-        nBS = Round(nBS * Tariffaktor, Genauigkeit)
+    Public Function GetBS(nBS As Decimal, Optional ByVal bNachlass As Boolean = False, Optional ByVal bTarif As Boolean = False) As Decimal
+        ' Unless bTarif is True, the rate is scaled by Tariffaktor and rounded to Genauigkeit
+        ' places first. Every later step works on this scaled value, so the rebates and the
+        ' surcharge scale with the factor as well. The Tarif sum passes bTarif and leaves the
+        ' factor out.
+        If (Not bTarif) Then nBS = Round(nBS * Tariffaktor, Genauigkeit)
         If (bNachlass) Then
             ' BSZuschlag and BSNachlass are used as fractions, not percent: 0.1 adds a tenth of
             ' the rate. This step runs only when bNachlass is True, so the Tarif sums, which call
@@ -1093,17 +1095,17 @@ Public Class clsGewerbeED
             ' Each position is priced at its own fixed per-mille base rate through GetBS, and
             ' BSTarif is not used on this path. Each line is rounded to cents before summing. For
             ' example, 100000 at 20.655 per mille gives 2065.50.
-            m += Round((VSU_Betriebseinrichtung * GetBS(18) / 1000), 2)
-            m += Round((VSU_21 * GetBS(1.1) / 1000), 2)
-            m += Round((VSU_22 * GetBS(2.2) / 1000), 2)
-            m += Round((VSU_23 * GetBS(1.3) / 1000), 2)
-            m += Round((VSU_24 * GetBS(1.5) / 1000), 2)
-            m += Round((VSU_25 * GetBS(3) / 1000), 2)
-            m += Round((VSU_26 * GetBS(2.6) / 1000), 2)
-            m += Round((VSU_27 * GetBS(7.5) / 1000), 2)
-            m += Round((VSU_28 * GetBS(27) / 1000), 2)
-            m += Round((VSU_29 * GetBS(54) / 1000), 2)
-            m += Round((VSU_Vorraete * GetBS(18) / 1000), 2)
+            m += Round((VSU_Betriebseinrichtung * GetBS(18, bTarif:=True) / 1000), 2)
+            m += Round((VSU_21 * GetBS(1.1, bTarif:=True) / 1000), 2)
+            m += Round((VSU_22 * GetBS(2.2, bTarif:=True) / 1000), 2)
+            m += Round((VSU_23 * GetBS(1.3, bTarif:=True) / 1000), 2)
+            m += Round((VSU_24 * GetBS(1.5, bTarif:=True) / 1000), 2)
+            m += Round((VSU_25 * GetBS(3, bTarif:=True) / 1000), 2)
+            m += Round((VSU_26 * GetBS(2.6, bTarif:=True) / 1000), 2)
+            m += Round((VSU_27 * GetBS(7.5, bTarif:=True) / 1000), 2)
+            m += Round((VSU_28 * GetBS(27, bTarif:=True) / 1000), 2)
+            m += Round((VSU_29 * GetBS(54, bTarif:=True) / 1000), 2)
+            m += Round((VSU_Vorraete * GetBS(18, bTarif:=True) / 1000), 2)
 
             Return m
 

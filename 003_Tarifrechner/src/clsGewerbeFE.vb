@@ -501,7 +501,7 @@ Public Class clsGewerbeFE
             If Not ProduktAktiv Then
                 Return 0
             Else
-                Return GrundbeitragTarif + BeitragEinschluesseTarif + ErhoehungEntschaedigungsgrenzenTarif
+                Return GrundbeitragTarif + BeitragEinschluesseTarif + If(PauschaldeklarationBeruecksichtigen, ErhoehungEntschaedigungsgrenzenTarif, 0D)
             End If
         End Get
     End Property

@@ -628,7 +628,7 @@ Public Class clsGewerbeST
     Public Overrides ReadOnly Property GesamtbeitragTarif() As Decimal
         Get
             Return If(ProduktAktiv, GrundbeitragTarif - BruchteilRabattBetragTarif +
-                                      BeitragEinschluesseTarif + ErhoehungEntschaedigungsgrenzenTarif, 0)
+                                      BeitragEinschluesseTarif + If(PauschaldeklarationBeruecksichtigen, ErhoehungEntschaedigungsgrenzenTarif, 0), 0)
         End Get
     End Property
 

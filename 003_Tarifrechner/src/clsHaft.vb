@@ -1123,9 +1123,9 @@ Public Class clsHaft
         Get
             ' A positive amount built from the raw table values, including the 270200 and 270300
             ' parts, with no season, product-liability or reduction adjustment. Midpoints are
-            ' rounded away from zero. There is no KEINE_AUFWAHL guard: with
-            ' Grundversicherungssumme at -1 the array access throws.
-            If AusschlussFlurschaeden = True Then
+            ' rounded away from zero. With Grundversicherungssumme at KEINE_AUFWAHL the
+            ' result is 0.
+            If AusschlussFlurschaeden = True And Grundversicherungssumme <> VERSICHERSUMFANG.KEINE_AUFWAHL Then
 
                 Dim prämiensumme As Decimal
 
@@ -1599,7 +1599,7 @@ Public Class clsHaft
 
             If WNR = "170900" Then
 
-                tmpDbl = tmpDbl + (Risikosumme2 * BeitragssatzRisiko2 * FaktorRisiko2)
+                tmpDbl = tmpDbl + (Risikosumme2 * BeitragssatzRisiko2Tarif * FaktorRisiko2)
 
             End If
 
@@ -1761,8 +1761,8 @@ Public Class clsHaft
                         BeitragsabsenkungSatz, _
                         FaktorRisiko2, _
                         Risikosumme1, _
-                        BeitragssatzRisiko2Tarif, _
-                        MindestbeitragRisiko2Tarif, _
+                        BeitragssatzRisiko1Tarif, _
+                        MindestbeitragRisiko1Tarif, _
                         FaktorRisiko)
             End If
 
@@ -1970,11 +1970,10 @@ Public Class clsHaft
 
             If Not MindestbetragGegenGesamtbetrag Then
 
-                ' In this tariff version, the shortfall of risk 1 below its minimum is taken out
-                ' of the risk-2 amount, floored at 0. Example: minimum 500, risk 1 at 380, risk 2
-                ' at 300: risk 2 becomes 180.
+                ' Mirrors the absorption test in BeitragRisiko1Tarif: once risk 1 has taken this
+                ' amount over, it is dropped here.
                 If MindestbeitragRisiko1Tarif > [myBase] Then
-                    tmpDbl = tmpDbl - (MindestbeitragRisiko1Tarif - [myBase])
+                    tmpDbl = 0
                 End If
 
                 If tmpDbl < 0 Then

@@ -16,6 +16,7 @@ Public Class clsInteressentenDatenbank
     ''' Int16 limits the list to 32767 entries.
     ''' </summary>
     Private m_anzInteressent As Int16   ' anzahl Interessenten
+    Private m_bDateiUnlesbar As Boolean
 #End Region
 
 #Region "Class-Properties und -Methoden"
@@ -126,10 +127,15 @@ Public Class clsInteressentenDatenbank
     End Function
 
     ''' <summary>
-    ''' Writes the whole list to the file, replacing its contents. Always returns True.
+    ''' Writes the whole list to the file, replacing its contents. Returns False without writing
+    ''' when the file could not be read on loading.
     ''' </summary>
     Public Function SaveDatabase() As Boolean
         Dim sXML As String = ""
+        If m_bDateiUnlesbar Then
+            RentadorMsgBox("Die Interessentendatei konnte nicht gelesen werden und wird nicht überschrieben.", MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            Return False
+        End If
         sXML = "<?xml version=""1.0"" encoding=""ISO-8859-1"" standalone=""yes""?>"
         sXML = "<?xml version=""1.0"" encoding=""UTF-8"" standalone=""yes""?>"            '  2.5.2011
         sXML &= "<RENTADOR>"
@@ -168,6 +174,9 @@ Public Class clsInteressentenDatenbank
         If My.Computer.FileSystem.FileExists(ValidPath(My.Settings.Verzeichnis_Interessenten) & sFileName) Then
             xmlDataDoc.Load(ValidPath(My.Settings.Verzeichnis_Interessenten) & sFileName)
             nodeList = xmlDataDoc.SelectSingleNode("/RENTADOR/Interessenten")
+            ' A file that cannot be read or parsed is not saved over, so its stored entries are
+            ' not replaced by an empty list.
+            m_bDateiUnlesbar = nodeList Is Nothing
             For Each elRoot In nodeList.ChildNodes
                 ' Skips entries where exactly one of Vorname and Name is filled. Person entries
                 ' are saved without Firma1, and company entries without Vorname and Name, so these

@@ -88,7 +88,7 @@ Partial Public Class clsRTFAusgabeGebaeude
                 'Nachlässe 
                 oRow("GL_GNLS" & sNr) = FormatUnit(.perNL624.Text, "%")
                 oRow("GL_GNLB" & sNr) = FormatUnit(.curNL624.Text, "")
-                oRow("GL_SBNLS" & sNr) = FormatUnit(.perGlasSB.Text, "EUR")
+                oRow("GL_SBNLS" & sNr) = FormatUnit(.perGlasSB.Text, "%")
                 oRow("GL_SBNLB" & sNr) = FormatUnit(.curGlasSBBetrag.Text, "EUR")
                 ' The combo entry "kein" is printed as "nicht vereinbart". Any other deductible
                 ' text is printed as shown.
@@ -258,7 +258,7 @@ Dokument_InsertFields_Error:
                     oRow("Ansprache_Kunde") = String.Format("Sehr geehrte Frau {0} {1},", .txtVorname.Text, .txtName.Text)
                 Case Else
                     ' This branch covers "Firma", "ohne Anrede" and an empty salutation.
-                    oRow("Ansprache_Kunde") = "Sehr geehrter Damen und Herren,"
+                    oRow("Ansprache_Kunde") = "Sehr geehrte Damen und Herren,"
             End Select
 
             If bPRIVAT Then

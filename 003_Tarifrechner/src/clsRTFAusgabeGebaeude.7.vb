@@ -56,7 +56,7 @@ Partial Public Class clsRTFAusgabeGebaeude
             ' The LW and ST blocks are the only ones that write an SBNL rate, so the sum has no FE
             ' term.
             oRow("GG_SU_SBR" & sNr) = FormatX((.bsCalc_SBNL_LW.DecimalValue + .bsCalc_SBNL_ST.DecimalValue) / 1000, "#,##0.000 ‰")
-            oRow("GG_SU_ZS2" & sNr) = FormatX((.bsCalc_ZS1_FE.DecimalValue + .bsCalc_ZS1_LW.DecimalValue + .bsCalc_ZS1_ST.DecimalValue) / 1000, "#,##0.000 ‰")
+            oRow("GG_SU_ZS2" & sNr) = FormatX((.bsCalc_ZS1_FE.DecimalValue + .bsCalc_ZS2_LW.DecimalValue + .bsCalc_ZS2_ST.DecimalValue) / 1000, "#,##0.000 ‰")
             ' A ZusGef rate is written only for FE and ST, so LW is left out of this sum.
             oRow("GG_SU_ZVG" & sNr) = FormatX((.bsCalc_ZusGef_FE.DecimalValue + .bsCalc_ZusGef_ST.DecimalValue) / 1000, "#,##0.000 ‰")
             oRow("GG_SU_BBS" & sNr) = FormatX((.bsCalc_BBS_FE.DecimalValue + .bsCalc_BBS_LW.DecimalValue + .bsCalc_BBS_ST.DecimalValue) / 1000, "#,##0.000 ‰")

@@ -65,7 +65,7 @@ Partial Public Class clsRTFAusgabeHaft
             sNameFirma1 = oIntressent.txtFirma1.Text
             sFirma2 = oIntressent.txtFirma2.Text
             sVorstand_GF = oIntressent.txtGeschäftsführer.Text
-            oRow("Kunde_Vorname_Name") = String.Format("{0}", oIntressent.txtFirma1.Text, oIntressent.txtFirma2.Text).Trim()
+            oRow("Kunde_Vorname_Name") = String.Format("{0} {1}", oIntressent.txtFirma1.Text, oIntressent.txtFirma2.Text).Trim()
         End If
 
         sStrasse = oIntressent.txtStrasse.Text

@@ -133,10 +133,12 @@ ErrorHandling:
                     nGew = .curRisikosumme1.DecimalValue + .curRisikosumme2.DecimalValue
                     ' Weighted rate is the sum of rate times amount over the sum of amounts.
                     ' Example: 2.5 on 100,000 and 4.0 on 300,000 give (250,000 + 1,200,000) /
-                    ' 400,000 = 3.625. If both amounts are zero, the division raises an error. The
-                    ' handler then resumes at the next line, so the rate is formatted from zero.
-                    nBS_Gesamt = Round(nSumme / nGew, 3)
-                    sBS_Gesamt = Format(nBS_Gesamt, "#,##0.000")
+                    ' 400,000 = 3.625. If both amounts are zero, no combined rate is computed and
+                    ' the rate column stays empty.
+                    If nGew <> 0 Then
+                        nBS_Gesamt = Round(nSumme / nGew, 3)
+                        sBS_Gesamt = Format(nBS_Gesamt, "#,##0.000")
+                    End If
                     oRow.Item("Haft_BS1") = sBS_Gesamt
                     oRow.Item("Haft_Einheit1") = .sufRisiko1.Text
                 Else

@@ -249,11 +249,11 @@ Partial Public Class clsRTFAusgabeInhalt
             End If
 
             If oAntrag.chkCalc_GG.Checked And .KleinBU And (.chkGG_BU_F.Checked Or .chkGG_BU_ED.Checked Or .chkGG_BU_LW.Checked Or .chkGG_BU_ST.Checked) Then
-                oRow("BB_KBU") = FormatCurrency(Round(.curBUVSU.DecimalValue * .TarifierungED.GetBS(3.6D, False) / 1000, 2) * (1 + .TarifierungED.VersicherungssteuerSatz))
+                oRow("BB_KBU") = FormatCurrency(Round(Round(.curBUVSU.DecimalValue * .TarifierungED.GetBS(3.6D, False) / 1000, 2) * (1 + .TarifierungED.VersicherungssteuerSatz), 2))
             End If
 
             If oAntrag.chkCalc_GG.Checked And .MittlereBU And (.chkGG_BU_F.Checked Or .chkGG_BU_ED.Checked Or .chkGG_BU_LW.Checked Or .chkGG_BU_ST.Checked) Then
-                oRow("BB_MBU") = FormatCurrency(Round(.curBUVSU.DecimalValue * .TarifierungED.GetBS(3.6D, False) / 1000, 2) * (1 + .TarifierungED.VersicherungssteuerSatz))
+                oRow("BB_MBU") = FormatCurrency(Round(Round(.curBUVSU.DecimalValue * .TarifierungED.GetBS(3.6D, False) / 1000, 2) * (1 + .TarifierungED.VersicherungssteuerSatz), 2))
             End If
 
             If oAntrag.chkCalc_GG.Checked And .KleinBU And (.chkGG_BU_F.Checked Or .chkGG_BU_ED.Checked Or .chkGG_BU_LW.Checked Or .chkGG_BU_ST.Checked) Then

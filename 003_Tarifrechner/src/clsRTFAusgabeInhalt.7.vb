@@ -75,7 +75,7 @@ Partial Public Class clsRTFAusgabeInhalt
             oRow("RW_ZS4_GE") = Format(.curRechenweg_B_F.DecimalValue + .curRechenweg_ZS4_ED.DecimalValue + .curRechenweg_ZS4_LW.DecimalValue + .curRechenweg_ZS4_ST.DecimalValue, "#,##0.00")
 
             oRow("RW_341_FE") = .curRechenweg_341_F.TextOhneEUR
-            oRow("RW_341_ED") = .curRechenweg_341_ED.Text
+            oRow("RW_341_ED") = .curRechenweg_341_ED.TextOhneEUR
             oRow("RW_341_LW") = .curRechenweg_341_LW.TextOhneEUR
             oRow("RW_341_ST") = .curRechenweg_341_ST.TextOhneEUR
             oRow("RW_342_FE") = .curRechenweg_342_F.TextOhneEUR

@@ -192,7 +192,7 @@ Err_Insert:
                 ' Every Anrede other than Herr and Frau, including an empty selection, gets the
                 ' general salutation.
                 Case Else
-                    oRow.Item("Ansprache_Kunde") = "Sehr geehrter Damen und Herren,"
+                    oRow.Item("Ansprache_Kunde") = "Sehr geehrte Damen und Herren,"
             End Select
 
 
@@ -208,7 +208,7 @@ Err_Insert:
                 sTmp2 = .txtFirma1.Text
                 sTmp3 = .txtFirma2.Text
                 sTmp4 = .txtGeschäftsführer.Text
-                oRow.Item("Kunde_Vorname_Name") = String.Format("{0}", .txtFirma1.Text, .txtFirma2.Text).Trim
+                oRow.Item("Kunde_Vorname_Name") = String.Format("{0} {1}", .txtFirma1.Text, .txtFirma2.Text).Trim
             End If
 
             sTmp5 = .txtStrasse.Text

@@ -61,7 +61,7 @@ Partial Public Class clsRTFAusgabeLandwirtschaft
                 oRow.Item("RW_SMB_ED") = .curRechenweg_B_ED_StaffelMB.TextOhneEUR
                 oRow.Item("RW_313_ED") = .curRechenweg_324_ED.TextOhneEUR
                 oRow.Item("RW_ZS4_ED") = .curRechenweg_ZS4_ED.TextOhneEUR
-                oRow.Item("RW_341_ED") = .curRechenweg_341_ED.Text
+                oRow.Item("RW_341_ED") = .curRechenweg_341_ED.TextOhneEUR
                 oRow.Item("RW_345_ED") = .curRechenweg_345_ED.TextOhneEUR
                 oRow.Item("RW_346_ED") = .curRechenweg_346_ED.TextOhneEUR
                 oRow.Item("RW_ZS5_ED") = .curRechenweg_ZS5_ED.TextOhneEUR

@@ -636,7 +636,7 @@ lbl_Error:
 
                     RemoveSelection("Risikoangaben12_box")
                     RemoveSelection("Risikoangaben11_check")
-                    If oAntrag.objGUVBetrieb.optGUB03_02.SelectedIndex = 0 Then
+                    If oAntrag.objGUVVereine.optGUB03_02.SelectedIndex = 0 Then
                         RemoveSelection("Risikoangaben121_box_ja")
                         RemoveSelection("Risikoangaben121_check_nein")
                     Else

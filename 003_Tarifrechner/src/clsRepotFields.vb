@@ -200,51 +200,53 @@ Public Class clsRepotFields
         ' oForm must be a frmAntragInhalt. iTask 0 opens a preview, 1 prints to sPrinter and 2
         ' writes a PDF to sFilename; any other value produces nothing. sFilename is used only by
         ' case 2 and sPrinter only by case 1.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocument(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocument(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            ' The page dialog is off and the paper is fixed to A4, so every preview, printout and
-            ' PDF uses A4 without asking the user.
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                ' The page dialog is off and the paper is fixed to A4, so every preview, printout and
+                ' PDF uses A4 without asking the user.
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -256,49 +258,51 @@ Public Class clsRepotFields
     Public Shared Sub PrintRTFLandwirtschaft(ByRef oForm As Object, ByVal sRTFFile As String, ByVal sCaption As String, Optional ByVal iTask As Short = 0, Optional ByVal sFilename As String = "", Optional ByVal sPrinter As String = "")
 
         ' oForm must be a frmAntragLWFeuer.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocumentLandwirtschaft(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocumentLandwirtschaft(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -311,49 +315,51 @@ Public Class clsRepotFields
 
         ' oForm must be a frmAntragGruppenunfall. The digit formatting depends on the template
         ' file name.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocumentGruppenunfall(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocumentGruppenunfall(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -365,49 +371,51 @@ Public Class clsRepotFields
 
         ' oForm must be a frmAntragGruppenunfall and oPerson a ucDetailPersonen. Each call
         ' produces the attachment for that one person.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocumentGruppenunfallAnlagePerson(sRTFFile, oForm, oPerson, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocumentGruppenunfallAnlagePerson(sRTFFile, oForm, oPerson, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -419,49 +427,51 @@ Public Class clsRepotFields
     Public Shared Sub PrintRTFHaft(ByRef oForm As Object, ByVal sRTFFile As String, ByVal sCaption As String, Optional ByVal iTask As Short = 0, Optional ByVal sFilename As String = "", Optional ByVal sPrinter As String = "")
 
         ' oForm must be a frmAntragHaft.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocumentHaft(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocumentHaft(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -473,49 +483,51 @@ Public Class clsRepotFields
     Public Shared Sub PrintRTFGebäude(ByRef oForm As Object, ByVal sRTFFile As String, ByVal sCaption As String, Optional ByVal iTask As Short = 0, Optional ByVal sFilename As String = "", Optional ByVal sPrinter As String = "")
 
         ' oForm must be a frmGewerbeGebäude.
-        Dim objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
-        Dim sVorgangsnummer As String
+        Using objRichEdit As RichEditDocumentServer = New RichEditDocumentServer()
+            Dim sVorgangsnummer As String
 
-        sVorgangsnummer = ""
-        If Not ProcessDocumentGebäude(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
+            sVorgangsnummer = ""
+            If Not ProcessDocumentGebäude(sRTFFile, oForm, objRichEdit, sVorgangsnummer) Then Exit Sub
 
-        Using objPrintingSystem As PrintingSystem = New PrintingSystem()
-            Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
+            Using objPrintingSystem As PrintingSystem = New PrintingSystem()
+                Using objLink As PrintableComponentLink = New PrintableComponentLink(objPrintingSystem) With {.PaperKind = Drawing.Printing.PaperKind.A4, .Component = objRichEdit, .EnablePageDialog = False}
 
-                Try
-                    With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
-                        .Application = "Muster Gewerbe Tarifrechner"
-                        .Author = My.User.Name
-                        .Title = sVorgangsnummer
-                        .Subject = sRTFFile
-                    End With
-                Catch ex As Exception
+                    Try
+                        With objLink.PrintingSystem.ExportOptions.Pdf.DocumentOptions
+                            .Application = "Muster Gewerbe Tarifrechner"
+                            .Author = My.User.Name
+                            .Title = sVorgangsnummer
+                            .Subject = sRTFFile
+                        End With
+                    Catch ex As Exception
 
-                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Muster Gewerbe Tarifrechner")
 
-                End Try
+                    End Try
 
-                Dim iTmp As Int16
+                    Dim iTmp As Int16
 
-                Select Case iTask
-                    'Anzeigen
-                    Case 0
-                        Dim objPreview As New frmPreview
-                        objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
-                        objPreview.PrintingSystem1.Links.Add(objLink)
-                        objLink.CreateDocument()
-                        objPreview.MdiParent = oForm.MdiParent
-                        objPreview.Show()
-                        objPreview = Nothing
-                        'Drucken
-                    Case 1
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.Print(sPrinter)
-                        'PDF Ablegen
-                    Case 2
-                        objLink.CreateDocument()
-                        objLink.PrintingSystem.ExportToPdf(sFilename)
-                End Select
+                    Select Case iTask
+                        'Anzeigen
+                        Case 0
+                            Dim objPreview As New frmPreview
+                            objPreview.Text = String.Format("Vorschau {0} - Vorgang {1}", sCaption, sVorgangsnummer)
+                            objPreview.PrintingSystem1.Links.Add(objLink)
+                            objLink.CreateDocument()
+                            objPreview.MdiParent = oForm.MdiParent
+                            objPreview.Show()
+                            objPreview = Nothing
+                            'Drucken
+                        Case 1
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.Print(sPrinter)
+                            'PDF Ablegen
+                        Case 2
+                            objLink.CreateDocument()
+                            objLink.PrintingSystem.ExportToPdf(sFilename)
+                    End Select
+
+                End Using
 
             End Using
 
@@ -532,7 +544,7 @@ Public Class clsRepotFields
 
     ''' <summary>
     ''' The deletion rules live in clsRTFAusgabeInhalt and act on the template before the merge.
-    ''' Errors go to the debug output and a message box and are not passed to the caller.
+    ''' Errors go to the debug output and a message box and are then passed to the caller.
     ''' </summary>
     Private Shared Sub RemoveSelections(ByRef oAntrag As frmAntragInhalt, ByRef oRTF As RichEditDocumentServer)
 
@@ -547,6 +559,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -564,6 +577,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -582,6 +596,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -597,6 +612,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -613,6 +629,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -633,6 +650,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -651,6 +669,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -668,6 +687,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -685,6 +705,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -700,6 +721,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -716,6 +738,7 @@ Public Class clsRepotFields
 
             Debug.Print(ex.Message)
             MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -947,8 +970,8 @@ Public Class clsRepotFields
     ''' <summary>
     ''' Builds the merged document for a contents application. Order matters: selections are deleted
     ''' and the logo is set on the template, then the fields are merged into oRTFOutput, and only
-    ''' the merged output gets the euro and digit passes. Returns True on every path. Errors inside
-    ''' the helpers show a message box, and processing continues with whatever the output holds.
+    ''' the merged output gets the euro and digit passes. Returns False when deleting the selections
+    ''' or merging the fields fails; those helpers show a message box first.
     ''' </summary>
     Private Shared Function ProcessDocument(ByVal sFile As String, ByRef oAntrag As frmAntragInhalt, ByRef oRTFOutput As RichEditDocumentServer, ByRef sVorgangsnummer As String) As Boolean
 
@@ -956,11 +979,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelections(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelections(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFields(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFields(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -977,11 +1006,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsLW(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsLW(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsLW(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFieldsLW(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -997,11 +1032,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsGUV(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsGUV(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsGUV(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFieldsGUV(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -1025,11 +1066,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsGUV(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsGUV(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsGUVAnlagePersion(oAntrag, oPerson, objRTFTemplate, oRTFOutput)
+            MergeFieldsGUVAnlagePersion(oAntrag, oPerson, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -1048,11 +1095,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsGUV(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsGUV(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsGUV(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFieldsGUV(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -1071,11 +1124,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsHaft(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsHaft(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsHaft(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFieldsHaft(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 
@@ -1093,11 +1152,17 @@ Public Class clsRepotFields
 
         LadeDokument(objRTFTemplate, sFile)
 
-        RemoveSelectionsGebäude(oAntrag, objRTFTemplate)
+        Try
+            RemoveSelectionsGebäude(oAntrag, objRTFTemplate)
 
-        RTFSetLogos(objRTFTemplate)
+            RTFSetLogos(objRTFTemplate)
 
-        MergeFieldsGebäude(oAntrag, objRTFTemplate, oRTFOutput)
+            MergeFieldsGebäude(oAntrag, objRTFTemplate, oRTFOutput)
+        Catch ex As Exception
+            Return False
+        Finally
+            objRTFTemplate.Dispose()
+        End Try
 
         ReplaceEUR(oRTFOutput)
 

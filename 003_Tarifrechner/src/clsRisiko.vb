@@ -131,10 +131,12 @@ Public Class clsRisiko
         End Get
 
         Set(ByVal value As Decimal)
-            ' A value equal to the current tariff-derived rate is not stored, so the rate keeps
-            ' following the tariff.
+            ' A value equal to the current tariff-derived rate is not stored and clears any
+            ' override, so the rate keeps following the tariff.
             If Not value = CalcBeitragsabsenkung(BeitragssatzTarif(Tarif), Dezimalstellen) Then
                 m_yBeitragssatz = value
+            Else
+                m_yBeitragssatz = 0
             End If
         End Set
     End Property

@@ -13,8 +13,8 @@ Public Class clsTarifgruppen
     Property TarifgruppenDatei As String = "Tarifgruppen.xml"
 
     ''' <summary>
-    ''' Adds the columns to the same table each time it runs. A second call on one instance throws
-    ''' on the duplicate column name.
+    ''' Builds a new table with its columns each time it runs, so a second call on one instance
+    ''' reloads the groups.
     ''' </summary>
     Private Sub LoadTarifwerk()
 
@@ -23,6 +23,8 @@ Public Class clsTarifgruppen
         Dim docS As XmlDocument
         Dim rootElement As XmlElement
         Dim itemElement As XmlElement
+
+        table = New DataTable("ParentTable")
 
         'Create table
         column = New DataColumn

@@ -103,11 +103,12 @@ Public Class clsTarifwerk2014
 	''' </summary>
 	Dim m_InhaltED_MiBU As New clsRisikoBeitragssatz
 	Dim oTarifInhED_MiBU As clsTarifRisiko
+	Dim ZONE_INHALT_ED_MiBU As String
 	Public Sub Load_InhED_MiBU(sBANR As String, sZone As String)
-		If m_InhaltED_MiBU.BANR <> sBANR Or ZONE_INHALT_ED <> sZone Then
+		If m_InhaltED_MiBU.BANR <> sBANR Or ZONE_INHALT_ED_MiBU <> sZone Then
 			m_InhaltED_MiBU.GetBeitragssatz(sBANR, oTarifInhED_MiBU.GetTabele.Rows.Find(sBANR & sZone))
 		End If
-		ZONE_INHALT_ED = sZone
+		ZONE_INHALT_ED_MiBU = sZone
 	End Sub
 	Public Function BS_InhED_MiBU(yVSU As Decimal) As Decimal
 		BS_InhED_MiBU = m_InhaltED_MiBU.BS(yVSU)

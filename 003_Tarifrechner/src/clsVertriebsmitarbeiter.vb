@@ -434,6 +434,7 @@ Public Class clsVertriebsmitarbeiter
         ' ReDim without Preserve drops all earlier records. Slot 0 is allocated but stays unused.
         ReDim matVertriebsmitarbeiter(miAnzVertriebsmitarbeiter)
         miPosition = 1
+        miAktuellerUser = -1
         ' From here a missing element skips only its own statement. That field stays Nothing and
         ' the load carries on.
         On Error Resume Next
@@ -468,7 +469,7 @@ Public Class clsVertriebsmitarbeiter
         Next iCnt
         ' The loop already moved to each match, so when several records carry the signed-in user,
         ' the last one wins.
-        If mbUserFound Then miPosition = miAktuellerUser
+        If miAktuellerUser > 0 Then miPosition = miAktuellerUser
     End Sub
     Public Sub SaveToXML()
         Dim File As String

@@ -195,7 +195,7 @@ HasRecht_Exit:
         Dim sFileName As String
         sFileName = ValidateFilename(String.Format("{0} {1}", Vorgang, Title), ".xml")
         SaveAntrag(sFileName)
-        FileName = My.Computer.FileSystem.GetName(sFileName)
+        FileName = My.Computer.FileSystem.GetName(VORGANG_FILE_NAME)
         SetFormCaption()
     End Sub
 #End Region
@@ -364,6 +364,7 @@ HasRecht_Exit:
     Public Function LoadAntrag(Optional ByVal sFileName As String = "") As Boolean
         Debug.Print("*** LoadAntrag ***")
         Dim objXML As New System.Xml.XmlDocument
+        Dim bLadeFehler As Boolean = False
 
         ' With no name given, a file dialog is shown. Cancelling it returns False.
         If sFileName = "" Then
@@ -424,9 +425,15 @@ HasRecht_Exit:
 
         Catch ex As Exception
             RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            bLadeFehler = True
         End Try
 
         Call ResumeLayout()
+
+        If bLadeFehler Then
+            IsLoading = False
+            Return False
+        End If
 
         If Not Modell4 Then SetRecalcValue()
 

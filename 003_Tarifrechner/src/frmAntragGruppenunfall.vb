@@ -459,8 +459,9 @@ Partial Class frmAntragGruppenunfall
                     m_arrTarifierungBetrieb(i - 1).GruppenUnfall.Text = m_arrTarifierungBetrieb(i).GruppenUnfall.Text
                     Dim lc1 As DevExpress.XtraLayout.LayoutControlItem = m_arrTarifierungBetrieb(i - 1).GruppenUnfall.Items(0)
                     Dim lc2 As DevExpress.XtraLayout.LayoutControlItem = m_arrTarifierungBetrieb(i).GruppenUnfall.Items(0)
+                    Dim gew As panelGUVKalkulationBetrieb = CType(lc1.Control, panelGUVKalkulationBetrieb)
                     lc1.Control = lc2.Control
-                    Dim gew As panelGUVKalkulationBetrieb = CType(lc2.Control, panelGUVKalkulationBetrieb)
+                    lc2.Control = gew
                     Try
                         gew.ResetValues()
                     Catch ex As Exception
@@ -503,8 +504,9 @@ Partial Class frmAntragGruppenunfall
                     m_arrTarifierungVerein(i - 1).GruppenUnfall.Text = m_arrTarifierungVerein(i).GruppenUnfall.Text
                     Dim lc1 As DevExpress.XtraLayout.LayoutControlItem = m_arrTarifierungVerein(i - 1).GruppenUnfall.Items(0)
                     Dim lc2 As DevExpress.XtraLayout.LayoutControlItem = m_arrTarifierungVerein(i).GruppenUnfall.Items(0)
+                    Dim gew As panelGUVKalkulationVerein = CType(lc1.Control, panelGUVKalkulationVerein)
                     lc1.Control = lc2.Control
-                    Dim gew As panelGUVKalkulationVerein = CType(lc2.Control, panelGUVKalkulationVerein)
+                    lc2.Control = gew
                     Try
                         gew.ResetValues()
                     Catch ex As Exception

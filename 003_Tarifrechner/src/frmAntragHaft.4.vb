@@ -266,6 +266,7 @@ ERR_LoadFromXMl:
 
                 Catch ex As Exception
                     RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                    oDruckAusgabe.Dispose()
                     Exit Sub
                 End Try
 
@@ -278,6 +279,7 @@ ERR_LoadFromXMl:
 
         End With
 
+        oDruckAusgabe.Dispose()
         oDruckAusgabe = Nothing
 
     End Sub
@@ -486,6 +488,7 @@ ERR_LoadFromXMl:
                     .Sachversicherungssumme = "der Grundversicherungssumme für Sachschäden"
             End Select
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 #End Region

@@ -36,6 +36,8 @@ Partial Public Class frmAntragInhalt
             ' For example, Value 50 with Delta 120 gives 0, and Value 300 gives 180.
             If objXTab.VerticalScroll.Value < e.Delta Then
                 objXTab.VerticalScroll.Value = 0
+            ElseIf objXTab.VerticalScroll.Value - e.Delta > objXTab.VerticalScroll.Maximum Then
+                objXTab.VerticalScroll.Value = objXTab.VerticalScroll.Maximum
             Else
                 objXTab.VerticalScroll.Value -= e.Delta
             End If

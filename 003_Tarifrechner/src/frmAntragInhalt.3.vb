@@ -254,6 +254,7 @@ Partial Public Class frmAntragInhalt
               BANR = "00000"
 
             End If
+            dlg.Dispose()
             dlg = Nothing
           Else
             RentadorMsgBox("Für die von Ihnen gewählte Betriebsart ist eine individuelle Tarifierung 'je nach Warenart' bzw. 'je nach Branche' notwendig." & vbCrLf & vbCrLf & "Bitte wenden Sie sich an den Innendienst.", MsgBoxStyle.Exclamation, "Tarifierung nicht möglich!")

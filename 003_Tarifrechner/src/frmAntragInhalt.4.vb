@@ -96,8 +96,8 @@ Partial Public Class frmAntragInhalt
         If newActivTab = "pgKalkInfo" And Not bAnyGroupActivated Or _
             (newActivTab = "pgKalkGG" Or newActivTab = "pgCalcRechenweg") And Not chkCalc_GG.Checked Or _
             newActivTab = "pgKalkGL" And Not chkCalc_GL.Checked Or _
-            newActivTab = "pgKalkTV" And Not chkCalc_GL.Checked Or _
-            newActivTab = "pgKalkTR" And Not chkCalc_GL.Checked Or _
+            newActivTab = "pgKalkTV" And Not chkCalc_TV.Checked Or _
+            newActivTab = "pgKalkTR" And Not chkCalc_TR.Checked Or _
             newActivTab = "pgKalkBHV" And Not chkCalc_BHV.Checked Then
 
 
@@ -143,6 +143,7 @@ Partial Public Class frmAntragInhalt
 
     Private Sub objSparteGlas_Calculated() Handles objSparteGlas.Calculated
         Dim curBeitrag As Decimal
+        Dim bMindestbeitrag As Boolean = False
 
         ' Re-entry guard: if Calculated is raised again while this handler is still updating
         ' fields, the nested call returns at once.
@@ -179,6 +180,7 @@ Partial Public Class frmAntragInhalt
                     End If
 
                     .Spartenmindestbeitrag = curBeitrag
+                    bMindestbeitrag = True
 
 
                     objBeitragsberechnung.curBB_GL_SN.DecimalValue = 0
@@ -222,6 +224,7 @@ Partial Public Class frmAntragInhalt
 
                 curJBB_GL.DecimalValue = .BruttojahresBeitrag
 
+                If Not bMindestbeitrag Then
                 objBeitragsberechnung.curBB_GL_NB.DecimalValue = .NettoPraemieTarif
                 If .TarifnachlassBetrag > 0 Then
                     objBeitragsberechnung.curBB_GL_SN.DecimalValue = .TarifnachlassBetrag
@@ -237,6 +240,7 @@ Partial Public Class frmAntragInhalt
 
                 objBeitragsberechnung.curBB_GL_EGN.DecimalValue = .ExistenzgruendernachlassBetrag
                 objBeitragsberechnung.curBB_GL_ZS4.DecimalValue = .NettoPraemie - .BuendelnachlassBetrag - .ExistenzgruendernachlassBetrag
+                End If
 
                 objBeitragsberechnung.curBB_GL_DN.DecimalValue = .DauernachlassBetrag
                 objBeitragsberechnung.curBB_GL_ZS2.DecimalValue = .NettojahresBeitrag
@@ -463,6 +467,7 @@ Partial Public Class frmAntragInhalt
             Catch ex As Exception
                 ' Any failure shows the error and leaves before DoDocument, so nothing is output.
                 RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                dlg.Dispose()
                 Exit Sub
             End Try
 
@@ -490,6 +495,7 @@ Partial Public Class frmAntragInhalt
                     End Try
                 Catch ex As Exception
                     RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                    dlg.Dispose()
                     Exit Sub
                 End Try
             End If
@@ -514,6 +520,7 @@ Partial Public Class frmAntragInhalt
                     End Try
                 Catch ex As Exception
                     RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                    dlg.Dispose()
                     Exit Sub
                 End Try
             End If
@@ -529,6 +536,7 @@ Partial Public Class frmAntragInhalt
 
 
         End If
+        dlg.Dispose()
         dlg = Nothing
 
 
@@ -593,6 +601,7 @@ Partial Public Class frmAntragInhalt
             gInhaltBetriebsarten.ResetFilter()
         End If
 
+        clsBetriebsartenSuchen.Dispose()
         clsBetriebsartenSuchen = Nothing
 
     End Sub

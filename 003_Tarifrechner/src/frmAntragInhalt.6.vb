@@ -275,6 +275,7 @@ Partial Public Class frmAntragInhalt
                 nMax = CType(MyDec(cGrid.GetFocusedRowCellValue("cMaximal")), Double)
                 If nVSU > nMax Then
                     nVSU = nMax
+                    e.Value = Format(nVSU, "#,##0 €")
                 End If
             End If
 
@@ -358,27 +359,35 @@ Partial Public Class frmAntragInhalt
 
             For nRow = 0 To objGridViewPD_F.RowCount
                 objGridViewPD_F.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_F.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_ED.RowCount
                 objGridViewPD_ED.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_ED.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_LW.RowCount
                 objGridViewPD_LW.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_LW.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_ST.RowCount
                 objGridViewPD_ST.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_ST.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_F_BU.RowCount
                 objGridViewPD_F_BU.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_F_BU.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_ED_BU.RowCount
                 objGridViewPD_ED_BU.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_ED_BU.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_LW_BU.RowCount
                 objGridViewPD_LW_BU.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_LW_BU.SetRowCellValue(nRow, "cBeitrag", "")
             Next
             For nRow = 0 To objGridViewPD_ST_BU.RowCount
                 objGridViewPD_ST_BU.SetRowCellValue(nRow, "cErhoehung", "")
+                objGridViewPD_ST_BU.SetRowCellValue(nRow, "cBeitrag", "")
             Next
 
             ' Totals are set to zero directly instead of being summed again from the grids.
@@ -446,9 +455,9 @@ Partial Public Class frmAntragInhalt
             ' The main grid's focused row is tried first and the business-interruption grid
             ' second. Only rows flagged bManuell can be deleted.
             If CType(cGrid.GetFocusedRowCellValue("bManuell"), Boolean) Then
-                cGrid.DeleteRow(cGrid.GetFocusedDataSourceRowIndex)
+                cGrid.DeleteRow(cGrid.FocusedRowHandle)
             ElseIf CType(cGridBU.GetFocusedRowCellValue("bManuell"), Boolean) Then
-                cGridBU.DeleteRow(cGridBU.GetFocusedDataSourceRowIndex)
+                cGridBU.DeleteRow(cGridBU.FocusedRowHandle)
             Else
                 RentadorMsgBox("Sie können nur manuell hinzugefügte Pauschaldeklarationen löschen." & vbNewLine & _
                                "Bitte markieren Sie die entsprechende Zeile!", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")

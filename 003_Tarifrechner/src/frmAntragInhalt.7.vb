@@ -114,6 +114,7 @@ Partial Public Class frmAntragInhalt
 
 		End If
 
+		oDlg.Dispose()
 		oDlg = Nothing
 
 	End Sub
@@ -157,7 +158,7 @@ Partial Public Class frmAntragInhalt
 
 		If objSparteGewerbe.curCalc_GG_VSU3.DecimalValue = 0 Then
 			If bShowMessage Then Call RentadorMsgBox(String.Format("Bitte erfassen Sie Vorräte (Gold-, Silber-, Platin- sowie Schmucksachen und Uhren) in Registerkarte 'Geschäft' der Registerkarte 'Kalkulation'!", vbNewLine), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
-			SetValidationError(True, objSparteGlas.curVSUIII)
+			SetValidationError(True, objSparteGewerbe.curCalc_GG_VSU3)
 			Return False
 		End If
 

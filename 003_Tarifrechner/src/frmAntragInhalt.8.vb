@@ -210,13 +210,13 @@ Partial Public Class frmAntragInhalt
             .Antrag = bAntrag
             .Juwelier = Me.Annahmehinweis = "Juwelierdeklaration"
             .Vorschlag = Not bAntrag
-            ' And binds tighter than Or: one required questionnaire that is filled in is enough
-            ' for the filled form. If FE is required and filled but ED is required and empty, this
-            ' is True and FragebogenPDF is False.
-            .Fragebogen = FragebogenNotwendig And (FragebogenErforderlich_FE And Me.objGewerbeFragebogenFE.Ausgefuellt Or FragebogenErforderlich_Elementar And Me.objGewerbeFragebogenElem.Ausgefuellt Or FragebogenErforderlich_ED And Me.objGewerbeFragebogenED.Ausgefuellt)
+            ' Every required questionnaire must be filled in for the filled form. If FE is
+            ' required and filled but ED is required and empty, this is False and FragebogenPDF
+            ' is True.
+            .Fragebogen = FragebogenNotwendig And bAlleFragebogenAusgefuellt
             ' This is always the exact complement of Fragebogen while a questionnaire is needed.
             ' When no questionnaire is needed, both are False.
-            .FragebogenPDF = FragebogenNotwendig And Not (FragebogenErforderlich_FE And Me.objGewerbeFragebogenFE.Ausgefuellt Or FragebogenErforderlich_Elementar And Me.objGewerbeFragebogenElem.Ausgefuellt Or FragebogenErforderlich_ED And Me.objGewerbeFragebogenED.Ausgefuellt)
+            .FragebogenPDF = FragebogenNotwendig And Not bAlleFragebogenAusgefuellt
             ' Uses the same condition that FrageboegenGaststaetten uses to ask for this
             ' questionnaire, plus the filled-in state.
             .FragebogenGaststaetten = IsGaststaette And chkCalc_GG.Checked And objSparteGewerbe.TarifierungFE.ProduktAktiv And Me.objGewerbeFragebogenGaststaetten.Ausgefuellt
@@ -467,7 +467,7 @@ Partial Public Class frmAntragInhalt
 
         ' Rebuilds the attachment list just before printing, in case the flag was cleared since
         ' the last build.
-        Call SetAnlagen(optDruckprozess.SelectedIndex <> 0)
+        Call SetAnlagen(bIsAntrag)
 
         ' If FileName is "Meier", the result is "Meier Antrag.pdf". If FileName is empty, Trim
         ' gives "Antrag.pdf".

@@ -565,9 +565,8 @@ Partial Public Class frmAntragInhalt
     Private Sub chkCalc_TV_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCalc_TV.CheckedChanged
         AktiviereKarteikarten()
         AktiviereTarife()
-        ' This runs on every change of TV, including unchecking it, while GG is off, and it forces
-        ' GG back on.
-        If Not chkCalc_GG.Checked Then
+        ' When TV is checked while GG is off, this forces GG back on.
+        If chkCalc_TV.Checked And Not chkCalc_GG.Checked Then
             RentadorMsgBox("Die Elektronik Pauschalversicherung (Anlagegruppe 1) kann nur zusammen mit einer Geschäftsinhaltsversicherung beantragt werden. Der Wert der Geräte und Anlagen ist in der Inhaltsversicherungssumme zu berücksichtigen." & vbNewLine & "Für eine separate Elektronikversicherung (alle Anlagegruppen) verwenden Sie bitte den Antrag Elektronik ABE (80 262).", vbExclamation, "Sparten")
             chkCalc_GG.Checked = True
         End If

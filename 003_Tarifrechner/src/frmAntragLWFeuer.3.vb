@@ -275,6 +275,7 @@ Partial Public Class frmAntragLWFeuer
             ' reported by the outer Catch.
             If xmlAntrag.SelectSingleNode("/RENTADOR/Produkt").InnerText <> "LandwirtschaftlicheVersicherung" Then
                 RentadorMsgBox(String.Format("Bei dem ausgewählten Antrag handelt es sich um keinen Antrag '{0}'!", "Landwirtschaftliche Versicherung"), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
+                IsLoading = False
                 Exit Function
             End If
 
@@ -285,6 +286,7 @@ Partial Public Class frmAntragLWFeuer
                 If RentadorMsgBox( _
                 String.Format("Der Antrag wurde mit einer ältern Version der Anwendung erstellt!{0}Möglicherweise sind nicht alle Felder korrekt und vollständig ausgefüllt.", vbNewLine), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
                     LoadAntrag = False
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -294,6 +296,7 @@ Partial Public Class frmAntragLWFeuer
             If xmlAntrag.SelectSingleNode("/RENTADOR/Version/Tarif").InnerText <> KonditionenStand Then
                 If RentadorMsgBox( _
                     String.Format("Die Konditionen haben sich seit der Erfassung des Antrages geändert!{0}Der Antrag wird mit den aktuellen Konditionen neu berechnet.", vbNewLine), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -421,7 +424,7 @@ Partial Public Class frmAntragLWFeuer
             sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("RisikoPLZ", txtCalcRisikoPLZ)
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtBANR.Text, "BANR")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikozone.Text, "Risikozone")
-            sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtSicherheitsklasse.Text, "Sicherheitsklasse")
+            sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", System.Security.SecurityElement.Escape(txtSicherheitsklasse.Text), "Sicherheitsklasse")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikogruppe.Text, "Risikogruppe")
             sAntrag = sAntrag & String.Format("<{1}>{0}</{1}>", sTarifierungsmerkmale, "Tarifierungsmerkmale") & vbNewLine
         Catch ex As Exception
@@ -510,7 +513,7 @@ L0:
         ' SetVorgang runs first so the suggested file name contains the current Vorgang.
         Dim sFileName As String = CStr(ValidateFilename(String.Format("{0} {1}", Vorgang, Title), ".xml"))
         SaveAntrag(sFileName, "", True)
-        FileName = My.Computer.FileSystem.GetName(sFileName)
+        FileName = My.Computer.FileSystem.GetName(VORGANG_FILE_NAME)
         SetFormCaption()
 
     End Sub

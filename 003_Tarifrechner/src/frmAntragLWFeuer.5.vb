@@ -89,7 +89,7 @@ Partial Public Class frmAntragLWFeuer
 
                 ' Zeile 32, rechte Rubrik
                 '
-                Me.curRechenweg_38_F.DecimalValue = Round(.curCalc_EE_FE.DecimalValue + .curCalc_EE_BU_FE.DecimalValue * .SondernachlassFaktor, 2)
+                Me.curRechenweg_38_F.DecimalValue = Round((.curCalc_EE_FE.DecimalValue + .curCalc_EE_BU_FE.DecimalValue) * .SondernachlassFaktor, 2)
 
                 ' Zeile 33, rechte Rubrik
                 '

@@ -390,7 +390,7 @@ Partial Public Class frmAntragLWFeuer
         Dim iAnz As Int16 = oGrid.RowCount
         Dim iRowCnt As Int16
 
-        For iRowCnt = 0 To iAnz
+        For iRowCnt = 0 To iAnz - 1
 
             Dim sText As String = CStr(oGrid.GetRowCellValue(iRowCnt, "cKlartext"))
             If InStr(sText, "Rückwirkungsschäden") <> 0 Then

@@ -278,35 +278,46 @@ Partial Public Class frmAntragLWFeuer
         If vAnswer = MsgBoxResult.Ok Then
             For i As Int16 = 0 To objGridViewPD_F.RowCount
                 objGridViewPD_F.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_F.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_ED.RowCount
                 objGridViewPD_ED.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_ED.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_LW.RowCount
                 objGridViewPD_LW.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_LW.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_ST.RowCount
                 objGridViewPD_ST.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_ST.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_F_BU.RowCount
                 objGridViewPD_F_BU.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_F_BU.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_ED_BU.RowCount
                 objGridViewPD_ED_BU.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_ED_BU.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_LW_BU.RowCount
                 objGridViewPD_LW_BU.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_LW_BU.SetRowCellValue(i, "cBeitrag", "")
             Next
 
             For i As Int16 = 0 To objGridViewPD_ST_BU.RowCount
                 objGridViewPD_ST_BU.SetRowCellValue(i, "cErhoehung", "")
+                objGridViewPD_ST_BU.SetRowCellValue(i, "cBeitrag", "")
             Next
+
+            ' Beitragssumme sowie Kosten aktualisieren
+            BerechnungBeitraegePauschaldeklartionen()
         End If
 
     End Sub
@@ -353,9 +364,9 @@ Partial Public Class frmAntragLWFeuer
         ' Option Strict Off and ends up here.
         Try
             If theGrid.GetFocusedRowCellValue("bManuell") Then
-                theGrid.DeleteRow(theGrid.GetFocusedDataSourceRowIndex())
+                theGrid.DeleteRow(theGrid.FocusedRowHandle)
             ElseIf theGridBU.GetFocusedRowCellValue("bManuell") Then
-                theGridBU.DeleteRow(theGrid.GetFocusedDataSourceRowIndex())
+                theGridBU.DeleteRow(theGridBU.FocusedRowHandle)
             Else
                 RentadorMsgBox("Sie können nur manuell hinzugefügte Pauschaldeklarationen löschen." & vbCrLf & _
                         "Bitte markieren Sie die entsprechende Zeile!", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
@@ -452,7 +463,7 @@ Partial Public Class frmAntragLWFeuer
             tempRow("cKlartext") = dlgAddPauschaldeklaration.txtKlartext.Text
             ' The " %" and " ‰" suffixes match the text format that CalcVSUGrenzePD and
             ' objGridViewPD_ValidatingEditor strip before parsing.
-            tempRow("cBisAuf") = dlgAddPauschaldeklaration.txtBisAuf.Text & " %"
+            tempRow("cBisAuf") = IIf(dlgAddPauschaldeklaration.txtBisAuf.Text <> "", dlgAddPauschaldeklaration.txtBisAuf.Text & " %", "")
             tempRow("cHoechstens") = dlgAddPauschaldeklaration.txtHoechstens.Text
             tempRow("cMaximal") = dlgAddPauschaldeklaration.txtMaxErhoerhung.Text
             tempRow("cBeitragssatz") = dlgAddPauschaldeklaration.txtBeitragssatz.Text & " ‰"
@@ -480,6 +491,7 @@ Partial Public Class frmAntragLWFeuer
             BerechnungBeitraegePauschaldeklartionen()
         End If
 
+        dlgAddPauschaldeklaration.Dispose()
         dlgAddPauschaldeklaration = Nothing
     End Sub
 #End Region ' Events

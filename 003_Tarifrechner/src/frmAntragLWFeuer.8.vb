@@ -11,6 +11,7 @@ Partial Public Class frmAntragLWFeuer
     Public ReadOnly Property ListeAllerAnlage() As String
         Get
             Dim strListe As String = ""
+            Dim blnGesamtfragebogen As Boolean = False
 
             For intDoc As Short = 0 To objAnlagenauswahl.AnzDocs - 1
                 ' InStr returns 0 when "(GFS_" is absent, so this branch handles only entries
@@ -22,9 +23,12 @@ Partial Public Class frmAntragLWFeuer
                     End If
                     ' The questionnaire line needs FragebogenNotwendig. Every questionnaire that
                     ' is required (FE, Elementar, ED) must also be filled in; one that is not
-                    ' required does not block it. The line is added once for each "(GFS_" entry
-                    ' that reaches this point.
-                    If Me.FragebogenNotwendig And (Not Me.FragebogenErforderlich_FE Or (Me.FragebogenErforderlich_FE And Me.objGewerbeFragebogenFE.Ausgefuellt)) And (Not Me.FragebogenErforderlich_Elementar Or (Me.FragebogenErforderlich_Elementar And Me.objGewerbeFragebogenElem.Ausgefuellt)) And (Not Me.FragebogenErforderlich_ED Or (Me.FragebogenErforderlich_ED And Me.objGewerbeFragebogenED.Ausgefuellt)) Then strListe += "Gesamtfragebogen Sach" & vbNewLine
+                    ' required does not block it. The line is added only once, at the first "(GFS_"
+                    ' entry that reaches this point.
+                    If Not blnGesamtfragebogen And Me.FragebogenNotwendig And (Not Me.FragebogenErforderlich_FE Or (Me.FragebogenErforderlich_FE And Me.objGewerbeFragebogenFE.Ausgefuellt)) And (Not Me.FragebogenErforderlich_Elementar Or (Me.FragebogenErforderlich_Elementar And Me.objGewerbeFragebogenElem.Ausgefuellt)) And (Not Me.FragebogenErforderlich_ED Or (Me.FragebogenErforderlich_ED And Me.objGewerbeFragebogenED.Ausgefuellt)) Then
+                        strListe += "Gesamtfragebogen Sach" & vbNewLine
+                        blnGesamtfragebogen = True
+                    End If
                 ElseIf objAnlagenauswahl.arrDokument(intDoc).Gruppe = "II. Antrag" Then
                 Else
                     ' All other entries are listed whether ticked or not. Entries in the "II.

@@ -58,9 +58,12 @@ Partial Public Class frmGewerbeGebäude
             Dim objPauschaldeklaration As panelGebäudePauschaldeklaration
 
 
-            ' Reset per location so the rent-loss discount below follows only this location's
-            ' master building entry.
+            ' Reset per location so the rent-loss discount and the peril flags below follow only
+            ' this location's master building entry.
             blnKomplettschutzgewaehlt = False
+            blnRisikoGG_F = False
+            blnRisikoGG_LW = False
+            blnRisikoGG_ST = False
 
             For shtVersicherungsort = 0 To 4
                 ' #####################################################

@@ -529,8 +529,8 @@ Partial Public Class frmGewerbeGebäude
 
             ' Below the limit, terror cover is forced on and locked. Both message flags are
             ' cleared, so crossing a threshold again shows its message again.
-            If Not IsLoading Then chkTerror.Checked = True
             chkTerror.Enabled = False
+            If Not IsLoading Then chkTerror.Checked = True
 
             If Not IsLoading Then MsgTerror10Shown = False
             If Not IsLoading Then MsgTerror25Shown = False

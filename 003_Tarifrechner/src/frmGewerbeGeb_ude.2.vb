@@ -220,6 +220,7 @@ Partial Public Class frmGewerbeGebäude
                         With CType(.Control, panelGebäudeMietverlust)
                             .GebäudeZuVersichern = (RisikoMV = True)
                             .Komplettschutznachlass = bKGNachlass
+                            .HatErfassungFeuergefBetriebe = Not RisikoGG
                         End With
                     End If
                 End With
@@ -472,9 +473,9 @@ Partial Public Class frmGewerbeGebäude
                 End If
                 GebäudePauschaldeklaration.optBauträger.Enabled = False
 
-                ' This always locks the year of construction on objGebaeude1, whatever
-                ' iGebaeudeIndex is.
-                Me.marrRisikoorte(iVersicherungsortIndex - 1).Risiko.objGebaeude1.txtGebaeudeBaujahr.Enabled = False
+                ' This locks the year of construction on the building given by
+                ' iGebaeudeIndex.
+                Me.marrRisikoorte(iVersicherungsortIndex - 1).Risiko.marrGebaeude(iGebaeudeIndex - 1).txtGebaeudeBaujahr.Enabled = False
             End If
         Catch ex As Exception
 

@@ -167,6 +167,7 @@ Partial Public Class frmGewerbeGebäude
         Else
             '(2) Versicherungsort mit allen Versicherungsdaten entfernen...
             page01Risiken.Controls.Remove(marrRisikoorte(iRisikoortIndex).Risiko)
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf marrRisikoorte(iRisikoortIndex).Risiko.Dispose))
 
             '(3.2) Verschieben der Risikoorte um die Position des gelöschten Risikoortes
 

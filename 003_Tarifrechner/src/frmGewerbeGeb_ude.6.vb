@@ -128,6 +128,7 @@ Partial Public Class frmGewerbeGebäude
                         .curCalc_ZS3_FE.ResetValue()
                         .curCalc_DNL_FE.ResetValue()
                         .curCalc_JNBeitrag_FE.ResetValue()
+                        .curCalc_JNBeitrag_Terror.ResetValue()
                         .curCalc_VersSt_FE.ResetValue()
                         .curCalc_JBBeitrag_FE.ResetValue()
 

@@ -480,7 +480,7 @@ ErrorHandler:
                 ' Alte Attribute für Tarifierung Besondere Gefahren nicht mehr übernehmen
                 Try
                     Dim b As Boolean
-                    b = CBool(oXMLDoc.SelectSingleNode(String.Format("/RENTADOR/Antrag/Tarifierungsmerkmale/Risiko[@Index='{0}']/Gebaeudeversicherung/BesGefahren5", iGebaeude)).InnerText)
+                    b = CBool(oXMLDoc.SelectSingleNode(String.Format("/RENTADOR/Antrag/Tarifierungsmerkmale/Risiko[@Index='{0}']/Gebaeudeversicherung/BesGefahren5", ((iVersicherungsortIndex - 1) * 5) + iGebaeude)).InnerText)
                     If Not b Then
                         strBauweise = "Bitte wählen Sie..."
                     Else

@@ -110,13 +110,6 @@ Partial Public Class frmGewerbeGebäude
         strZusatzError = ""
 
 
-        If bDruckprozess Then
-            If Not objVorversicherungenVorschaeden.ValidateVorversicherungen(True) Then
-                bOK = False
-                strError += ControlChars.Tab & "Register 'Vorversicherung/Vorschäden'" & vbNewLine
-            End If
-        End If
-
         If Not ValidateVersicherungsorte() Then
             bOK = False
             strError += ControlChars.Tab & "Register 'Versicherungsorte/Gebäude'" & vbNewLine

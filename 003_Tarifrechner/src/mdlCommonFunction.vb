@@ -306,25 +306,25 @@ errorHandler:
         sDocName = My.Computer.FileSystem.GetFileInfo(sPDF).Name
 
         Try
-            Dim objViewer As New GdViewer
-            objViewer.SetLicenseNumber("YOUR-GDPICTURE-LICENSE-KEY")
+            Using objViewer As New GdViewer
+                objViewer.SetLicenseNumber("YOUR-GDPICTURE-LICENSE-KEY")
 
-            Dim pSET As Printing.PrinterSettings
-            objViewer.DisplayFromFile(sPDF)
-            objViewer.PrintSetDocumentName(sDocName)
-            If sPrinter <> "" Then
-                objViewer.PrintSetActivePrinter(sPrinter)
-                pSET = objViewer.PrintGetPrinterSettings
-                pSET.PrinterName = sPrinter
-                pSET.PrintRange = Printing.PrintRange.Selection
-                pSET.FromPage = 1
-                pSET.ToPage = objViewer.PageCount
-                objViewer.PrintSetPrinterSettings(pSET)
-            End If
+                Dim pSET As Printing.PrinterSettings
+                objViewer.DisplayFromFile(sPDF)
+                objViewer.PrintSetDocumentName(sDocName)
+                If sPrinter <> "" Then
+                    objViewer.PrintSetActivePrinter(sPrinter)
+                    pSET = objViewer.PrintGetPrinterSettings
+                    pSET.PrinterName = sPrinter
+                    pSET.PrintRange = Printing.PrintRange.Selection
+                    pSET.FromPage = 1
+                    pSET.ToPage = objViewer.PageCount
+                    objViewer.PrintSetPrinterSettings(pSET)
+                End If
 
-            objViewer.PrintSetFromToPage(1, objViewer.PageCount)
-            objViewer.Print()
-            objViewer = Nothing
+                objViewer.PrintSetFromToPage(1, objViewer.PageCount)
+                objViewer.Print()
+            End Using
         Catch ex As Exception
             MsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try
@@ -1011,18 +1011,19 @@ errorHandler:
                     Select Case TypeName(obj)
                         Case "hiTextbox"
                             o = obj
+                            Dim sFieldNode As String = sNode
                             ' These three fields are looked up under grpCalcZusaetzlicheGefahren
                             ' rather than grpCalcGrundbeitragssatz.
                             If o.Name = "bsCalc_Unruhen_F" Or o.Name = "bsCalc_Fahrzeuganprall_F" Or o.Name = "bsCalc_Elementar_ST" Then
-                                sNode = Replace(sNode, "grpCalcGrundbeitragssatz", "grpCalcZusaetzlicheGefahren")
+                                sFieldNode = Replace(sNode, "grpCalcGrundbeitragssatz", "grpCalcZusaetzlicheGefahren")
                             End If
                             ' A missing node makes InnerText throw a NullReferenceException. It is
                             ' caught below and the control keeps its current value. An empty node
                             ' clears the control.
-                            If oXMLDoc.SelectSingleNode(String.Format("{0}{1}", sNode, obj.Name)).InnerText = "" Then
+                            If oXMLDoc.SelectSingleNode(String.Format("{0}{1}", sFieldNode, obj.Name)).InnerText = "" Then
                                 o.EditValue = Nothing
                             Else
-                                o.DecimalValue = CDec(oXMLDoc.SelectSingleNode(String.Format("{0}{1}", sNode, obj.Name)).InnerText)
+                                o.DecimalValue = CDec(oXMLDoc.SelectSingleNode(String.Format("{0}{1}", sFieldNode, obj.Name)).InnerText)
                             End If
                         Case "TextEdit"
                             oText = obj
@@ -1399,7 +1400,7 @@ errorHandler:
                     Return False
                 End If
 
-                o.Text = Format((Math.Ceiling(CDbl(MyDec(o.EditValue)) * (10 ^ iPotenz)) / (10 ^ iPotenz)), sFormat)
+                o.Text = Format((Math.Ceiling(Math.Round(CDbl(MyDec(o.EditValue)) * (10 ^ iPotenz), 3)) / (10 ^ iPotenz)), sFormat)
             End If
 
             Return True
@@ -1423,7 +1424,7 @@ errorHandler:
                     Return False
                 End If
 
-                o.Text = Format((Math.Ceiling(CDbl(MyDec(o.EditValue)) * (10 ^ iPotenz)) / (10 ^ iPotenz)), sFormat)
+                o.Text = Format((Math.Ceiling(Math.Round(CDbl(MyDec(o.EditValue)) * (10 ^ iPotenz), 3)) / (10 ^ iPotenz)), sFormat)
             End If
 
             Return True
@@ -1953,6 +1954,7 @@ errorHandler:
         ' DialogResult and MsgBoxResult share numeric values (OK 1, Cancel 2, Yes 6, No 7), so the
         ' dialog result converts directly.
         RentadorMsgBox = dlg.ShowDialog()
+        dlg.Dispose()
 
         If bFrm Then
             gDlg.Visible = True

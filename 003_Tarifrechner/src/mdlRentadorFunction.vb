@@ -5,7 +5,7 @@ Module mdlRentadorFunction
     Public goInteressenten As New clsInteressentenDatenbank
 
     ''' <summary>
-    ''' Builds a document number: agency prefix, then a 12 to 14 digit time stamp, then a mod-11
+    ''' Builds a document number: agency prefix, then a 13 digit time stamp, then a mod-11
     ''' check value. Two calls in the same millisecond give the same number.
     ''' </summary>
     Public Function DocumentNumber(Optional ByVal sAgentur As String = "") As Object
@@ -13,6 +13,7 @@ Module mdlRentadorFunction
         Dim sM, sJ, sA, sH, sS, sMs As String
         Dim lNumm As Long
         Dim myDate As Date
+        Dim dNow As Date = Date.Now()
 
         ' With no agency passed, the prefix comes from gcVM, so gcVM must be set up before the
         ' first call.
@@ -27,28 +28,28 @@ Module mdlRentadorFunction
         sAgentur = Replace(sAgentur, "<", " ")
         sAgentur = Replace(sAgentur, ">", " ")
 
-        myDate = Date.Today()
+        myDate = dNow.Date
         iY = myDate.Year
         ' Only the last digit of the year is used, so 2024 gives "4" and the year repeats every
         ' ten years.
         sJ = iY.ToString.Substring(3, 1)
-        myDate = Date.Today()
+        myDate = dNow.Date
         sA = Format(myDate.DayOfYear, "000")
-        myDate = Date.Now()
+        myDate = dNow
         sH = Format(myDate.Hour, "00")
-        myDate = Date.Now()
+        myDate = dNow
         sM = Format(myDate.Minute, "00")
-        myDate = Date.Now()
+        myDate = dNow
         sS = Format(myDate.Second, "00")
-        myDate = Date.Now()
-        ' The milliseconds are not padded, so this part is one to three digits and the number's
-        ' length varies.
-        sMs = Format(myDate.Millisecond, "0")
-        ' At most 1+3+2+2+2+3 = 13 digits, which fits in a Long. For day 5 at 09:07:03.045 in 2024
-        ' this gives "4"+"005"+"09"+"07"+"03"+"45" = 400509070345.
+        myDate = dNow
+        ' The milliseconds are padded to three digits, so the time stamp always has the same
+        ' length.
+        sMs = Format(myDate.Millisecond, "000")
+        ' 1+3+2+2+2+3 = 13 digits, which fits in a Long. For day 5 at 09:07:03.045 in 2024
+        ' this gives "4"+"005"+"09"+"07"+"03"+"045" = 4005090703045.
         lNumm = CLng(sJ & sA & sH & sM & sS & sMs)
-        ' The check value is 0 to 10. In the example, 400509070345 Mod 11 = 10, so two characters
-        ' "10" are appended.
+        ' The check value is 0 to 10, so one or two characters are appended. In the example,
+        ' 4005090703045 Mod 11 = 3.
         lNumm = lNumm Mod (11)
         If lNumm > 10 Then lNumm = lNumm - 10
 
@@ -64,20 +65,21 @@ Module mdlRentadorFunction
         Dim sM, sJ, sA, sH, sS, sMs As String
         Dim lNumm As Long
         Dim myDate As Date
+        Dim dNow As Date = Date.Now()
 
-        myDate = Date.Today()
+        myDate = dNow.Date
         iY = myDate.Year
         sJ = iY.ToString.Substring(3, 1)
-        myDate = Date.Today()
+        myDate = dNow.Date
         sA = Format(myDate.DayOfYear, "000")
-        myDate = Date.Now()
+        myDate = dNow
         sH = Format(myDate.Hour, "00")
-        myDate = Date.Now()
+        myDate = dNow
         sM = Format(myDate.Minute, "00")
-        myDate = Date.Now()
+        myDate = dNow
         sS = Format(myDate.Second, "00")
-        myDate = Date.Now()
-        sMs = Format(myDate.Millisecond, "0")
+        myDate = dNow
+        sMs = Format(myDate.Millisecond, "000")
         lNumm = CLng(sJ & sA & sH & sM & sS & sMs)
         lNumm = lNumm Mod (11)
         If lNumm > 10 Then lNumm = lNumm - 10

@@ -102,14 +102,14 @@ Partial Public Class panelFragebogenED
 
             ' Höhe unmittelbar an die öffentliche Straße bzw. Weg angrenzenden Fassade
             Ausgefuellt = Ausgefuellt And ValidObjekt(optFB_FrageB11)
-            Ausgefuellt = Ausgefuellt And ValidObjekt(optFB_FrageB11)
+            Ausgefuellt = Ausgefuellt And ValidObjekt(txtFB_FrageB11_1)
             Ausgefuellt = Ausgefuellt And ValidObjekt(txtFB_FrageB12_1)
             Ausgefuellt = Ausgefuellt And ValidObjekt(txtFB_FrageB12_2)
             Ausgefuellt = Ausgefuellt And ValidObjekt(txtFB_FrageB12_3)
 
             ' Übliche Abwesenheiten
             Ausgefuellt = Ausgefuellt And ValidObjekt(optFB_FrageB13)
-            Ausgefuellt = Ausgefuellt And ValidObjekt(optFB_FrageB13)
+            Ausgefuellt = Ausgefuellt And ValidObjekt(txtFB_FrageB13_1)
 
         End Get
     End Property

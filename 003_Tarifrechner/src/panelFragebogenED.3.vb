@@ -92,7 +92,7 @@ Partial Public Class panelFragebogenED
         txtED1_12_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tueren12_Anz"))
         txtED1_12_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tueren12_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore_Anzahl"))
+        txtED2AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore_Anzahl"))
         ' Gates use k = 2 with rows 1 to 7. A row without a matching control here is never loaded.
         txtED2_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore1_Anz"))
         txtED2_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore1_Plan"))
@@ -109,7 +109,7 @@ Partial Public Class panelFragebogenED
         txtED2_7_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore7_Anz"))
         txtED2_7_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Tore7_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster_Anzahl"))
+        txtED3AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster_Anzahl"))
         ' Shop windows use k = 3 with rows 1 to 5.
         txtED3_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster1_Anz"))
         txtED3_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster1_Plan"))
@@ -122,21 +122,21 @@ Partial Public Class panelFragebogenED
         txtED3_5_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster5_Anz"))
         txtED3_5_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Schaufenster5_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster_Anzahl"))
+        txtED4AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster_Anzahl"))
         ' Cellar windows use k = 4 with rows 1 and 2.
         txtED4_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster1_Anz"))
         txtED4_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster1_Plan"))
         txtED4_2_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster2_Anz"))
         txtED4_2_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Kellerfenster2_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster_Anzahl"))
+        txtED5AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster_Anzahl"))
         ' Roof windows use k = 5 with rows 1 and 2.
         txtED5_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster1_Anz"))
         txtED5_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster1_Plan"))
         txtED5_2_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster2_Anz"))
         txtED5_2_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Dachfenster2_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster_Anzahl"))
+        txtED6AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster_Anzahl"))
         ' Other windows use k = 6 with rows 1 to 5.
         txtED6_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster1_Anz"))
         txtED6_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster1_Plan"))
@@ -149,7 +149,7 @@ Partial Public Class panelFragebogenED
         txtED6_5_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster5_Anz"))
         txtED6_5_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AndereFenster5_Plan"))
 
-        txtED1AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Lichtkuppeln_Anzahl"))
+        txtED7AnzahlGesamt.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Lichtkuppeln_Anzahl"))
         ' Skylights use k = 7 with a single row.
         txtED7_1_Anz.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Lichtkuppeln1_Anz"))
         txtED7_1_Lage.EditValue = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Lichtkuppeln1_Plan"))

@@ -36,7 +36,7 @@ Partial Public Class panelGUVAllgemeineFragen
                     If Not itemGruppenUnfall.Control Is Nothing Then
                         ' The Gruppe attribute is 1-based, and Gruppenname comes before the person
                         ' data inside each Personenliste.
-                        sGruppeAntrag &= String.Format("<Personenliste Gruppe=""{0}""><{2}>{3}</{2}>{1}</Personenliste>", iGruppe + 1, ctlGruppeAntrag.GetSaveXML(), "Gruppenname", DirectCast(m_arrTarifierungBetrieb(iGruppe).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Text) & vbCrLf
+                        sGruppeAntrag &= String.Format("<Personenliste Gruppe=""{0}""><{2}>{3}</{2}>{1}</Personenliste>", iGruppe + 1, ctlGruppeAntrag.GetSaveXML(), "Gruppenname", System.Security.SecurityElement.Escape(DirectCast(m_arrTarifierungBetrieb(iGruppe).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Text)) & vbCrLf
                     End If
                 End If
             End If
@@ -55,7 +55,7 @@ Partial Public Class panelGUVAllgemeineFragen
             If Not itemGruppe Is Nothing Then
                 If DirectCast(m_arrTarifierungBetrieb(iGruppe).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always Then
                     Dim ctlGruppe As panelGUVPersonen = itemGruppe.Control
-                    If Not itemGruppe.Control Is Nothing And iPerson <= ctlGruppe.AnzahlPersonenInGruppe Then
+                    If Not itemGruppe.Control Is Nothing AndAlso iPerson <= ctlGruppe.AnzahlPersonenInGruppe Then
                         Return ctlGruppe.marrListenelemente(iPerson).Objekt
                     End If
                 End If
@@ -363,7 +363,7 @@ ObjektEvent:
                 oControl.ErrorText = sError
                 ' On error the editor is widened by 20 and the suffix label moved right by the
                 ' same amount. The Else branch restores width 100 and position 574.
-                oControl.Width += 20
+                oControl.Width = 120
                 oControl.ErrorText = sError
                 ' Cancelling keeps the focus in the start field until the input passes.
                 e.Cancel = True

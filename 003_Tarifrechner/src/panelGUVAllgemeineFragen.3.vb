@@ -315,7 +315,7 @@ Partial Public Class panelGUVAllgemeineFragen
         Dim objLCI_GruppenUnfall As DevExpress.XtraLayout.LayoutControlItem = New DevExpress.XtraLayout.LayoutControlItem
 
 
-        grp01WeitereAngaben.Top = grpRisikoanschrift.Top
+        If RisikoAnschrift Then grp01WeitereAngaben.Top = grpRisikoanschrift.Top + grpRisikoanschrift.Height + 10 Else grp01WeitereAngaben.Top = grpRisikoanschrift.Top
 
         iNeuePosition = grp01WeitereAngaben.Top + grp01WeitereAngaben.Height + 8
 
@@ -462,7 +462,7 @@ Partial Public Class panelGUVAllgemeineFragen
     Private Function CreateKalkulationBetrieb(ByVal bIstErstesGebäude As Boolean) As panelGUVPersonen
         Dim iNeuePosition As Short
 
-        grp01WeitereAngaben.Top = grpRisikoanschrift.Top
+        If RisikoAnschrift Then grp01WeitereAngaben.Top = grpRisikoanschrift.Top + grpRisikoanschrift.Height + 10 Else grp01WeitereAngaben.Top = grpRisikoanschrift.Top
         iNeuePosition = grp01WeitereAngaben.Top + grp01WeitereAngaben.Height + 8
 
         CreateKalkulationBetrieb = New panelGUVPersonen

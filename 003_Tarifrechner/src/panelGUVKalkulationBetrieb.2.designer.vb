@@ -135,7 +135,7 @@ Partial Class panelGUVKalkulationBetrieb
         Me.sufGUB05_04.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
         Me.sufGUB05_04.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Me.sufGUB05_04.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.sufGUB05_04.Location = New System.Drawing.Point(435, 107)
+        Me.sufGUB05_04.Location = New System.Drawing.Point(435, 31)
         Me.sufGUB05_04.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
         Me.sufGUB05_04.LookAndFeel.UseDefaultLookAndFeel = False
         Me.sufGUB05_04.Margin = New System.Windows.Forms.Padding(0, 8, 10, 8)

@@ -118,6 +118,9 @@ Partial Public Class panelGUVKalkulationVerein
                     optGUBProgression.SelectedIndex = 1
                     optGUBProgression.Properties.Items(0).Enabled = False
                     optGUBProgression.Properties.Items(2).Enabled = False
+                Else
+                    optGUBProgression.Properties.Items(0).Enabled = True
+                    optGUBProgression.Properties.Items(2).Enabled = Not m_bAltersgruppe6570
                 End If
                 SetCalcValues()
             End If

@@ -227,6 +227,15 @@ Partial Public Class panelGebäudeAllgemeineFragen
         Me.txtVereinbarung2.BackColor = Color.White
         Me.optVertragsdauer.BackColor = Color.Transparent
         Me.optZahlweise.BackColor = Color.Transparent
+        Me.txtVertrag.BackColor = Color.White
+        Me.opt02_1.BackColor = Color.Transparent
+        Me.opt02_2.BackColor = Color.Transparent
+        Me.opt02_3.BackColor = Color.Transparent
+        Me.opt02_4.BackColor = Color.Transparent
+        Me.opt04_1.BackColor = Color.Transparent
+        Me.opt05_1.BackColor = Color.Transparent
+        Me.opt07_1.BackColor = Color.Transparent
+        Me.opt07_2.BackColor = Color.Transparent
 
     End Sub
 
@@ -326,6 +335,9 @@ Partial Public Class panelGebäudeAllgemeineFragen
         ' Loaded after Bestandsvertrag, so the field's enabled state already matches the loaded
         ' choice.
         txtVertrag.Text = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "Vertragsnummer"))
+
+        '01.6 abweichende Betriebsart
+        txtAbwBetriebsart.Text = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "AbweichendeBetriebsart"))
 
         '01.7 besondere vereinbarungen
         memoVereinbarungen.Text = GetXMLValue(GetNodeText(oXMLDoc, sBasenode & "BesondereVereinbarungen"))

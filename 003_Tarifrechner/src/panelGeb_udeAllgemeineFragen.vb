@@ -163,7 +163,7 @@ Partial Public Class panelGebäudeAllgemeineFragen
                 DE.ErrorText = strMessage
                 ' The editor grows by 20 and its suffix moves by the same 20 pixels. The else
                 ' branch restores width 100 and the old position.
-                DE.Width += 20
+                DE.Width = 120
                 DE.ErrorText = strMessage
                 ' Cancelling keeps focus in the editor and suppresses Validated, so
                 ' CalcVertragsende runs only for an accepted start.
@@ -206,7 +206,7 @@ Partial Public Class panelGebäudeAllgemeineFragen
 
             If strMessage <> "" Then
                 RentadorMsgBox(strMessage, MsgBoxStyle.Exclamation, "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!")
-                DE.Width += 20
+                DE.Width = 120
                 DE.ErrorText = strMessage
                 e.Cancel = True
                 sufVertragsende.Left = 594

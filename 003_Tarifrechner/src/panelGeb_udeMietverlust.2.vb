@@ -75,7 +75,7 @@ Partial Public Class panelGebäudeMietverlust
             BSFEVorhanden = False
             BS_FE = 0
         End If
-        If Verbot_LW = False And STnachWarenart = False Then
+        If Verbot_LW = False And LWnachWarenart = False Then
             'BS (Leitungswasser Gebäude)
             Dim dBSLW As Decimal = MyDec(ReadNode("/Haupttarif/BSGebaeudeMVLW"))
             BSLWVorhanden = dBSLW > 0
@@ -84,7 +84,7 @@ Partial Public Class panelGebäudeMietverlust
             BSLWVorhanden = False
             BS_LW = 0
         End If
-        If Verbot_ST = False And LWnachWarenart = False Then
+        If Verbot_ST = False And STnachWarenart = False Then
             'BS (Sturm)
             Dim dBSST As Decimal = MyDec(ReadNode("/Haupttarif/BSGebaeudeMVST"))
             BSSTVorhanden = dBSST > 0
@@ -97,7 +97,7 @@ Partial Public Class panelGebäudeMietverlust
 
 E_RIsikostatus:
         'Fehler bei der Risikostatus-Ermittlung
-        Resume
+        Resume Next
     End Sub
 
     ''' <summary>

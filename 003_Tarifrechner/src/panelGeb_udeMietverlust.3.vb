@@ -124,6 +124,7 @@ Partial Public Class panelGebäudeMietverlust
             ' Row 0 stays on the panel and is only reset.
             For iIndex = 1 To AnzBetriebsartenInnerhalb - 1
                 grp05bBesGefahrenFeuer.Controls.Remove(marrBetriebsartenInnerhalb(iIndex))
+                marrBetriebsartenInnerhalb(iIndex).Dispose()
             Next iIndex
             AnzBetriebsartenInnerhalb = 1
             ReDim Preserve marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb)
@@ -131,6 +132,7 @@ Partial Public Class panelGebäudeMietverlust
 
             For iIndex = 1 To AnzBetriebsartenNachbarschaft - 1
                 grp05cBesGefahrenFeuer.Controls.Remove(marrBetriebsartenNachbarschaft(iIndex))
+                marrBetriebsartenNachbarschaft(iIndex).Dispose()
             Next iIndex
             AnzBetriebsartenNachbarschaft = 1
             ReDim Preserve marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft)

@@ -110,10 +110,11 @@ Partial Public Class panelGebäudeMietverlust
             Dim tmpDialog As dlgFeuergefahrBetrieb
             tmpDialog = New dlgFeuergefahrBetrieb()
             tmpDialog.ShowDialog()
-            If tmpDialog.DialogResult <> DialogResult.OK Then Exit Sub
+            If tmpDialog.DialogResult <> DialogResult.OK Then tmpDialog.Dispose() : Exit Sub
             ' Answering the first option of the share question adds no row; the parent is told
             ' through BetriebÜber50Prozent instead.
             If tmpDialog.optAnteil50Prozent.SelectedIndex = 0 Then
+                tmpDialog.Dispose()
                 RaiseEvent BetriebÜber50Prozent(Me)
                 Exit Sub
             End If
@@ -154,6 +155,7 @@ Partial Public Class panelGebäudeMietverlust
                 ' Handles on the WithEvents field.
                 AddHandler tmpBetriebsart.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
                 AddHandler tmpBetriebsart.DoDelete, AddressOf Me.objListeBetriebsartInnerhalb_DoDelete
+                tmpDialog.Dispose()
                 tmpDialog = Nothing
                 ' Layout rule: each row sits 6 below the previous row, the button sits 6 below the
                 ' last row, and the group ends 40 below the button. Example with rows of height 60
@@ -166,7 +168,7 @@ Partial Public Class panelGebäudeMietverlust
             marrBetriebsartenInnerhalb(0).DatensatzBearbeiten()
         End If
 
-        ReloadTarifBS()
+        FeuergefährlicheBetriebe()
         cmdAddBetriebsartInnerhalb.Focus()
     End Sub
 
@@ -175,7 +177,11 @@ Partial Public Class panelGebäudeMietverlust
         ' With more than one row, the row is removed and the rows after it move up one index.
         ' Otherwise the mandatory row 0 is cleared and shows a placeholder text.
         If AnzBetriebsartenInnerhalb > 1 Then
-            grp05bBesGefahrenFeuer.Controls.Remove(marrBetriebsartenInnerhalb(ObjektNummer))
+            Dim objEntfernt As ucBetriebsart = marrBetriebsartenInnerhalb(ObjektNummer)
+            grp05bBesGefahrenFeuer.Controls.Remove(objEntfernt)
+            RemoveHandler objEntfernt.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
+            RemoveHandler objEntfernt.DoDelete, AddressOf Me.objListeBetriebsartInnerhalb_DoDelete
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf objEntfernt.Dispose))
             For i = ObjektNummer + 1 To AnzBetriebsartenInnerhalb - 1
                 marrBetriebsartenInnerhalb(i - 1) = marrBetriebsartenInnerhalb(i)
                 ' Renumbering keeps LfdNummer equal to the index for later delete events.
@@ -285,6 +291,7 @@ Partial Public Class panelGebäudeMietverlust
             marrBetriebsartenNachbarschaft(0).DatensatzBearbeiten()
         End If
 
+        FeuergefährlicheBetriebe()
         cmdAddBetriebsartUmgebung.Focus()
     End Sub
 
@@ -315,6 +322,9 @@ Partial Public Class panelGebäudeMietverlust
             AnzBetriebsartenInnerhalb = 1
             ReDim Preserve marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb)
             marrBetriebsartenInnerhalb(0).ResetValues()
+            cmdAddBetriebsartInnerhalb.Top = marrBetriebsartenInnerhalb(0).Top + marrBetriebsartenInnerhalb(0).Height + 6
+            grp05bBesGefahrenFeuer.Height = cmdAddBetriebsartInnerhalb.Top + 40
+            FeuergefährlicheBetriebe()
             RaiseEvent BetriebÜber50Prozent(Me)
         Else
             FeuergefährlicheBetriebe()

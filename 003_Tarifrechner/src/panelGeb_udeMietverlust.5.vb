@@ -66,10 +66,10 @@ Partial Public Class panelGebäudeMietverlust
         Next
 
 
-        ' Indexes the last two rows, so at least two rows must exist by now. It pulls the last row
+        ' Indexes the last two rows, so it runs only when at least two rows exist. It pulls the last row
         ' up to 6 px below the one before it, which is tighter than the 8 px gap used while adding
         ' rows.
-        marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Top = marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Top + marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Height + 6
+        If AnzBetriebsartenInnerhalb > 1 Then marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Top = marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Top + marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Height + 6
         Me.cmdAddBetriebsartInnerhalb.Top = marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Top + marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Height + 6
 
         ' The group ends 40 px below the top of the add button, which leaves room for the button
@@ -123,10 +123,10 @@ Partial Public Class panelGebäudeMietverlust
         Next
 
 
-        ' Indexes the last two rows, so at least two rows must exist by now. It pulls the last row
+        ' Indexes the last two rows, so it runs only when at least two rows exist. It pulls the last row
         ' up to 6 px below the one before it, which is tighter than the 8 px gap used while adding
         ' rows.
-        marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
+        If AnzBetriebsartenNachbarschaft > 1 Then marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
         Me.cmdAddBetriebsartUmgebung.Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Height + 6
 
         Me.grp05cBesGefahrenFeuer.Height = Me.cmdAddBetriebsartUmgebung.Top + 40

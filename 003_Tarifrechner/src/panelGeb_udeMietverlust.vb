@@ -134,11 +134,11 @@ Partial Public Class panelGebäudeMietverlust
         End Set
     End Property
     ''' <summary>
-    ''' Shared field: setting BANR on any panel instance changes the value that every instance
-    ''' reads, and each set reloads the tariff through ReloadTarifBS, even when the value is
+    ''' Instance field: each panel instance keeps its own BANR value, and each set reloads the
+    ''' tariff through ReloadTarifBS, even when the value is
     ''' unchanged.
     ''' </summary>
-    Shared ms_BANR As String
+    Dim ms_BANR As String
     ' (String) Betriebsartenschlüsselnummer (z.B. '0001')
     Public Property BANR() As String
         Get

@@ -82,6 +82,7 @@ Partial Public Class panelGebäudePauschaldeklaration
             BerechnungBeitraegePauschaldeklartionen()
         End If
 
+        oDlg.Dispose()
         oDlg = Nothing
     End Sub
     ''' <summary>

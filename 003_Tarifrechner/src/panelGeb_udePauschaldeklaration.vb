@@ -65,10 +65,10 @@ Partial Public Class panelGebäudePauschaldeklaration
         Set(ByVal value As Boolean)
             m_bIsOffen = value
             ' The setter called last decides whether the LW fields show. LoadXML sets IsOffen
-            ' after IsSilo, so after a load these fields are always visible.
-            GenLabel6.Visible = True
-            bsSiloLW.Visible = True
-            GenLabel10.Visible = True
+            ' after IsSilo, so after a load these fields show only for open-sided buildings.
+            GenLabel6.Visible = value
+            bsSiloLW.Visible = value
+            GenLabel10.Visible = value
 
             Select Case value
                 Case True : GenLabel2.Text = "Erweiterung der Pauschaldeklaration" + vbCrLf + "für Gebäude mit offenen Seiten"
@@ -263,21 +263,21 @@ Partial Public Class panelGebäudePauschaldeklaration
         '<Pauschaldeklaration>
         objGridViewPD_F.ClearSorting()
         Dim I2 As Int16
-        For I2 = 0 To objGridViewPD_F.RowCount
+        For I2 = 0 To objGridViewPD_F.RowCount - 1
             objGridViewPD_F.SetRowCellValue(I2, "cErhoehung", "")
             objGridViewPD_F.SetRowCellValue(I2, "cBeitrag", "")
         Next I2
 
         objGridViewPD_LW.ClearSorting()
         Dim I3 As Int16
-        For I3 = 0 To objGridViewPD_LW.RowCount
+        For I3 = 0 To objGridViewPD_LW.RowCount - 1
             objGridViewPD_LW.SetRowCellValue(I3, "cErhoehung", "")
             objGridViewPD_LW.SetRowCellValue(I3, "cBeitrag", "")
         Next I3
 
         objGridViewPD_ST.ClearSorting()
         Dim I4 As Int16
-        For I4 = 0 To objGridViewPD_ST.RowCount
+        For I4 = 0 To objGridViewPD_ST.RowCount - 1
             objGridViewPD_ST.SetRowCellValue(I4, "cErhoehung", "")
             objGridViewPD_ST.SetRowCellValue(I4, "cBeitrag", "")
         Next I4

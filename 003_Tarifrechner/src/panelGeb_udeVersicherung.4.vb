@@ -58,7 +58,7 @@ Partial Public Class panelGebäudeVersicherung
         ' Betriebe innerhalb löschen
         For i As Int16 = 1 To AnzBetriebsartenInnerhalb - 1
             grp05bBesGefahrenFeuer.Controls.Remove(marrBetriebsartenInnerhalb(i))
-
+            marrBetriebsartenInnerhalb(i).Dispose()
         Next
 
         ' in Erstzustand schalten
@@ -71,7 +71,7 @@ Partial Public Class panelGebäudeVersicherung
         ' Betriebe Nachbarschaft löschen
         For i As Int16 = 1 To AnzBetriebsartenNachbarschaft - 1
             grp05cBesGefahrenFeuer.Controls.Remove(marrBetriebsartenNachbarschaft(i))
-
+            marrBetriebsartenNachbarschaft(i).Dispose()
         Next
         ' in Erstzustand schalten
         AnzBetriebsartenNachbarschaft = 1

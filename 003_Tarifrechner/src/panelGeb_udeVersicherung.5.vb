@@ -107,7 +107,7 @@ Partial Public Class panelGebäudeVersicherung
         Next oBetriebNode
 
         'Das Control soll auf der Linie unterhalb der letzten platziert werden
-        marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
+        If AnzBetriebsartenNachbarschaft > 1 Then marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
 
         ' The add button goes 6 px under the last entry, and the group box is sized 40 px past the
         ' button's top, so the box grows with each loaded entry. Example: a last entry with Top

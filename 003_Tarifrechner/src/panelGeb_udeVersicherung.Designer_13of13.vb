@@ -195,6 +195,8 @@ Partial Public Class panelGebäudeVersicherung
             RentadorMsgBox(SetErrortext, MsgBoxStyle.Information, "Falsche Modellauswahl")
             Ctrl.ErrorText = SetErrortext
             e.Cancel = True
+        Else
+            Ctrl.ErrorText = ""
         End If
 
     End Sub
@@ -439,7 +441,13 @@ Partial Public Class panelGebäudeVersicherung
             End With
 
             'EntferneDesSilos
-            Me.grp02VSeSilo.Controls.Remove(marrSilos(iLfdNr))
+            Dim objEntfernt As ucSilo = marrSilos(iLfdNr)
+            RemoveHandler objEntfernt.DoDelete, AddressOf Me.DelSilo
+            RemoveHandler objEntfernt.RisikoChanged, AddressOf Me.SiloRisikoChanged
+            RemoveHandler objEntfernt.VSUChanged, AddressOf Me.SiloVSUChanged
+            Me.grp02VSeSilo.Controls.Remove(objEntfernt)
+            ' Disposed once the silo's own DoDelete event has finished.
+            Me.BeginInvoke(New MethodInvoker(AddressOf objEntfernt.Dispose))
             If iLfdNr = 1 Then
                 marrSilos(1) = marrSilos(2)
                 With marrSilos(1)

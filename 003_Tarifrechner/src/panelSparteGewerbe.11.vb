@@ -253,7 +253,7 @@ Partial Public Class panelSparteGewerbe
         ElseIf Me.VertragsmindestbeitragFaktor > 1D And bVertragsmindestbeitragFaktorChanged Then
             Me.VertragsmindestbeitragAngewendet = True
             RaiseEvent CalculatedVertragsmindestbeitrag()
-        Else
+        ElseIf Me.VertragsmindestbeitragFaktor <= 1D Then
             If Me.VertragsmindestbeitragAngewendet Then
                 Me.VertragsmindestbeitragAngewendet = False
                 RaiseEvent CalculatedVertragsmindestbeitrag()

@@ -81,7 +81,10 @@ Partial Public Class panelSparteGewerbe
             dlgBetriebsart.ShowAnteil = False
             dlgBetriebsart.ShowDialog()
             ' Cancelling leaves the list, the surcharge and the focus unchanged.
-            If dlgBetriebsart.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If dlgBetriebsart.DialogResult <> Windows.Forms.DialogResult.OK Then
+                dlgBetriebsart.Dispose()
+                Exit Sub
+            End If
             Dim neuerBetrieb As New ucBetriebsart
             With neuerBetrieb
                 .Left = Me.marrBetriebsartenInnerhalb(0).Left
@@ -125,6 +128,7 @@ Partial Public Class panelSparteGewerbe
             AddHandler neuerBetrieb.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
             AddHandler neuerBetrieb.DoDelete, AddressOf objListeBetriebsartInnerhalb_DoDelete
 
+            dlgBetriebsart.Dispose()
             dlgBetriebsart = Nothing
             ' The count is at least 2 here, so index Anz - 2 exists. Rows are stacked 6 pixels
             ' apart.
@@ -226,7 +230,10 @@ Partial Public Class panelSparteGewerbe
             Dim dlgBetriebsart As New dlgFeuergefahrBetrieb
             dlgBetriebsart.ShowAnteil = False
             dlgBetriebsart.ShowDialog()
-            If dlgBetriebsart.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If dlgBetriebsart.DialogResult <> Windows.Forms.DialogResult.OK Then
+                dlgBetriebsart.Dispose()
+                Exit Sub
+            End If
             Dim neuerBetrieb As New ucBetriebsart
             With neuerBetrieb
                 .Left = Me.marrBetriebsartenNachbarschaft(0).Left
@@ -256,6 +263,7 @@ Partial Public Class panelSparteGewerbe
             AddHandler neuerBetrieb.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
             AddHandler neuerBetrieb.DoDelete, AddressOf objListeBetriebsartNachbarschaft_DoDelete
 
+            dlgBetriebsart.Dispose()
             dlgBetriebsart = Nothing
             Me.marrBetriebsartenNachbarschaft(Me.AnzBetriebsartenNachbarschaft - 1).Top = Me.marrBetriebsartenNachbarschaft(Me.AnzBetriebsartenNachbarschaft - 2).Top + Me.marrBetriebsartenNachbarschaft(Me.AnzBetriebsartenNachbarschaft - 2).Height + 6
             Me.cmdAddBetriebsartUmgebung.Top = Me.marrBetriebsartenNachbarschaft(Me.AnzBetriebsartenNachbarschaft - 1).Top + Me.marrBetriebsartenNachbarschaft(Me.AnzBetriebsartenNachbarschaft - 1).Height + 6
@@ -263,6 +271,7 @@ Partial Public Class panelSparteGewerbe
         Else
             Me.marrBetriebsartenNachbarschaft(0).DatensatzBearbeiten()
         End If
+        FeuergefährlicheBetriebe()
         Me.cmdAddBetriebsartUmgebung.Focus()
     End Sub
 

@@ -67,10 +67,10 @@ Partial Public Class panelSparteGewerbe
             End With
 
         Next
-        ' This needs at least two rows. It moves the last row to 6 pixels below the one before it,
+        ' With two or more rows, this moves the last row to 6 pixels below the one before it,
         ' while rows are added with an 8 pixel gap. With a row at Top 100 and Height 60, the next
         ' row is added at 168 and then moved to 166.
-        marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Top = marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Top + marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Height + 6
+        If AnzBetriebsartenInnerhalb > 1 Then marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 1).Top = marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Top + marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb - 2).Height + 6
 
 
         ' The add button sits 6 pixels below the last row, and the group box ends 40 pixels below
@@ -121,9 +121,9 @@ Partial Public Class panelSparteGewerbe
             End With
 
         Next
-        ' This needs at least two neighbouring rows, and the last one is pulled up to a 6 pixel
+        ' With two or more neighbouring rows, the last one is pulled up to a 6 pixel
         ' gap as in the building list.
-        marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
+        If AnzBetriebsartenNachbarschaft > 1 Then marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
 
 
         cmdAddBetriebsartUmgebung.Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Height + 6

@@ -237,6 +237,7 @@ Partial Public Class panelSparteGewerbe
         ' A box that is already checked is cleared once its risk becomes disallowed, so no
         ' disabled risk stays priced.
         If Me.chkCalc_F.Checked And (Me.lblAnfrage_F.Text = "Verbot" Or (Not Me.IsGID And Me.TarifierungFE.HatAnfrage)) Then Me.chkCalc_F.Checked = False
+        If Me.chkCalc_ED.Checked And (Me.lblAnfrage_ED.Text = "Verbot" Or (Not Me.IsGID And Me.TarifierungED.HatAnfrage)) Then Me.chkCalc_ED.Checked = False
         If Me.chkCalc_LW.Checked And (Me.lblAnfrage_LW.Text = "Verbot" Or (Not Me.IsGID And Me.TarifierungLW.HatAnfrage)) Then Me.chkCalc_LW.Checked = False
         If Me.chkCalc_ST.Checked And (Me.lblAnfrage_ST.Text = "Verbot" Or (Not Me.IsGID And Me.TarifierungST.HatAnfrage)) Then Me.chkCalc_ST.Checked = False
         Me.enable_optVSeKlausel1()

@@ -159,7 +159,7 @@ Partial Public Class panelSparteGewerbe
         chkVSeKlausel2.Enabled = SparteAusgewaehlt And curCalc_GG_VSU1.DecimalValue <> 0
     End Sub
 
-    Private Sub enable_optVSeKlausel3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles curCalc_GG_VSU1.Validated, curCalc_GG_VSU2.Validated, chkVSeKlausel1.CheckedChanged
+    Private Sub enable_optVSeKlausel3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles curCalc_GG_VSU1.Validated, curCalc_GG_VSU2.Validated, curCalc_GG_VSU4.Validated, chkVSeKlausel1.CheckedChanged
         enable_optVSeKlausel3()
     End Sub
     ''' <summary>

@@ -101,7 +101,7 @@ Partial Public Class panelSparteGewerbe
         chkCalc_Rabatt1_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt1_ED"))
         chkCalc_Rabatt2_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt2_ED"))
         chkCalc_Rabatt3_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt3_ED"))
-        chkCalc_Rabatt4_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt5_ED"))
+        chkCalc_Rabatt4_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt4_ED"))
         chkCalc_Rabatt5_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt5_ED"))
         chkCalc_Rabatt6_ED.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcRabatte_Sicherungsmassnahmen/chkCalc_Rabatt6_ED"))
 
@@ -139,7 +139,7 @@ Partial Public Class panelSparteGewerbe
         chkCalc341_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc341_LW"))
         chkCalc342_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc342_LW"))
         chkCalc343_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc343_LW"))
-        chkCalc343_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc344_LW"))
+        chkCalc344_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc344_LW"))
         chkCalc345_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc345_LW"))
         chkCalc346_LW.Checked = GetXMLBooleanValue(GetNodeText(oXMLDoc, "/RENTADOR/Antrag/pgKalkulation/pgKalkGG/grpCalcBesondereEinschlüsse/chkCalc346_LW"))
 

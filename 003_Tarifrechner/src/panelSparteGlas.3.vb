@@ -389,7 +389,7 @@ Partial Public Class panelSparteGlas
     End Sub
 
     Public Event ClassMouseWheel As ClassMouseWheelEventHandler
-    Private Sub doScroll(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles grpGlas1.MouseWheel, grpGlasII.MouseWheel, grpGlasIII.MouseWheel, grpGlasV.MouseWheel, grpGlasVI.MouseWheel
+    Private Sub doScroll(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles grpGlas1.MouseWheel, grpGlasII.MouseWheel, grpGlasIII.MouseWheel, grpGlasIV.MouseWheel, grpGlasV.MouseWheel, grpGlasVI.MouseWheel
         Try
             RaiseEvent ClassMouseWheel(Me, e)
         Catch ex As Exception

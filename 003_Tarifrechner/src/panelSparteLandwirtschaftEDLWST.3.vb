@@ -487,7 +487,7 @@ Partial Public Class panelSparteLandwirtschaftEDLWST
     ''' </summary>
     Private Sub LoadXMLTierhaltung(ByRef oXMLDoc As System.Xml.XmlDocument, Optional ByVal sBasenode As String = "/RENTADOR/Antrag/")
 
-        Dim oXMLElem As System.Xml.XmlElement = CType(oXMLDoc.SelectSingleNode(sBasenode), System.Xml.XmlElement)
+        Dim oXMLElem As System.Xml.XmlElement = CType(oXMLDoc.SelectSingleNode(sBasenode.TrimEnd("/"c)), System.Xml.XmlElement)
 
         Dim i As Short = 0
         ' Every child must be an element. A comment or text node fails the cast in the loop.

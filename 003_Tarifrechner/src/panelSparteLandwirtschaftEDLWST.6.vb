@@ -357,7 +357,7 @@ Partial Public Class panelSparteLandwirtschaftEDLWST
     Private Sub calcGG_BU(sender As Object, e As System.EventArgs) Handles _
         curCalc_BU_ED.EditValueChanged, curCalc_BU_LW.EditValueChanged, curCalc_BU_ST.EditValueChanged, curCalc_BU_ELEM.EditValueChanged, curCalc_BU_F.EditValueChanged
 
-        curCalc_BU_Summe.DecimalValue = curCalc_BU_ED.DecimalValue + curCalc_BU_LW.DecimalValue + curCalc_BU_ST.DecimalValue + curCalc_BU_ELEM.DecimalValue
+        curCalc_BU_Summe.DecimalValue = curCalc_BU_ED.DecimalValue + curCalc_BU_LW.DecimalValue + curCalc_BU_ST.DecimalValue + curCalc_BU_ELEM.DecimalValue + curCalc_BU_F.DecimalValue
     End Sub
 
 

@@ -30,6 +30,7 @@ Partial Public Class panelSparteLandwirtschaftEDLWST
             ' The control has to leave the group before its slot is overwritten by the shift
             ' below, because after that the array no longer holds it.
             grp01_VSU.Controls.Remove(marrListenelemente(iLfdNr).Objekt)
+            marrListenelemente(iLfdNr).Objekt.Dispose()
 
             '--- Wenn der erste Eintrag geloescht wird, dann wird der 
             '   zweite an die Position des ersten geschoben, nur dann

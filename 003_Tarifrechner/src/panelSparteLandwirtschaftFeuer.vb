@@ -108,7 +108,10 @@ Partial Public Class panelSparteLandwirtschaftFE
       dlgFeuerGefahr.ShowDialog()
 
       ' On cancel the sub exits before any layout change or recalculation.
-      If dlgFeuerGefahr.DialogResult <> DialogResult.OK Then Exit Sub
+      If dlgFeuerGefahr.DialogResult <> DialogResult.OK Then
+        dlgFeuerGefahr.Dispose()
+        Exit Sub
+      End If
 
       ' ---------- Statische Elemente am Formular platzieren
 
@@ -153,6 +156,7 @@ Partial Public Class panelSparteLandwirtschaftFE
       AddHandler objNeu.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
       AddHandler objNeu.DoDelete, AddressOf objListeBetriebsartNachbarschaft_DoDelete
 
+      dlgFeuerGefahr.Dispose()
       dlgFeuerGefahr = Nothing
 
       ' ---------- Neue Elemente anordnen
@@ -192,7 +196,11 @@ Partial Public Class panelSparteLandwirtschaftFE
     ' 0 never disappears.
     If AnzBetriebsartenNachbarschaft > 1 Then
 
-      grp06_BesGefahrenFeuer.Controls.Remove(marrBetriebsartenNachbarschaft(ObjektNummer))
+      Dim objEntfernt As ucBetriebsart = marrBetriebsartenNachbarschaft(ObjektNummer)
+      grp06_BesGefahrenFeuer.Controls.Remove(objEntfernt)
+      RemoveHandler objEntfernt.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
+      RemoveHandler objEntfernt.DoDelete, AddressOf objListeBetriebsartNachbarschaft_DoDelete
+      objEntfernt.Dispose()
       For i = (ObjektNummer + 1) To AnzBetriebsartenNachbarschaft - 1
         marrBetriebsartenNachbarschaft(i - 1) = marrBetriebsartenNachbarschaft(i)
         marrBetriebsartenNachbarschaft(i - 1).LfdNummer = i - 1
@@ -254,7 +262,7 @@ Partial Public Class panelSparteLandwirtschaftFE
       marrBetriebsartenNachbarschaft(i).Enabled = bEnabled
       ' The highest surcharge among the listed businesses applies, not their sum. Starting from 0
       ' means the result is never negative.
-      perZuschlag = Max(perZuschlag, marrBetriebsartenNachbarschaft(i).Zuschlag)
+      If bEnabled Then perZuschlag = Max(perZuschlag, marrBetriebsartenNachbarschaft(i).Zuschlag)
     Next
 
     cmdAddBetriebsartUmgebung.Enabled = bEnabled
@@ -762,6 +770,7 @@ Partial Public Class panelSparteLandwirtschaftFE
 
   Private Sub optBetriebUmgebung_SelectedIndexChanged( _
       ByVal sender As Object, ByVal e As EventArgs) Handles optBetriebUmgebung.SelectedIndexChanged
+    FeuergefährlicheBetriebe()
     objListeBetriebsartUmgebung.Enabled = (optBetriebUmgebung.SelectedIndex = 0) And optBetriebUmgebung.Enabled
     cmdAddBetriebsartUmgebung.Enabled = objListeBetriebsartUmgebung.Enabled
 

@@ -281,6 +281,10 @@ Partial Public Class panelSparteTransport
         'ab jetzt keine Geschaeftslogik ausfuehren
         Me.IsLoading = True
 
+        ' Felder, die KalkulationZuruecksetzen nicht leert, auf Anfangsstand setzen
+        Me.Tarifierung.ProduktAktiv = False
+        Me.perRisikozuschlag.DecimalValue = 0
+
         sXB = "/RENTADOR/Antrag/Transportversicherung/Ausgewaehlt"
         Me.Tarifierung.ProduktAktiv = mdlCommonFunction.GetXMLBooleanValue(oXMLDoc.SelectSingleNode(sXB).InnerText)
 

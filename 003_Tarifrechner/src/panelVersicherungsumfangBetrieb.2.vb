@@ -187,9 +187,15 @@ Partial Public Class panelVersicherungsumfangBetrieb
     End Property
 
     Private Sub cmdAnschriftUebernehmen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAnschriftUebernehmen.Click
-        ' This checks the postcode already in this panel, before the applicant's address is copied
-        ' over it. A zone of "0" stops the copy.
-        If gTarifwerk.GetZone_InhED(txtPLZ.Text) = "0" Then
+        ' This checks the applicant's postcode, before the applicant's address is copied over this
+        ' panel's. A zone of "0" stops the copy.
+        Dim strPLZ As String = txtPLZ.Text
+        If TypeOf Me.ParentForm Is frmAntragInhalt Then
+            strPLZ = CType(Me.ParentForm, frmAntragInhalt).objInteressent.txtPLZ.Text
+        ElseIf TypeOf Me.ParentForm Is frmAntragLWFeuer Then
+            strPLZ = CType(Me.ParentForm, frmAntragLWFeuer).objInteressent.txtPLZ.Text
+        End If
+        If gTarifwerk.GetZone_InhED(strPLZ) = "0" Then
             RentadorMsgBox("Die von Ihnen eingegebene Postleitzahl ist ungültig bzw. unbekannt und kann nicht übernommen werden!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Muster Gewerbe Tarifrechner")
             Exit Sub
         End If

@@ -377,7 +377,10 @@ Partial Public Class panelVersicherungsumfangBetrieb
 
         If AnzFilialen > 1 Then
 
-            grpFilialen.Controls.Remove(marrFilialen(iLfdNr).Objekt)
+            Dim objAlt As ucDetailFilialen = marrFilialen(iLfdNr).Objekt
+            grpFilialen.Controls.Remove(objAlt)
+            RemoveHandler objAlt.DoDelete, AddressOf DelFiliale
+            objAlt.Dispose()
 
             'alle oberen Filialen alle einen Platz nach unten rücken
             If iLfdNr = 1 Then
@@ -386,7 +389,6 @@ Partial Public Class panelVersicherungsumfangBetrieb
                     .Top = 30
                     .LfdNummer = 1
                     .ShowCaptionLine = True
-                    .ResetValues()
                 End With
                 iLfdNr = iLfdNr + 1
             End If

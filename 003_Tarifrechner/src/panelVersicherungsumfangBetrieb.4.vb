@@ -69,6 +69,8 @@ Partial Public Class panelVersicherungsumfangBetrieb
         ' control.
         If AnzLageplan > 1 Then
             grpLageplan.Controls.Remove(marrLageplan(iLfdNr))
+            RemoveHandler marrLageplan(iLfdNr).DoDelete, AddressOf DelLageplan
+            marrLageplan(iLfdNr).Dispose()
             If iLfdNr = 1 Then
                 ' erster Lageplan wurde gelöscht
                 marrLageplan(1) = marrLageplan(2)
@@ -76,7 +78,6 @@ Partial Public Class panelVersicherungsumfangBetrieb
                     .Top = 30
                     .LfdNummer = 1
                     .ShowCaptionLine = True
-                    .ResetValues()
                 End With
                 ' The moved entry already fills slot 1, so shifting starts at slot 2. With exactly
                 ' two entries the loop does not run.

@@ -13,11 +13,15 @@ Partial Public Class panelVersicherungsumfangBetrieb
 
     ''' <summary>
     ''' This handler reacts to the same size and location events as grpFilialen_SizeChanged, and
-    ''' both set grpLageplan.Top. Only that other handler also reacts to VisibleChanged and checks
-    ''' visibility.
+    ''' both set grpLageplan.Top the same way, checking visibility. Only that other handler also
+    ''' reacts to VisibleChanged.
     ''' </summary>
     Private Sub grpFilialen_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpFilialen.SizeChanged, grpFilialen.LocationChanged
-        grpLageplan.Top = (grpFilialen.Top + grpFilialen.Height + 10)
+        If grpFilialen.Visible Then
+            grpLageplan.Top = (grpFilialen.Top + grpFilialen.Height + 10)
+        Else
+            grpLageplan.Top = grpFilialen.Top
+        End If
     End Sub
 
     Private Sub grpLageplan_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpLageplan.LocationChanged, grpLageplan.SizeChanged

@@ -501,11 +501,11 @@ Partial Public Class ucAllgemeineFragenHaft
                 Dim dtmVon, dtmBis As Date
                 dtmVon = CDate(dtmVertragsbeginn.EditValue)
                 dtmBis = CDate(dtmVertragsende.EditValue)
-                If dtmVon.AddMonths(1) <= dtmBis Then
+                If dtmVon.AddMonths(1) >= dtmBis Then
                     Return 0.25D
-                ElseIf dtmVon.AddMonths(3) <= dtmBis Then
+                ElseIf dtmVon.AddMonths(3) >= dtmBis Then
                     Return 0.5D
-                ElseIf dtmVon.AddMonths(6) <= dtmBis Then
+                ElseIf dtmVon.AddMonths(6) >= dtmBis Then
                     Return 0.75D
                 Else
                     Return 1

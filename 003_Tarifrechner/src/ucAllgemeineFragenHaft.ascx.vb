@@ -425,7 +425,10 @@ Partial Public Class ucAllgemeineFragenHaft
         ' The last remaining row is never removed. ResetValues is called on it instead, so there
         ' is always at least slot 1.
         If AnzFilialen > 1 Then
-            grp02Filialen.Controls.Remove(marrFilialen(iLfdNr).Objekt)
+            Dim objEntfernt As ucDetailFilialen = marrFilialen(iLfdNr).Objekt
+            grp02Filialen.Controls.Remove(objEntfernt)
+            RemoveHandler objEntfernt.DoDelete, AddressOf DelFiliale
+            objEntfernt.Dispose()
 
             If iLfdNr = 1 Then
                 ' Removing the first row promotes the second control into slot 1. It moves to Top
@@ -436,7 +439,6 @@ Partial Public Class ucAllgemeineFragenHaft
                     .Top = 30
                     .LfdNummer = 1
                     .ShowCaptionLine = True
-                    .ResetValues()
                 End With
                 iLfdNr = iLfdNr + 1
             End If

@@ -62,7 +62,10 @@ Partial Public Class ucAllgemeineFragenHaft
     Public Sub DelBoot(ByVal iLfdNr As Short)
         If AnzBoote > 1 Then
 
-            grp02bBoote.Controls.Remove(marrBoote(iLfdNr).Objekt)
+            Dim oldBoot As ucBoot = marrBoote(iLfdNr).Objekt
+            grp02bBoote.Controls.Remove(oldBoot)
+            RemoveHandler oldBoot.DoDelete, AddressOf DelBoot
+            oldBoot.Dispose()
 
             ' Deleting row 1: row 2 moves into slot 1 and takes over the first row's position,
             ' caption line and number 1. Raising iLfdNr to 2 makes the shift loop below start
@@ -73,7 +76,6 @@ Partial Public Class ucAllgemeineFragenHaft
                     .Top = 30
                     .LfdNummer = 1
                     .ShowCaptionLine = True
-                    .ResetValues()
                     .cmdDelete.Visible = False
                 End With
                 iLfdNr += 1

@@ -265,7 +265,7 @@ Partial Public Class ucInteressent
                 With goInteressenten.GetInteressent(iSucheFirmaErgebnis)
                     ' The format string uses only {0} to {4} and {7}; arguments 5 and 6 are passed
                     ' but not shown.
-                    If RentadorMsgBox(String.Format("Es wurde eine Firma {0} {1}, {2}, {3} {4} gefunden.{7}{7}Sollen diese Interessentendaten übernommen werden?{7}{7}Eventuell veraltete Stammdaten können direkt im Antrag aktualisiert werden.", .InteressentVorname, .InteressentName, .AnschriftStrasse, .AnschriftPLZ, .AnschriftOrt, .InteressentGeburtsdatum, .InteressentGeburtsort, vbNewLine), MsgBoxStyle.Question, "Interessent gefunden") = MsgBoxResult.Ok Then
+                    If RentadorMsgBox(String.Format("Es wurde eine Firma {0} {1}, {2}, {3} {4} gefunden.{7}{7}Sollen diese Interessentendaten übernommen werden?{7}{7}Eventuell veraltete Stammdaten können direkt im Antrag aktualisiert werden.", .InteressentFirma1, .InteressentFirma2, .AnschriftStrasse, .AnschriftPLZ, .AnschriftOrt, .InteressentGeburtsdatum, .InteressentGeburtsort, vbNewLine), MsgBoxStyle.Question, "Interessent gefunden") = MsgBoxResult.Ok Then
                         InteressentLaden(iSucheFirmaErgebnis)
                     End If
                 End With

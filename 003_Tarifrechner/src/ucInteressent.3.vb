@@ -222,7 +222,7 @@ L0:
             Dim iterator As XPathNodeIterator = _
             navigator.Select("/partnerRechtsform/keyValue")
             ' The list is cleared before loading. If the file cannot be read or decrypted, the
-            ' empty Catch leaves the combo empty or partly filled.
+            ' error is shown and the combo stays empty or partly filled.
             cmbRechtsform.Properties.Items.Clear()
             While (iterator.MoveNext())
 
@@ -238,6 +238,7 @@ L0:
 
             cmbRechtsform.Properties.Sorted = True
         Catch ex As Exception
+            RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try
     End Sub
     Private Sub InitLaender()
@@ -277,6 +278,7 @@ L0:
             cmbStaatsangehoerigkeit.Properties.Sorted = True
             cmbGeburtsland.Properties.Sorted = True
         Catch ex As Exception
+            RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
         End Try
 
     End Sub

@@ -214,6 +214,7 @@ Partial Public Class ucInteressent
         If objdlgSearchInteressent.ShowDialog = Windows.Forms.DialogResult.OK Then
             XXX()
         End If
+        objdlgSearchInteressent.Dispose()
         objdlgSearchInteressent = Nothing
     End Sub
 
@@ -223,6 +224,7 @@ Partial Public Class ucInteressent
         If objdlgInteressentErfassen.ShowDialog = Windows.Forms.DialogResult.OK Then
             XXX()
         End If
+        objdlgInteressentErfassen.Dispose()
         objdlgInteressentErfassen = Nothing
     End Sub
 
@@ -234,6 +236,7 @@ Partial Public Class ucInteressent
         If objdlgSearchInteressent.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call LadeInteressentByID(objdlgSearchInteressent.InteressentID)
         End If
+        objdlgSearchInteressent.Dispose()
         objdlgSearchInteressent = Nothing
     End Sub
 

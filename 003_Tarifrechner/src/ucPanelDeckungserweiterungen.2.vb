@@ -186,6 +186,7 @@ L0:
         If chkDeckungserw02b.Checked Then
             ' This block is appended whenever the box is checked, even if no damage entries were
             ' listed.
+            If RetVal <> "" Then RetVal &= "\vbLf\vbLf"
             RetVal &= "Sonstige Vereinbarunge zu Auslandschäden:" & vbCrLf & Me.memoDeckungserw02b.Text & "\vbLf"
         End If
         Return RetVal

@@ -91,6 +91,7 @@ Partial Public Class ucPanelDeckungserweiterungen
     Private Sub DelDeckungserw01(ByVal iLfdNr As Short)
         If AnzDeckungserw01 > 1 Then
             grp01Zusatzwagnisse.Controls.Remove(marrDeckungserw01(iLfdNr).Objekt)
+            marrDeckungserw01(iLfdNr).Objekt.Dispose()
             If iLfdNr = 1 Then
                 marrDeckungserw01(1).Objekt = marrDeckungserw01(2).Objekt
                 marrDeckungserw01(1).Objekt.Top = 76
@@ -191,6 +192,7 @@ Partial Public Class ucPanelDeckungserweiterungen
             cmdAddDetailDeckungserw02.Top = cmdAddDetailDeckungserw02.Top - 30
             grp03Auslandsschaeden.Height = grp03Auslandsschaeden.Height - 30
             grp03Auslandsschaeden.Controls.Remove(marrDeckungserw02(iLfdNr).Objekt)
+            marrDeckungserw02(iLfdNr).Objekt.Dispose()
             chkDeckungserw02b.Top -= 30
             memoDeckungserw02b.Top -= 30
             If iLfdNr = 1 Then

@@ -64,8 +64,8 @@ Partial Public Class ucPanelProdukterweiterungen
                     praefixLWEinschluss.Visible = False
                     sufLWEinschluss.Visible = False
                     chkLWEinschluss.Top = 33
-                    chkLWAusschlussFlurschaeden.Top = 33
-                    chkLWAusschlussGewahrsamsschaeden.Top = 65
+                    chkLWAusschlussGewahrsamsschaeden.Top = 33
+                    chkLWAusschlussFlurschaeden.Top = 65
                     infoLWAusschlussFlurschaeden.Top = 67
                 End If
             End If

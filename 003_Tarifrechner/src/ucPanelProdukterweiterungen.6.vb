@@ -175,6 +175,9 @@ Partial Public Class ucPanelProdukterweiterungen
         ' always exists.
         If AnzRisiko877000() > 1 Then
             grpUHV01_04.Controls.Remove(marrRisiko877000(iLfdNr).Objekt)
+            RemoveHandler marrRisiko877000(iLfdNr).Objekt.DoDelete, AddressOf DelRisiko877000
+            RemoveHandler marrRisiko877000(iLfdNr).Objekt.BeitragChanged, AddressOf CalcRisiko877000
+            marrRisiko877000(iLfdNr).Objekt.Dispose()
 
             Dim val As Short
             ' When the first row goes, the second takes over its position and gets the caption
@@ -413,6 +416,9 @@ Partial Public Class ucPanelProdukterweiterungen
 
         If AnzRisiko873300() > 1 Then
             grpUHV01_04.Controls.Remove(marrRisiko873300(iLfdNr).Objekt)
+            RemoveHandler marrRisiko873300(iLfdNr).Objekt.DoDelete, AddressOf DelRisiko873300
+            RemoveHandler marrRisiko873300(iLfdNr).Objekt.BeitragChanged, AddressOf CalcRisiko873300
+            marrRisiko873300(iLfdNr).Objekt.Dispose()
 
             If iLfdNr = 1 Then
                 marrRisiko873300(1).Objekt = marrRisiko873300(2).Objekt

@@ -63,6 +63,7 @@ Partial Public Class ucPanelUmwelthaftpflicht
             ' The control is removed before the slots are shifted. After the shift nothing in the
             ' array refers to it any more.
             grpUSV02Anlagen.Controls.Remove(marrUHVWasser01(iLfdNr).Objekt)
+            marrUHVWasser01(iLfdNr).Objekt.Dispose()
             If iLfdNr = 1 Then
                 'Ersten Eintrag löschen
                 ' Die Inhalte des zweiten Eintrags in den ersten kopieren und
@@ -275,7 +276,8 @@ Partial Public Class ucPanelUmwelthaftpflicht
         objNew.LfdNummer = AnzRisiko873100
         objNew.Init873100()
         objNew.Tarif = Risiko.Tarif
-        objNew.SonderNachlassSatz = Risiko.SonderNachlassSatz
+        objNew.SonderNachlassSatz = SonderNachlassSatz
+        objNew.RisikoZuschlagSatz = RisikoZuschlagSatz
 
         With grpUSV02Anlagen
             .Height = .Height + 30
@@ -425,9 +427,10 @@ Partial Public Class ucPanelUmwelthaftpflicht
                 'Ersten Eintrag löschen
                 ' Die Inhalte des zweiten Eintrags in den ersten kopieren und
                 ' Bezeichnungen ausblenden da er jetzt der oberste ist
+                Dim nTopErste As Integer = marrUHVSonst01(1).Objekt.Top
                 marrUHVSonst01(1).Objekt = marrUHVSonst01(2).Objekt
                 With marrUHVSonst01(1).Objekt
-                    .Top = .Top - 55
+                    .Top = nTopErste
                     .LfdNummer = 1
                     .ShowCaptionLine = True
                 End With

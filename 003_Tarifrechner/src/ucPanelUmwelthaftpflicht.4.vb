@@ -424,7 +424,7 @@ ErrHandler:
     Private Sub curRisiko873200Beitrag_Validated(sender As Object, e As EventArgs) Handles curRisiko873200Beitrag.Validated
         ' A manual rate counts only when there was a previous value, the value changed and the new
         ' value is not 0.
-        If curRisiko873200Beitrag.OldEditValue <> "" Then
+        If Convert.ToString(curRisiko873200Beitrag.OldEditValue) <> "" Then
             If curRisiko873200Beitrag.OldEditValue <> curRisiko873200Beitrag.DecimalValue And curRisiko873200Beitrag.DecimalValue <> 0 Then ManuellerBS = True
         End If
 

@@ -41,12 +41,12 @@ Partial Public Class ucPanelUmwelthaftpflicht
     Public Event UHVUSVCalculated As UHVUSVCalculatedEventHandler
 
     ''' <summary>
-    ''' Reading this property sets ProduktAktiv to True as a side effect, even when no sum insured
+    ''' Reading this property sets ProduktAktiv as a side effect, to True only when a sum insured
     ''' is selected.
     ''' </summary>
     Public ReadOnly Property UHVUSVBeitrag() As Decimal
         Get
-            oSparte.ProduktAktiv = True
+            oSparte.ProduktAktiv = Not (cmbVersicherungssumme.SelectedIndex = -1)
             Return oSparte.NettoPraemie
         End Get
     End Property
@@ -141,8 +141,8 @@ Partial Public Class ucPanelUmwelthaftpflicht
         Else
             ActivateAbweichendeVSU(False)
         End If
-        ' No selection (-1) marks the product inactive; the UHVUSVBeitrag getter sets it active
-        ' again when read.
+        ' No selection (-1) marks the product inactive; the UHVUSVBeitrag getter keeps it so
+        ' when read.
         oSparte.ProduktAktiv = Not (cmbVersicherungssumme.SelectedIndex = -1)
 
         ValidiereVSU()

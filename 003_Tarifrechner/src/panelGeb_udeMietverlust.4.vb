@@ -209,7 +209,11 @@ Partial Public Class panelGebäudeMietverlust
     Private Sub objListeBetriebsartNachbarschaft_DoDelete(ByVal ObjektNummer As Int16) Handles objListeBetriebsartUmgebung.DoDelete
         Dim i, iIndex As Int16
         If AnzBetriebsartenNachbarschaft > 1 Then
-            grp05cBesGefahrenFeuer.Controls.Remove(marrBetriebsartenNachbarschaft(ObjektNummer))
+            Dim objEntfernt As ucBetriebsart = marrBetriebsartenNachbarschaft(ObjektNummer)
+            grp05cBesGefahrenFeuer.Controls.Remove(objEntfernt)
+            RemoveHandler objEntfernt.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
+            RemoveHandler objEntfernt.DoDelete, AddressOf Me.objListeBetriebsartNachbarschaft_DoDelete
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf objEntfernt.Dispose))
             For i = ObjektNummer + 1 To AnzBetriebsartenNachbarschaft - 1
                 marrBetriebsartenNachbarschaft(i - 1) = marrBetriebsartenNachbarschaft(i)
                 marrBetriebsartenNachbarschaft(i - 1).LfdNummer = i - 1
@@ -254,7 +258,7 @@ Partial Public Class panelGebäudeMietverlust
             ' Rows in the neighbourhood list have no share question, in the dialog or in the row.
             tmpDialog.ShowAnteil = False
             tmpDialog.ShowDialog()
-            If tmpDialog.DialogResult <> DialogResult.OK Then Exit Sub
+            If tmpDialog.DialogResult <> DialogResult.OK Then tmpDialog.Dispose() : Exit Sub
             Dim tmpBetriebsart As New ucBetriebsart
             With tmpBetriebsart
                 .Left = marrBetriebsartenNachbarschaft(0).Left
@@ -282,6 +286,7 @@ Partial Public Class panelGebäudeMietverlust
                 .Visible = True
                 AddHandler tmpBetriebsart.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
                 AddHandler tmpBetriebsart.DoDelete, AddressOf Me.objListeBetriebsartNachbarschaft_DoDelete
+                tmpDialog.Dispose()
                 tmpDialog = Nothing
                 marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
                 cmdAddBetriebsartUmgebung.Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Height + 6

@@ -13,10 +13,11 @@ Partial Public Class panelGebäudeVersicherung
       Dim objForm As New dlgFeuergefahrBetrieb
       objForm.ShowDialog()
       ' Cancelling leaves the list and the premium untouched.
-      If objForm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+      If objForm.DialogResult <> Windows.Forms.DialogResult.OK Then objForm.Dispose() : Exit Sub
       ' A business covering over 50% of the building is not added as a row. The container handles
       ' it through the event, and no recalculation follows here.
       If objForm.optAnteil50Prozent.SelectedIndex = 0 Then
+        objForm.Dispose()
         RaiseEvent BetriebÜber50Prozent(Me)
         Exit Sub
       End If
@@ -60,6 +61,7 @@ Partial Public Class panelGebäudeVersicherung
       AddHandler objEdit.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
       AddHandler objEdit.DoDelete, AddressOf objListeBetriebsartInnerhalb_DoDelete
 
+      objForm.Dispose()
       objForm = Nothing
 
       ' Placed 6 pixels below the previous row. The count is at least 2 here, because row 0 always
@@ -98,7 +100,7 @@ Partial Public Class panelGebäudeVersicherung
       ' Neighbouring businesses have no share question, so they never take the over-50% path.
       objForm.ShowAnteil = False
       objForm.ShowDialog()
-      If objForm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+      If objForm.DialogResult <> Windows.Forms.DialogResult.OK Then objForm.Dispose() : Exit Sub
 
       Dim objEdit As New ucBetriebsart
       With objEdit
@@ -130,6 +132,7 @@ Partial Public Class panelGebäudeVersicherung
       AddHandler objEdit.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
       AddHandler objEdit.DoDelete, AddressOf objListeBetriebsartNachbarschaft_DoDelete
 
+      objForm.Dispose()
       objForm = Nothing
 
       marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6

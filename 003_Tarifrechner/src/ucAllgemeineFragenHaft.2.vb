@@ -250,7 +250,7 @@ Partial Public Class ucAllgemeineFragenHaft
                 'Fehlermeldung
                 RentadorMsgBox(sFehler, MsgBoxStyle.Exclamation, "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!")
                 iEdit.ErrorText = sFehler
-                iEdit.Width += 20
+                iEdit.Width = 120
                 iEdit.ErrorText = sFehler
                 ' Cancel keeps the focus in the editor, so Validated and the recalculation of the
                 ' end date do not run until the start is accepted.
@@ -298,7 +298,7 @@ Partial Public Class ucAllgemeineFragenHaft
             If sFehler <> "" Then
                 'Fehlermeldung
                 RentadorMsgBox(sFehler, MsgBoxStyle.Exclamation, "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!")
-                iEdit.Width += 20
+                iEdit.Width = 120
                 iEdit.ErrorText = sFehler
                 e.Cancel = True
                 'Label verschieben

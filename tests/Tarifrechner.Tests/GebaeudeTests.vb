@@ -237,6 +237,162 @@ Public Class GebaeudeTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The differing business type of the general questions (01.6) is written by the save and read
+    ''' back by the load.
+    ''' </summary>
+    <Fact>
+    Public Sub SpeichernUndLaden_AbweichendeBetriebsartBleibt()
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "GebaeudeTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        frm.objAllgemeineFragen.txtAbwBetriebsart.Text = "Konditorei"
+        GetType(frmGewerbeGebäude).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Abweichend.xml", sOrdner, False})
+        frm.Close()
+        Dim sDatei = Path.Combine(sOrdner, "Abweichend.xml")
+        Dim frm2 = NeuesFormular()
+        Try
+            Assert.True(frm2.LoadAntrag(sDatei))
+            Assert.Equal("Konditorei", frm2.objAllgemeineFragen.txtAbwBetriebsart.Text)
+        Finally
+            frm2.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each building's Mietverlust panel keeps its own business type: a second building "Scheune"
+    ''' (01110) leaves the fire rate of the first building's rent loss (Bäckerei, 10710) as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub Mietverlust_ZweitesGebaeudeLaesstDenSatzDesErsten()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            frm.objVersicherungsort1.objRisikoOrt.chkSparteMV.Checked = True
+            Dim mv As panelGebäudeMietverlust = CType(frm.m_arrTarifierung(0).Mietverlust(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            mv.curJahresmietwert.DecimalValue = 50000D
+            mv.cmbHaftzeit.SelectedIndex = 0
+            Dim yBS = mv.BS_FE
+            Assert.True(yBS > 0)
+            With frm.objVersicherungsort1
+                .cmdAddGebäude.PerformClick()
+                .marrGebaeude(1).cmbGebaeudeTyp.EditValue = "Gebäude"
+                .marrGebaeude(1).txtGebaeudeBaujahr.Text = "2000"
+                MeldungBeantworten(Sub(dlg) Return)
+                .marrGebaeude(1).cmbHauptwagnis.EditValue = "Scheune"
+            End With
+            Application.DoEvents()
+            ' Choosing another liability period recalculates the first building's rent loss.
+            mv.cmbHaftzeit.SelectedIndex = 1
+            Assert.Equal(yBS, mv.BS_FE)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Terror: above 10 Mio. fire sum terror is excluded (box free, unchecked); back at 10 Mio. or
+    ''' below, the box is checked and locked again and terror is in the base rate: no terror amount.
+    ''' </summary>
+    <Fact>
+    Public Sub Terror_ZurueckUnterZehnMioOhneTerrorbeitrag()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim ySumme = frm.curBruttoSum.DecimalValue
+            Dim oPanel = Gebäudepanel(frm, 0)
+            Using New Meldungen
+                oPanel.curCalc_GG_VSU1.DecimalValue = 15000000D
+                oPanel.ValidateChildren()
+                Application.DoEvents()
+                Assert.True(frm.chkTerror.Enabled)
+                Assert.False(frm.chkTerror.Checked)
+                oPanel.curCalc_GG_VSU1.DecimalValue = 1000000D
+                oPanel.ValidateChildren()
+                Application.DoEvents()
+            End Using
+            Assert.True(frm.chkTerror.Checked And Not frm.chkTerror.Enabled)
+            Assert.Equal(0D, frm.bsTerror.DecimalValue)
+            Assert.Equal(ySumme, frm.curBruttoSum.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A building whose Rechenweg showed a terror amount loses its building cover: its fire lines,
+    ''' the terror line with them, are emptied.
+    ''' </summary>
+    <Fact>
+    Public Sub Rechenweg_OhneGebaeudeversicherungKeinTerrorbetrag()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim oPanel = Gebäudepanel(frm, 0)
+            Dim oRW As panelGebäudeRechenweg = CType(frm.m_arrTarifierung(0).Rechenweg(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            Using New Meldungen
+                oPanel.curCalc_GG_VSU1.DecimalValue = 15000000D
+                oPanel.ValidateChildren()
+                Application.DoEvents()
+                frm.chkTerror.Checked = True
+                Assert.True(oRW.curCalc_JNBeitrag_Terror.DecimalValue > 0)
+                frm.objVersicherungsort1.objRisikoOrt.chkSparteGG.Checked = False
+                Application.DoEvents()
+            End Using
+            Assert.False(frm.m_arrTarifierung(0).RisikoGG)
+            Assert.Equal(0D, oRW.curCalc_JNBeitrag_FE.DecimalValue)
+            Assert.Equal(0D, oRW.curCalc_JNBeitrag_Terror.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A file of a version before 3.11.5 holds the construction type as BesGefahren5 of each slot's
+    ''' building cover (Risiko Index 1 to 20): the second location's building takes its own.
+    ''' </summary>
+    <Fact>
+    Public Sub Laden_AlteVersionBauweiseAusEigenemRisiko()
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "GebaeudeTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        frm.cmdAddRisikoort.PerformClick()
+        With frm.marrRisikoorte(1).Risiko
+            .objRisikoOrt.txtRisikoPLZ.Text = "80331"
+            .objRisikoOrt.txtRisikoOrt.Text = "München"
+            .objRisikoOrt.txtRisikoStrasse.Text = "Marienplatz"
+            .objRisikoOrt.txtRisikoNr.Text = "1"
+            .objRisikoOrt.BestimmeZonen()
+            .objGebaeude1.cmbGebaeudeTyp.EditValue = "Gebäude"
+            .objGebaeude1.txtGebaeudeBaujahr.Text = "2000"
+            .objGebaeude1.cmbHauptwagnis.EditValue = "Bäckerei"
+        End With
+        Application.DoEvents()
+        GetType(frmGewerbeGebäude).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"BaeckereiAlt.xml", sOrdner, False})
+        frm.Close()
+        Dim sDatei = Path.Combine(sOrdner, "BaeckereiAlt.xml")
+        Dim oXml As New Xml.XmlDocument
+        oXml.Load(sDatei)
+        oXml.SelectSingleNode("/RENTADOR/Version/Anwendung").InnerText = "3.11.4.0"
+        ' Slot 1 (location 1, building 1) with a special construction, slot 6 (location 2, building 1) without.
+        For Each iRisiko In {1, 6}
+            Dim oGG = oXml.SelectSingleNode(String.Format("/RENTADOR/Antrag/Tarifierungsmerkmale/Risiko[@Index='{0}']/Gebaeudeversicherung", iRisiko))
+            If oGG.SelectSingleNode("BesGefahren5") Is Nothing Then oGG.AppendChild(oXml.CreateElement("BesGefahren5"))
+            oGG.SelectSingleNode("BesGefahren5").InnerText = (iRisiko = 6).ToString()
+        Next
+        oXml.Save(sDatei)
+        Dim frm2 = NeuesFormular()
+        Try
+            Using New Meldungen
+                Assert.True(frm2.LoadAntrag(sDatei))
+            End Using
+            Assert.Equal(2, frm2.AnzRisikoorte)
+            Assert.Equal("Bitte wählen Sie...", frm2.marrRisikoorte(0).Risiko.objGebaeude1.cmbBauweise.Text)
+            Assert.Equal("keine besondere Bauweise", frm2.marrRisikoorte(1).Risiko.objGebaeude1.cmbBauweise.Text)
+        Finally
+            frm2.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
 #Region "Vorlagen: Abschnitte, die der Druck entfernt"
 
     ''' <summary>

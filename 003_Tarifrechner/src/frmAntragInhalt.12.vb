@@ -128,10 +128,9 @@ Partial Public Class frmAntragInhalt
     Private Sub objSparteGewerbe_Calculated_EDLWST() Handles objSparteGewerbe.Calculated_ED, objSparteGewerbe.Calculated_LW, objSparteGewerbe.Calculated_ST
 
         With objSparteGewerbe
-            ' The main branches contribute NettoPraemieTarif, while the BU parts contribute
-            ' NettoPraemie.
+            ' Every part, BU included, contributes NettoPraemieTarif, so NB less SN plus RZ gives ZS.
             objBeitragsberechnung.curBB_GG_NB.DecimalValue = _
-            .TarifierungED.NettoPraemieTarif + .TarifierungEDBU.NettoPraemie + .TarifierungLW.NettoPraemieTarif + .TarifierungLWBU.NettoPraemie + .TarifierungST.NettoPraemieTarif + .TarifierungSTBU.NettoPraemie + .TarifierungElementarBU.NettoPraemie
+            .TarifierungED.NettoPraemieTarif + .TarifierungEDBU.NettoPraemieTarif + .TarifierungLW.NettoPraemieTarif + .TarifierungLWBU.NettoPraemieTarif + .TarifierungST.NettoPraemieTarif + .TarifierungSTBU.NettoPraemieTarif + .TarifierungElementarBU.NettoPraemieTarif
         End With
 
         ' Discount amounts are netted per branch group before being split: ED with ED BU, LW with
@@ -392,10 +391,10 @@ Partial Public Class frmAntragInhalt
         End Try
 
         ' Index 5 is the sixth page by position, so reordering tab pages changes which page
-        ' triggers SetAnlagen. SetAnlagen gets True whenever any option other than the first is
-        ' selected.
+        ' triggers SetAnlagen. SetAnlagen gets True for any option after the first; no selection
+        ' (-1) is a proposal, as in Druckprozess.
         If objTabControl.SelectedTabPageIndex = 5 Then
-            SetAnlagen(optDruckprozess.SelectedIndex <> 0)
+            SetAnlagen(optDruckprozess.SelectedIndex > 0)
         End If
     End Sub
 

@@ -87,9 +87,9 @@ Partial Public Class frmAntragInhalt
     Private Sub optDruckprozess_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optDruckprozess.SelectedIndexChanged
 
         ' Any earlier attachment confirmation is dropped before the attachments are set again.
-        ' Index 0 switches them off and every other index switches them on.
+        ' Index 0 and no selection (-1) switch them off, every later index switches them on.
         AnlagenOK = False
-        SetAnlagen(optDruckprozess.SelectedIndex <> 0)
+        SetAnlagen(optDruckprozess.SelectedIndex > 0)
 
     End Sub
 

@@ -31,10 +31,10 @@ Partial Public Class frmAntragLWFeuer
         '----------------------------------------------------------------------------------
         'Gesamtergebnis
 
-        objBeitragsberechnung.curBB_GG_NB.DecimalValue = Me.panelSparteLandwirtschaftEDLWST.TarifierungED.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungEDBU.NettoPraemie _
-                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungLW.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungLWBU.NettoPraemie _
-                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungST.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungSTBU.NettoPraemie _
-                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungElementarBU.NettoPraemie
+        objBeitragsberechnung.curBB_GG_NB.DecimalValue = Me.panelSparteLandwirtschaftEDLWST.TarifierungED.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungEDBU.NettoPraemieTarif _
+                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungLW.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungLWBU.NettoPraemieTarif _
+                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungST.NettoPraemieTarif + Me.panelSparteLandwirtschaftEDLWST.TarifierungSTBU.NettoPraemieTarif _
+                                                       + Me.panelSparteLandwirtschaftEDLWST.TarifierungElementarBU.NettoPraemieTarif
 
         '-----------------------------------------------------------------------
 
@@ -84,7 +84,7 @@ Partial Public Class frmAntragLWFeuer
         ' sum.
         objBeitragsberechnung.curBB_GG_RZ.DecimalValue = Summe_Gesamt_RZ
         ' ZS sums NettoPraemie for all seven parts, while the NB total above uses
-        ' NettoPraemieTarif for ED, LW and ST.
+        ' NettoPraemieTarif for them.
         objBeitragsberechnung.curBB_GG_ZS.DecimalValue = Me.panelSparteLandwirtschaftEDLWST.TarifierungED.NettoPraemie + Me.panelSparteLandwirtschaftEDLWST.TarifierungEDBU.NettoPraemie _
                                                        + Me.panelSparteLandwirtschaftEDLWST.TarifierungLW.NettoPraemie + Me.panelSparteLandwirtschaftEDLWST.TarifierungLWBU.NettoPraemie _
                                                        + Me.panelSparteLandwirtschaftEDLWST.TarifierungST.NettoPraemie + Me.panelSparteLandwirtschaftEDLWST.TarifierungSTBU.NettoPraemie _

@@ -409,15 +409,11 @@ Partial Public Class frmAntragLWFeuer
             If FragebogenErforderlich_ED Then
                 bFragebogenAusgefuellt = bFragebogenAusgefuellt And objGewerbeFragebogenED.Ausgefuellt
             End If
-            ' When questionnaires are needed, Fragebogen and FragebogenPDF are opposites. If any
+            ' When questionnaires are needed, Fragebogen and FragebogenPDF are opposites. If every
             ' required questionnaire is filled in, the generated one is attached; otherwise the
             ' blank PDF form for handwriting is attached. When none is needed, both stay False.
-            .Fragebogen = (FragebogenNotwendig And ((FragebogenErforderlich_FE And objGewerbeFragebogenFE.Ausgefuellt) Or _
-                        (FragebogenErforderlich_Elementar And objGewerbeFragebogenElem.Ausgefuellt) _
-                        Or (FragebogenErforderlich_ED And objGewerbeFragebogenED.Ausgefuellt)))
-            .FragebogenPDF = (FragebogenNotwendig And Not ((FragebogenErforderlich_FE And objGewerbeFragebogenFE.Ausgefuellt) Or _
-                        (FragebogenErforderlich_Elementar And objGewerbeFragebogenElem.Ausgefuellt) _
-                        Or (FragebogenErforderlich_ED And objGewerbeFragebogenED.Ausgefuellt)))
+            .Fragebogen = FragebogenNotwendig And bFragebogenAusgefuellt
+            .FragebogenPDF = FragebogenNotwendig And Not bFragebogenAusgefuellt
             .IsF = chkCalc_FE.Checked
             .IsED = chkCalc_EDLWST.Checked And panelSparteLandwirtschaftEDLWST.Hat_ED
             .IsLW = chkCalc_EDLWST.Checked And panelSparteLandwirtschaftEDLWST.Hat_LW
@@ -454,6 +450,8 @@ Partial Public Class frmAntragLWFeuer
             ' Value 50 with Delta 120 gives 0, and Value 300 with Delta 120 gives 180.
             If objTab.VerticalScroll.Value < e.Delta Then
                 objTab.VerticalScroll.Value = 0
+            ElseIf objTab.VerticalScroll.Value - e.Delta > objTab.VerticalScroll.Maximum Then
+                objTab.VerticalScroll.Value = objTab.VerticalScroll.Maximum
             Else
                 objTab.VerticalScroll.Value -= e.Delta
             End If

@@ -201,6 +201,7 @@ Partial Public Class frmAntragLWFeuer
 
                 If tempEndbetrag > tempMax Then
                     tempEndbetrag = tempMax
+                    e.Value = Format(tempEndbetrag, "#,##0 €")
                 End If
             End If
 

@@ -210,10 +210,11 @@ Partial Public Class frmGewerbeGebäude
 
                 ' Wheel up gives a positive Delta, so subtracting it moves the page up. The
                 ' position is clamped at 0. For example, at 80 with Delta 120 the page goes to 0,
-                ' and at 300 it goes to 180. Wheel down (Delta -120) always takes the Else branch
-                ' and adds 120; that branch sets no upper limit.
+                ' and at 300 it goes to 180. Wheel down (Delta -120) adds 120, clamped at Maximum.
                 If objPage.VerticalScroll.Value < e.Delta Then
                     objPage.VerticalScroll.Value = 0
+                ElseIf objPage.VerticalScroll.Value - e.Delta > objPage.VerticalScroll.Maximum Then
+                    objPage.VerticalScroll.Value = objPage.VerticalScroll.Maximum
                 Else
                     objPage.VerticalScroll.Value -= e.Delta
                 End If

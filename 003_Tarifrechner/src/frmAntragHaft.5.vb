@@ -26,7 +26,7 @@ Partial Public Class frmAntragHaft
                 Case True ' Anfang ist erreicht
                     oCtrl.VerticalScroll.Value = 0
                 Case False
-                    oCtrl.VerticalScroll.Value -= e.Delta
+                    oCtrl.VerticalScroll.Value = Math.Min(oCtrl.VerticalScroll.Value - e.Delta, oCtrl.VerticalScroll.Maximum)
             End Select
         Catch ex As Exception
 
@@ -218,7 +218,7 @@ Partial Public Class frmAntragHaft
                 Case True ' Anfang ist erreicht
                     oCtrl.VerticalScroll.Value = 0
                 Case False
-                    oCtrl.VerticalScroll.Value -= e.Delta
+                    oCtrl.VerticalScroll.Value = Math.Min(oCtrl.VerticalScroll.Value - e.Delta, oCtrl.VerticalScroll.Maximum)
             End Select
         Catch ex As Exception
 

@@ -155,6 +155,8 @@ L1:
                 ' position is clamped at 0 rather than going negative.
                 If CType(oPage, XtraTabPage).VerticalScroll.Value < e.Delta Then
                     CType(oPage, XtraTabPage).VerticalScroll.Value = 0
+                ElseIf CType(oPage, XtraTabPage).VerticalScroll.Value - e.Delta > CType(oPage, XtraTabPage).VerticalScroll.Maximum Then
+                    CType(oPage, XtraTabPage).VerticalScroll.Value = CType(oPage, XtraTabPage).VerticalScroll.Maximum
                 Else
                     CType(oPage, XtraTabPage).VerticalScroll.Value -= e.Delta
                 End If

@@ -151,4 +151,50 @@ Public Class GewerbeSparteTests
         Assert.Equal(150D, oHP.Beitrag1)
     End Sub
 
+    <Fact>
+    Public Sub Panel_BetriebInDerUmgebungHinzufuegenSetztDenZuschlag()
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.SparteAusgewaehlt = True
+            oPanel.chkCalc_F.Checked = True
+            oPanel.curCalc_GG_VSU1.DecimalValue = 100000
+            oPanel.optBetriebUmgebung.SelectedIndex = 0
+            oPanel.objListeBetriebsartUmgebung.cmbBetriebsart.Text = "Einzelhandel Bekleidung"
+            oPanel.Calc_FE()
+            Dim decVorher As Decimal = oPanel.TarifierungFE.NettoPraemie
+            Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler oTimer.Tick, Sub()
+                                        Dim dlg = System.Windows.Forms.Application.OpenForms.OfType(Of dlgFeuergefahrBetrieb)().FirstOrDefault(Function(f) f.Visible)
+                                        If dlg Is Nothing Then Return
+                                        oTimer.Stop()
+                                        dlg.cmbBetriebsart.EditValue = "Bäckerei"   ' AF0: 90 %
+                                        dlg.optTrennwand.SelectedIndex = 1
+                                        dlg.cmdOK.PerformClick()
+                                    End Sub
+            oTimer.Start()
+            oPanel.AddBetriebsartNachbarschaft()
+            oTimer.Dispose()
+            Assert.Equal(90D, oPanel.perCalc_Zuschlag5_F.DecimalValue)
+            Assert.True(oPanel.TarifierungFE.NettoPraemie > decVorher)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Panel_LadenAltesFormatRabatt4UndEinschluss344()
+        Dim oDoc As New XmlDocument
+        oDoc.LoadXml("<RENTADOR><Antrag><pgKalkulation><grpCalc_Sparten><chkCalc_GG>True</chkCalc_GG></grpCalc_Sparten><pgKalkGG>" &
+                     "<grpCalcGrundbeitragssatz><chkCalc_ED>True</chkCalc_ED><chkCalc_LW>True</chkCalc_LW></grpCalcGrundbeitragssatz>" &
+                     "<grpCalcRabatte_Sicherungsmassnahmen><chkCalc_Rabatt4_ED>True</chkCalc_Rabatt4_ED><chkCalc_Rabatt5_ED>False</chkCalc_Rabatt5_ED></grpCalcRabatte_Sicherungsmassnahmen>" &
+                     "<grpCalcBesondereEinschlüsse><chkCalc343_LW>False</chkCalc343_LW><chkCalc344_LW>True</chkCalc344_LW></grpCalcBesondereEinschlüsse>" &
+                     "</pgKalkGG></pgKalkulation></Antrag></RENTADOR>")
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.LoadFromXML_v131(oDoc)
+            Assert.True(oPanel.chkCalc_Rabatt4_ED.Checked)
+            Assert.False(oPanel.chkCalc_Rabatt5_ED.Checked)
+            Assert.False(oPanel.chkCalc343_LW.Checked)
+            Assert.True(oPanel.chkCalc344_LW.Checked)
+        End Using
+    End Sub
+
 End Class

@@ -240,4 +240,59 @@ Public Class GewerbeTests
         End Using
     End Sub
 
+    ''' <summary>A new calculation with Klein-BU for fire and burglary and 10 % special discount on both.</summary>
+    Private Function NeueBerechnungMitBUUndSondernachlass() As frmAntragInhalt
+        Dim frm = NeueBerechnung("Bäckerei", 100000)
+        With frm.objSparteGewerbe
+            .optBetriebsunterbrechung.SelectedIndex = 1
+            .curBU_VSU.DecimalValue = 100000
+            .curBU_VSU.DoValidate()
+            .chkGG_BU_F.Checked = True
+            .chkGG_BU_ED.Checked = True
+            .perCalc_SN_F.DecimalValue = 10
+            .perCalc_SN_F.DoValidate()
+            .perCalc_SN_ED.DecimalValue = 10
+            .perCalc_SN_ED.DoValidate()
+        End With
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Tableau_FeuerMitBUUndSondernachlassGehtAuf()
+        Using frm = NeueBerechnungMitBUUndSondernachlass()
+            Assert.True(frm.objSparteGewerbe.TarifierungFEBU.TarifnachlassBetrag > 0)
+            ' NB less the special discount plus the surcharge gives the subtotal ZS.
+            With frm.objBeitragsberechnung
+                Assert.Equal(.curBB_F_ZS.DecimalValue, .curBB_F_NB.DecimalValue - .curBB_F_SN.DecimalValue + .curBB_F_RZ.DecimalValue)
+            End With
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Tableau_GeschaeftMitBUUndSondernachlassGehtAuf()
+        Using frm = NeueBerechnungMitBUUndSondernachlass()
+            Assert.True(frm.objSparteGewerbe.TarifierungEDBU.TarifnachlassBetrag > 0)
+            With frm.objBeitragsberechnung
+                Assert.Equal(.curBB_GG_ZS.DecimalValue, .curBB_GG_NB.DecimalValue - .curBB_GG_SN.DecimalValue + .curBB_GG_RZ.DecimalValue)
+            End With
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Glas_SpartenmindestbeitragMitDauernachlassImTableau()
+        Using frm = NeueBerechnung("Bäckerei", 100000)
+            frm.objSparteGewerbe.chkCalc_F.Checked = False
+            frm.chkCalc_GL.Checked = True
+            frm.objSparteGlas.chkGlasII.Checked = True
+            frm.objSparteGlas.intFlaecheII.DecimalValue = 10
+            frm.objSparteGlas.intFlaecheII.DoValidate()
+            frm.objSparteGlas.Dauernachlass = True
+            ' 10 m² x 1,80 = 18 lies below the minimum of 60, less 10 % Dauernachlass 54.
+            With frm.objBeitragsberechnung
+                Assert.Equal(54D, .curBB_GL_ZS2.DecimalValue)
+                Assert.Equal(.curBB_GL_ZS2.DecimalValue, .curBB_GL_ZS4.DecimalValue - .curBB_GL_DN.DecimalValue)
+            End With
+        End Using
+    End Sub
+
 End Class

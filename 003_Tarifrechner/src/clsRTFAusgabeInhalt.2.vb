@@ -432,7 +432,7 @@ L0:
                 sAz2 = .txtFirma1.Text
                 sAz3 = .txtFirma2.Text
                 sAz4 = .txtGeschäftsführer.Text
-                oRow("Kunde_Vorname_Name") = String.Format("{0}", .txtFirma1.Text, .txtFirma2.Text).Trim
+                oRow("Kunde_Vorname_Name") = String.Format("{0} {1}", .txtFirma1.Text, .txtFirma2.Text).Trim
             End If
 
             sAz5 = .txtStrasse.Text

@@ -268,7 +268,7 @@ Dokument_InsertFields_Error:
                 sA2 = .txtFirma1.Text
                 sA3 = .txtFirma2.Text
                 sA4 = .txtGeschäftsführer.Text
-                oRow("Kunde_Vorname_Name") = String.Format("{0}", .txtFirma1.Text, .txtFirma2.Text).Trim
+                oRow("Kunde_Vorname_Name") = String.Format("{0} {1}", .txtFirma1.Text, .txtFirma2.Text).Trim
             End If
 
             sA5 = .txtStrasse.Text

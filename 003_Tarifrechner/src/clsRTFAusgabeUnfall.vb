@@ -1832,9 +1832,7 @@ lbl_exit:
                 sName = .txtFirma1.Text
                 sFirmenzusatz = .txtFirma2.Text
                 sGeschäftsführer = .txtGeschäftsführer.Text
-                ' Only Firma1 goes into this field. Firma2 reaches the address block through
-                ' sFirmenzusatz.
-                oRow("Kunde_Vorname_Name") = String.Format("{0}", .txtFirma1.Text, .txtFirma2.Text).Trim
+                oRow("Kunde_Vorname_Name") = String.Format("{0} {1}", .txtFirma1.Text, .txtFirma2.Text).Trim
             End If
 
             sStrasse = .txtStrasse.Text

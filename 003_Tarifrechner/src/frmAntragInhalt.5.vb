@@ -139,22 +139,24 @@ Partial Public Class frmAntragInhalt
         Try
             xmlDocument.Load(sFileName)
 
-            ' A missing node makes InnerText throw, which the outer catch reports. On this exit
-            ' and the two below, IsLoading is not cleared.
+            ' A missing node makes InnerText throw, which the outer catch reports.
             If xmlDocument.SelectSingleNode("/RENTADOR/Produkt").InnerText <> "Geschaeftsversicherung" Then
                 RentadorMsgBox("Bei dem ausgewählten Antrag handelt es sich um keinen Antrag '" & "Dialog Gewerbe" & "'!", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
+                IsLoading = False
                 Exit Function
             End If
 
             ' If the user answers anything other than Ok, loading stops and returns False.
             If VersionVergleichen(xmlDocument.SelectSingleNode("/RENTADOR/Version/Anwendung").InnerText, My.Application.Info.Version.ToString) Then
                 If Not RentadorMsgBox("Der Antrag wurde mit einer ältern Version der Anwendung erstellt!" & vbNewLine & "Möglicherweise sind nicht alle Felder korrekt und vollständig ausgefüllt.", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
+                    IsLoading = False
                     Return False
                 End If
             End If
 
             If xmlDocument.SelectSingleNode("/RENTADOR/Version/Tarif").InnerText <> KonditionenStand Then
                 If Not RentadorMsgBox("Die Konditionen haben sich seit der Erfassung des Antrages geändert!" & vbNewLine & "Der Antrag wird mit den aktuellen Konditionen neu berechnet.", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
+                    IsLoading = False
                     Exit Function
                 End If
             End If

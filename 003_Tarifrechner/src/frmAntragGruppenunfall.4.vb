@@ -388,6 +388,7 @@ HasRecht_Exit:
             objXML.Load(sFileName)
             If objXML.SelectSingleNode("/RENTADOR/Produkt").InnerText <> "Gruppenunfallversicherung" Then
                 RentadorMsgBox(String.Format("Bei dem ausgewählten Antrag handelt es sich um keinen Antrag '{0}'!", "Gruppenunfallversicherung"), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
+                IsLoading = False
                 Exit Function
             End If
             If VersionVergleichen(objXML.SelectSingleNode("/RENTADOR/Version/Anwendung").InnerText, _
@@ -396,6 +397,7 @@ HasRecht_Exit:
                         MsgBoxStyle.Exclamation, _
                         "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
                     LoadAntrag = False
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -405,6 +407,7 @@ HasRecht_Exit:
                 If RentadorMsgBox(String.Format("Die Konditionen haben sich seit der Erfassung des Antrages geändert!{0}Der Antrag wird mit den aktuellen Konditionen neu berechnet.", vbCrLf), _
                         MsgBoxStyle.Exclamation, _
                         "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
+                    IsLoading = False
                     Exit Function
                 End If
             End If

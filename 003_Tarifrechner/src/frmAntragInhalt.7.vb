@@ -88,7 +88,7 @@ Partial Public Class frmAntragInhalt
 			oRow.Item("cKlartext") = oDlg.txtKlartext.Text
 			' The percent and per-mille signs are added for display only. The amounts below are
 			' computed from the dialog's EditValue, not from these strings.
-			oRow.Item("cBisAuf") = oDlg.txtBisAuf.Text & " %"
+			oRow.Item("cBisAuf") = IIf(oDlg.txtBisAuf.Text <> "", oDlg.txtBisAuf.Text & " %", "")
 			oRow.Item("cHoechstens") = oDlg.txtHoechstens.Text
 			oRow.Item("cMaximal") = oDlg.txtMaxErhoerhung.Text
 			oRow.Item("cBeitragssatz") = oDlg.txtBeitragssatz.Text & " ‰"

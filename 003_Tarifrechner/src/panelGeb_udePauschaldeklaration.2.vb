@@ -56,7 +56,7 @@ Partial Public Class panelGebäudePauschaldeklaration
 
             ' The unit suffixes only affect the displayed text; the sums below are computed from
             ' EditValue.
-            newRow.Item("cBisAuf") = oDlg.txtBisAuf.Text & " %"
+            newRow.Item("cBisAuf") = IIf(oDlg.txtBisAuf.Text <> "", oDlg.txtBisAuf.Text & " %", "")
             newRow.Item("cHoechstens") = oDlg.txtHoechstens.Text
             newRow.Item("cMaximal") = oDlg.txtMaxErhoerhung.Text
             newRow.Item("cBeitragssatz") = oDlg.txtBeitragssatz.Text & " ‰"

@@ -316,6 +316,7 @@ Partial Public Class frmAntragInhalt
         Get
             Dim i As Int16
             Dim strRV As String
+            Dim blnGesamtfragebogen As Boolean = False
 
             strRV = ""
 
@@ -330,14 +331,15 @@ Partial Public Class frmAntragInhalt
                     End If
 
                     'Platzhalter für den Gesamtfragebogen Sach
-                    If FragebogenNotwendig And _
+                    If Not blnGesamtfragebogen And FragebogenNotwendig And _
                        (Not FragebogenErforderlich_FE Or FragebogenErforderlich_FE And objGewerbeFragebogenFE.Ausgefuellt) And _
                        (Not FragebogenErforderlich_Elementar Or FragebogenErforderlich_Elementar And objGewerbeFragebogenElem.Ausgefuellt) And _
                        (Not FragebogenErforderlich_ED Or FragebogenErforderlich_ED And objGewerbeFragebogenED.Ausgefuellt) _
                        Then
-                        ' This line is appended once for each questionnaire entry, whether that
-                        ' entry is checked or not.
+                        ' This line is appended only once, at the first questionnaire entry,
+                        ' whether that entry is checked or not.
                         strRV = strRV & "Gesamtfragebogen Sach" & vbNewLine
+                        blnGesamtfragebogen = True
                     End If
 
                     'Platzhalter f. d. Fragebogen Gaststätten

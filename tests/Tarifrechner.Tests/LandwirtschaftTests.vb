@@ -186,4 +186,100 @@ Public Class LandwirtschaftTests
         End Try
     End Sub
 
+    ''' <summary>A company customer: the name line holds both company lines, the letter the plural salutation.</summary>
+    <Fact>
+    Public Sub Feldtabelle_FirmaMitZweiterZeile()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            With frm.objInteressent
+                .cmbAnrede.SelectedIndex = 2
+                .txtFirma1.Text = "Hof Meier"
+                .txtFirma2.Text = "Landwirtschaft GbR"
+            End With
+            Dim oRow As DataRow = clsRTFAusgabeLandwirtschaft.FormData(frm).Rows(0)
+            Assert.Equal("Hof Meier Landwirtschaft GbR", oRow("Kunde_Vorname_Name").ToString)
+            Assert.Equal("Sehr geehrte Damen und Herren,", oRow("Ansprache_Kunde").ToString)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>A security class with "&amp;" (internal sales may type it) is saved as valid XML and loads back.</summary>
+    <Fact>
+    Public Sub Speichern_SicherheitsklasseMitUndZeichen_LaedtWieder()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "LandwirtschaftTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim sDatei = Path.Combine(sOrdner, "Sicherheitsklasse.xml")
+        Try
+            frm.txtSicherheitsklasse.Text = "SK 2 & 3"
+            GetType(frmAntragLWFeuer).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Sicherheitsklasse.xml", sOrdner, False})
+        Finally
+            frm.Close()
+        End Try
+        Using New Meldungen
+            Dim frm2 = NeuesFormular(sDatei)
+            Try
+                Assert.Equal("SK 2 & 3", frm2.txtSicherheitsklasse.Text)
+                Assert.Equal(232.85D, frm2.curJBB_F.DecimalValue)
+            Finally
+                frm2.Close()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Resetting the flat-rate increases takes their premium out of the ED premium again.</summary>
+    <Fact>
+    Public Sub Pauschaldeklaration_ZuruecksetzenNimmtBeitragHeraus()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            frm.chkCalc_EDLWST.Checked = True
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEDLWST
+            Application.DoEvents()
+            With frm.panelSparteLandwirtschaftEDLWST.objDetailEDLWST
+                .curVSU.DecimalValue = 50000D
+                .chkED.Checked = True
+            End With
+            Application.DoEvents()
+            Dim yOhne As Decimal = frm.curJBB_ED.DecimalValue
+            Dim dt As DataTable = CType(frm.objGridControlPD_ED.DataSource, DataTable)
+            Dim oRow As DataRow = dt.NewRow()
+            oRow("bManuell") = True
+            oRow("cZiffer") = "9.9"
+            oRow("cKlartext") = "Erhöhung"
+            oRow("cErhoehung") = "10.000 €"
+            oRow("cBeitragssatz") = "5 ‰"
+            oRow("cBeitrag") = "50,00 €"
+            dt.Rows.Add(oRow)
+            GetType(frmAntragLWFeuer).GetMethod("BerechnungBeitraegePauschaldeklartionen", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Assert.True(frm.curJBB_ED.DecimalValue > yOhne)
+            Using New Meldungen
+                GetType(frmAntragLWFeuer).GetMethod("cmdPDReset_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.cmdPDReset1, EventArgs.Empty})
+            End Using
+            Assert.Equal(yOhne, frm.curJBB_ED.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Answering "no fire-dangerous businesses nearby" after recording one drops its surcharge (50 %) again.</summary>
+    <Fact>
+    Public Sub BetriebeInUmgebung_AbgewaehltOhneZuschlag()
+        Dim frm = NeueBerechnung("Ackerbau", 20D)
+        Try
+            With frm.panelSparteLandwirtschaftFE
+                .optBetriebUmgebung.SelectedIndex = 0
+                .objListeBetriebsartUmgebung.cmbBetriebsart.Text = "Schreinerei"
+                .objListeBetriebsartUmgebung.perZuschlag.DecimalValue = 50D
+                GetType(panelSparteLandwirtschaftFE).GetMethod("FeuergefährlicheBetriebe", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.panelSparteLandwirtschaftFE, Nothing)
+                Assert.True(.curJBB_FE.DecimalValue > 232.85D)
+                .optBetriebUmgebung.SelectedIndex = 1
+                Assert.Equal(232.85D, .curJBB_FE.DecimalValue)
+            End With
+            Assert.Equal(232.85D, frm.curJBB_F.DecimalValue)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
 End Class

@@ -303,7 +303,7 @@ Public Class clsGebäudeLW
     Public Overrides ReadOnly Property GesamtbeitragTarif() As Decimal
         Get
             If Not ProduktAktiv Then Return 0
-            Return GrundbeitragTarif + BeitragEinschluesseTarif + ErhoehungEntschaedigungsgrenzenTarif
+            Return GrundbeitragTarif + BeitragEinschluesseTarif + ErhoehungEntschaedigungsgrenzen
         End Get
     End Property
 

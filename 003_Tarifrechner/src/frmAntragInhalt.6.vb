@@ -86,10 +86,6 @@ Partial Public Class frmAntragInhalt
             cCol_ErhoeVSe.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Top
             cCol_ErhoeVSe.AppearanceCell.BorderColor = Color.Black
             cCol_ErhoeVSe.AppearanceCell.Options.UseBorderColor = True
-            ' These two lines change the shared default appearance for all controls, not just this
-            ' column.
-            DevExpress.Utils.AppearanceObject.ControlAppearance.BorderColor = Color.Black
-            DevExpress.Utils.AppearanceObject.ControlAppearance.Options.UseBorderColor = True
 
             Dim cCol_Maximal As GridColumn = .Columns("cMaximal")
             cCol_Maximal.Caption = "maximale Erhöhung"

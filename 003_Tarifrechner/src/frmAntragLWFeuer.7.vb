@@ -82,10 +82,6 @@ Partial Public Class frmAntragLWFeuer
                 .AppearanceCell.TextOptions.VAlignment = Utils.VertAlignment.Center
                 .AppearanceCell.BorderColor = Color.Black
                 .AppearanceCell.Options.UseBorderColor = True
-                ' These two lines set the Shared ControlAppearance rather than this column's
-                ' appearance, so their effect is not limited to this grid.
-                DevExpress.Utils.AppearanceObject.ControlAppearance.BorderColor = Color.Black
-                DevExpress.Utils.AppearanceObject.ControlAppearance.Options.UseBorderColor = True
             End With
 
             With .Columns("cMaximal")

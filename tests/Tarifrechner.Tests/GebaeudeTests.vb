@@ -105,6 +105,39 @@ Public Class GebaeudeTests
     End Sub
 
     <Fact>
+    Public Sub Dokument_AnspracheFirma()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            frm.objInteressent.cmbAnrede.EditValue = "Firma"
+            Dim dt As DataTable = clsRTFAusgabeGebaeude.FormData(frm)
+            Assert.Equal("Sehr geehrte Damen und Herren,", dt.Rows(0)("Ansprache_Kunde"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' With a deductible on LW and ST their Zwischensumme 2 falls below Zwischensumme 1; the
+    ''' Rechenweg's total of Zwischensumme 2 is the sum of the three per-peril rows.
+    ''' </summary>
+    <Fact>
+    Public Sub Dokument_RechenwegSummeZwischensumme2MitSelbstbehalt()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            Dim p = Gebäudepanel(frm, 0)
+            p.cmbCalcSB_LW.EditValue = "500 €"
+            p.cmbCalcSB_ST.EditValue = "500 €"
+            Application.DoEvents()
+            Dim r As DataRow = clsRTFAusgabeGebaeude.FormData(frm).Rows(0)
+            Dim Promille = Function(sFeld As String) Decimal.Parse(CStr(r(sFeld)).Replace("‰", "").Trim(), Globalization.CultureInfo.GetCultureInfo("de-DE"))
+            Assert.True(Promille("GG_LW_ZS2_g01") < Promille("GG_LW_ZS1_g01"))
+            Assert.Equal(Math.Round(Promille("GG_FE_ZS2_g01") + Promille("GG_LW_ZS2_g01") + Promille("GG_ST_ZS2_g01"), 3), Promille("GG_SU_ZS2_g01"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Hauptnutzung_MitAnfragepflichtMeldetSieMitTariflichemSelbstbehalt()
         Dim frm = NeuesFormular()
         Try

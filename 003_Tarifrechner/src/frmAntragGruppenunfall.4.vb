@@ -505,7 +505,7 @@ HasRecht_Exit:
                                            (iIndex + 1), _
                                            uc.GetSaveXML, _
                                            "Gruppenname", _
-                                            m_arrTarifierungBetrieb(iIndex).GruppenUnfall.Text _
+                                            ParseAttributeValue(m_arrTarifierungBetrieb(iIndex).GruppenUnfall.Text) _
                                             ) & vbCrLf
                     End If
                 End If
@@ -543,7 +543,7 @@ HasRecht_Exit:
                                                (iIndex + 1), _
                                                uc.GetSaveXML, _
                                                "Gruppenname", _
-                                                m_arrTarifierungVerein(iIndex).GruppenUnfall.Text _
+                                                ParseAttributeValue(m_arrTarifierungVerein(iIndex).GruppenUnfall.Text) _
                                                 ) & vbCrLf
                         End If
                     End If

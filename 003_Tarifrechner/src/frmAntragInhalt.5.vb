@@ -114,6 +114,7 @@ Partial Public Class frmAntragInhalt
     Public Function LoadAntrag(Optional ByVal sFileName As String = "") As Boolean
         Dim xmlDocument As System.Xml.XmlDocument
         Dim sTmp As String
+        Dim bLadeFehler As Boolean = False
 
         Debug.Print("*** LoadAntrag ***")
 
@@ -207,9 +208,15 @@ Partial Public Class frmAntragInhalt
 
         Catch ex As Exception
             RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            bLadeFehler = True
         End Try
 
         ResumeLayout()
+
+        If bLadeFehler Then
+            IsLoading = False
+            Return False
+        End If
 
         objInteressent.InteressentenAbgleichNachLaden()
 

@@ -243,6 +243,7 @@ Partial Public Class frmAntragLWFeuer
         Dim sRValue As String
         Dim sFehlerMeldung As String
         Dim sParameter As String
+        Dim bLadeFehler As Boolean = False
 
         Debug.Print("*** LoadAntrag ***")
         xmlAntrag = New XmlDocument
@@ -350,9 +351,15 @@ Partial Public Class frmAntragLWFeuer
             End Try
         Catch ex As Exception
             RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            bLadeFehler = True
         End Try
 
         Me.ResumeLayout()
+
+        If bLadeFehler Then
+            IsLoading = False
+            Return False
+        End If
 
         objInteressent.InteressentenAbgleichNachLaden()
 
@@ -382,8 +389,8 @@ Partial Public Class frmAntragLWFeuer
 
         IsLoading = False
         AnlagenOK = False
-        ' True is also returned after a load error was shown in a Catch block; False is returned
-        ' only when no file was chosen or the user refused an older application version.
+        ' True is also returned after an error in one of the parts was shown; False is returned
+        ' when no file was chosen, the file could not be read or the user refused a notice.
         Return True
 
     End Function

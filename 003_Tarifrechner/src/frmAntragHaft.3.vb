@@ -401,6 +401,7 @@ Partial Public Class frmAntragHaft
 
         Catch ex As Exception
             RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            GoTo result
         End Try
 
         Call objInteressent.InteressentenAbgleichNachLaden()

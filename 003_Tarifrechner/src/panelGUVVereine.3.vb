@@ -394,7 +394,7 @@ L0:
     "Ihre Zustimmung als Versicherungsnehmer ist hierfür nicht erforderlich. Wir leisten direkt an die versicherte Person.<br>" & _
     "2. Sie als Versicherungsnehmer informieren jede versicherte Person über den im Rahmen dieses Vertrages bestehenden Versicherungsschutz und über diese Vereinbarung.")
 
-        InitToolTipText(PictureBox6, "Umsatzsumme", "Maßgebend ist die Umsatzsumme des Kunden innerhalb eines Geschäfts-/Kalenderjahres. " & vbVerticalTab & _
+        InitToolTipText(PictureBox6, "Umsatzsumme", "Maßgebend ist die Umsatzsumme des Kunden innerhalb eines Geschäfts-/Kalenderjahres. " & "<br>" & _
 "Unter Umsatz sind die Einnahmen aus Mitgliedsbeiträgen, Spenden, Sponsoring, Sammlungen, Zuschüssen, Einkünften aus steuerpflichtigen wirtschaftlichen Geschäftsbetrieben, Einkünften aus Vermietung und Verpachtung usw. zu verstehen. Die Umsatzsteuer ist bei der Ermittlung des Umsatzes nicht zu berücksichtigen.")
 
 

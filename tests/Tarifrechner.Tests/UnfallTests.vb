@@ -192,4 +192,81 @@ Public Class UnfallTests
         End Using
     End Sub
 
+    ''' <summary>Deleting group 1 of two: the second group moves up with its sums, and the premium is its own.</summary>
+    <Fact>
+    Public Sub Betrieb_GruppeLoeschenBehaeltDieFolgendeGruppe()
+        Using frm = NeuBetrieb(10, 100000D, 50000D)
+            frm.objGUVBetrieb.cmdAddDetailGruppeBetriebe.PerformClick()
+            With frm.objGUVBetrieb.grpGruppenBetriebe04.Controls.OfType(Of ucDetailBetrieb)().Single(Function(r) r.LfdNummer = 2)
+                .cmbHauptwagnis.EditValue = "Bäckerei"
+                .cmbAltersgruppe.SelectedIndex = 0
+                .txtAnzahlPersonen.EditValue = "10"
+            End With
+            With frm.GruppeBetrieb(2)
+                .curGUBInvaliditätGrundsumme.DecimalValue = 200000D
+                .optGUBDeckungsumfang.SelectedIndex = 1
+                .optGUBDeckungsumfang.SelectedIndex = 0
+            End With
+            Privat(frm.objGUVBetrieb, "DelListenelement", 1S)
+            Assert.Equal(200000D, frm.GruppeBetrieb(1).curGUBInvaliditätGrundsumme.DecimalValue)
+            ' 10 persons, group A: 0,95 ‰ of 200.000 = 190 per person.
+            Assert.Equal(1900D, frm.NettoBeitragsSumme)
+        End Using
+    End Sub
+
+    ''' <summary>A sports group named with an ampersand is saved as a file that loads again.</summary>
+    <Fact>
+    Public Sub Sportverein_GruppennameMitUndZeichenBleibtLesbar()
+        Dim sPfad = Path.Combine(Path.GetTempPath(), "GUV Sparte.xml")
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell2.PerformClick()
+            With frm.objGUVSportvereine.objDetailSportverein
+                .cmbStatus.EditValue = "Aktives Mitglied"
+                .cmbAbteilung.EditValue = "sonstige Sportart"
+                .txtSparte.EditValue = "Rudern & Segeln"
+                .txtGefahrengruppe.EditValue = "2"
+                .txtAnzahlPersonen.EditValue = "20"
+            End With
+            Privat(frm, "SaveAntrag", Path.GetFileName(sPfad), Path.GetTempPath(), False)
+        End Using
+        Dim oXML As New Xml.XmlDocument
+        Try
+            oXML.Load(sPfad)
+        Finally
+            File.Delete(sPfad)
+        End Try
+        Assert.Equal("Rudern & Segeln", oXML.SelectSingleNode("//Personenliste[@Gruppe='1']/Gruppenname").InnerText)
+    End Sub
+
+    ''' <summary>Model Verein: the application's direct-claim boxes follow the club's answer, not the unused company panel's.</summary>
+    <Fact>
+    Public Sub Dokument_VereinRisikoangabenNachDerAntwortDesVereins()
+        Using frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.cmdModell3.PerformClick()
+            frm.objGUVVereine.optGUB03_01.SelectedIndex = 1
+            frm.objGUVVereine.optGUB03_02.SelectedIndex = 0
+            frm.objGUVBetrieb.optGUB03_02.SelectedIndex = 1
+            Dim sPdf As String = Path.GetTempFileName()
+            clsRepotFields.PrintRTFGruppenunfall(frm, "Vorlage_Antrag_Gruppenunfallversicherung.rtf", "Antrag", 2, sPdf)
+            Dim sText As String = File.ReadAllText(sPdf, Text.Encoding.GetEncoding(28591))
+            File.Delete(sPdf)
+            Assert.Contains("[Risikoangaben121_check_ja]", sText)
+            Assert.DoesNotContain("[Risikoangaben121_check_nein]", sText)
+        End Using
+    End Sub
+
+    ''' <summary>A file that is no XML is refused, so no empty form opens under its name.</summary>
+    <Fact>
+    Public Sub Laden_UnlesbareDateiWirdAbgewiesen()
+        Dim sDatei = Path.Combine(Path.GetTempPath(), "GUV Defekt.xml")
+        File.WriteAllText(sDatei, "kein XML")
+        Using oMeldungen As New Meldungen(), frm As New frmAntragGruppenunfall
+            Assert.False(frm.LoadAntrag(sDatei))
+            Assert.Single(oMeldungen.Texte)
+        End Using
+        File.Delete(sDatei)
+    End Sub
+
 End Class

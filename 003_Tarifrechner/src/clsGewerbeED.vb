@@ -1533,13 +1533,12 @@ Public Class clsGewerbeED
             If (Not ProduktAktiv) Then Return 0
 
             ' The fractional rebate reduces only the base premium, not the covers or the raise of
-            ' indemnity limits. ErhoehungEntschaedigungsgrenzenTarif is added as entered, without
-            ' the PauschaldeklarationBeruecksichtigen check that ErhoehungEntschaedigungsgrenzen
-            ' applies.
+            ' indemnity limits. The raise counts, as in Gesamtbeitrag, only when the lump-sum
+            ' declaration is taken into account.
             Return GrundbeitragTarif _
                    - BruchteilRabattBetragTarif _
                    + BeitragEinschluesseTarif _
-                   + ErhoehungEntschaedigungsgrenzenTarif
+                   + If(PauschaldeklarationBeruecksichtigen, ErhoehungEntschaedigungsgrenzenTarif, 0D)
         End Get
     End Property
 

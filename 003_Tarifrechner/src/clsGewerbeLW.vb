@@ -586,9 +586,9 @@ Public Class clsGewerbeLW
     Public Overrides ReadOnly Property GesamtbeitragTarif() As Decimal
         Get
             If Not ProduktAktiv Then Exit Property
-            ' Unlike Gesamtbeitrag, this adds the tariff increase of the compensation limits
-            ' regardless of PauschaldeklarationBeruecksichtigen.
-            Return GrundbeitragTarif - BruchteilRabattBetragTarif + BeitragEinschluesseTarif + ErhoehungEntschaedigungsgrenzenTarif
+            ' Like Gesamtbeitrag, this adds the tariff increase of the compensation limits only
+            ' when PauschaldeklarationBeruecksichtigen is set.
+            Return GrundbeitragTarif - BruchteilRabattBetragTarif + BeitragEinschluesseTarif + If(PauschaldeklarationBeruecksichtigen, ErhoehungEntschaedigungsgrenzenTarif, 0D)
         End Get
     End Property
 

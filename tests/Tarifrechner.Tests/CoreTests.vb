@@ -54,6 +54,18 @@ Public Class CoreTests
     End Sub
 
     <Fact>
+    Public Sub Tarifwerk_MiBULaedtNeueZoneAuchNachKBU()
+        Dim oTarif As New clsTarifwerk2014
+
+        ' BUFaktor 0,6: zone 1 gives 1,1 x 0,6, zone 2 gives 1,65 x 0,6 for 1 Mio.
+        oTarif.Load_InhED_MiBU("10710", "1")
+        Assert.Equal(0.66D, oTarif.BS_InhED_MiBU(1000000D))
+        oTarif.Load_InhED_KBU("10710", "2")
+        oTarif.Load_InhED_MiBU("10710", "2")
+        Assert.Equal(0.99D, oTarif.BS_InhED_MiBU(1000000D))
+    End Sub
+
+    <Fact>
     Public Sub Tarifwerk_UnbekannteBANRGibtBeitragssatz0()
         Dim oTarif As New clsTarifwerk2014
 

@@ -126,6 +126,74 @@ Public Class GewerbeSparteTests
     End Sub
 
     <Fact>
+    Public Sub Sparten_ErhoehungOhnePauschaldeklarationNichtImTarifbeitrag()
+        Dim oFE As New clsGewerbeFE With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oED As New clsGewerbeED With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        oED.Risikozone = "1"
+        Dim oLW As New clsGewerbeLW With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oST As New clsGewerbeST With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oBU As New clsGewerbeBU With {.ProduktAktiv = True, .BUZuschlagsatz = 10, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        oBU.SetBSTarif(2)
+        oBU.VSU = 10000
+        ' Ohne Pauschaldeklaration zählt die Erhöhung weder im Beitrag noch im Tarifbeitrag.
+        Assert.Equal(1900D, oFE.GesamtbeitragTarif)
+        Assert.Equal(1100D, oED.GesamtbeitragTarif)
+        Assert.Equal(550D, oLW.GesamtbeitragTarif)
+        Assert.Equal(300D, oST.GesamtbeitragTarif)
+        Assert.Equal(20D, oBU.GesamtbeitragTarif)
+        For Each oSparte As clsVersicherung In {oFE, oED, oLW, oST, oBU}
+            Assert.Equal(oSparte.Gesamtbeitrag, oSparte.GesamtbeitragTarif)
+            Assert.Equal(0D, oSparte.TarifnachlassBetrag)
+        Next
+        oFE.PauschaldeklarationBeruecksichtigen = True
+        Assert.Equal(2000D, oFE.GesamtbeitragTarif)
+    End Sub
+
+    <Fact>
+    Public Sub Einbruch_TarifbeitragEinzelpositionenOhneTariffaktor()
+        ' 100.000 Betriebseinrichtung zu 18 Promille, 10 % Sondernachlass
+        Dim oED As New clsGewerbeED With {.ProduktAktiv = True, .BANR = "10710", .VSU_Betriebseinrichtung = 100000, .Tarifnachlass = 0.1D}
+        oED.Risikozone = "1"
+        Assert.Equal(1800D, oED.GrundbeitragTarif)
+        Assert.Equal(1620D, oED.Grundbeitrag)
+        Assert.Equal(180D, oED.TarifnachlassBetrag)
+        ' Der Satz einer Position im Dokument trägt den Tariffaktor.
+        Assert.Equal(16.2D, oED.GetBS(18, False))
+    End Sub
+
+    <Fact>
+    Public Sub Dauernachlass_OhneBeitragKeinNegativerJahresbeitrag()
+        Dim oTR As New clsGewerbeTR With {.ProduktAktiv = True, .VSU = 0, .Spartenmindestbeitrag = 100, .Dauernachlass = True}
+        Assert.Equal(0D, oTR.DauernachlassBetrag)
+        Assert.Equal(0D, oTR.NettojahresBeitrag)
+    End Sub
+
+    <Fact>
+    Public Sub FragebogenED_AnzahlGesamtJeGruppeSpeichernLaden()
+        Using oFB As New panelFragebogenED
+            oFB.txtED1AnzahlGesamt.EditValue = "1"
+            oFB.txtED2AnzahlGesamt.EditValue = "2"
+            oFB.txtED3AnzahlGesamt.EditValue = "3"
+            oFB.txtED4AnzahlGesamt.EditValue = "4"
+            oFB.txtED5AnzahlGesamt.EditValue = "5"
+            oFB.txtED6AnzahlGesamt.EditValue = "6"
+            oFB.txtED7AnzahlGesamt.EditValue = "7"
+            Dim oDoc As New XmlDocument
+            oDoc.LoadXml("<RENTADOR><Antrag><Einbruchdiebstahl>" & oFB.GetSaveXML() & "</Einbruchdiebstahl></Antrag></RENTADOR>")
+            Using oNeu As New panelFragebogenED
+                oNeu.LoadFromXML(oDoc, "Einbruchdiebstahl/")
+                Assert.Equal("1", oNeu.txtED1AnzahlGesamt.Text)
+                Assert.Equal("2", oNeu.txtED2AnzahlGesamt.Text)
+                Assert.Equal("3", oNeu.txtED3AnzahlGesamt.Text)
+                Assert.Equal("4", oNeu.txtED4AnzahlGesamt.Text)
+                Assert.Equal("5", oNeu.txtED5AnzahlGesamt.Text)
+                Assert.Equal("6", oNeu.txtED6AnzahlGesamt.Text)
+                Assert.Equal("7", oNeu.txtED7AnzahlGesamt.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Elektronik_SummenstaffelUndHoechstsumme()
         Dim oEL As New clsGewerbeEL With {.ProduktAktiv = True, .VSU = 100000}
         Assert.Equal(350D, oEL.NettoPraemie)

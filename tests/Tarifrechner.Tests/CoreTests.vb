@@ -196,6 +196,23 @@ Public Class CoreTests
                 Assert.Equal(-1, oNachLoeschen.SucheInteressent("Mustermann", "Max"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Interessenten_UnlesbareDateiWirdNichtUeberschrieben()
+        Dim sDatei As String = ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Interessenten) & "Interessentenverwaltung.xml"
+
+        MitLeererDatei(sDatei,
+            Sub()
+                File.WriteAllText(sDatei, "<RENTADOR><Interessenten><Interessent>")
+                Dim oDB As New clsInteressentenDatenbank
+                Using oMeldungen As New Meldungen
+                    oDB.AddInteressent(Person("Max", "Mustermann", #2/1/1980#))
+                    Application.DoEvents()
+                    Assert.Single(oMeldungen.Texte)
+                End Using
+                Assert.Equal("<RENTADOR><Interessenten><Interessent>", File.ReadAllText(sDatei))
+            End Sub)
+    End Sub
 #End Region
 
 #Region "XML"

@@ -1152,7 +1152,7 @@ Public Class clsHaft
     ''' </summary>
     Public ReadOnly Property NachlassAusschlussGewahrsamsschaeden As Decimal
         Get
-            If AusschlussGewahrsamsschaeden = True Then
+            If AusschlussGewahrsamsschaeden = True And Grundversicherungssumme <> VERSICHERSUMFANG.KEINE_AUFWAHL Then
 
                 Dim prämiensumme As Decimal
 

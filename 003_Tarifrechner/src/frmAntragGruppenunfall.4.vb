@@ -52,6 +52,7 @@ Partial Public Class frmAntragGruppenunfall
             End With
         Catch ex As Exception
             RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            dlgDoc.Dispose()
             Exit Sub
         End Try
 
@@ -98,6 +99,7 @@ Partial Public Class frmAntragGruppenunfall
         dlgDoc.PDFTempFile3 = sPDFAenderungen4
         dlgDoc.DoDocument()
 HasRecht_Exit:
+        dlgDoc.Dispose()
         dlgDoc = Nothing
     End Sub
 

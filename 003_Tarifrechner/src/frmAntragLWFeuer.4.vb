@@ -66,6 +66,7 @@ Partial Public Class frmAntragLWFeuer
                 ' A failed main document ends the run before DoDocument, so nothing is printed,
                 ' mailed or saved.
                 RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                objDokumentAusgabeForm.Dispose()
                 Exit Sub
             End Try
             strTempFile2 = ""
@@ -87,6 +88,7 @@ Partial Public Class frmAntragLWFeuer
                     RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
                     ' A failed questionnaire also ends the whole run, even though the main
                     ' document has already been rendered.
+                    objDokumentAusgabeForm.Dispose()
                     Exit Sub
                 End Try
             End If
@@ -100,6 +102,7 @@ Partial Public Class frmAntragLWFeuer
             objDokumentAusgabeForm.PDFTempFile3 = strTempFile3
             objDokumentAusgabeForm.DoDocument()
         End If
+        objDokumentAusgabeForm.Dispose()
         objDokumentAusgabeForm = Nothing
     End Sub
 

@@ -402,6 +402,7 @@ Partial Public Class frmGewerbeGebäude
                 gDlg.Hide()
 
                 RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                dlgDocAusgabe.Dispose()
                 Exit Sub
             End Try
 
@@ -416,6 +417,7 @@ Partial Public Class frmGewerbeGebäude
 
         End If
 
+        dlgDocAusgabe.Dispose()
         dlgDocAusgabe = Nothing
 
     End Sub

@@ -21,6 +21,9 @@ Partial Public Class ucPanelProdukterweiterungen
         If AnzRisiko873300 = 0 Then Exit Sub
         If AnzRisiko021000 > 1 Then
             grpGewaesserschaden.Controls.Remove(marrRisiko021000(iLfdNr).Objekt)
+            RemoveHandler marrRisiko021000(iLfdNr).Objekt.DoDelete, AddressOf DelRisiko021000
+            RemoveHandler marrRisiko021000(iLfdNr).Objekt.BeitragChanged, AddressOf CalcRisiko021000
+            marrRisiko021000(iLfdNr).Objekt.Dispose()
             ' Entry 1 carries the caption line, so the entry taking its place moves up 65 instead
             ' of 30 pixels and gets the caption line. Example: removing entry 1 of 3 moves entry 2
             ' up 65 into slot 1, then the loop from 2 to 2 moves entry 3 up 30 into slot 2.

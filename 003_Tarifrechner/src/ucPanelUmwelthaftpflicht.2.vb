@@ -305,6 +305,7 @@ Partial Public Class ucPanelUmwelthaftpflicht
                 .Height = .Height - 30
             End With
             grpUSV02Anlagen.Controls.Remove(marrRisiko873100(iLfdNr).Objekt)
+            marrRisiko873100(iLfdNr).Objekt.Dispose()
             If iLfdNr = 1 Then
                 'Ersten Eintrag löschen
                 ' Die Inhalte des zweiten Eintrags in den ersten kopieren und
@@ -423,6 +424,7 @@ Partial Public Class ucPanelUmwelthaftpflicht
                 .Height = .Height - 55
             End With
             grpUSV03SonstUmweltrisiken.Controls.Remove(marrUHVSonst01(iLfdNr).Objekt)
+            marrUHVSonst01(iLfdNr).Objekt.Dispose()
             If iLfdNr = 1 Then
                 'Ersten Eintrag löschen
                 ' Die Inhalte des zweiten Eintrags in den ersten kopieren und

@@ -220,6 +220,57 @@ Public Class HaftTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Dokument_FirmaMitZweiterNamenszeile()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            With frm.objInteressent
+                .cmbAnrede.EditValue = "Firma"
+                .txtFirma1.Text = "Bäckerei Korn"
+                .txtFirma2.Text = "GmbH & Co. KG"
+            End With
+            Dim dt As DataTable = clsRTFAusgabeHaft.FormData(frm)
+            Assert.Equal("Bäckerei Korn GmbH & Co. KG", dt.Rows(0)("Kunde_Vorname_Name"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Boote_LoeschenDesErstenBehaeltDasZweite()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            With frm.objAllgemeineFragen
+                .AddBoot()
+                .grp02bBoote.Controls.OfType(Of ucBoot)().Single(Function(o) o.LfdNummer = 2).txtName.Text = "Möwe"
+                .DelBoot(1)
+                Dim oBoot = .grp02bBoote.Controls.OfType(Of ucBoot)().Single()
+                Assert.Equal(1, oBoot.LfdNummer)
+                Assert.Equal("Möwe", oBoot.txtName.Text)
+            End With
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Filialen_LoeschenDerErstenBehaeltDieZweite()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            With frm.objAllgemeineFragen
+                ' The add button and the row's delete button call these two.
+                GetType(ucAllgemeineFragenHaft).GetMethod("AddFiliale", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.objAllgemeineFragen, Nothing)
+                .grp02Filialen.Controls.OfType(Of ucDetailFilialen)().Single(Function(o) o.LfdNummer = 2).txtFilialeStrasse.Text = "Hafenweg 1"
+                GetType(ucAllgemeineFragenHaft).GetMethod("DelFiliale", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.objAllgemeineFragen, New Object() {CShort(1)})
+                Dim oFiliale = .grp02Filialen.Controls.OfType(Of ucDetailFilialen)().Single()
+                Assert.Equal(1, oFiliale.LfdNummer)
+                Assert.Equal("Hafenweg 1", oFiliale.txtFilialeStrasse.Text)
+            End With
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
 
     Private Shared Function LadeXml(sDatei As String) As Xml.XmlDocument
         Dim oXML As New Xml.XmlDocument

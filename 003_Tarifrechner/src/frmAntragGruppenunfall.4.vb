@@ -52,6 +52,7 @@ Partial Public Class frmAntragGruppenunfall
             End With
         Catch ex As Exception
             RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbCrLf, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            dlgDoc.Dispose()
             Exit Sub
         End Try
 
@@ -98,6 +99,7 @@ Partial Public Class frmAntragGruppenunfall
         dlgDoc.PDFTempFile3 = sPDFAenderungen4
         dlgDoc.DoDocument()
 HasRecht_Exit:
+        dlgDoc.Dispose()
         dlgDoc = Nothing
     End Sub
 
@@ -195,7 +197,7 @@ HasRecht_Exit:
         Dim sFileName As String
         sFileName = ValidateFilename(String.Format("{0} {1}", Vorgang, Title), ".xml")
         SaveAntrag(sFileName)
-        FileName = My.Computer.FileSystem.GetName(sFileName)
+        FileName = My.Computer.FileSystem.GetName(VORGANG_FILE_NAME)
         SetFormCaption()
     End Sub
 #End Region
@@ -364,6 +366,7 @@ HasRecht_Exit:
     Public Function LoadAntrag(Optional ByVal sFileName As String = "") As Boolean
         Debug.Print("*** LoadAntrag ***")
         Dim objXML As New System.Xml.XmlDocument
+        Dim bLadeFehler As Boolean = False
 
         ' With no name given, a file dialog is shown. Cancelling it returns False.
         If sFileName = "" Then
@@ -387,6 +390,7 @@ HasRecht_Exit:
             objXML.Load(sFileName)
             If objXML.SelectSingleNode("/RENTADOR/Produkt").InnerText <> "Gruppenunfallversicherung" Then
                 RentadorMsgBox(String.Format("Bei dem ausgewählten Antrag handelt es sich um keinen Antrag '{0}'!", "Gruppenunfallversicherung"), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
+                IsLoading = False
                 Exit Function
             End If
             If VersionVergleichen(objXML.SelectSingleNode("/RENTADOR/Version/Anwendung").InnerText, _
@@ -395,6 +399,7 @@ HasRecht_Exit:
                         MsgBoxStyle.Exclamation, _
                         "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
                     LoadAntrag = False
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -404,6 +409,7 @@ HasRecht_Exit:
                 If RentadorMsgBox(String.Format("Die Konditionen haben sich seit der Erfassung des Antrages geändert!{0}Der Antrag wird mit den aktuellen Konditionen neu berechnet.", vbCrLf), _
                         MsgBoxStyle.Exclamation, _
                         "Dialog Gewerbe Tarifrechner") <> MsgBoxResult.Ok Then
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -424,9 +430,15 @@ HasRecht_Exit:
 
         Catch ex As Exception
             RentadorMsgBox(ex.Message, MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+            bLadeFehler = True
         End Try
 
         Call ResumeLayout()
+
+        If bLadeFehler Then
+            IsLoading = False
+            Return False
+        End If
 
         If Not Modell4 Then SetRecalcValue()
 
@@ -495,7 +507,7 @@ HasRecht_Exit:
                                            (iIndex + 1), _
                                            uc.GetSaveXML, _
                                            "Gruppenname", _
-                                            m_arrTarifierungBetrieb(iIndex).GruppenUnfall.Text _
+                                            ParseAttributeValue(m_arrTarifierungBetrieb(iIndex).GruppenUnfall.Text) _
                                             ) & vbCrLf
                     End If
                 End If
@@ -533,7 +545,7 @@ HasRecht_Exit:
                                                (iIndex + 1), _
                                                uc.GetSaveXML, _
                                                "Gruppenname", _
-                                                m_arrTarifierungVerein(iIndex).GruppenUnfall.Text _
+                                                ParseAttributeValue(m_arrTarifierungVerein(iIndex).GruppenUnfall.Text) _
                                                 ) & vbCrLf
                         End If
                     End If

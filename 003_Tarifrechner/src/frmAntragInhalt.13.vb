@@ -36,6 +36,8 @@ Partial Public Class frmAntragInhalt
             ' For example, Value 50 with Delta 120 gives 0, and Value 300 gives 180.
             If objXTab.VerticalScroll.Value < e.Delta Then
                 objXTab.VerticalScroll.Value = 0
+            ElseIf objXTab.VerticalScroll.Value - e.Delta > objXTab.VerticalScroll.Maximum Then
+                objXTab.VerticalScroll.Value = objXTab.VerticalScroll.Maximum
             Else
                 objXTab.VerticalScroll.Value -= e.Delta
             End If
@@ -85,9 +87,9 @@ Partial Public Class frmAntragInhalt
     Private Sub optDruckprozess_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optDruckprozess.SelectedIndexChanged
 
         ' Any earlier attachment confirmation is dropped before the attachments are set again.
-        ' Index 0 switches them off and every other index switches them on.
+        ' Index 0 and no selection (-1) switch them off, every later index switches them on.
         AnlagenOK = False
-        SetAnlagen(optDruckprozess.SelectedIndex <> 0)
+        SetAnlagen(optDruckprozess.SelectedIndex > 0)
 
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class frmAntragInhalt
 			oRow.Item("cKlartext") = oDlg.txtKlartext.Text
 			' The percent and per-mille signs are added for display only. The amounts below are
 			' computed from the dialog's EditValue, not from these strings.
-			oRow.Item("cBisAuf") = oDlg.txtBisAuf.Text & " %"
+			oRow.Item("cBisAuf") = IIf(oDlg.txtBisAuf.Text <> "", oDlg.txtBisAuf.Text & " %", "")
 			oRow.Item("cHoechstens") = oDlg.txtHoechstens.Text
 			oRow.Item("cMaximal") = oDlg.txtMaxErhoerhung.Text
 			oRow.Item("cBeitragssatz") = oDlg.txtBeitragssatz.Text & " ‰"
@@ -114,6 +114,7 @@ Partial Public Class frmAntragInhalt
 
 		End If
 
+		oDlg.Dispose()
 		oDlg = Nothing
 
 	End Sub
@@ -157,7 +158,7 @@ Partial Public Class frmAntragInhalt
 
 		If objSparteGewerbe.curCalc_GG_VSU3.DecimalValue = 0 Then
 			If bShowMessage Then Call RentadorMsgBox(String.Format("Bitte erfassen Sie Vorräte (Gold-, Silber-, Platin- sowie Schmucksachen und Uhren) in Registerkarte 'Geschäft' der Registerkarte 'Kalkulation'!", vbNewLine), MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
-			SetValidationError(True, objSparteGlas.curVSUIII)
+			SetValidationError(True, objSparteGewerbe.curCalc_GG_VSU3)
 			Return False
 		End If
 

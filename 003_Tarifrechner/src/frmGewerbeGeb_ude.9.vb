@@ -110,13 +110,6 @@ Partial Public Class frmGewerbeGebäude
         strZusatzError = ""
 
 
-        If bDruckprozess Then
-            If Not objVorversicherungenVorschaeden.ValidateVorversicherungen(True) Then
-                bOK = False
-                strError += ControlChars.Tab & "Register 'Vorversicherung/Vorschäden'" & vbNewLine
-            End If
-        End If
-
         If Not ValidateVersicherungsorte() Then
             bOK = False
             strError += ControlChars.Tab & "Register 'Versicherungsorte/Gebäude'" & vbNewLine
@@ -409,6 +402,7 @@ Partial Public Class frmGewerbeGebäude
                 gDlg.Hide()
 
                 RentadorMsgBox(String.Format("Anwendungsfehler aufgetreten: {0}({1}) {2}", vbNewLine, Err.Number, Err.Description), MsgBoxStyle.Critical, "Dialog Gewerbe Tarifrechner")
+                dlgDocAusgabe.Dispose()
                 Exit Sub
             End Try
 
@@ -423,6 +417,7 @@ Partial Public Class frmGewerbeGebäude
 
         End If
 
+        dlgDocAusgabe.Dispose()
         dlgDocAusgabe = Nothing
 
     End Sub

@@ -110,10 +110,11 @@ Partial Public Class panelGebäudeMietverlust
             Dim tmpDialog As dlgFeuergefahrBetrieb
             tmpDialog = New dlgFeuergefahrBetrieb()
             tmpDialog.ShowDialog()
-            If tmpDialog.DialogResult <> DialogResult.OK Then Exit Sub
+            If tmpDialog.DialogResult <> DialogResult.OK Then tmpDialog.Dispose() : Exit Sub
             ' Answering the first option of the share question adds no row; the parent is told
             ' through BetriebÜber50Prozent instead.
             If tmpDialog.optAnteil50Prozent.SelectedIndex = 0 Then
+                tmpDialog.Dispose()
                 RaiseEvent BetriebÜber50Prozent(Me)
                 Exit Sub
             End If
@@ -154,6 +155,7 @@ Partial Public Class panelGebäudeMietverlust
                 ' Handles on the WithEvents field.
                 AddHandler tmpBetriebsart.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
                 AddHandler tmpBetriebsart.DoDelete, AddressOf Me.objListeBetriebsartInnerhalb_DoDelete
+                tmpDialog.Dispose()
                 tmpDialog = Nothing
                 ' Layout rule: each row sits 6 below the previous row, the button sits 6 below the
                 ' last row, and the group ends 40 below the button. Example with rows of height 60
@@ -166,7 +168,7 @@ Partial Public Class panelGebäudeMietverlust
             marrBetriebsartenInnerhalb(0).DatensatzBearbeiten()
         End If
 
-        ReloadTarifBS()
+        FeuergefährlicheBetriebe()
         cmdAddBetriebsartInnerhalb.Focus()
     End Sub
 
@@ -175,7 +177,11 @@ Partial Public Class panelGebäudeMietverlust
         ' With more than one row, the row is removed and the rows after it move up one index.
         ' Otherwise the mandatory row 0 is cleared and shows a placeholder text.
         If AnzBetriebsartenInnerhalb > 1 Then
-            grp05bBesGefahrenFeuer.Controls.Remove(marrBetriebsartenInnerhalb(ObjektNummer))
+            Dim objEntfernt As ucBetriebsart = marrBetriebsartenInnerhalb(ObjektNummer)
+            grp05bBesGefahrenFeuer.Controls.Remove(objEntfernt)
+            RemoveHandler objEntfernt.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
+            RemoveHandler objEntfernt.DoDelete, AddressOf Me.objListeBetriebsartInnerhalb_DoDelete
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf objEntfernt.Dispose))
             For i = ObjektNummer + 1 To AnzBetriebsartenInnerhalb - 1
                 marrBetriebsartenInnerhalb(i - 1) = marrBetriebsartenInnerhalb(i)
                 ' Renumbering keeps LfdNummer equal to the index for later delete events.
@@ -203,7 +209,11 @@ Partial Public Class panelGebäudeMietverlust
     Private Sub objListeBetriebsartNachbarschaft_DoDelete(ByVal ObjektNummer As Int16) Handles objListeBetriebsartUmgebung.DoDelete
         Dim i, iIndex As Int16
         If AnzBetriebsartenNachbarschaft > 1 Then
-            grp05cBesGefahrenFeuer.Controls.Remove(marrBetriebsartenNachbarschaft(ObjektNummer))
+            Dim objEntfernt As ucBetriebsart = marrBetriebsartenNachbarschaft(ObjektNummer)
+            grp05cBesGefahrenFeuer.Controls.Remove(objEntfernt)
+            RemoveHandler objEntfernt.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
+            RemoveHandler objEntfernt.DoDelete, AddressOf Me.objListeBetriebsartNachbarschaft_DoDelete
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf objEntfernt.Dispose))
             For i = ObjektNummer + 1 To AnzBetriebsartenNachbarschaft - 1
                 marrBetriebsartenNachbarschaft(i - 1) = marrBetriebsartenNachbarschaft(i)
                 marrBetriebsartenNachbarschaft(i - 1).LfdNummer = i - 1
@@ -248,7 +258,7 @@ Partial Public Class panelGebäudeMietverlust
             ' Rows in the neighbourhood list have no share question, in the dialog or in the row.
             tmpDialog.ShowAnteil = False
             tmpDialog.ShowDialog()
-            If tmpDialog.DialogResult <> DialogResult.OK Then Exit Sub
+            If tmpDialog.DialogResult <> DialogResult.OK Then tmpDialog.Dispose() : Exit Sub
             Dim tmpBetriebsart As New ucBetriebsart
             With tmpBetriebsart
                 .Left = marrBetriebsartenNachbarschaft(0).Left
@@ -276,6 +286,7 @@ Partial Public Class panelGebäudeMietverlust
                 .Visible = True
                 AddHandler tmpBetriebsart.BetriebsartChanged, AddressOf Me.objListeBetriebsart_BetriebsartChanged
                 AddHandler tmpBetriebsart.DoDelete, AddressOf Me.objListeBetriebsartNachbarschaft_DoDelete
+                tmpDialog.Dispose()
                 tmpDialog = Nothing
                 marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 2).Height + 6
                 cmdAddBetriebsartUmgebung.Top = marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Top + marrBetriebsartenNachbarschaft(AnzBetriebsartenNachbarschaft - 1).Height + 6
@@ -285,6 +296,7 @@ Partial Public Class panelGebäudeMietverlust
             marrBetriebsartenNachbarschaft(0).DatensatzBearbeiten()
         End If
 
+        FeuergefährlicheBetriebe()
         cmdAddBetriebsartUmgebung.Focus()
     End Sub
 
@@ -315,6 +327,9 @@ Partial Public Class panelGebäudeMietverlust
             AnzBetriebsartenInnerhalb = 1
             ReDim Preserve marrBetriebsartenInnerhalb(AnzBetriebsartenInnerhalb)
             marrBetriebsartenInnerhalb(0).ResetValues()
+            cmdAddBetriebsartInnerhalb.Top = marrBetriebsartenInnerhalb(0).Top + marrBetriebsartenInnerhalb(0).Height + 6
+            grp05bBesGefahrenFeuer.Height = cmdAddBetriebsartInnerhalb.Top + 40
+            FeuergefährlicheBetriebe()
             RaiseEvent BetriebÜber50Prozent(Me)
         Else
             FeuergefährlicheBetriebe()

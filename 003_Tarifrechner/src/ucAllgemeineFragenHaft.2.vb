@@ -250,7 +250,7 @@ Partial Public Class ucAllgemeineFragenHaft
                 'Fehlermeldung
                 RentadorMsgBox(sFehler, MsgBoxStyle.Exclamation, "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!")
                 iEdit.ErrorText = sFehler
-                iEdit.Width += 20
+                iEdit.Width = 120
                 iEdit.ErrorText = sFehler
                 ' Cancel keeps the focus in the editor, so Validated and the recalculation of the
                 ' end date do not run until the start is accepted.
@@ -298,7 +298,7 @@ Partial Public Class ucAllgemeineFragenHaft
             If sFehler <> "" Then
                 'Fehlermeldung
                 RentadorMsgBox(sFehler, MsgBoxStyle.Exclamation, "Bei der Prüfung der Eingabe wurde ein Fehler festgestellt!")
-                iEdit.Width += 20
+                iEdit.Width = 120
                 iEdit.ErrorText = sFehler
                 e.Cancel = True
                 'Label verschieben
@@ -501,11 +501,11 @@ Partial Public Class ucAllgemeineFragenHaft
                 Dim dtmVon, dtmBis As Date
                 dtmVon = CDate(dtmVertragsbeginn.EditValue)
                 dtmBis = CDate(dtmVertragsende.EditValue)
-                If dtmVon.AddMonths(1) <= dtmBis Then
+                If dtmVon.AddMonths(1) >= dtmBis Then
                     Return 0.25D
-                ElseIf dtmVon.AddMonths(3) <= dtmBis Then
+                ElseIf dtmVon.AddMonths(3) >= dtmBis Then
                     Return 0.5D
-                ElseIf dtmVon.AddMonths(6) <= dtmBis Then
+                ElseIf dtmVon.AddMonths(6) >= dtmBis Then
                     Return 0.75D
                 Else
                     Return 1

@@ -54,6 +54,18 @@ Public Class CoreTests
     End Sub
 
     <Fact>
+    Public Sub Tarifwerk_MiBULaedtNeueZoneAuchNachKBU()
+        Dim oTarif As New clsTarifwerk2014
+
+        ' BUFaktor 0,6: zone 1 gives 1,1 x 0,6, zone 2 gives 1,65 x 0,6 for 1 Mio.
+        oTarif.Load_InhED_MiBU("10710", "1")
+        Assert.Equal(0.66D, oTarif.BS_InhED_MiBU(1000000D))
+        oTarif.Load_InhED_KBU("10710", "2")
+        oTarif.Load_InhED_MiBU("10710", "2")
+        Assert.Equal(0.99D, oTarif.BS_InhED_MiBU(1000000D))
+    End Sub
+
+    <Fact>
     Public Sub Tarifwerk_UnbekannteBANRGibtBeitragssatz0()
         Dim oTarif As New clsTarifwerk2014
 
@@ -182,6 +194,23 @@ Public Class CoreTests
                 Assert.Equal(1, oNachLoeschen.AnzahlInteressenten)
                 Assert.Equal("Moritz", oNachLoeschen.GetInteressent(1).InteressentVorname)
                 Assert.Equal(-1, oNachLoeschen.SucheInteressent("Mustermann", "Max"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Interessenten_UnlesbareDateiWirdNichtUeberschrieben()
+        Dim sDatei As String = ValidPath(Tarifrechner.My.MySettings.Default.Verzeichnis_Interessenten) & "Interessentenverwaltung.xml"
+
+        MitLeererDatei(sDatei,
+            Sub()
+                File.WriteAllText(sDatei, "<RENTADOR><Interessenten><Interessent>")
+                Dim oDB As New clsInteressentenDatenbank
+                Using oMeldungen As New Meldungen
+                    oDB.AddInteressent(Person("Max", "Mustermann", #2/1/1980#))
+                    Application.DoEvents()
+                    Assert.Single(oMeldungen.Texte)
+                End Using
+                Assert.Equal("<RENTADOR><Interessenten><Interessent>", File.ReadAllText(sDatei))
             End Sub)
     End Sub
 #End Region

@@ -126,6 +126,74 @@ Public Class GewerbeSparteTests
     End Sub
 
     <Fact>
+    Public Sub Sparten_ErhoehungOhnePauschaldeklarationNichtImTarifbeitrag()
+        Dim oFE As New clsGewerbeFE With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oED As New clsGewerbeED With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        oED.Risikozone = "1"
+        Dim oLW As New clsGewerbeLW With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oST As New clsGewerbeST With {.ProduktAktiv = True, .BANR = "10710", .VSU_InEinerPosition = 1000000, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        Dim oBU As New clsGewerbeBU With {.ProduktAktiv = True, .BUZuschlagsatz = 10, .ErhoehungEntschaedigungsgrenzenTarif = 100}
+        oBU.SetBSTarif(2)
+        oBU.VSU = 10000
+        ' Ohne Pauschaldeklaration zählt die Erhöhung weder im Beitrag noch im Tarifbeitrag.
+        Assert.Equal(1900D, oFE.GesamtbeitragTarif)
+        Assert.Equal(1100D, oED.GesamtbeitragTarif)
+        Assert.Equal(550D, oLW.GesamtbeitragTarif)
+        Assert.Equal(300D, oST.GesamtbeitragTarif)
+        Assert.Equal(20D, oBU.GesamtbeitragTarif)
+        For Each oSparte As clsVersicherung In {oFE, oED, oLW, oST, oBU}
+            Assert.Equal(oSparte.Gesamtbeitrag, oSparte.GesamtbeitragTarif)
+            Assert.Equal(0D, oSparte.TarifnachlassBetrag)
+        Next
+        oFE.PauschaldeklarationBeruecksichtigen = True
+        Assert.Equal(2000D, oFE.GesamtbeitragTarif)
+    End Sub
+
+    <Fact>
+    Public Sub Einbruch_TarifbeitragEinzelpositionenOhneTariffaktor()
+        ' 100.000 Betriebseinrichtung zu 18 Promille, 10 % Sondernachlass
+        Dim oED As New clsGewerbeED With {.ProduktAktiv = True, .BANR = "10710", .VSU_Betriebseinrichtung = 100000, .Tarifnachlass = 0.1D}
+        oED.Risikozone = "1"
+        Assert.Equal(1800D, oED.GrundbeitragTarif)
+        Assert.Equal(1620D, oED.Grundbeitrag)
+        Assert.Equal(180D, oED.TarifnachlassBetrag)
+        ' Der Satz einer Position im Dokument trägt den Tariffaktor.
+        Assert.Equal(16.2D, oED.GetBS(18, False))
+    End Sub
+
+    <Fact>
+    Public Sub Dauernachlass_OhneBeitragKeinNegativerJahresbeitrag()
+        Dim oTR As New clsGewerbeTR With {.ProduktAktiv = True, .VSU = 0, .Spartenmindestbeitrag = 100, .Dauernachlass = True}
+        Assert.Equal(0D, oTR.DauernachlassBetrag)
+        Assert.Equal(0D, oTR.NettojahresBeitrag)
+    End Sub
+
+    <Fact>
+    Public Sub FragebogenED_AnzahlGesamtJeGruppeSpeichernLaden()
+        Using oFB As New panelFragebogenED
+            oFB.txtED1AnzahlGesamt.EditValue = "1"
+            oFB.txtED2AnzahlGesamt.EditValue = "2"
+            oFB.txtED3AnzahlGesamt.EditValue = "3"
+            oFB.txtED4AnzahlGesamt.EditValue = "4"
+            oFB.txtED5AnzahlGesamt.EditValue = "5"
+            oFB.txtED6AnzahlGesamt.EditValue = "6"
+            oFB.txtED7AnzahlGesamt.EditValue = "7"
+            Dim oDoc As New XmlDocument
+            oDoc.LoadXml("<RENTADOR><Antrag><Einbruchdiebstahl>" & oFB.GetSaveXML() & "</Einbruchdiebstahl></Antrag></RENTADOR>")
+            Using oNeu As New panelFragebogenED
+                oNeu.LoadFromXML(oDoc, "Einbruchdiebstahl/")
+                Assert.Equal("1", oNeu.txtED1AnzahlGesamt.Text)
+                Assert.Equal("2", oNeu.txtED2AnzahlGesamt.Text)
+                Assert.Equal("3", oNeu.txtED3AnzahlGesamt.Text)
+                Assert.Equal("4", oNeu.txtED4AnzahlGesamt.Text)
+                Assert.Equal("5", oNeu.txtED5AnzahlGesamt.Text)
+                Assert.Equal("6", oNeu.txtED6AnzahlGesamt.Text)
+                Assert.Equal("7", oNeu.txtED7AnzahlGesamt.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Elektronik_SummenstaffelUndHoechstsumme()
         Dim oEL As New clsGewerbeEL With {.ProduktAktiv = True, .VSU = 100000}
         Assert.Equal(350D, oEL.NettoPraemie)
@@ -149,6 +217,52 @@ Public Class GewerbeSparteTests
         Assert.Equal(240D, oHP.Beitrag1)
         oHP.VSU1 = 20000
         Assert.Equal(150D, oHP.Beitrag1)
+    End Sub
+
+    <Fact>
+    Public Sub Panel_BetriebInDerUmgebungHinzufuegenSetztDenZuschlag()
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.SparteAusgewaehlt = True
+            oPanel.chkCalc_F.Checked = True
+            oPanel.curCalc_GG_VSU1.DecimalValue = 100000
+            oPanel.optBetriebUmgebung.SelectedIndex = 0
+            oPanel.objListeBetriebsartUmgebung.cmbBetriebsart.Text = "Einzelhandel Bekleidung"
+            oPanel.Calc_FE()
+            Dim decVorher As Decimal = oPanel.TarifierungFE.NettoPraemie
+            Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler oTimer.Tick, Sub()
+                                        Dim dlg = System.Windows.Forms.Application.OpenForms.OfType(Of dlgFeuergefahrBetrieb)().FirstOrDefault(Function(f) f.Visible)
+                                        If dlg Is Nothing Then Return
+                                        oTimer.Stop()
+                                        dlg.cmbBetriebsart.EditValue = "Bäckerei"   ' AF0: 90 %
+                                        dlg.optTrennwand.SelectedIndex = 1
+                                        dlg.cmdOK.PerformClick()
+                                    End Sub
+            oTimer.Start()
+            oPanel.AddBetriebsartNachbarschaft()
+            oTimer.Dispose()
+            Assert.Equal(90D, oPanel.perCalc_Zuschlag5_F.DecimalValue)
+            Assert.True(oPanel.TarifierungFE.NettoPraemie > decVorher)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Panel_LadenAltesFormatRabatt4UndEinschluss344()
+        Dim oDoc As New XmlDocument
+        oDoc.LoadXml("<RENTADOR><Antrag><pgKalkulation><grpCalc_Sparten><chkCalc_GG>True</chkCalc_GG></grpCalc_Sparten><pgKalkGG>" &
+                     "<grpCalcGrundbeitragssatz><chkCalc_ED>True</chkCalc_ED><chkCalc_LW>True</chkCalc_LW></grpCalcGrundbeitragssatz>" &
+                     "<grpCalcRabatte_Sicherungsmassnahmen><chkCalc_Rabatt4_ED>True</chkCalc_Rabatt4_ED><chkCalc_Rabatt5_ED>False</chkCalc_Rabatt5_ED></grpCalcRabatte_Sicherungsmassnahmen>" &
+                     "<grpCalcBesondereEinschlüsse><chkCalc343_LW>False</chkCalc343_LW><chkCalc344_LW>True</chkCalc344_LW></grpCalcBesondereEinschlüsse>" &
+                     "</pgKalkGG></pgKalkulation></Antrag></RENTADOR>")
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.LoadFromXML_v131(oDoc)
+            Assert.True(oPanel.chkCalc_Rabatt4_ED.Checked)
+            Assert.False(oPanel.chkCalc_Rabatt5_ED.Checked)
+            Assert.False(oPanel.chkCalc343_LW.Checked)
+            Assert.True(oPanel.chkCalc344_LW.Checked)
+        End Using
     End Sub
 
 End Class

@@ -227,7 +227,7 @@ Module mdlRentadorFunction
 
     End Function
 
-    Public Sub XXX()
+    Public Sub NichtImplementiert()
         RentadorMsgBox("Die aufgerufene Funktionalität ist leider noch nicht implementiert.", MsgBoxStyle.Exclamation, "Vielen Dank für das Testen der Funktionen!")
 
     End Sub

@@ -47,7 +47,7 @@ Partial Public Class ucInteressent
     End Sub
 
     ''' <summary>Ein gesuchter oder erfasster Beitragszahler ist eine andere Person als der Versicherungsnehmer.</summary>
-    Private Sub XXX()
+    Private Sub BeitragszahlerAbweichend()
         cmbBeitragszahler.SelectedIndex = 1
     End Sub
 

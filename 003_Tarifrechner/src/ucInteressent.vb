@@ -212,7 +212,7 @@ Partial Public Class ucInteressent
         Dim objdlgSearchInteressent As New dlgSearchInteressent
         objdlgSearchInteressent.Text = "Beitragszahler suchen"
         If objdlgSearchInteressent.ShowDialog = Windows.Forms.DialogResult.OK Then
-            XXX()
+            BeitragszahlerAbweichend()
         End If
         objdlgSearchInteressent.Dispose()
         objdlgSearchInteressent = Nothing
@@ -222,7 +222,7 @@ Partial Public Class ucInteressent
         Dim objdlgInteressentErfassen As New dlgInteressentErfassen
         objdlgInteressentErfassen.Text = "Beitragszahler erfassen"
         If objdlgInteressentErfassen.ShowDialog = Windows.Forms.DialogResult.OK Then
-            XXX()
+            BeitragszahlerAbweichend()
         End If
         objdlgInteressentErfassen.Dispose()
         objdlgInteressentErfassen = Nothing

@@ -281,7 +281,7 @@ Partial Public Class ucPanelProdukterweiterungen
     ''' <remarks></remarks>
     Public Sub InitRisiken(ByVal sTarif As String, ByVal sWagnis As String, ByVal nSN As Decimal, ByVal SBNL As Decimal)
 
-        XXX()
+        NichtImplementiert()
 
     End Sub
 

@@ -12,7 +12,6 @@ Module mdlRentadorFunction
         Dim iY As Integer
         Dim sM, sJ, sA, sH, sS, sMs As String
         Dim lNumm As Long
-        Dim myDate As Date
         Dim dNow As Date = Date.Now()
 
         ' With no agency passed, the prefix comes from gcVM, so gcVM must be set up before the
@@ -28,23 +27,17 @@ Module mdlRentadorFunction
         sAgentur = Replace(sAgentur, "<", " ")
         sAgentur = Replace(sAgentur, ">", " ")
 
-        myDate = dNow.Date
-        iY = myDate.Year
+        iY = dNow.Year
         ' Only the last digit of the year is used, so 2024 gives "4" and the year repeats every
         ' ten years.
         sJ = iY.ToString.Substring(3, 1)
-        myDate = dNow.Date
-        sA = Format(myDate.DayOfYear, "000")
-        myDate = dNow
-        sH = Format(myDate.Hour, "00")
-        myDate = dNow
-        sM = Format(myDate.Minute, "00")
-        myDate = dNow
-        sS = Format(myDate.Second, "00")
-        myDate = dNow
+        sA = Format(dNow.DayOfYear, "000")
+        sH = Format(dNow.Hour, "00")
+        sM = Format(dNow.Minute, "00")
+        sS = Format(dNow.Second, "00")
         ' The milliseconds are padded to three digits, so the time stamp always has the same
         ' length.
-        sMs = Format(myDate.Millisecond, "000")
+        sMs = Format(dNow.Millisecond, "000")
         ' 1+3+2+2+2+3 = 13 digits, which fits in a Long. For day 5 at 09:07:03.045 in 2024
         ' this gives "4"+"005"+"09"+"07"+"03"+"045" = 4005090703045.
         lNumm = CLng(sJ & sA & sH & sM & sS & sMs)
@@ -64,22 +57,15 @@ Module mdlRentadorFunction
         Dim iY As Integer
         Dim sM, sJ, sA, sH, sS, sMs As String
         Dim lNumm As Long
-        Dim myDate As Date
         Dim dNow As Date = Date.Now()
 
-        myDate = dNow.Date
-        iY = myDate.Year
+        iY = dNow.Year
         sJ = iY.ToString.Substring(3, 1)
-        myDate = dNow.Date
-        sA = Format(myDate.DayOfYear, "000")
-        myDate = dNow
-        sH = Format(myDate.Hour, "00")
-        myDate = dNow
-        sM = Format(myDate.Minute, "00")
-        myDate = dNow
-        sS = Format(myDate.Second, "00")
-        myDate = dNow
-        sMs = Format(myDate.Millisecond, "000")
+        sA = Format(dNow.DayOfYear, "000")
+        sH = Format(dNow.Hour, "00")
+        sM = Format(dNow.Minute, "00")
+        sS = Format(dNow.Second, "00")
+        sMs = Format(dNow.Millisecond, "000")
         lNumm = CLng(sJ & sA & sH & sM & sS & sMs)
         lNumm = lNumm Mod (11)
         If lNumm > 10 Then lNumm = lNumm - 10

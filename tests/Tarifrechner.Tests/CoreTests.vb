@@ -9,7 +9,7 @@ Imports Tarifrechner
 ''' <summary>
 ''' The calculator's core: tariff and zone lookup, business types, sales staff and
 ''' prospect files, the XML helpers on real controls and RentadorMsgBox's answers. The data files
-''' are the ones in 003_Tarifrechner/src/Tarife, copied beside Tarifrechner.dll.
+''' are the ones in Tarifrechner/src/Tarife, copied beside Tarifrechner.dll.
 ''' </summary>
 Public Class CoreTests
 

@@ -3,7 +3,7 @@ Imports Tarifrechner
 
 ''' <summary>
 ''' Gewerbe/Inhalt, job 2: the Sparte panels and their calculation classes price a business type
-''' and sums from the tariff files in 003_Tarifrechner/src/Tarife; the questionnaires save and load.
+''' and sums from the tariff files in Tarifrechner/src/Tarife; the questionnaires save and load.
 ''' Test values: BANR 10710 "Bäckerei" (FE 1,9 x (VSU/1 Mio)^-0,12; ED zone 1 1,1 x ^-0,2;
 ''' LW 0,55 x ^-0,1; ST 0,3 x ^-0,05).
 ''' </summary>

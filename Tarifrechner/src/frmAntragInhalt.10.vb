@@ -231,7 +231,7 @@ Partial Public Class frmAntragInhalt
             strTarifierungsmerkmale = strTarifierungsmerkmale & ExportValue("RisikoPLZ", txtCalcRisikoPLZ)
             strTarifierungsmerkmale = strTarifierungsmerkmale & ExportValue("BANR", txtBANR)
             strTarifierungsmerkmale = strTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikozone.Text, "Risikozone")
-            strTarifierungsmerkmale = strTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", System.Security.SecurityElement.Escape(txtSicherheitsklasse.Text), "Sicherheitsklasse")
+            strTarifierungsmerkmale = strTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", ParseAttributeValue(txtSicherheitsklasse.Text), "Sicherheitsklasse")
             strTarifierungsmerkmale = strTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikogruppe.Text, "Risikogruppe")
             strXML = strXML & String.Format("<{1}>{0}</{1}>", strTarifierungsmerkmale, "Tarifierungsmerkmale") & vbCrLf
         Catch ex As Exception

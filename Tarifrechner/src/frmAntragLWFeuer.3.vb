@@ -431,7 +431,7 @@ Partial Public Class frmAntragLWFeuer
             sTarifierungsmerkmale = sTarifierungsmerkmale & ExportValue("RisikoPLZ", txtCalcRisikoPLZ)
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtBANR.Text, "BANR")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikozone.Text, "Risikozone")
-            sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", System.Security.SecurityElement.Escape(txtSicherheitsklasse.Text), "Sicherheitsklasse")
+            sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", ParseAttributeValue(txtSicherheitsklasse.Text), "Sicherheitsklasse")
             sTarifierungsmerkmale = sTarifierungsmerkmale & String.Format("<{1}>{0}</{1}>", txtRisikogruppe.Text, "Risikogruppe")
             sAntrag = sAntrag & String.Format("<{1}>{0}</{1}>", sTarifierungsmerkmale, "Tarifierungsmerkmale") & vbNewLine
         Catch ex As Exception

@@ -36,7 +36,7 @@ Partial Public Class panelGUVAllgemeineFragen
                     If Not itemGruppenUnfall.Control Is Nothing Then
                         ' The Gruppe attribute is 1-based, and Gruppenname comes before the person
                         ' data inside each Personenliste.
-                        sGruppeAntrag &= String.Format("<Personenliste Gruppe=""{0}""><{2}>{3}</{2}>{1}</Personenliste>", iGruppe + 1, ctlGruppeAntrag.GetSaveXML(), "Gruppenname", System.Security.SecurityElement.Escape(DirectCast(m_arrTarifierungBetrieb(iGruppe).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Text)) & vbCrLf
+                        sGruppeAntrag &= String.Format("<Personenliste Gruppe=""{0}""><{2}>{3}</{2}>{1}</Personenliste>", iGruppe + 1, ctlGruppeAntrag.GetSaveXML(), "Gruppenname", ParseAttributeValue(DirectCast(m_arrTarifierungBetrieb(iGruppe).GruppenUnfall, DevExpress.XtraLayout.LayoutGroup).Text)) & vbCrLf
                     End If
                 End If
             End If

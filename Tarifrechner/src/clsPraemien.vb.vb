@@ -237,10 +237,11 @@ Public Class clsPraemien
     Public Overridable ReadOnly Property DauernachlassBetrag() As Decimal
         Get
             If Dauernachlass Then
-                ' If the remainder after bundle and start-up discounts is above zero but below the line minimum,
-                ' the discount is taken from the minimum instead. For example, minimum 200 at 10 %
-                ' gives 20, matching SpartenMBnachDNL.
-                If Round(NettoPraemie - BuendelnachlassBetrag - ExistenzgruendernachlassBetrag, 2) < Spartenmindestbeitrag And Spartenmindestbeitrag > 0 And Round(NettoPraemie - BuendelnachlassBetrag - ExistenzgruendernachlassBetrag, 2) > 0 Then
+                ' If the remainder after bundle and start-up discounts is above zero but below the
+                ' line minimum, the discount is taken from the minimum instead. For example, minimum
+                ' 200 at 10 % gives 20, matching SpartenMBnachDNL.
+                Dim nRest As Decimal = Round(NettoPraemie - BuendelnachlassBetrag - ExistenzgruendernachlassBetrag, 2)
+                If nRest < Spartenmindestbeitrag And Spartenmindestbeitrag > 0 And nRest > 0 Then
                     Return Round(Spartenmindestbeitrag * DauernachlassSatz, 2)
                 Else
                     Return Round((NettoPraemie - BuendelnachlassBetrag - ExistenzgruendernachlassBetrag) * DauernachlassSatz, 2)

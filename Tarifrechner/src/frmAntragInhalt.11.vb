@@ -37,7 +37,7 @@ Partial Public Class frmAntragInhalt
 
         curJBB_F.DecimalValue = objTarifierung.BruttojahresBeitrag + objTarifierungBU.BruttojahresBeitrag
 
-        objBeitragsberechnung.curBB_F_NB.DecimalValue = objTarifierung.NettoPraemieTarif + objTarifierungBU.NettoPraemie + objTarifierungBU.TarifnachlassBetrag
+        objBeitragsberechnung.curBB_F_NB.DecimalValue = objTarifierung.NettoPraemieTarif + objTarifierungBU.NettoPraemieTarif
 
         ' A single tariff discount amount is split by sign across two fields. A positive sum goes
         ' to SN as a discount. A zero or negative sum goes to RZ as a surcharge, negated so it

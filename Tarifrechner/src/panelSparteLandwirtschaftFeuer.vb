@@ -200,7 +200,7 @@ Partial Public Class panelSparteLandwirtschaftFE
       grp06_BesGefahrenFeuer.Controls.Remove(objEntfernt)
       RemoveHandler objEntfernt.BetriebsartChanged, AddressOf objListeBetriebsart_BetriebsartChanged
       RemoveHandler objEntfernt.DoDelete, AddressOf objListeBetriebsartNachbarschaft_DoDelete
-      objEntfernt.Dispose()
+      Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf objEntfernt.Dispose))
       For i = (ObjektNummer + 1) To AnzBetriebsartenNachbarschaft - 1
         marrBetriebsartenNachbarschaft(i - 1) = marrBetriebsartenNachbarschaft(i)
         marrBetriebsartenNachbarschaft(i - 1).LfdNummer = i - 1

@@ -6,6 +6,7 @@ Public Class clsInstall
    Public Event Finish(ByVal bFinish As Boolean)
 
    Private Property Installationsliste As String
+   Private mbDownloadFehler As Boolean
 
    Public Property ApplicationFolder As String
 
@@ -68,6 +69,7 @@ Public Class clsInstall
       Dim oFTP As clsFTP = Nothing
       Dim iCnt As Short
 
+      mbDownloadFehler = False
       Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(Installationsliste)
          parser.TextFieldType = FileIO.FieldType.Delimited
          parser.SetDelimiters(";")
@@ -143,7 +145,7 @@ Public Class clsInstall
       End Try
 
       oFTP = Nothing
-      Return True
+      Return Not mbDownloadFehler
    End Function
 
 
@@ -160,13 +162,16 @@ Public Class clsInstall
    Private Sub CheckFile(ByRef oFTP As clsFTP, ByVal sSourceFile As String, ByVal sDestFile As String, ByVal sVersion As String, ByVal sFileDate As String, ByVal sBeschreibung As String)
       Dim sVersionLocalFile As String
       Dim sDateLocalFile As String
+      Dim oVersion As Version = Nothing
+      Dim oVersionLocalFile As Version = Nothing
 
       If Dir(sDestFile) <> "" Then
          ' hat die Datei eine Version?
          If sVersion <> "" Then
             sVersionLocalFile = FileVersionInfo.GetVersionInfo(sDestFile).FileVersion
 
-            If sVersion > sVersionLocalFile Then
+            ' Versionen wie 10.0.0.0 und 9.0.0.0 numerisch vergleichen; nicht lesbare (z.B. ohne lokale Version) als Text.
+            If If(Version.TryParse(sVersion, oVersion) AndAlso Version.TryParse(sVersionLocalFile, oVersionLocalFile), oVersion > oVersionLocalFile, sVersion > sVersionLocalFile) Then
                RaiseEvent InstallStep($"{sBeschreibung} wird aktualisiert.")
                Download(oFTP, sSourceFile, sDestFile)
             Else
@@ -198,15 +203,21 @@ Public Class clsInstall
    Private Sub Download(ByRef oFTP As clsFTP, ByVal sSourceFile As String, ByVal sDestFile As String)
       If oFTP Is Nothing Then oFTP = New clsFTP
 
-      If My.Computer.FileSystem.FileExists(sDestFile) Then
-         Try
-            My.Computer.FileSystem.DeleteFile(sDestFile)
-         Catch ex As Exception
-            RaiseEvent InstallError($"Eine vorhandene Datei konnte nicht entfernt werden!{vbNewLine}Stellen Sie sicher, dass das Zielverzeichnis nicht schreibgeschützt und die Anwendung nicht aktiv ist.")
-         End Try
+      ' Erst in eine temporäre Datei laden; die vorhandene Datei wird nur nach erfolgreichem Download ersetzt.
+      Dim sTempFile As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+      If Not oFTP.Download(My.Settings.Company, My.Settings.Project, My.Settings.Application, "", sSourceFile, sTempFile) Then
+         mbDownloadFehler = True
+         Exit Sub
       End If
 
-      oFTP.Download(My.Settings.Company, My.Settings.Project, My.Settings.Application, "", sSourceFile, sDestFile)
+      Try
+         If My.Computer.FileSystem.FileExists(sDestFile) Then
+            My.Computer.FileSystem.DeleteFile(sDestFile)
+         End If
+         My.Computer.FileSystem.MoveFile(sTempFile, sDestFile)
+      Catch ex As Exception
+         RaiseEvent InstallError($"Eine vorhandene Datei konnte nicht entfernt werden!{vbNewLine}Stellen Sie sicher, dass das Zielverzeichnis nicht schreibgeschützt und die Anwendung nicht aktiv ist.")
+      End Try
    End Sub
 
 End Class

@@ -97,4 +97,34 @@ Public Class clsInstallTests
         Assert.True(File.Exists(sGestartet))
     End Sub
 
+    <Fact>
+    Public Sub Update_FehlgeschlagenerDownloadBehaeltDateiUndMeldetFehler()
+        Chilkat.Ftp2.UnlockedByTest = True
+        Lokal("fehlt.txt", "lokal", #1/1/2000#)
+        Using oServer As New UpdateServer("fehlt.txt;;;2020-01-01;ACTIVE;Fehlende Datei"), oMeldungen As New Meldungen()
+            Assert.False(Aktualisieren())
+        End Using
+
+        Assert.Single(lstFehler)
+        Assert.Equal("lokal", Inhalt("fehlt.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub Update_VergleichtVersionenAlsZahlen()
+        Chilkat.Ftp2.UnlockedByTest = True
+        For Each a In {({"neun.dll", "9.0.0.0"}), ({"zehn.dll", "10.0.0.0"})}
+            Using oCompiler As New Microsoft.CSharp.CSharpCodeProvider()
+                oCompiler.CompileAssemblyFromSource(New CodeDom.Compiler.CompilerParameters() With {.OutputAssembly = Path.Combine(sOrdner, a(0))},
+                    $"[assembly: System.Reflection.AssemblyFileVersion(""{a(1)}"")] class K {{ }}")
+            End Using
+        Next
+        Using oServer As New UpdateServer("neun.dll;;10.0.0.0;;ACTIVE;Neuer" & vbCrLf & "zehn.dll;;9.0.0.0;;ACTIVE;Älter", "neun.dll", "neu", "zehn.dll", "alt"),
+              oMeldungen As New Meldungen()
+            Assert.True(Aktualisieren())
+        End Using
+
+        Assert.Equal("neu", Inhalt("neun.dll"))
+        Assert.Equal("10.0.0.0", Diagnostics.FileVersionInfo.GetVersionInfo(Path.Combine(sOrdner, "zehn.dll")).FileVersion)
+    End Sub
+
 End Class

@@ -314,11 +314,12 @@ Partial Public Class frmAntragGruppenunfall
                         ' most half of the total. Example: total 300,000 and per person 200,000
                         ' gives 200,000 > 100,000, so a warning offers 100,000 as the limit.
                         If objKalkulation.GesamtversicherungssummePerson > GesamtversicherungssummeGruppenGesamt - objKalkulation.GesamtversicherungssummePerson Then
-                            ' The result comes from the user's answer, so OK lets the check pass
-                            ' anyway. Without messages this check never fails validation.
+                            ' OK lets this check pass anyway and Cancel fails validation; an
+                            ' earlier failure stays. Without messages this check never fails
+                            ' validation.
                             If bShowMessage Then
                                 '    Versicherungssumme in Gruppe kann nicht höher 
-                                bReturnValue = RentadorMsgBox(
+                                bReturnValue = bReturnValue And RentadorMsgBox(
                                     String.Format("Die Versicherung aus Todes- und Invaliditätsgrundsumme für jede versicherte Person sollte nicht höher sein als die Hälfte der Gesamtversicherungssumme aus Todes- und Invaliditätsgrundsumme für alle versicherten Personen zusammen." & vbCrLf & vbCrLf &
                                                   "Bitte reduzieren Sie die Versicherungssumme für Todes- und Invaliditätsgrundsumme in Gruppe Nr. {0} auf {2:c2}." & vbCrLf & vbCrLf &
                                                   "Wollen Sie dennoch fortfahren?",

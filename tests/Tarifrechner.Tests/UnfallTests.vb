@@ -257,6 +257,26 @@ Public Class UnfallTests
         End Using
     End Sub
 
+    ''' <summary>A failed company check stays failed when the user goes on past a later group's sum warning.</summary>
+    <Fact>
+    Public Sub Betrieb_FehlerBleibtTrotzFortfahrenBeiSummenwarnung()
+        Using frm = NeuBetrieb(2, 10000D, 0D)
+            frm.objGUVBetrieb.cmdAddDetailGruppeBetriebe.PerformClick()
+            With frm.objGUVBetrieb.grpGruppenBetriebe04.Controls.OfType(Of ucDetailBetrieb)().Single(Function(r) r.LfdNummer = 2)
+                .cmbHauptwagnis.EditValue = "Bäckerei"
+                .cmbAltersgruppe.SelectedIndex = 0
+                .txtAnzahlPersonen.EditValue = "1"
+            End With
+            frm.GruppeBetrieb(2).curGUBInvaliditätGrundsumme.DecimalValue = 1000000D
+            ' No large company: this alone fails the tariff concept.
+            frm.objGUVBetrieb.optGUB02_02.SelectedIndex = 1
+            Using oMeldungen As New Meldungen()
+                Assert.False(CBool(Privat(frm, "ValidierungGültigkeitTarifierungskonzept", True)))
+                Assert.Equal(2, oMeldungen.Texte.Count)
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>A file that is no XML is refused, so no empty form opens under its name.</summary>
     <Fact>
     Public Sub Laden_UnlesbareDateiWirdAbgewiesen()

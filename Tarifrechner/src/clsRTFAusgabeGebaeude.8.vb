@@ -212,10 +212,10 @@ Partial Public Class clsRTFAusgabeGebaeude
                         oControl = CType(oGroupControl.Control, panelGebäudeVersicherung)
 
                         With oControl
-                            ' Surcharges come first, then discounts with a leading minus, each as
-                            ' "FE", "LW" or "ST". The n1 format gives one decimal place with the
-                            ' current culture's separator. Every fragment ends in a space so that
-                            ' fragments and risks can be joined directly.
+                            ' Special discounts (perSN) come first, then risk surcharges (perRZ)
+                            ' with a leading minus, each as "FE", "LW" or "ST". The n1 format gives
+                            ' one decimal place with the current culture's separator. Every fragment
+                            ' ends in a space so that fragments and risks can be joined directly.
                             If .perSN_FE.DecimalValue <> 0 Then
                                 SN_RZ_GG = SN_RZ_GG + String.Format("FE {0:n1} ", .perSN_FE.DecimalValue)
                             End If
@@ -228,7 +228,7 @@ Partial Public Class clsRTFAusgabeGebaeude
                                 SN_RZ_GG = SN_RZ_GG + String.Format("ST {0:n1} ", .perSN_ST.DecimalValue)
                             End If
 
-                            ' Rabatt
+                            ' Risikozuschlag
                             If .perRZ_FE.DecimalValue <> 0 Then
                                 SN_RZ_GG = SN_RZ_GG + String.Format("FE -{0:n1} ", .perRZ_FE.DecimalValue)
                             End If
@@ -274,7 +274,7 @@ Partial Public Class clsRTFAusgabeGebaeude
                                 SN_RZ_MV = SN_RZ_MV + String.Format("ST {0:n1} ", .perSN_ST.DecimalValue)
                             End If
 
-                            ' Rabatt
+                            ' Risikozuschlag
                             If .perRZ_FE.DecimalValue <> 0 Then
                                 SN_RZ_MV = SN_RZ_MV + String.Format("FE -{0:n1} ", .perRZ_FE.DecimalValue)
                             End If
@@ -309,8 +309,8 @@ Partial Public Class clsRTFAusgabeGebaeude
                                 SN_RZ_GL = SN_RZ_GL + String.Format("GL {0:n1} ", .perSondernachlass.DecimalValue)
                             End If
 
-                            If .perSondernachlass.DecimalValue <> 0 Then
-                                SN_RZ_GL = SN_RZ_GL + String.Format("GL -{0:n1} ", .perSondernachlass.DecimalValue)
+                            If .perRisikozuschlag.DecimalValue <> 0 Then
+                                SN_RZ_GL = SN_RZ_GL + String.Format("GL -{0:n1} ", .perRisikozuschlag.DecimalValue)
                             End If
                         End With
                     End If

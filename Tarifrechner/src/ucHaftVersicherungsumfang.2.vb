@@ -258,8 +258,7 @@ Partial Public Class ucHaftVersicherungsumfang
                 Return False
             End If
         Catch ex As Exception
-            ' Any exception while building the dates, for example a part outside the Short range,
-            ' gives False instead of an error.
+            ' Any exception while building the dates gives False instead of an error.
             Return False
         End Try
     End Function
@@ -347,11 +346,11 @@ Partial Public Class ucHaftVersicherungsumfang
         ' The day is the text before the first dot. For example, "12.05." gives "12".
         Dim sTag As String = sEingabe.Substring(0, iPunktPos - 1)
 
-        If Not IsNumeric(sTag) Then
+        ' A number outside the Short range (e.g. "40000.") also returns 0, as the value is
+        ' narrowed to Short, which would otherwise throw an OverflowException.
+        If Not IsNumeric(sTag) OrElse Math.Abs(CDbl(sTag)) > Short.MaxValue Then
             Return 0
         Else
-            ' The value is narrowed to Short. A number outside that range throws an
-            ' OverflowException instead of returning 0.
             Return CInt(sTag)
         End If
 
@@ -381,7 +380,7 @@ Partial Public Class ucHaftVersicherungsumfang
                 sMonat = sMonat.Substring(0, iPunktPos - 1)
             End If
 
-            If Not IsNumeric(sMonat) Then
+            If Not IsNumeric(sMonat) OrElse Math.Abs(CDbl(sMonat)) > Short.MaxValue Then
                 Return 0
             Else
                 Return CInt(sMonat)

@@ -406,4 +406,33 @@ Public Class DocumentTests
     End Sub
 #End Region
 
+#Region "Gebäude-Dokument"
+    ''' <summary>The glass risk's special discount (10) and risk surcharge (5) both reach SN_RiZ, in the order and signs of the building and rent-loss entries.</summary>
+    <Fact>
+    Public Sub Gebaeude_GlasSondernachlassUndRisikozuschlagInSN_RiZ()
+        Tarifrechner.My.Forms.mdiApplication.Show()
+        Dim frm As New frmGewerbeGebäude With {.MdiParent = Tarifrechner.My.Forms.mdiApplication}
+        frm.Show()
+        Try
+            frm.cmdModell1.PerformClick()
+            With frm.objVersicherungsort1
+                .objRisikoOrt.txtRisikoPLZ.Text = "20095"
+                .objRisikoOrt.txtRisikoOrt.Text = "Hamburg"
+                .objRisikoOrt.BestimmeZonen()
+                .objGebaeude1.cmbGebaeudeTyp.EditValue = "Gebäude"
+                .objGebaeude1.txtGebaeudeBaujahr.Text = "2000"
+                .objGebaeude1.cmbHauptwagnis.EditValue = "Bäckerei"
+                .objRisikoOrt.chkSparteGL.Checked = True
+            End With
+            Application.DoEvents()
+            Dim oGlas As panelGebäudeGlas = CType(CType(frm.m_arrTarifierung(0).Glas, DevExpress.XtraLayout.LayoutGroup)(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            oGlas.perSondernachlass.DecimalValue = 10D
+            oGlas.perRisikozuschlag.DecimalValue = 5D
+            Assert.Equal("(1.1) GL 10,0 GL -5,0", CStr(clsRTFAusgabeGebaeude.FormData(frm).Rows(0)("SN_RiZ")).Trim())
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+#End Region
+
 End Class

@@ -272,6 +272,26 @@ Public Class HaftTests
     End Sub
 
 
+    ''' <summary>A season day beyond the Short range ("40000.") is refused with the message like any other impossible date.</summary>
+    <Fact>
+    Public Sub Saison_TagUeberDemZahlenbereichAbgewiesen()
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        Try
+            With frm.objHaftVersicherungsumfang
+                Dim e As New System.ComponentModel.CancelEventArgs
+                .chkSaisonbetrieb.Checked = True
+                .txtVon.Text = "40000."
+                MeldungBeantworten(Sub(dlg) Return)
+                GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(.txtVon, {e})
+                Assert.True(e.Cancel)
+                Assert.True(.txtVon.IsError)
+                .txtVon.Text = ""
+            End With
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     Private Shared Function LadeXml(sDatei As String) As Xml.XmlDocument
         Dim oXML As New Xml.XmlDocument
         oXML.Load(sDatei)

@@ -257,6 +257,9 @@ Partial Public Class frmGewerbeGebäude
                 layoutItem.Control = Nothing
             Next 'intI
 
+            '(6) Pauschaldeklarationen der folgenden Versicherungsorte nachrücken
+            VersicherungsortPDEntfernen(iRisikoortIndex + 1)
+
             'Layoutcontrol anpassen
             DeAktivierePanelVisibility(iRisikoortIndex * 5, 19)
 

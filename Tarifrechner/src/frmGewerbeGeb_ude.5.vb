@@ -211,16 +211,18 @@ Partial Public Class frmGewerbeGebäude
 
             'Das Control vom Versicherungsort+1 kopieren 
             objLCI_PDSource.Control = objLCI_PD.Control
+            If objLCI_PDSource.Control IsNot Nothing Then CType(objLCI_PDSource.Control, panelGebäudePauschaldeklaration).VersicherungsortNummer = iVersicherungsortRueck + 1
             ' The active flag moves together with the control, so that flag and panel stay paired.
             m_arrVersicherungsorte(iVersicherungsortRueck).Aktiv = m_arrVersicherungsorte(iVersicherungsortRueck + 1).Aktiv
 
-            'Gebäude anzeigen
-            m_arrTarifierung(iVersicherungsortRueck).Gebäude.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
+            'Pauschaldeklaration anzeigen
+            m_arrVersicherungsorte(iVersicherungsortRueck).Pauschaldeklaration.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
 
         Next iVersicherungsortRueck
 
         'Letzen Versicherungsort verstecken
-        m_arrTarifierung(3).Gebäude.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
+        CType(m_arrVersicherungsorte(3).Pauschaldeklaration(0), DevExpress.XtraLayout.LayoutControlItem).Control = Nothing
+        m_arrVersicherungsorte(3).Pauschaldeklaration.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
 
     End Sub
 

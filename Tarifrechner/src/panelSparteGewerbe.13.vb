@@ -513,7 +513,7 @@ Partial Public Class panelSparteGewerbe
 #End Region
 
 
-    Private Sub hndlSNLRiz_vs_manBS_FE(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsCalc_ABS_ED.Validated, perCalc_Nachlass_ED.Validated, perCalc_Zuschlag_ED.Validated
+    Private Sub hndlSNLRiz_vs_manBS_FE(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsCalc_ABS_F.Validated, perCalc_Nachlass_F.Validated, perCalc_Zuschlag_F.Validated
         ' Fire SN and RiZ can be entered only while the fire absolute rate, discount and surcharge
         ' are all zero and fire cover is ticked.
         Me.perCalc_SN_F.Enabled = (Me.bsCalc_ABS_F.DecimalValue = 0 And Me.perCalc_Nachlass_F.DecimalValue = 0 And Me.perCalc_Zuschlag_F.DecimalValue = 0) And Me.chkCalc_F.Checked

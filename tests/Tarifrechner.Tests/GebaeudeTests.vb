@@ -246,6 +246,23 @@ Public Class GebaeudeTests
         End Try
     End Sub
 
+    ''' <summary>The second location's flat-rate declaration moves up with it, as its building panel does.</summary>
+    <Fact>
+    Public Sub Versicherungsort_ErstenEntfernenRuecktDiePauschaldeklarationNach()
+        Dim frm = NeueBerechnung("Bäckerei", 1000000D)
+        Try
+            frm.cmdAddRisikoort.PerformClick()
+            Dim oPD2 As panelGebäudePauschaldeklaration = CType(frm.m_arrVersicherungsorte(1).Pauschaldeklaration(0), DevExpress.XtraLayout.LayoutControlItem).Control
+            MeldungBeantworten(Sub(dlg) Return)
+            frm.objVersicherungsort1.cmdDelete.PerformClick()
+            Assert.Same(oPD2, CType(frm.m_arrVersicherungsorte(0).Pauschaldeklaration(0), DevExpress.XtraLayout.LayoutControlItem).Control)
+            Assert.Equal(1S, oPD2.VersicherungsortNummer)
+            Assert.Null(CType(frm.m_arrVersicherungsorte(1).Pauschaldeklaration(0), DevExpress.XtraLayout.LayoutControlItem).Control)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A new location, incomplete at first, locks the building pages; building 1 keeps its perils
     ''' (building and Mietverlust) and its premium, also when an empty third one is added and removed.

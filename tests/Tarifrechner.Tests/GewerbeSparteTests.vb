@@ -265,4 +265,19 @@ Public Class GewerbeSparteTests
         End Using
     End Sub
 
+    ''' <summary>A fire absolute rate, once the field is left, locks fire SN and RiZ (as burglary's does for burglary).</summary>
+    <Fact>
+    Public Sub Feuer_AbsoluterBeitragssatzSperrtSNUndRiZ()
+        Using oPanel As New panelSparteGewerbe
+            oPanel.BANR = "10710"
+            oPanel.SparteAusgewaehlt = True
+            oPanel.chkCalc_F.Checked = True
+            Assert.True(oPanel.perCalc_SN_F.Enabled)
+            oPanel.bsCalc_ABS_F.DecimalValue = 3
+            oPanel.bsCalc_ABS_F.DoValidate()
+            Assert.False(oPanel.perCalc_SN_F.Enabled)
+            Assert.False(oPanel.perCalc_RiZ_F.Enabled)
+        End Using
+    End Sub
+
 End Class

@@ -384,8 +384,6 @@ HasRecht_Exit:
         ' IsLoading blocks ResetVorgang while the controls are being filled.
         IsLoading = True
 
-        FileName = My.Computer.FileSystem.GetName(sFileName)
-
         Try
             objXML.Load(sFileName)
             If objXML.SelectSingleNode("/RENTADOR/Produkt").InnerText <> "Gruppenunfallversicherung" Then
@@ -413,6 +411,9 @@ HasRecht_Exit:
                     Exit Function
                 End If
             End If
+
+            ' The file becomes the form's file only once it is accepted.
+            FileName = My.Computer.FileSystem.GetName(sFileName)
 
             Call SuspendLayout()
 

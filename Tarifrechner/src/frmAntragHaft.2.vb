@@ -441,8 +441,8 @@ Partial Public Class frmAntragHaft
 
 
     ''' <summary>
-    ''' Clears all panels and file information. AnlagenOK is cleared because any earlier attachment
-    ''' state no longer matches.
+    ''' Clears all panels and, unless a file is being loaded, the file information. AnlagenOK is
+    ''' cleared because any earlier attachment state no longer matches.
     ''' </summary>
     Private Sub ResetEingaben(Optional ByVal bResetWagnis As Boolean = True)
 
@@ -474,8 +474,11 @@ Partial Public Class frmAntragHaft
         End If
 
 
-        FileName = ""
-        Vorgang = ""
+        ' While loading, the number and file of the loaded case are kept, as in ResetVorgang.
+        If Not IsLoading Then
+            FileName = ""
+            Vorgang = ""
+        End If
 
         SetTitle()
 

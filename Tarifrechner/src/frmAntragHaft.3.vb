@@ -222,9 +222,9 @@ Partial Public Class frmAntragHaft
             ' that whole section while the remaining sections are still saved.
             sValue = ""
             sValue += ExportValue("Betriebsart", cmbHauptwagnis)
-            sValue += String.Format("<{1}>{0}</{1}>", txtWagnisnummer.Text, "Wagnisnummer")
-            sValue += String.Format("<{1}>{0}</{1}>", txtTarifabschnitt.Text, "Tarifabschnitt")
-            sValue += String.Format("<{1}>{0}</{1}>", txtTarifbezeichnung.Text, "Tarifbezeichnung")
+            sValue += String.Format("<{1}>{0}</{1}>", ParseAttributeValue(txtWagnisnummer.Text), "Wagnisnummer")
+            sValue += String.Format("<{1}>{0}</{1}>", ParseAttributeValue(txtTarifabschnitt.Text), "Tarifabschnitt")
+            sValue += String.Format("<{1}>{0}</{1}>", ParseAttributeValue(txtTarifbezeichnung.Text), "Tarifbezeichnung")
 
             sXML &= String.Format("<{1}>{0}</{1}>", sValue, "Hauptwagnis") & vbNewLine
         Catch ex As Exception
@@ -323,8 +323,6 @@ Partial Public Class frmAntragHaft
         ' Vorgang and FileName.
         IsLoading = True
 
-        FileName = My.Computer.FileSystem.GetName(sFileName)
-
         Try
             If ParameterLoaded = False Then Call Init()
             oXML.Load(sFileName)
@@ -365,6 +363,9 @@ Partial Public Class frmAntragHaft
             Catch ex As Exception
 
             End Try
+
+            ' The file becomes the form's file only once it is accepted.
+            FileName = My.Computer.FileSystem.GetName(sFileName)
 
             'Vorgangsnummer
             Vorgang = oXML.SelectSingleNode("/RENTADOR/Vorgang").InnerText

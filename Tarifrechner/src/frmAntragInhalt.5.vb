@@ -134,8 +134,6 @@ Partial Public Class frmAntragInhalt
 
         IsLoading = True
 
-        FileName = My.Computer.FileSystem.GetName(sFileName)
-
         ' XML laden
         Try
             xmlDocument.Load(sFileName)
@@ -161,6 +159,9 @@ Partial Public Class frmAntragInhalt
                     Exit Function
                 End If
             End If
+
+            ' The file becomes the form's file only once it is accepted.
+            FileName = My.Computer.FileSystem.GetName(sFileName)
 
             SuspendLayout()
             Vorgang = xmlDocument.SelectSingleNode("/RENTADOR/Vorgang").InnerText

@@ -392,6 +392,13 @@ Partial Public Class frmAntragInhalt
         End If
     End Sub
 
+    ' The flat-rate declaration grid the user last entered; its marked row is the one to delete.
+    Private m_oPDGridZuletzt As DevExpress.XtraGrid.GridControl
+
+    Private Sub objGridControlPD_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles objGridControlPD_F.Enter, objGridControlPD_ED.Enter, objGridControlPD_LW.Enter, objGridControlPD_ST.Enter, objGridControlPD_F_BU.Enter, objGridControlPD_ED_BU.Enter, objGridControlPD_LW_BU.Enter, objGridControlPD_ST_BU.Enter
+        m_oPDGridZuletzt = CType(sender, DevExpress.XtraGrid.GridControl)
+    End Sub
+
     Private Sub cmdPDDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPDDel1.Click
         Dim cGrid As GridView
         ' Tab page index 0 to 3 maps to the fire, ED, LW and ST grids. Any other index falls back
@@ -446,10 +453,13 @@ Partial Public Class frmAntragInhalt
                 End If
         End Select
 
+        ' Only the grid the user last entered counts, so a row focused in the other grid is not
+        ' deleted; the second delete check then only repeats the first.
+        If m_oPDGridZuletzt Is cGridBU.GridControl Then cGrid = cGridBU Else cGridBU = cGrid
+
         Try
 
-            ' The main grid's focused row is tried first and the business-interruption grid
-            ' second. Only rows flagged bManuell can be deleted.
+            ' Only rows flagged bManuell can be deleted.
             If CType(cGrid.GetFocusedRowCellValue("bManuell"), Boolean) Then
                 cGrid.DeleteRow(cGrid.FocusedRowHandle)
             ElseIf CType(cGridBU.GetFocusedRowCellValue("bManuell"), Boolean) Then

@@ -267,8 +267,6 @@ Partial Public Class frmAntragLWFeuer
         ' back.
         IsLoading = True
 
-        FileName = My.Computer.FileSystem.GetName(sFileName)
-
         Try
             xmlAntrag.Load(sFileName)
 
@@ -301,6 +299,9 @@ Partial Public Class frmAntragLWFeuer
                     Exit Function
                 End If
             End If
+
+            ' The file becomes the form's file only once it is accepted.
+            FileName = My.Computer.FileSystem.GetName(sFileName)
 
             Me.SuspendLayout()
 

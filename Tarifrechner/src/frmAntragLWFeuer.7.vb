@@ -319,6 +319,13 @@ Partial Public Class frmAntragLWFeuer
 
     End Sub
 
+    ' The flat-rate declaration grid the user last entered; its marked row is the one to delete.
+    Private m_oPDGridZuletzt As DevExpress.XtraGrid.GridControl
+
+    Private Sub objGridControlPD_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles objGridControlPD_F.Enter, objGridControlPD_ED.Enter, objGridControlPD_LW.Enter, objGridControlPD_ST.Enter, objGridControlPD_F_BU.Enter, objGridControlPD_ED_BU.Enter, objGridControlPD_LW_BU.Enter, objGridControlPD_ST_BU.Enter
+        m_oPDGridZuletzt = CType(sender, DevExpress.XtraGrid.GridControl)
+    End Sub
+
     ''' <summary>
     ''' Only rows flagged bManuell, which are the rows created by cmdPDAdd_Click, can be deleted.
     ''' </summary>
@@ -355,6 +362,9 @@ Partial Public Class frmAntragLWFeuer
                 If objGridControlPD_F_BU.Enabled Then theGridBU = objGridViewPD_F_BU Else theGridBU = theGrid
         End Select
 
+        ' Only the grid the user last entered counts, so a row focused in the other grid is not
+        ' deleted; the second delete check then only repeats the first.
+        If m_oPDGridZuletzt Is theGridBU.GridControl Then theGrid = theGridBU Else theGridBU = theGrid
 
         ' Any exception while reading the flag or deleting the row is answered with the
         ' older-version message. A DBNull bManuell fails the implicit Boolean conversion under

@@ -329,9 +329,11 @@ Partial Public Class frmGewerbeGebäude
 
 
         ' Cleared before SetTitle so the caption shows only the customer title or the bare
-        ' caption.
-        FileName = ""
-        Vorgang = ""
+        ' caption. While loading, the number of the loaded case is kept, as in ResetVorgang.
+        If Not IsLoading Then
+            FileName = ""
+            Vorgang = ""
+        End If
 
         SetTitle()
         tabControlHaft.SelectedTabPageIndex = 0

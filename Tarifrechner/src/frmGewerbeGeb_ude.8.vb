@@ -58,6 +58,7 @@ Partial Public Class frmGewerbeGebäude
                 Call RentadorMsgBox(String.Format("Bei dem ausgewählten Antrag handelt es sich um keinen Antrag '{0}'!", "Dialog Gewerbe"), _
                                     MsgBoxStyle.Exclamation, _
                                     "Dialog Gewerbe Tarifrechner")
+                IsLoading = False
                 Exit Function
             End If
 
@@ -69,6 +70,7 @@ Partial Public Class frmGewerbeGebäude
                                   MsgBoxStyle.Exclamation, _
                                   "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
                 Else
+                    IsLoading = False
                     Return False
                 End If
             End If
@@ -79,6 +81,7 @@ Partial Public Class frmGewerbeGebäude
                       MsgBoxStyle.Exclamation, _
                       "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
                 Else
+                    IsLoading = False
                     Exit Function
                 End If
             End If
@@ -95,6 +98,7 @@ Partial Public Class frmGewerbeGebäude
                                       MsgBoxStyle.Exclamation, _
                                       "Dialog Gewerbe Tarifrechner") = MsgBoxResult.Ok Then
                     Else
+                        IsLoading = False
                         Exit Function
                     End If
                 End If

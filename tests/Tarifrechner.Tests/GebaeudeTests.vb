@@ -73,6 +73,7 @@ Public Class GebaeudeTests
         Directory.CreateDirectory(sOrdner)
         Dim frm = NeueBerechnung("Bäckerei", 1000000D)
         Dim ySumme = frm.curBruttoSum.DecimalValue
+        frm.Vorgang = "4711"
         GetType(frmGewerbeGebäude).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Baeckerei.xml", sOrdner, False})
         frm.Close()
         Dim sDatei = Path.Combine(sOrdner, "Baeckerei.xml")
@@ -84,6 +85,8 @@ Public Class GebaeudeTests
             Assert.Equal("Bäckerei", frm2.objVersicherungsort1.objGebaeude1.cmbHauptwagnis.Text)
             Assert.Equal(1000000D, Gebäudepanel(frm2, 0).curCalc_GG_VSU1.DecimalValue)
             Assert.Equal(ySumme, frm2.curBruttoSum.DecimalValue)
+            ' The loaded case keeps its number, so saving it again does not start a new case.
+            Assert.Equal("4711", frm2.Vorgang)
         Finally
             frm2.Close()
             File.Delete(sDatei)
@@ -188,6 +191,8 @@ Public Class GebaeudeTests
             Assert.False(frm.LoadAntrag(sDatei))
             Assert.Contains("keinen Antrag", sMeldung)
             Assert.False(frm.Modell1)
+            ' The refused file leaves the form calculating as before.
+            Assert.False(frm.IsLoading)
         Finally
             frm.Close()
             File.Delete(sDatei)

@@ -219,6 +219,8 @@ Public Class GewerbeTests
         File.WriteAllText(sDatei, "<RENTADOR><Produkt>Haftpflichtversicherung</Produkt></RENTADOR>")
         Using frm As New frmAntragInhalt
             Assert.False(frm.LoadAntrag(sDatei))
+            ' The refused file does not become the form's file.
+            Assert.Equal("", frm.FileName & "")
         End Using
         Assert.Contains(m_lstMeldungen, Function(m) m.Contains("keinen Antrag"))
     End Sub
@@ -275,6 +277,32 @@ Public Class GewerbeTests
             With frm.objBeitragsberechnung
                 Assert.Equal(.curBB_GG_ZS.DecimalValue, .curBB_GG_NB.DecimalValue - .curBB_GG_SN.DecimalValue + .curBB_GG_RZ.DecimalValue)
             End With
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pauschaldeklaration_LoeschenNurInDerMarkiertenTabelle()
+        Using frm = NeueBerechnungMitBUUndSondernachlass()
+            frm.tabKalkulation.SelectedTabPage = frm.pgCalcEE
+            frm.tabPD.SelectedTabPageIndex = 0
+            Application.DoEvents()
+            ' A hand-entered row in the BU table, focused there.
+            Dim oBU As DataTable = frm.objGridControlPD_F_BU.DataSource
+            Dim oRow As DataRow = oBU.NewRow()
+            oRow("bManuell") = True
+            oBU.Rows.Add(oRow)
+            frm.objGridViewPD_F_BU.FocusedRowHandle = frm.objGridViewPD_F_BU.RowCount - 1
+            ' The user then marks a standard row of the contents table and deletes.
+            frm.ActiveControl = frm.objGridControlPD_F
+            frm.objGridViewPD_F.FocusedRowHandle = 0
+            Assert.False(CBool(frm.objGridViewPD_F.GetFocusedRowCellValue("bManuell")))
+            frm.cmdPDDel1.PerformClick()
+            Assert.Contains(m_lstMeldungen, Function(m) m.Contains("nur manuell hinzugefügte"))
+            Assert.Equal(DataRowState.Added, oRow.RowState)
+            ' Marked in the BU table, the hand-entered row is deleted.
+            frm.ActiveControl = frm.objGridControlPD_F_BU
+            frm.cmdPDDel1.PerformClick()
+            Assert.Equal(DataRowState.Detached, oRow.RowState)
         End Using
     End Sub
 

@@ -103,6 +103,7 @@ Public Class HaftTests
         Dim yBrutto = frm.curBruttoBeitragGesamt.DecimalValue
         frm.objPanelProdukthaftpflicht.memoProdHaft01.Text = "Backwaren"
         frm.objPanelProdukthaftpflicht.chkZiffer4_2.Checked = True
+        frm.Vorgang = "4711"
         ' SaveAntrag without prompt, as EditAnschreiben saves its temporary file.
         GetType(frmAntragHaft).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Baeckerei.xml", sOrdner, False})
         frm.Close()
@@ -117,11 +118,30 @@ Public Class HaftTests
             Assert.Equal(800000D, frm2.objHaftVersicherungsumfang.curRisikosumme1.DecimalValue)
             Assert.Equal("Backwaren", frm2.objPanelProdukthaftpflicht.memoProdHaft01.Text)
             Assert.True(frm2.objPanelProdukthaftpflicht.chkZiffer4_2.Checked)
+            ' The loaded case keeps its number and file, so saving it again does not start a new case.
+            Assert.Equal("4711", frm2.Vorgang)
+            Assert.Equal("Baeckerei.xml", frm2.FileName)
             ' 800.000 x 0,001 x 3,2 = 2.560 net.
             Assert.Equal(2560D * 1.19D, yBrutto)
             Assert.Equal(yBrutto, frm2.curBruttoBeitragGesamt.DecimalValue)
         Finally
             frm2.Close()
+            File.Delete(sDatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Speichern_ZeichenDerTarifbezeichnungBleibenLesbar()
+        Dim sOrdner = Path.Combine(Path.GetTempPath(), "HaftTests")
+        Directory.CreateDirectory(sOrdner)
+        Dim frm = NeueBerechnung("Bäckerei", 0, 500000D)
+        frm.txtTarifbezeichnung.Text = "Handwerk & Handel <Sonstige>"
+        GetType(frmAntragHaft).GetMethod("SaveAntrag", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {"Zeichen.xml", sOrdner, False})
+        frm.Close()
+        Dim sDatei = Path.Combine(sOrdner, "Zeichen.xml")
+        Try
+            Assert.Equal("Handwerk & Handel <Sonstige>", GetNodeText(LadeXml(sDatei), "/RENTADOR/Antrag/Hauptwagnis/Tarifbezeichnung"))
+        Finally
             File.Delete(sDatei)
         End Try
     End Sub
@@ -137,6 +157,8 @@ Public Class HaftTests
             Assert.False(frm.LoadAntrag(sDatei))
             Assert.Contains("keinen Antrag", sMeldung)
             Assert.Null(frm.cmbHauptwagnis.EditValue)
+            ' The refused file does not become the form's file.
+            Assert.Equal("", frm.FileName & "")
         Finally
             frm.Close()
             File.Delete(sDatei)

@@ -285,6 +285,7 @@ Public Class UnfallTests
         Using oMeldungen As New Meldungen(), frm As New frmAntragGruppenunfall
             Assert.False(frm.LoadAntrag(sDatei))
             Assert.Single(oMeldungen.Texte)
+            Assert.Equal("", frm.FileName & "")
         End Using
         File.Delete(sDatei)
     End Sub

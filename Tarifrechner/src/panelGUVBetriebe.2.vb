@@ -228,12 +228,16 @@ Partial Public Class panelGUVBetriebe
     End Sub
 
     Private Sub objDetailGruppeBetriebe_RisikoChanged(ByVal sender As ucDetailBetrieb) Handles objDetailGruppeBetriebe.RisikoChanged
-        ' Rows without a numeric person count raise no RisikoChanged. The flag
-        ' optGUB03_01.SelectedIndex = 0 is True only for the first option and False when nothing
-        ' is selected (-1).
-        If IsNumeric(sender.txtAnzahlPersonen.Text) Then
-            RaiseEvent RisikoChanged(sender.LfdNummer, sender.txtGefahrengruppe.Text, CInt(sender.txtAnzahlPersonen.Text), AnzahlPersonenGesamt(), sender.Freizeitschutz, sender.Tagegeld, sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
-        End If
+        ' Rows without a numeric person count raise no RisikoChanged. Nor, as in
+        ' RaiseRisikoChanged, do rows whose count does not fit the event's Short (above 32767).
+        ' The flag optGUB03_01.SelectedIndex = 0 is True only for the first option and False when
+        ' nothing is selected (-1).
+        Try
+            If IsNumeric(sender.txtAnzahlPersonen.Text) Then
+                RaiseEvent RisikoChanged(sender.LfdNummer, sender.txtGefahrengruppe.Text, CInt(sender.txtAnzahlPersonen.Text), AnzahlPersonenGesamt(), sender.Freizeitschutz, sender.Tagegeld, sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
+            End If
+        Catch ex As Exception
+        End Try
     End Sub
     Private ReadOnly Property MinAlter() As Short
         Get
@@ -241,9 +245,9 @@ Partial Public Class panelGUVBetriebe
         End Get
     End Property
     Public Function ValidierungGültigkeitTarifierungskonzept(Optional ByVal bShowMessage As Boolean = True) As Boolean
-        ' SelectedIndex 1 is the answer the warning refers to, and it blocks whatever branch is
-        ' selected.
-        If optGUB02_02.SelectedIndex = 1 Then
+        ' SelectedIndex 1 is the answer the warning refers to. As in the change handler, it blocks
+        ' only "Landwirtschaft und Weinbau", the one branch that shows the question.
+        If optGUB02_02.SelectedIndex = 1 And cmbGUB02_01.EditValue = "Landwirtschaft und Weinbau" Then
             If bShowMessage Then RentadorMsgBox("Handelt es sich um keinen Großbetrieb mit hauptberuflich angestellten Mitarbeitern, " & _
                                                 "können wir Versicherungsschutz für diese Betriebe nur über die Familienunfallversicherung " & _
                                                 "im Bereich Privatkunden anbieten.", MsgBoxStyle.Exclamation, "")

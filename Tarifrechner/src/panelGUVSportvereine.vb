@@ -495,25 +495,33 @@ Partial Public Class panelGUVSportvereine
     End Sub
 
     Private Sub objDetailSportverein_RisikoChanged(ByVal sender As ucDetailSportverein) Handles objDetailSportverein.RisikoChanged
-        ' RisikoChanged is only raised when the person count is numeric. AnfragePflichtChanged is
-        ' raised in every case.
-        If IsNumeric(sender.txtAnzahlPersonen.Text) Then
-            ' Member rows pass False for all six cover flags, because those options exist only for
-            ' staff rows.
-            RaiseEvent RisikoChanged(2, sender.LfdNummer, sender.txtGefahrengruppe.Text, CShort(sender.txtAnzahlPersonen.Text), _
-                                     AnzahlPersonenGesamt(), False, False, False, False, False, False, sender.MinAlter, sender.MaxAlter)
-        End If
+        ' RisikoChanged is only raised when the person count is numeric and, as in
+        ' RaiseDataChanged, fits the event's Short (up to 32767). AnfragePflichtChanged is raised
+        ' in every case.
+        Try
+            If IsNumeric(sender.txtAnzahlPersonen.Text) Then
+                ' Member rows pass False for all six cover flags, because those options exist only
+                ' for staff rows.
+                RaiseEvent RisikoChanged(2, sender.LfdNummer, sender.txtGefahrengruppe.Text, CShort(sender.txtAnzahlPersonen.Text), _
+                                         AnzahlPersonenGesamt(), False, False, False, False, False, False, sender.MinAlter, sender.MaxAlter)
+            End If
+        Catch ex As Exception
+        End Try
         RaiseEvent AnfragePflichtChanged(AnfragePflichtAntrag)
     End Sub
 
     Private Sub objDetailGruppeBetriebe_RisikoChanged(ByVal sender As ucDetailBetrieb) Handles objDetailBetrieb.RisikoChanged
-        If IsNumeric(sender.txtAnzahlPersonen.Text) Then
-            ' Staff rows pass their own cover options, and the panel-wide optGUB03_01 choice is
-            ' passed as a flag.
-            RaiseEvent RisikoChanged(1, sender.LfdNummer, sender.txtGefahrengruppe.Text, CShort(sender.txtAnzahlPersonen.Text), _
-                                     AnzahlPersonenGesamt(), sender.Freizeitschutz, sender.Tagegeld, _
-                                     sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
-        End If
+        ' As for member rows, a count above 32767 is not reported.
+        Try
+            If IsNumeric(sender.txtAnzahlPersonen.Text) Then
+                ' Staff rows pass their own cover options, and the panel-wide optGUB03_01 choice is
+                ' passed as a flag.
+                RaiseEvent RisikoChanged(1, sender.LfdNummer, sender.txtGefahrengruppe.Text, CShort(sender.txtAnzahlPersonen.Text), _
+                                         AnzahlPersonenGesamt(), sender.Freizeitschutz, sender.Tagegeld, _
+                                         sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
+            End If
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub optGUB03_012_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optGUB03_01.SelectedIndexChanged, optGUB03_02.SelectedIndexChanged, optGUB03_02Mitglieder.SelectedIndexChanged

@@ -52,13 +52,17 @@ Partial Public Class panelGUVVereine
     ''' </summary>
     Private Sub objDetailSportverein_RisikoChanged(ByVal sender As ucDetailVerein) Handles objDetailVerein.RisikoChanged
 
-        ' Rows whose person count is not numeric are not reported, so the container keeps its
-        ' previous figures for them.
-        If IsNumeric(sender.txtAnzahlPersonen.Text) Then
-            Dim lGefahrengruppe As String
-            lGefahrengruppe = GetGefahrengruppeVerein(sender.txtGefahrengruppe.Text, sender.cmbStatus.EditValue)
-            RaiseEvent RisikoChanged(2, sender.LfdNummer, lGefahrengruppe, sender.txtAnzahlPersonen.Text, AnzahlPersonenGesamt, False, False, False, False, False, False, sender.MinAlter, sender.MaxAlter)
-        End If
+        ' Rows whose person count is not numeric, or as in RaiseDataChanged does not fit the
+        ' event's Short (above 32767), are not reported, so the container keeps its previous
+        ' figures for them.
+        Try
+            If IsNumeric(sender.txtAnzahlPersonen.Text) Then
+                Dim lGefahrengruppe As String
+                lGefahrengruppe = GetGefahrengruppeVerein(sender.txtGefahrengruppe.Text, sender.cmbStatus.EditValue)
+                RaiseEvent RisikoChanged(2, sender.LfdNummer, lGefahrengruppe, sender.txtAnzahlPersonen.Text, AnzahlPersonenGesamt, False, False, False, False, False, False, sender.MinAlter, sender.MaxAlter)
+            End If
+        Catch ex As Exception
+        End Try
 
     End Sub
 
@@ -68,9 +72,12 @@ Partial Public Class panelGUVVereine
     ''' </summary>
     Private Sub objDetailGruppeBetriebe_RisikoChanged(ByVal sender As ucDetailBetrieb) Handles objDetailBetrieb.RisikoChanged
 
-        If IsNumeric(sender.txtAnzahlPersonen.Text) Then
-            RaiseEvent RisikoChanged(1, sender.LfdNummer, sender.txtGefahrengruppe.Text, sender.txtAnzahlPersonen.Text, AnzahlPersonenGesamt, sender.Freizeitschutz, sender.Tagegeld, sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
-        End If
+        Try
+            If IsNumeric(sender.txtAnzahlPersonen.Text) Then
+                RaiseEvent RisikoChanged(1, sender.LfdNummer, sender.txtGefahrengruppe.Text, sender.txtAnzahlPersonen.Text, AnzahlPersonenGesamt, sender.Freizeitschutz, sender.Tagegeld, sender.Berufsunfall, sender.Gliedertaxe, optGUB03_01.SelectedIndex = 0, sender.Altersgruppe6570, sender.MinAlter, sender.MaxAlter)
+            End If
+        Catch ex As Exception
+        End Try
 
     End Sub
 

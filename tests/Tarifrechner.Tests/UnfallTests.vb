@@ -268,12 +268,41 @@ Public Class UnfallTests
                 .txtAnzahlPersonen.EditValue = "1"
             End With
             frm.GruppeBetrieb(2).curGUBInvaliditätGrundsumme.DecimalValue = 1000000D
-            ' No large company: this alone fails the tariff concept.
-            frm.objGUVBetrieb.optGUB02_02.SelectedIndex = 1
             Using oMeldungen As New Meldungen()
+                ' No large company in agriculture: this alone fails the tariff concept.
+                frm.objGUVBetrieb.cmbGUB02_01.EditValue = "Landwirtschaft und Weinbau"
+                frm.objGUVBetrieb.optGUB02_02.SelectedIndex = 1
+                oMeldungen.Texte.Clear()
                 Assert.False(CBool(Privat(frm, "ValidierungGültigkeitTarifierungskonzept", True)))
                 Assert.Equal(2, oMeldungen.Texte.Count)
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>Model Betrieb: a "Nein" to the Großbetrieb question, asked for agriculture only, does not block the branch chosen afterwards.</summary>
+    <Fact>
+    Public Sub Betrieb_GrossbetriebZaehltNurInDerLandwirtschaft()
+        Using oMeldungen As New Meldungen(), frm = NeuBetrieb(10, 100000D, 50000D)
+            With frm.objGUVBetrieb
+                .cmbGUB02_01.EditValue = "Landwirtschaft und Weinbau"
+                .optGUB02_02.SelectedIndex = 1
+                Assert.False(.ValidierungGültigkeitTarifierungskonzept(False))
+                .cmbGUB02_01.EditValue = "Bauhandwerk"
+                Assert.True(.ValidierungGültigkeitTarifierungskonzept(False))
+            End With
+        End Using
+    End Sub
+
+    ''' <summary>A person count above 32767 (the Short of the panels' RisikoChanged) typed into any group row does not end the program.</summary>
+    <Fact>
+    Public Sub Personenzahl_UeberShortBereichBrichtNichtAb()
+        Using oMeldungen As New Meldungen(), frm As New frmAntragGruppenunfall
+            frm.Show()
+            frm.objGUVBetrieb.objDetailGruppeBetriebe.txtAnzahlPersonen.EditValue = "40000"
+            frm.objGUVSportvereine.objDetailSportverein.txtAnzahlPersonen.EditValue = "40000"
+            frm.objGUVSportvereine.objDetailBetrieb.txtAnzahlPersonen.EditValue = "40000"
+            frm.objGUVVereine.objDetailVerein.txtAnzahlPersonen.EditValue = "40000"
+            frm.objGUVVereine.objDetailBetrieb.txtAnzahlPersonen.EditValue = "40000"
         End Using
     End Sub
 

@@ -468,6 +468,8 @@ Partial Public Class frmAntragInhalt
                 RentadorMsgBox("Sie können nur manuell hinzugefügte Pauschaldeklarationen löschen." & vbNewLine & _
                                "Bitte markieren Sie die entsprechende Zeile!", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
             End If
+            ' Recalculates after a row is removed so that the premium totals no longer include it.
+            Call BerechnungBeitraegePauschaldeklartionen()
         Catch ex As Exception
             RentadorMsgBox("Diese Antrag wurde mit einer ältern Version der Anwendung erstellt." & vbNewLine & _
                            "Sie können die mit einer ältern Version erfassten Pauschaldeklarationen leider nicht einzeln löschen." & vbNewLine & _

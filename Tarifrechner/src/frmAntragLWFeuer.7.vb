@@ -378,6 +378,8 @@ Partial Public Class frmAntragLWFeuer
                 RentadorMsgBox("Sie können nur manuell hinzugefügte Pauschaldeklarationen löschen." & vbCrLf & _
                         "Bitte markieren Sie die entsprechende Zeile!", MsgBoxStyle.Exclamation, "Dialog Gewerbe Tarifrechner")
             End If
+            ' Recalculates after a row is removed so that the premium totals no longer include it.
+            BerechnungBeitraegePauschaldeklartionen()
         Catch ex As Exception
             RentadorMsgBox("Diese Antrag wurde mit einer ältern Version der Anwendung erstellt." & vbCrLf & _
                         "Sie können die mit einer ältern Version erfassten Pauschaldeklarationen leider nicht einzeln löschen." & vbCrLf & _

@@ -290,7 +290,10 @@ Public Class GewerbeTests
             Dim oBU As DataTable = frm.objGridControlPD_F_BU.DataSource
             Dim oRow As DataRow = oBU.NewRow()
             oRow("bManuell") = True
+            oRow("cBeitrag") = "100,00 €"
             oBU.Rows.Add(oRow)
+            GetType(frmAntragInhalt).GetMethod("BerechnungBeitraegePauschaldeklartionen", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Assert.Equal(100D, frm.objSparteGewerbe.TarifierungFEBU.ErhoehungEntschaedigungsgrenzenTarif)
             frm.objGridViewPD_F_BU.FocusedRowHandle = frm.objGridViewPD_F_BU.RowCount - 1
             ' The user then marks a standard row of the contents table and deletes.
             frm.ActiveControl = frm.objGridControlPD_F
@@ -303,6 +306,8 @@ Public Class GewerbeTests
             frm.ActiveControl = frm.objGridControlPD_F_BU
             frm.cmdPDDel1.PerformClick()
             Assert.Equal(DataRowState.Detached, oRow.RowState)
+            ' Its premium no longer counts.
+            Assert.Equal(0D, frm.objSparteGewerbe.TarifierungFEBU.ErhoehungEntschaedigungsgrenzenTarif)
         End Using
     End Sub
 
